@@ -1,0 +1,3 @@
+Partial Class logins_resetpassword
+    Inherits System.Web.UI.Page
+End Class

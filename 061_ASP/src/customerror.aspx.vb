@@ -79,7 +79,7 @@ Partial Public Class selfdestruct_customerror
 
             ' The provider is prepended here, so the configured connection string must hold only
             ' the connection details.
-            Dim connection As New OleDbConnection("Provider=SQLOLEDB;" & Configuration.ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
+            Dim connection As New OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
             connection.Open()
 
             strSQL = "SELECT BaseColor, BackgroundColor, NavigationMenuType, SiteURL " & _

@@ -291,7 +291,6 @@ Namespace ASP
             Me.SetStringResourcePointer(__stringResource, 0)
             Me.__BuildControlTree(Me)
             Me.AddWrappedFileDependencies(__fileDependencies)
-            Me.ValidateRequestMode = System.Web.UI.ValidateRequestMode.Disabled
         End Sub
 
         <DebuggerNonUserCode()>

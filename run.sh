@@ -1,31 +1,48 @@
 #!/usr/bin/env bash
-# Starts a program of Security: ./run.sh db | web | build | test
+# Builds and starts the programs of Security: ./run.sh db | web | api | mobile | service | build | test
 set -euo pipefail
 cd "$(dirname "$0")"
 export MONO_IOMAP=all DOTNET_CLI_TELEMETRY_OPTOUT=1 DOTNET_NOLOGO=1
 LOGS=${LOGS:-/tmp/security-logs}; mkdir -p "$LOGS"
+MOBILE_PARTS="022 011 019 023 025 026 027 036 082 086 090"
+NOT_WEB_PARTS="$MOBILE_PARTS 034 006"
 
 up() { (exec 3<>"/dev/tcp/127.0.0.1/$1") 2>/dev/null; }
-wait_port() { for _ in $(seq 1 ${2:-120}); do up "$1" && return 0; sleep 0.5; done; echo "port $1 did not open" >&2; return 1; }
+wait_port() { for _ in $(seq 1 240); do up "$1" && return 0; sleep 0.5; done; echo "port $1 did not open" >&2; return 1; }
+
+# Copies the built assemblies of the given parts (and the site's own files) into a site's bin/.
+site_bin() {
+  local site=$1; shift; mkdir -p "$site/bin"
+  for p in "$@"; do cp -u $p*/src/bin/Release/*.dll "$site/bin/" 2>/dev/null || true; done
+  cp -u stubs/WebHost/bin/Release/WebHost.exe "$site"/*.compiled "$site/bin/" 2>/dev/null || true
+}
 
 build() {
   dotnet build Security.slnx -c Release -v q -nologo
-  mkdir -p web/bin
-  cp -u web/src/bin/Release/*.dll [0-9][0-9][0-9]_*/src/bin/Release/*.dll stubs/WebHost/bin/Release/WebHost.exe web/bin/ 2>/dev/null || true
+  local web_parts="web/" n
+  for d in [0-9][0-9][0-9]_*; do n=${d%%_*}; [[ " $NOT_WEB_PARTS " == *" $n "* ]] || web_parts+=" $n"; done
+  site_bin web $web_parts
+  site_bin api 034
+  site_bin mobile $MOBILE_PARTS
 }
 
 db() {
   up 1433 && return 0
-  if ! pg_lsclusters -h 2>/dev/null | grep -q online; then pg_ctlcluster 15 main start; fi
+  pg_lsclusters -h 2>/dev/null | grep -q online || pg_ctlcluster 15 main start
   dotnet build stubs/SqlServer/SqlServer.csproj -c Release -v q -nologo
   nohup dotnet stubs/SqlServer/bin/Release/SqlServer.dll --create-from database/schema.sql >"$LOGS/db.log" 2>&1 &
   wait_port 1433
 }
 
+site() { db; [ "${NO_BUILD:-}" ] || build; exec mono stubs/WebHost/bin/Release/WebHost.exe --root "$1" --port "$2" --user "${WEBHOST_USER:-SECURITY\\admin}"; }
+
 case "${1:-}" in
   db) db ;;
   build) build ;;
-  web) db; build; exec mono stubs/WebHost/bin/Release/WebHost.exe --root web --port 8080 --user "${WEBHOST_USER:-SECURITY\\admin}" ;;
-  test) build; dotnet test tests/WebSite.Tests/WebSite.Tests.vbproj -nologo ;;
-  *) echo "usage: ./run.sh db|web|build|test" >&2; exit 2 ;;
+  web) site web 8080 ;;
+  api) site api 8081 ;;
+  mobile) site mobile 8082 ;;
+  service) db; [ "${NO_BUILD:-}" ] || build; exec mono 006_PasswordstateService/src/bin/Release/006_PasswordstateService.exe ;;
+  test) build; for t in tests/*/*.??proj; do NO_BUILD=1 dotnet test "$t" -nologo; done ;;
+  *) echo "usage: ./run.sh db|web|api|mobile|service|build|test" >&2; exit 2 ;;
 esac

@@ -1,11 +1,11 @@
-Public Module Authenticate
+Partial Public Class Authenticate
 
     ''' <summary>
     ''' Counts a failed sign-in in the session; once the count passes FailedLoginThresholdCount
     ''' within FailedLoginThresholdTime minutes (or at once when the count is 0), the security
     ''' administrators with the user-accounts role get a "Failed Login Attempt" e-mail.
     ''' </summary>
-    Public Sub SendFailedLoginAttemptAlert(ByVal strUserID As String, ByVal LoginType As String)
+    Public Shared Sub SendFailedLoginAttemptAlert(ByVal strUserID As String, ByVal LoginType As String)
         Dim settings As DataRow = SystemSetting.Settings()
         If Not CBool(settings("FailedLoginAttemptsAlert")) Then Exit Sub
         Dim session = HttpContext.Current.Session
@@ -30,4 +30,4 @@ Public Module Authenticate
         Next
     End Sub
 
-End Module
+End Class

@@ -1,8 +1,8 @@
-Public Module Common
+Partial Public Class Common
 
     ''' <summary>The site's colour styling; the custom error page holds it.</summary>
-    Public Function ReturnCSSStyling() As String
+    Public Shared Function ReturnCSSStyling() As String
         Return selfdestruct_customerror.ReturnCSSStyling()
     End Function
 
-End Module
+End Class

@@ -1,10 +1,10 @@
-Public Module Email
+Partial Public Class Email
 
     ''' <summary>
     ''' Queues an e-mail of a template category for the service to send, unless the template is
     ''' disabled, no mail server is set, the address is empty or the user is disabled.
     ''' </summary>
-    Public Sub QueueEmail(ByVal Category As String, ByVal UserID As String, ByVal ToAddress As String, ByVal ToFirstName As String, ByVal AdditionalBodyText As String)
+    Public Shared Sub QueueEmail(ByVal Category As String, ByVal UserID As String, ByVal ToAddress As String, ByVal ToFirstName As String, ByVal AdditionalBodyText As String)
         If ToAddress = "" OrElse SystemSetting.Settings()("MailServer").ToString() = "" Then Exit Sub
         If Database.Query("SELECT Category FROM [EmailTemplates] WHERE Category = @p0 AND Enabled = 1", Category).Rows.Count = 0 Then Exit Sub
         If Database.Query("SELECT UserID FROM [UserAccounts] WHERE UserID = @p0 AND Enabled = 1", UserID).Rows.Count = 0 Then Exit Sub
@@ -13,4 +13,4 @@ Public Module Email
                          Category, ToAddress, ToFirstName, AdditionalBodyText, CStr(session("FirstName")), CStr(session("Surname")), Now, UserID)
     End Sub
 
-End Module
+End Class

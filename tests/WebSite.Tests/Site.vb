@@ -1,0 +1,81 @@
+Imports System.Diagnostics
+Imports System.IO
+Imports System.Net.Sockets
+
+''' <summary>Starts the web site with ./run.sh web for the tests and stops it after them.</summary>
+Public Class Site
+    Implements IDisposable
+
+    Public Const Root As String = "http://127.0.0.1:8080"
+    Private ReadOnly process As Process
+
+    Public Sub New()
+        Dim repo As String = AppContext.BaseDirectory
+        Do Until File.Exists(Path.Combine(repo, "run.sh"))
+            repo = Path.GetDirectoryName(repo)
+        Loop
+        Dim start As New ProcessStartInfo("bash", "run.sh web") With {.WorkingDirectory = repo, .UseShellExecute = False}
+        process = Process.Start(start)
+        Dim until As DateTime = DateTime.Now.AddMinutes(5)
+        Do
+            Try
+                Using client As New TcpClient("127.0.0.1", 8080)
+                    Exit Do
+                End Using
+            Catch ex As SocketException
+                If DateTime.Now > until OrElse process.HasExited Then Throw New Exception("the web site did not start")
+                Threading.Thread.Sleep(500)
+            End Try
+        Loop
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        process.Kill(True)
+    End Sub
+
+End Class
+
+<CollectionDefinition("site")>
+Public Class SiteCollection
+    Implements ICollectionFixture(Of Site)
+End Class
+
+''' <summary>A browser session: keeps cookies, and posts a page's form back with its hidden fields.</summary>
+Public Class Browser
+
+    Private ReadOnly client As New HttpClient(New HttpClientHandler With {.AllowAutoRedirect = False, .CookieContainer = New CookieContainer()}) With {.BaseAddress = New Uri(Site.Root), .Timeout = TimeSpan.FromMinutes(2)}
+    Public Page As String
+    Public Status As HttpStatusCode
+    Public Location As String
+
+    Public Function [Get](ByVal url As String) As String
+        Return Send(New HttpRequestMessage(HttpMethod.Get, url))
+    End Function
+
+    ''' <summary>Posts the current page's form: its hidden and text inputs, the given fields, and __EVENTTARGET.</summary>
+    Public Function PostBack(ByVal url As String, ByVal eventTarget As String, ParamArray fields() As String) As String
+        Dim values As New Dictionary(Of String, String)
+        For Each input As Match In Regex.Matches(Page, "<input[^>]*>")
+            Dim name = Regex.Match(input.Value, "name=""([^""]*)""").Groups(1).Value
+            If name <> "" AndAlso Not input.Value.Contains("type=""checkbox""") Then values(name) = WebUtility.HtmlDecode(Regex.Match(input.Value, "value=""([^""]*)""").Groups(1).Value)
+        Next
+        For Each selectTag As Match In Regex.Matches(Page, "<select[^>]*name=""([^""]*)""[\s\S]*?</select>")
+            values(selectTag.Groups(1).Value) = WebUtility.HtmlDecode(Regex.Match(selectTag.Value, "<option[^>]*selected[^>]*value=""([^""]*)""|<option[^>]*value=""([^""]*)""[^>]*selected").Groups.Cast(Of Group)().Skip(1).FirstOrDefault(Function(g) g.Success)?.Value)
+        Next
+        values("__EVENTTARGET") = eventTarget
+        For i As Integer = 0 To fields.Length - 1 Step 2
+            values(fields(i)) = fields(i + 1)
+        Next
+        Return Send(New HttpRequestMessage(HttpMethod.Post, url) With {.Content = New FormUrlEncodedContent(values)})
+    End Function
+
+    Private Function Send(ByVal request As HttpRequestMessage) As String
+        Using response As HttpResponseMessage = client.Send(request)
+            Status = response.StatusCode
+            Location = If(response.Headers.Location?.OriginalString, "")
+            Page = response.Content.ReadAsStringAsync().Result
+        End Using
+        Return Page
+    End Function
+
+End Class

@@ -30,7 +30,10 @@ db() {
   up 1433 && return 0
   pg_lsclusters -h 2>/dev/null | grep -q online || pg_ctlcluster 15 main start
   dotnet build stubs/SqlServer/SqlServer.csproj -c Release -v q -nologo
-  nohup dotnet stubs/SqlServer/bin/Release/SqlServer.dll --create-from database/schema.sql >"$LOGS/db.log" 2>&1 &
+  runuser -u postgres -- psql -qtc "SELECT 1 FROM pg_roles WHERE rolname = 'root'" | grep -q 1 ||
+    runuser -u postgres -- psql -qc "CREATE ROLE root SUPERUSER LOGIN"
+  nohup dotnet stubs/SqlServer/bin/Release/SqlServer.dll --pg "Host=/var/run/postgresql;Username=root;Database=postgres" \
+    --create-from database/schema.sql >"$LOGS/db.log" 2>&1 &
   wait_port 1433
 }
 

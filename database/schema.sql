@@ -718,3 +718,6 @@ INSERT INTO [EmailTemplates] ([Category], [Enabled]) VALUES (N'Password Updated'
 INSERT INTO [EmailTemplates] ([Category], [Enabled]) VALUES (N'Password Viewed', 1)
 INSERT INTO [EmailTemplates] ([Category], [Enabled]) VALUES (N'Self Destruct Message Read', 1)
 GO
+INSERT INTO [UserAccounts] ([UserID], [FirstName], [Surname], [EmailAddress], [Enabled]) VALUES (N'SECURITY\admin', N'Security', N'Admin', N'admin@security.test', 1)
+INSERT INTO [SecurityAdmins] ([UserID], [Role_UserAccounts]) VALUES (N'SECURITY\admin', 1)
+GO

@@ -75,26 +75,14 @@ namespace Telerik.Web.UI
 
         private byte[] Draw(string code)
         {
-            var rnd = new Random();
             using (var bmp = new Bitmap(CaptchaImage.Width, CaptchaImage.Height))
             using (var g = Graphics.FromImage(bmp))
-            using (var font = new Font(FontFamily.GenericSansSerif, CaptchaImage.Height * 0.45f, FontStyle.Bold, GraphicsUnit.Pixel))
+            using (var font = new Font(FontFamily.GenericMonospace, CaptchaImage.Height * 0.5f, FontStyle.Bold, GraphicsUnit.Pixel))
             using (var ms = new MemoryStream())
             {
                 g.SmoothingMode = SmoothingMode.AntiAlias;
                 g.Clear(Color.WhiteSmoke);
-                float step = (float)CaptchaImage.Width / (code.Length + 1);
-                for (int i = 0; i < code.Length; i++)
-                {
-                    var state = g.Save();
-                    g.TranslateTransform(step * (i + 0.5f), CaptchaImage.Height * 0.2f + rnd.Next(-4, 5));
-                    g.RotateTransform(rnd.Next(-20, 21));
-                    g.DrawString(code[i].ToString(), font, Brushes.DimGray, 0, 0);
-                    g.Restore(state);
-                }
-                using (var pen = new Pen(Color.Silver, 1))
-                    for (int i = 0; i < 6; i++)
-                        g.DrawLine(pen, rnd.Next(CaptchaImage.Width), rnd.Next(CaptchaImage.Height), rnd.Next(CaptchaImage.Width), rnd.Next(CaptchaImage.Height));
+                g.DrawString(code, font, Brushes.DimGray, CaptchaImage.Height * 0.2f, CaptchaImage.Height * 0.2f);
                 bmp.Save(ms, ImageFormat.Png);
                 return ms.ToArray();
             }

@@ -79,3 +79,17 @@ Public Class Browser
     End Function
 
 End Class
+
+''' <summary>Reads the database behind the stand-in directly, to see what a job wrote.</summary>
+Public Module Database
+
+    Public Function Scalar(ByVal sql As String) As Object
+        Using connection As New Npgsql.NpgsqlConnection("Host=/var/run/postgresql;Username=root;Database=passwordstate")
+            connection.Open()
+            Using command As New Npgsql.NpgsqlCommand(sql, connection)
+                Return command.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+End Module

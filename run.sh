@@ -46,6 +46,9 @@ case "${1:-}" in
   api) site api 8081 ;;
   mobile) site mobile 8082 ;;
   service) db; [ "${NO_BUILD:-}" ] || build; exec mono 006_PasswordstateService/src/bin/Release/006_PasswordstateService.exe ;;
-  test) build; for t in tests/*/*.??proj; do NO_BUILD=1 dotnet test "$t" -nologo; done ;;
+  test) build; pkill -f stubs/SqlServer/bin/ || true; sleep 1
+    # The tests start from a database made anew from database/schema.sql.
+    pg_lsclusters -h 2>/dev/null | grep -q online && runuser -u postgres -- psql -qc "DROP DATABASE IF EXISTS passwordstate WITH (FORCE)"
+    db; for t in tests/*/*.??proj; do NO_BUILD=1 dotnet test "$t" -nologo; done ;;
   *) echo "usage: ./run.sh db|web|api|mobile|service|build|test" >&2; exit 2 ;;
 esac

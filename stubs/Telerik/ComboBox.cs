@@ -74,8 +74,6 @@ namespace Telerik.Web.UI
         public string OnClientDropDownClosing { get; set; }
         public string OnClientFocus { get; set; }
         public string OnClientItemsRequested { get; set; }
-        public string OnClientDropDownOpening { get; set; }
-        public string OnClientLoad { get; set; }
 
         public event RadComboBoxSelectedIndexChangedEventHandler SelectedIndexChanged;
 
@@ -106,9 +104,7 @@ namespace Telerik.Web.UI
         public RadComboBoxItem FindItemByText(string text, bool ignoreCase) => items.FindItemByText(text, ignoreCase);
         public RadComboBoxItem FindItemByValue(string value) => items.FindItemByValue(value);
         public RadComboBoxItem FindItemByValue(string value, bool ignoreCase) => items.FindItemByValue(value, ignoreCase);
-        public int FindItemIndexByValue(string value) => items.FindItemIndexByValue(value);
         public void ClearSelection() => Select(null);
-        public void ClearCheckedItems() { foreach (var i in items) i.Checked = false; }
         public void SortItems()
         {
             int dir = Sort == RadComboBoxSort.Descending ? -1 : 1;

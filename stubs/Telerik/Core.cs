@@ -34,6 +34,7 @@ namespace Telerik.Web.UI
         protected string Str(string key, string def = "") => (string)ViewState[key] ?? def;
         protected T Get<T>(string key, T def) => ViewState[key] is T v ? v : def;
         public void SetAttribute(string name, string value) => Attributes[name] = value;
+        internal static string SkinCss(string name, string skin) => string.IsNullOrEmpty(skin) ? name : name + " " + name + "_" + skin;
     }
 
     /// <summary>Data-bound base (DataSource / DataSourceID / DataBind from System.Web's DataBoundControl).</summary>
@@ -96,10 +97,6 @@ namespace Telerik.Web.UI
         public T FindItemByText(string text, bool ignoreCase) => this.FirstOrDefault(i => string.Equals(i.Text, text, ignoreCase ? StringComparison.OrdinalIgnoreCase : StringComparison.Ordinal));
         public T FindItemByValue(string value) => FindItemByValue(value, false);
         public T FindItemByValue(string value, bool ignoreCase) => this.FirstOrDefault(i => string.Equals(i.Value, value, ignoreCase ? StringComparison.OrdinalIgnoreCase : StringComparison.Ordinal));
-        public int FindItemIndexByValue(string value) => IndexOf(FindItemByValue(value));
-        public int FindItemIndexByText(string text) => IndexOf(FindItemByText(text));
-        public void AddRange(IEnumerable<T> items) { foreach (var i in items) Add(i); }
-        public void Remove(int index) => RemoveAt(index);
         public void Sort() => Sort((a, b) => string.Compare(a.Text, b.Text, StringComparison.CurrentCulture));
         public void Sort(Comparison<T> cmp) { var l = this.ToList(); l.Sort(cmp); ClearItems(); foreach (var i in l) Add(i); }
         // View state: every item in order with its child items (items carry their own state, tracked from creation).

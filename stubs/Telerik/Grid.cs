@@ -23,7 +23,7 @@ namespace Telerik.Web.UI
     public enum GridSortOrder { None, Ascending, Descending }
     public enum GridChildLoadMode { ServerBind, ServerOnDemand, Client, Conditional }
     public enum GridRebindReason { InitialLoad, ExplicitRebind, PostBackEvent, PostbackViewStateNotPersisted }
-    public enum AnimationType { None, Linear, InQuad, OutQuad, InOutQuad, InCubic, OutCubic, InOutCubic, InQuart, OutQuart, InOutQuart, InQuint, OutQuint, InOutQuint, InSine, OutSine, InOutSine, InExpo, OutExpo, InOutExpo, InBack, OutBack, InOutBack, InBounce, OutBounce, InOutBounce, InElastic, OutElastic, InOutElastic }
+    public enum AnimationType { None, Linear, OutQuint, OutExpo }
 
     public class AnimationSettings
     {
@@ -176,7 +176,7 @@ namespace Telerik.Web.UI
     public class GridBoundColumn : GridEditableColumn
     {
         public string DataFormatString { get; set; } = "";
-        public string EmptyDataText { get; set; } = "&nbsp;";
+        private const string EmptyDataText = "&nbsp;";
         public bool HtmlEncode { get; set; } = true;
         public override void BindCell(TableCell cell, GridItem item)
         {
@@ -207,8 +207,6 @@ namespace Telerik.Web.UI
         public GridColumnCollection(GridTableView owner) { this.owner = owner; }
         protected override void InsertItem(int index, GridColumn item) { item.Owner = owner; base.InsertItem(index, item); }
         public GridColumn FindByUniqueName(string name) => this.FirstOrDefault(c => string.Equals(c.UniqueName, name, StringComparison.Ordinal)) ?? throw new ArgumentException("Cannot find a column with UniqueName '" + name + "'");
-        public GridColumn FindByUniqueNameSafe(string name) => this.FirstOrDefault(c => c.UniqueName == name);
-        public GridColumn FindByDataField(string field) => this.FirstOrDefault(c => c.DataField == field);
     }
 
     // ---- items ----
@@ -220,7 +218,6 @@ namespace Telerik.Web.UI
         internal GridItem(GridTableView owner, int itemIndex) { OwnerTableView = owner; ItemIndex = itemIndex; }
         public GridTableView OwnerTableView { get; }
         public int ItemIndex { get; }
-        public string ItemIndexHierarchical => ItemIndex.ToString(CultureInfo.InvariantCulture);
         public object DataItem { get; set; }
         public int DataItemIndex => ItemIndex;
         public int DisplayIndex => ItemIndex;
@@ -308,7 +305,7 @@ namespace Telerik.Web.UI
         [PersistenceMode(PersistenceMode.InnerProperty)] public GridNestedViewSettings NestedViewSettings { get; } = new GridNestedViewSettings();
         [TemplateContainer(typeof(GridItem)), PersistenceMode(PersistenceMode.InnerProperty), Browsable(false)] public ITemplate NoRecordsTemplate { get; set; }
         [TemplateContainer(typeof(GridNestedViewItem)), PersistenceMode(PersistenceMode.InnerProperty), Browsable(false)] public ITemplate NestedViewTemplate { get; set; }
-        public string NoMasterRecordsText { get; set; } = "No records to display.";
+        private const string NoMasterRecordsText = "No records to display.";
         public bool ShowHeadersWhenNoRecords { get; set; } = true;
         public bool ShowHeader { get; set; } = true;
         public GridChildLoadMode HierarchyLoadMode { get; set; }
@@ -320,11 +317,10 @@ namespace Telerik.Web.UI
         public string FilterExpression { get => (string)ViewState["FilterExpression"] ?? ""; set => ViewState["FilterExpression"] = value; }
         public int CurrentPageIndex { get => ViewState["Page"] is int i ? i : 0; set => ViewState["Page"] = value; }
         public int PageSize { get => OwnerGrid.PageSize; set => OwnerGrid.PageSize = value; }
-        public int VirtualItemCount { get => ViewState["Total"] is int i ? i : 0; internal set => ViewState["Total"] = value; }
-        public int PageCount => PageSize > 0 ? Math.Max(1, (VirtualItemCount + PageSize - 1) / PageSize) : 1;
+        internal int VirtualItemCount { get => ViewState["Total"] is int i ? i : 0; set => ViewState["Total"] = value; }
+        internal int PageCount => PageSize > 0 ? Math.Max(1, (VirtualItemCount + PageSize - 1) / PageSize) : 1;
         public GridDataItemCollection Items => items;
         public GridColumn GetColumn(string uniqueName) => columns.FindByUniqueName(uniqueName);
-        public GridColumn GetColumnSafe(string uniqueName) => columns.FindByUniqueNameSafe(uniqueName);
         public void Rebind() => OwnerGrid.Rebind();
         internal bool Paging => AllowPaging ?? OwnerGrid.AllowPaging;
         internal bool Sorting => AllowSorting ?? OwnerGrid.AllowSorting;
@@ -544,7 +540,6 @@ namespace Telerik.Web.UI
         public bool AllowPaging { get; set; }
         public int PageSize { get => ViewState["PageSize"] is int i ? i : 10; set => ViewState["PageSize"] = value; }
         public int CurrentPageIndex { get => master.CurrentPageIndex; set => master.CurrentPageIndex = value; }
-        public int PageCount => master.PageCount;
         public bool AllowSorting { get; set; }
         public bool AllowFilteringByColumn { get; set; }
         public bool AllowMultiRowSelection { get; set; }
@@ -698,7 +693,7 @@ namespace Telerik.Web.UI
         protected override void AddAttributesToRender(HtmlTextWriter w)
         {
             base.AddAttributesToRender(w);
-            if (CssClass.Length == 0) w.AddAttribute(HtmlTextWriterAttribute.Class, "RadGrid RadGrid_" + Skin);
+            if (CssClass.Length == 0) w.AddAttribute(HtmlTextWriterAttribute.Class, RadWebControl.SkinCss("RadGrid", Skin));
         }
     }
 }

@@ -145,7 +145,6 @@ namespace Telerik.Web.UI
         public DateTime MinDate { get; set; } = new DateTime(1980, 1, 1);
         public DateTime MaxDate { get; set; } = new DateTime(2099, 12, 31);
         public bool AutoPostBack { get; set; }
-        public event EventHandler SelectedDateChanged;
         protected virtual string InputType => "date";
         protected virtual string Format => "yyyy-MM-dd";
         public bool LoadPostData(string postDataKey, NameValueCollection post)
@@ -158,7 +157,7 @@ namespace Telerik.Web.UI
             SelectedDate = d;
             return true;
         }
-        public void RaisePostDataChangedEvent() => SelectedDateChanged?.Invoke(this, EventArgs.Empty);
+        public void RaisePostDataChangedEvent() { }
         protected override void RenderContents(HtmlTextWriter w)
         {
             w.AddAttribute(HtmlTextWriterAttribute.Id, DateInput.ClientID);
@@ -173,17 +172,16 @@ namespace Telerik.Web.UI
         }
     }
 
-    public class RadTimePicker : RadDatePicker
-    {
-        protected override string InputType => "time";
-        protected override string Format => "HH:mm";
-        public TimeSpan? SelectedTime { get => SelectedDate?.TimeOfDay; set => SelectedDate = value.HasValue ? DateTime.Today + value.Value : (DateTime?)null; }
-    }
-
     public class RadDateTimePicker : RadDatePicker
     {
         protected override string InputType => "datetime-local";
         protected override string Format => "yyyy-MM-ddTHH:mm";
+    }
+
+    public class RadTimePicker : RadDateTimePicker
+    {
+        protected override string InputType => "time";
+        protected override string Format => "HH:mm";
     }
 
     // ---- editor ----
@@ -231,15 +229,14 @@ namespace Telerik.Web.UI
         public bool AutoResizeHeight { get; set; }
         public bool EnableResize { get; set; } = true;
         public string OnClientLoad { get; set; }
-        public event EventHandler TextChanged;
         public bool LoadPostData(string postDataKey, NameValueCollection post)
         {
             var v = post[postDataKey];
-            if (v == null || !IsEnabled || v == Content) return false;
+            if (v == null || !IsEnabled) return false;
             Content = v;
-            return true;
+            return false;
         }
-        public void RaisePostDataChangedEvent() => TextChanged?.Invoke(this, EventArgs.Empty);
+        public void RaisePostDataChangedEvent() { }
         protected override void AddAttributesToRender(HtmlTextWriter w)
         {
             base.AddAttributesToRender(w);
@@ -384,14 +381,12 @@ namespace Telerik.Web.UI
         public ColorPreset Preset { get; set; } = ColorPreset.Default;
         public bool EnableCustomColor { get; set; }
         public bool ShowIcon { get; set; }
-        public event EventHandler ColorChanged;
         protected override string InputType => "color";
         protected override string PostedText
         {
             get => SelectedColor.IsEmpty ? "#000000" : "#" + SelectedColor.R.ToString("x2") + SelectedColor.G.ToString("x2") + SelectedColor.B.ToString("x2");
             set { try { SelectedColor = ColorTranslator.FromHtml(value); } catch (Exception) { } }
         }
-        protected override void OnChanged() => ColorChanged?.Invoke(this, EventArgs.Empty);
     }
 
     // ---- search and auto-complete ----
@@ -417,9 +412,7 @@ namespace Telerik.Web.UI
         public bool EnableAutoComplete { get; set; } = true;
         public string OnClientSearch { get; set; }
         public string EmptyMessage { get; set; } = "";
-        public event EventHandler TextChanged;
         protected override string PostedText { get => Text; set => Text = value; }
-        protected override void OnChanged() => TextChanged?.Invoke(this, EventArgs.Empty);
         protected override void AddAttributesToRender(HtmlTextWriter w)
         {
             base.AddAttributesToRender(w);
@@ -472,7 +465,6 @@ namespace Telerik.Web.UI
         public bool ShowLoadingIcon { get; set; } = true;
         public string OnClientLoad { get; set; }
         public string Text => string.Join(";", Entries.Select(e => e.Text));
-        public event EventHandler EntryAdded;
         protected override object SaveViewState() => new Pair(base.SaveViewState(), Entries.Select(e => new Pair(e.Text, e.Value)).ToArray());
         protected override void LoadViewState(object savedState)
         {
@@ -486,12 +478,11 @@ namespace Telerik.Web.UI
             var text = post[postDataKey];
             if (text == null || !IsEnabled) return false;
             var value = post[postDataKey + "$Value"] ?? "";
-            var before = Text;
             Entries.Clear();
             if (text.Trim().Length > 0 && (AllowCustomEntry || value.Length > 0)) Entries.Add(new AutoCompleteBoxEntry(text.Trim(), value));
-            return Text != before;
+            return false;
         }
-        public void RaisePostDataChangedEvent() => EntryAdded?.Invoke(this, EventArgs.Empty);
+        public void RaisePostDataChangedEvent() { }
         protected override void RenderContents(HtmlTextWriter w)
         {
             var e = Entries.FirstOrDefault();
@@ -523,7 +514,6 @@ namespace Telerik.Web.UI
         public bool OverwriteExistingFiles { get; set; }
         public string OnClientFileSelected { get; set; }
         public IList<HttpPostedFile> UploadedFiles { get; } = new List<HttpPostedFile>();
-        public event EventHandler FileUploaded;
         protected override void OnPreRender(EventArgs e)
         {
             base.OnPreRender(e);
@@ -545,9 +535,9 @@ namespace Telerik.Web.UI
                 var path = Path.Combine(Page.MapPath(TargetFolder), name);
                 if (!File.Exists(path) || OverwriteExistingFiles) f.SaveAs(path);
             }
-            return UploadedFiles.Count > 0;
+            return false;
         }
-        public void RaisePostDataChangedEvent() => FileUploaded?.Invoke(this, EventArgs.Empty);
+        public void RaisePostDataChangedEvent() { }
         protected override void RenderContents(HtmlTextWriter w)
         {
             for (int i = 0; i < Math.Max(1, Math.Min(MaxFileInputsCount, 5)); i++)

@@ -24,7 +24,6 @@ namespace Telerik.Web.UI
         public ToolTipRelativeDisplay RelativeTo { get; set; }
         public bool Sticky { get; set; }
         public int AutoCloseDelay { get; set; }
-        public int ShowDelay { get; set; }
         protected override void AddAttributesToRender(HtmlTextWriter w)
         {
             base.AddAttributesToRender(w);
@@ -73,7 +72,6 @@ namespace Telerik.Web.UI
         public string Title { get => (string)ViewState["Title"] ?? ""; set => ViewState["Title"] = value; }
         [TypeConverter(typeof(StringArrayConverter))] public string[] AllowedZones { get; set; } = new string[0];
         [TemplateContainer(typeof(RadDock)), PersistenceMode(PersistenceMode.InnerProperty), Browsable(false)] public ITemplate ContentTemplate { get; set; }
-        public Control ContentContainer { get { EnsureChildControls(); return content; } }
         public Dock.DefaultCommands DefaultCommands { get; set; }
         public DockHandle DockHandle { get; set; } = DockHandle.TitleBar;
         public DockMode DockMode { get; set; }
@@ -150,10 +148,6 @@ namespace Telerik.Web.UI
     {
         public RadFilterContainsFilterExpression(string fieldName) { FieldName = fieldName; }
     }
-    public class RadFilterEqualToFilterExpression<T> : RadFilterSingleValueExpression<T>
-    {
-        public RadFilterEqualToFilterExpression(string fieldName) { FieldName = fieldName; }
-    }
 
     /// <summary>Turns a filter group into a SQL-style condition ("([Title] LIKE '%x%') OR ..."), which is also
     /// the syntax of a DataView row filter.</summary>
@@ -175,9 +169,6 @@ namespace Telerik.Web.UI
             {
                 case RadFilterGroupExpression g: return Group(g);
                 case RadFilterContainsFilterExpression c: return "([" + c.FieldName + "] LIKE '%" + RadGrid.EscapeLike(c.Value ?? "") + "%')";
-                case RadFilterNonGroupExpression n:
-                    var v = n.GetType().GetProperty("Value")?.GetValue(n);
-                    return "([" + n.FieldName + "] = " + (v is string || v is DateTime ? "'" + Convert.ToString(v).Replace("'", "''") + "'" : Convert.ToString(v, System.Globalization.CultureInfo.InvariantCulture)) + ")";
                 default: return "";
             }
         }

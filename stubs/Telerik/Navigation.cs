@@ -89,7 +89,6 @@ namespace Telerik.Web.UI
         public RadMenuItem FindItemByText(string text) => GetAllItems().FirstOrDefault(i => i.Text == text);
         public RadMenuItem FindItemByText(string text, bool ignoreCase) => GetAllItems().FirstOrDefault(i => string.Equals(i.Text, text, ignoreCase ? StringComparison.OrdinalIgnoreCase : StringComparison.Ordinal));
         public RadMenuItem FindItemByValue(string value) => GetAllItems().FirstOrDefault(i => i.Value == value);
-        public RadMenuItem FindItemByUrl(string url) => GetAllItems().FirstOrDefault(i => i.NavigateUrl == url);
         int IItemOwner.IndexOf(ControlItem item) => item is RadMenuItem m ? Items.IndexOf(m) : -1;
 
         // Templated items hold their template's controls, so they join the control tree.
@@ -131,7 +130,7 @@ namespace Telerik.Web.UI
         protected override void AddAttributesToRender(HtmlTextWriter w)
         {
             base.AddAttributesToRender(w);
-            if (CssClass.Length == 0) w.AddAttribute(HtmlTextWriterAttribute.Class, "RadMenu RadMenu_" + Skin);
+            if (CssClass.Length == 0) w.AddAttribute(HtmlTextWriterAttribute.Class, RadWebControl.SkinCss("RadMenu", Skin));
         }
 
         protected override void RenderContents(HtmlTextWriter w) => RenderGroup(w, Items, "", "rmRootGroup");
@@ -190,13 +189,6 @@ namespace Telerik.Web.UI
         public RadTabCollection(Control owner) : base(owner) { }
     }
 
-    public class RadTabStripEventArgs : EventArgs
-    {
-        public RadTabStripEventArgs(RadTab tab) { Tab = tab; }
-        public RadTab Tab { get; }
-    }
-    public delegate void RadTabStripEventHandler(object sender, RadTabStripEventArgs e);
-
     [ParseChildren(true), PersistChildren(false)]
     public class RadTabStrip : ControlItemContainer, IPostBackEventHandler, IItemOwner
     {
@@ -205,9 +197,6 @@ namespace Telerik.Web.UI
         public string MultiPageID { get; set; } = "";
         public TabStripOrientation Orientation { get; set; }
         public bool AutoPostBack { get; set; }
-        public string OnClientTabSelected { get; set; }
-        public string OnClientTabSelecting { get; set; }
-        public event RadTabStripEventHandler TabClick;
         public int SelectedIndex { get => ViewState["SelectedIndex"] is int i ? i : Tabs.ToList().FindIndex(t => t.Selected); set => ViewState["SelectedIndex"] = value; }
         public RadTab SelectedTab => SelectedIndex >= 0 && SelectedIndex < Tabs.Count ? Tabs[SelectedIndex] : null;
         public RadTab FindTabByText(string text) => Tabs.FindItemByText(text);
@@ -235,13 +224,12 @@ namespace Telerik.Web.UI
                 var view = Tabs[n].PageViewID.Length > 0 ? mp.PageViews.FindIndex(v => v.ID == Tabs[n].PageViewID) : n;
                 if (view >= 0) mp.SelectedIndex = view;
             }
-            TabClick?.Invoke(this, new RadTabStripEventArgs(Tabs[n]));
         }
 
         protected override void AddAttributesToRender(HtmlTextWriter w)
         {
             base.AddAttributesToRender(w);
-            if (CssClass.Length == 0) w.AddAttribute(HtmlTextWriterAttribute.Class, "RadTabStrip RadTabStrip_" + Skin);
+            if (CssClass.Length == 0) w.AddAttribute(HtmlTextWriterAttribute.Class, RadWebControl.SkinCss("RadTabStrip", Skin));
         }
 
         protected override void RenderContents(HtmlTextWriter w)
@@ -278,20 +266,13 @@ namespace Telerik.Web.UI
             get => ViewState["SelectedIndex"] is int i ? i : PageViews.FindIndex(v => v.SelectedFlag);
             set => ViewState["SelectedIndex"] = value;
         }
-        public RadPageView SelectedPageView { get { var v = PageViews; int i = SelectedIndex; return i >= 0 && i < v.Count ? v[i] : null; } }
-        public RadPageView FindPageViewByID(string id) => PageViews.FirstOrDefault(v => v.ID == id);
-        public bool RenderSelectedPageOnly { get; set; }
-        public string OnClientPageViewChanged { get; set; }
+        internal RadPageView SelectedPageView { get { var v = PageViews; int i = SelectedIndex; return i >= 0 && i < v.Count ? v[i] : null; } }
         protected override void RenderContents(HtmlTextWriter w)
         {
             var sel = SelectedPageView;
             foreach (Control c in Controls)
             {
-                if (c is RadPageView v && v != sel)
-                {
-                    if (RenderSelectedPageOnly) continue;
-                    v.Hidden = true;
-                }
+                if (c is RadPageView v && v != sel) v.Hidden = true;
                 c.RenderControl(w);
             }
         }
@@ -362,17 +343,13 @@ namespace Telerik.Web.UI
         public bool EnableDragAndDropBetweenNodes { get; set; }
         public bool CheckBoxes { get; set; }
         public bool MultipleSelect { get; set; }
-        public string OnClientNodeClicking { get; set; }
-        public string OnClientNodeClicked { get; set; }
-        public event EventHandler NodeSelected;
 
-        public IList<RadTreeNode> GetAllNodes() { var l = new List<RadTreeNode>(); Walk(Nodes, l); return l; }
+        private IList<RadTreeNode> GetAllNodes() { var l = new List<RadTreeNode>(); Walk(Nodes, l); return l; }
         private static void Walk(RadTreeNodeCollection nodes, List<RadTreeNode> l) { foreach (var n in nodes) { l.Add(n); Walk(n.Nodes, l); } }
         public RadTreeNode FindNodeByValue(string value) => GetAllNodes().FirstOrDefault(n => n.Value == value);
         public RadTreeNode FindNodeByText(string text) => GetAllNodes().FirstOrDefault(n => n.Text == text);
         public RadTreeNode SelectedNode => GetAllNodes().FirstOrDefault(n => n.Selected);
         public string SelectedValue => SelectedNode?.Value ?? "";
-        public IList<RadTreeNode> SelectedNodes => GetAllNodes().Where(n => n.Selected).ToList();
         public void UnselectAllNodes() { foreach (var n in GetAllNodes()) n.Selected = false; }
         int IItemOwner.IndexOf(ControlItem item) => item is RadTreeNode t ? Nodes.IndexOf(t) : -1;
 
@@ -414,12 +391,12 @@ namespace Telerik.Web.UI
             foreach (var n in GetAllNodes()) n.Selected = n.Value == v && n.Enabled;
             return SelectedNode != before;
         }
-        public void RaisePostDataChangedEvent() => NodeSelected?.Invoke(this, EventArgs.Empty);
+        public void RaisePostDataChangedEvent() { }
 
         protected override void AddAttributesToRender(HtmlTextWriter w)
         {
             base.AddAttributesToRender(w);
-            if (CssClass.Length == 0) w.AddAttribute(HtmlTextWriterAttribute.Class, "RadTreeView RadTreeView_" + Skin);
+            if (CssClass.Length == 0) w.AddAttribute(HtmlTextWriterAttribute.Class, RadWebControl.SkinCss("RadTreeView", Skin));
         }
         protected override void RenderContents(HtmlTextWriter w) => RenderNodes(w, Nodes);
 

@@ -45,7 +45,11 @@ case "${1:-}" in
   web) site web 8080 ;;
   api) site api 8081 ;;
   mobile) site mobile 8082 ;;
-  service) db; [ "${NO_BUILD:-}" ] || build; exec mono 006_PasswordstateService/src/bin/Release/006_PasswordstateService.exe ;;
+  service) db; [ "${NO_BUILD:-}" ] || build
+    up 25 || nohup dotnet stubs/Smtp/bin/Release/Smtp.dll >"$LOGS/smtp.log" 2>&1 &
+    up 389 || nohup dotnet stubs/Directory/bin/Release/Directory.dll >"$LOGS/directory.log" 2>&1 &
+    ss -lun | grep -q '127.0.0.1:514 ' || nohup dotnet stubs/Syslog/bin/Release/Syslog.dll >"$LOGS/syslog-standin.log" 2>&1 &
+    MONO_EVENTLOG_TYPE=local:$LOGS/eventlog exec mono 006_PasswordstateService/src/bin/Release/006_PasswordstateService.exe ;;
   test) build; pkill -f stubs/SqlServer/bin/ || true; sleep 1
     # The tests start from a database made anew from database/schema.sql.
     pg_lsclusters -h 2>/dev/null | grep -q online && runuser -u postgres -- psql -qc "DROP DATABASE IF EXISTS passwordstate WITH (FORCE)"

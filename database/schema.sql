@@ -38,7 +38,8 @@ CREATE TABLE [Auditing] (
   [PasswordListID] int NULL,
   [Platform] int NULL DEFAULT (0),
   [Surname] nvarchar(255) NULL,
-  [UserID] nvarchar(255) NULL
+  [UserID] nvarchar(255) NULL,
+  [SyslogSent] bit NULL DEFAULT (0)
 )
 GO
 CREATE TABLE [BadPasswords] (
@@ -57,6 +58,14 @@ CREATE TABLE [BlockedNotifications] (
   [UserID] nvarchar(255) NULL
 )
 GO
+CREATE TABLE [DebugInfo] (
+  [DebugID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+  [Category] nvarchar(255) NULL,
+  [DebugDateTime] datetime NULL,
+  [DebugInformation] nvarchar(max) NULL,
+  [EventType] nvarchar(50) NULL
+)
+GO
 CREATE TABLE [EmailNotificationGroupsACL] (
   [EmailNotificationGroupID] int NULL,
   [SecurityGroupID] int NULL,
@@ -65,7 +74,10 @@ CREATE TABLE [EmailNotificationGroupsACL] (
 GO
 CREATE TABLE [EmailTemplates] (
   [Category] nvarchar(255) NULL,
-  [Enabled] bit NULL DEFAULT (1)
+  [Enabled] bit NULL DEFAULT (1),
+  [EmailSubject] nvarchar(255) NULL,
+  [EmailBody] nvarchar(max) NULL,
+  [GenericMailboxes] nvarchar(1000) NULL
 )
 GO
 CREATE TABLE [FavoritePasswords] (
@@ -92,7 +104,8 @@ CREATE TABLE [Hosts] (
   [SQLInstanceName] nvarchar(255) NULL,
   [SQLServer] bit NULL DEFAULT (0),
   [Tag] nvarchar(255) NULL,
-  [Unmanaged] bit NULL DEFAULT (0)
+  [Unmanaged] bit NULL DEFAULT (0),
+  [LastOnline] datetime NULL
 )
 GO
 CREATE TABLE [HostTypes] (
@@ -395,7 +408,8 @@ CREATE TABLE [PasswordsACL] (
   [PasswordID] int NULL,
   [Permissions] nvarchar(1) NULL,
   [SecurityGroupID] int NULL,
-  [UserID] nvarchar(255) NULL
+  [UserID] nvarchar(255) NULL,
+  [AccessExpiresAt] datetime NULL
 )
 GO
 CREATE TABLE [PasswordStrengthPolicies] (
@@ -440,7 +454,8 @@ CREATE TABLE [QueuedEmail] (
   [PermissionType] nvarchar(255) NULL,
   [ToEmailAddress] nvarchar(255) NULL,
   [ToFirstName] nvarchar(255) NULL,
-  [ToUserID] nvarchar(255) NULL
+  [ToUserID] nvarchar(255) NULL,
+  [EmailID] int IDENTITY(1,1) NOT NULL PRIMARY KEY
 )
 GO
 CREATE TABLE [ResetTasks] (
@@ -499,6 +514,24 @@ CREATE TABLE [ResetTasksQueue] (
   [TreePath] nvarchar(255) NULL,
   [URL] nvarchar(1000) NULL,
   [UserName] nvarchar(255) NULL
+)
+GO
+CREATE TABLE [ScheduledReports] (
+  [ReportID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+  [AppendDate] bit NULL DEFAULT (0),
+  [CCEmailAddresses] nvarchar(1000) NULL,
+  [DayOfMonth] int NULL DEFAULT (0),
+  [DayOfWeek] nvarchar(20) NULL,
+  [DoNotSendEmailNoResults] bit NULL DEFAULT (0),
+  [ExpiringPasswordsPeriod] int NULL DEFAULT (0),
+  [FileName] nvarchar(255) NULL,
+  [Interval] nvarchar(1) NULL,
+  [LastRun] datetime NULL,
+  [ReportHour] int NULL DEFAULT (0),
+  [ReportMinute] int NULL DEFAULT (0),
+  [ReportName] nvarchar(255) NULL,
+  [ReportType] int NULL DEFAULT (0),
+  [UserID] nvarchar(255) NULL
 )
 GO
 CREATE TABLE [Scripts] (
@@ -622,7 +655,22 @@ CREATE TABLE [SystemSettings] (
   [TOTPMaxClockDrift] int NULL DEFAULT (0),
   [UseRegExMatchingBadPasswords] bit NULL DEFAULT (0),
   [ValidateADPasswordsInSync] bit NULL DEFAULT (0),
-  [Version] nvarchar(255) NULL
+  [Version] nvarchar(255) NULL,
+  [SyslogServer] nvarchar(255) NULL,
+  [Excessive_Activity_Report] bit NULL DEFAULT (0),
+  [ExcessiveEvents] int NULL DEFAULT (0),
+  [ExcessiveMinutes] int NULL DEFAULT (0),
+  [ManagedHostOfflineDays] int NULL DEFAULT (0),
+  [UnmanagedHostOfflineDays] int NULL DEFAULT (0),
+  [BackupsEnabled] bit NULL DEFAULT (0),
+  [BackupFilePath] nvarchar(500) NULL,
+  [BackupUserName] nvarchar(255) NULL,
+  [BackupPassword] nvarchar(255) NULL,
+  [BackupStartTime] nvarchar(5) NULL,
+  [BackupInterval] int NULL DEFAULT (24),
+  [ADSyncInterval] int NULL DEFAULT (0),
+  [ADSyncSchedule] nvarchar(5) NULL,
+  [EnableADSyncDebug] bit NULL DEFAULT (0)
 )
 GO
 CREATE TABLE [TreeViewState] (
@@ -685,7 +733,8 @@ CREATE TABLE [UserAccounts] (
   [TempPinCodeEmailAddress] varbinary(max) NULL,
   [TOTPClockDrift] int NULL DEFAULT (0),
   [TOTPTimeStep] int NULL DEFAULT (0),
-  [UserID] nvarchar(255) NULL
+  [UserID] nvarchar(255) NULL,
+  [AccountExpiryDate] datetime NULL
 )
 GO
 CREATE TABLE [ValidationScripts] (
@@ -705,6 +754,7 @@ INSERT INTO [SystemSettings] ([AllowPreventAuditing], [AttemptBrowserFormFill], 
 VALUES (0, 0, 0, N'', N'', N'#FFFFFF', 5, N'#0080af', N'1', N'1', N'en-US', 0, 1, 3, 5, 0, 0, 0, 10, N'127.0.0.1', 25, 0, NULL, N'', 0, N'', N'', 1, 1, 0, 5, N'1', N'', 10, N'Security', N'H', 10, 0, N'', N'', 5, 3, 5, N'', 1812, 0, N'http://127.0.0.1:8080', 0, 10, 6, 1, 0, 0, N'1.0', 0)
 GO
 INSERT INTO [EmailTemplates] ([Category], [Enabled]) VALUES (N'Access to Password List Granted', 1)
+INSERT INTO [EmailTemplates] ([Category], [Enabled]) VALUES (N'Access to Password List Removed', 1)
 INSERT INTO [EmailTemplates] ([Category], [Enabled]) VALUES (N'Access to Password Removed', 1)
 INSERT INTO [EmailTemplates] ([Category], [Enabled]) VALUES (N'Failed Login Attempt', 1)
 INSERT INTO [EmailTemplates] ([Category], [Enabled]) VALUES (N'One-Time Access Permissions Removed', 1)

@@ -293,6 +293,17 @@ sealed class Session
                 Pg.Dispose();   // PostgreSQL went away and came back: new session
                 Pg = Program.Open(Db);
             }
+            var backup = System.Text.RegularExpressions.Regex.Match(text, @"^\s*BACKUP\s+DATABASE\s+\[?([^\]\s]+)\]?\s+TO\s+DISK\s*=\s*(?:'([^']*)'|(@\w+))", System.Text.RegularExpressions.RegexOptions.IgnoreCase);
+            if (backup.Success)
+            {
+                // BACKUP DATABASE: a dump of the database, written to the file named
+                string file = backup.Groups[2].Success ? backup.Groups[2].Value : prms[backup.Groups[3].Value].Value as string;
+                var dump = System.Diagnostics.Process.Start("pg_dump", new[] { "-Fc", "-h", "/var/run/postgresql", "-f", file, backup.Groups[1].Value.ToLowerInvariant() });
+                dump.WaitForExit();
+                if (dump.ExitCode != 0) throw new TdsError(3201, $"Cannot open backup device '{file}'.");
+                w.Done(done, 0, 0, 0);
+                return true;
+            }
             foreach (var toks in Translator.Split(Translator.Lex(text)))
             {
                 st = Translator.Translate(toks);

@@ -1,7 +1,7 @@
 Imports System.Web
 Imports Passwordstate
 
-Partial Class admin_systemsettings_menuaccess
+Partial Public Class admin_systemsettings_menuaccess
     Inherits System.Web.UI.Page
 
     ''' <summary>

@@ -2511,7 +2511,7 @@ Public Class AccountController
         Dim Result As Boolean = False
 
         Dim RADIUSSecret As String = Session("RADIUSSecret")
-        Dim IPAddressToSendRequestFrom As String = Dns.GetHostEntry(Dns.GetHostName).AddressList(1).ToString()
+        Dim IPAddressToSendRequestFrom As String = Dns.GetHostEntry(Dns.GetHostName).AddressList.Last().ToString()
         Dim ServerIP As String = Session("RADIUSServerIP")
         Dim ServerPort As String = Session("RADIUSServerPort")
         Dim SendTimeout As String = CInt(Session("RADIUSSendTimeout") * 1000)

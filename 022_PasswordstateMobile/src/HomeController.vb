@@ -68,7 +68,7 @@ Public Class HomeController
 
                     Dim pwdList As New PasswordList()
                     pwdList.PasswordListID = CInt(reader("PasswordListID"))
-                    pwdList.DisplayName = reader("PasswordList").ToString()
+                    pwdList.PasswordList = reader("PasswordList").ToString()
                     pwdList.Description = reader("Description").ToString()
                     pwdList.CombinedTreePath = reader("CombinedTreePath").ToString()
                     pwdList.ImageFileName = reader("ImageFileName").ToString()

@@ -357,7 +357,7 @@ Partial Public Class Common
         ' For strings, Nothing and "" compare equal in VB, so both give 0.
         If testString <> Nothing And testString <> "" Then
             ' String has to contain characters, or we shoulde get in recursion
-            Dim m As MatchCollection = Regex.Matches(testString, regex, RegexOptions.Compiled)
+            Dim m As MatchCollection = System.Text.RegularExpressions.Regex.Matches(testString, regex, RegexOptions.Compiled)
 
             If m.Count <> 0 Then
                 returnVal = m.Count

@@ -20,7 +20,6 @@ Imports System.Linq.Enumerable
 Imports System.Net.Http.Formatting
 Imports System.Net.WebRequestMethods
 Imports System.Web.Mvc.ActionResult
-Imports System.Net.Http.HttpRequestMessageExtensions
 Imports System.Web.Http.ModelBinding
 Imports System.Web.UI.WebControls
 imports System.Drawing

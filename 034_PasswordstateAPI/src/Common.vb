@@ -507,7 +507,7 @@ Partial Public Class Common
             CodePageList.Add(New CodePage("Windows-1252", "Western European (Windows)"))
 
             For Each CP As CodePage In CodePageList
-                If CP.ay = CodePage Then
+                If CP.Codepage = CodePage Then
                     strCodePageName = CP.Description
                 End If
             Next

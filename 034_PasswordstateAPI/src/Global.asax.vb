@@ -63,7 +63,9 @@ Public Class CustomModifyingErrorMessageDelegatingHandler
 
     Protected Overrides Function SendAsync(ByVal request As HttpRequestMessage, ByVal cancellationToken As Threading.CancellationToken) As Threading.Tasks.Task(Of HttpResponseMessage)
 
+        Dim RequestContext As HttpContext = HttpContext.Current ' the continuation runs without the request's context; auditing reads it
         Return MyBase.SendAsync(request, cancellationToken).ContinueWith(Function(responseToCompleteTask As Task(Of HttpResponseMessage))
+                                                                             HttpContext.Current = RequestContext
 
                                                                              Dim response As HttpResponseMessage = responseToCompleteTask.Result
                                                                              Dim NewResponse As HttpResponseMessage = Nothing
@@ -83,7 +85,7 @@ Public Class CustomModifyingErrorMessageDelegatingHandler
                                                                                          If content.Values.ElementAtOrDefault(counter).ToString() <> "" Then
                                                                                              If FullHttpResponseDebug = True Then
                                                                                                  ErrorMessage = ErrorMessage & content.Values.ElementAtOrDefault(counter).ToString() & ", "
-                                                                                             ElseIf content.Values.ElementAtOrDefault(counter).ToString.IndexOf(vbCr) = -1 Or content.Values.ElementAtOrDefault(counter).ToString.IndexOf(vbCrLf) = -1 Then
+                                                                                             ElseIf content.Values.ElementAtOrDefault(counter).ToString.IndexOf(vbLf) = -1 And content.Values.ElementAtOrDefault(counter).ToString.IndexOf(vbCrLf) = -1 Then
                                                                                                  ErrorMessage = ErrorMessage & content.Values.ElementAtOrDefault(counter).ToString() & ", "
                                                                                              End If
                                                                                          End If

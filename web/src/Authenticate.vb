@@ -30,4 +30,21 @@ Partial Public Class Authenticate
         Next
     End Sub
 
+    ''' <summary>
+    ''' Loads a directory (Windows) user's account settings into the session; with AuditLogin the
+    ''' sign-in is audited, and with RecordActiveUser the user joins the site's active users.
+    ''' </summary>
+    Public Shared Sub QueryADAuthenticationDetails(ByVal UserID As String, ByVal AuditLogin As Boolean, ByVal RecordActiveUser As Boolean)
+        Dim context As HttpContext = HttpContext.Current
+        context.Session("UserID") = UserID
+        User.QueryUserSettings()
+        If AuditLogin Then Audit.AddAuditing("Login Attempt Succeeded", "Successful 'Passthrough AD' login for UserID '" & UserID & "' from the IP Address '" & context.Request.UserHostAddress & "'.", 0, 0)
+        If RecordActiveUser Then
+            context.Application.Lock()
+            Dim activeUsers = TryCast(context.Application("ActiveUsers"), List(Of String))
+            If activeUsers IsNot Nothing AndAlso Not activeUsers.Contains(UserID) Then activeUsers.Add(UserID)
+            context.Application.UnLock()
+        End If
+    End Sub
+
 End Class

@@ -118,7 +118,6 @@ Namespace ASP
             Me.SetStringResourcePointer(__stringResource, 0)
             __BuildControlTree(Me)
             AddWrappedFileDependencies(__fileDependencies)
-            ValidateRequestMode = ValidateRequestMode.Disabled
         End Sub
 
         <DebuggerNonUserCode>

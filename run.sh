@@ -17,8 +17,9 @@ site_bin() {
   cp -u stubs/WebHost/bin/Release/WebHost.exe "$site"/*.compiled "$site/bin/" 2>/dev/null || true
 }
 
-build() {
-  dotnet build Security.slnx -c Release -v q -nologo
+build() { dotnet build Security.slnx -c Release -v q -nologo; copy; }
+
+copy() {
   local web_parts="web/" n
   for d in [0-9][0-9][0-9]_*; do n=${d%%_*}; [[ " $NOT_WEB_PARTS " == *" $n "* ]] || web_parts+=" $n"; done
   site_bin web $web_parts
@@ -37,14 +38,16 @@ db() {
   wait_port 1433
 }
 
-site() { db; [ "${NO_BUILD:-}" ] || build; exec mono stubs/WebHost/bin/Release/WebHost.exe --root "$1" --port "$2" --user "${WEBHOST_USER:-SECURITY\\admin}"; }
+site() { db; if [ "${NO_BUILD:-}" ]; then copy; else build; fi; exec mono stubs/WebHost/bin/Release/WebHost.exe --root "$1" --port "$2" --user "${WEBHOST_USER:-SECURITY\\admin}"; }
 
 case "${1:-}" in
   db) db ;;
   build) build ;;
-  web) site web 8080 ;;
-  api) site api 8081 ;;
-  mobile) site mobile 8082 ;;
+  web) site web "${PORT:-8080}" ;;
+  api) site api "${PORT:-8081}" ;;
+  mobile) site mobile "${PORT:-8082}" ;;
+  db-reset) pkill -f stubs/SqlServer/bin/ || true; sleep 1
+    runuser -u postgres -- psql -qc "DROP DATABASE IF EXISTS passwordstate WITH (FORCE)"; db ;;
   service) db; [ "${NO_BUILD:-}" ] || build
     up 25 || nohup dotnet stubs/Smtp/bin/Release/Smtp.dll >"$LOGS/smtp.log" 2>&1 &
     up 389 || nohup dotnet stubs/Directory/bin/Release/Directory.dll >"$LOGS/directory.log" 2>&1 &

@@ -6,7 +6,9 @@ Imports System.Net.Sockets
 Public Class Site
     Implements IDisposable
 
-    Public Const Root As String = "http://127.0.0.1:8080"
+    ''' <summary>The port is 8080, or PORT where several sites run side by side.</summary>
+    Public Shared ReadOnly Port As Integer = CInt(If(Environment.GetEnvironmentVariable("PORT"), "8080"))
+    Public Shared ReadOnly Root As String = "http://127.0.0.1:" & Port
     Private ReadOnly process As Process
 
     Public Sub New()
@@ -19,7 +21,7 @@ Public Class Site
         Dim until As DateTime = DateTime.Now.AddMinutes(5)
         Do
             Try
-                Using client As New TcpClient("127.0.0.1", 8080)
+                Using client As New TcpClient("127.0.0.1", Port)
                     Exit Do
                 End Using
             Catch ex As SocketException

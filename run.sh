@@ -3,8 +3,13 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 export MONO_IOMAP=all DOTNET_CLI_TELEMETRY_OPTOUT=1 DOTNET_NOLOGO=1
+export PATH="$PWD/stubs/vbnc:$PATH"  # Mono compiles the VB CodeFile pages with `vbnc`: the Roslyn wrapper
 LOGS=${LOGS:-/tmp/security-logs}; mkdir -p "$LOGS"
-MOBILE_PARTS="022 011 019 023 025 026 027 036 082 086 090"
+# The code turns encrypted bytes into text with the system's default encoding, Windows-1252 on
+# Windows; Mono takes it from an ISO-8859-1 locale.
+export LOCPATH=$LOGS/locale
+[ -d "$LOCPATH/en_US.ISO-8859-1" ] || { mkdir -p "$LOCPATH"; localedef -i en_US -f ISO-8859-1 "$LOCPATH/en_US.ISO-8859-1"; }
+MOBILE_PARTS="022 011 019 023 025 026 027 036 082 086 090 mobile"
 NOT_WEB_PARTS="$MOBILE_PARTS 034 006"
 
 up() { (exec 3<>"/dev/tcp/127.0.0.1/$1") 2>/dev/null; }
@@ -23,8 +28,17 @@ copy() {
   local web_parts="web/" n
   for d in [0-9][0-9][0-9]_*; do n=${d%%_*}; [[ " $NOT_WEB_PARTS " == *" $n "* ]] || web_parts+=" $n"; done
   site_bin web $web_parts
+  markup_pages
   site_bin api 034
   site_bin mobile $MOBILE_PARTS
+}
+
+# Pages that stand as .aspx markup with a VB CodeFile (compiled by Mono at run time): each part's
+# .aspx and its code file are copied to the page's URL path under web/ (part file, URL, code file).
+markup() { local d="web/${2%/*}" cf; cf=$(grep -oi 'CodeFile="[^"]*"' "$1" | head -1 | cut -d'"' -f2)
+  [[ $cf == "~/"* ]] && cf="web/${cf#\~/}" || cf="$d/$cf"; mkdir -p "$d"; cp -u "$1" "web/$2"; cp -u "$3" "$cf"; }
+markup_pages() {
+  markup 031_part/src/default.aspx admin/securityadmins/default.aspx 031_part/src/default.aspx.vb
 }
 
 db() {
@@ -38,13 +52,13 @@ db() {
   wait_port 1433
 }
 
-site() { db; if [ "${NO_BUILD:-}" ]; then copy; else build; fi; exec mono stubs/WebHost/bin/Release/WebHost.exe --root "$1" --port "$2" --user "${WEBHOST_USER:-SECURITY\\admin}"; }
+site() { db; if [ "${NO_BUILD:-}" ]; then copy; else build; fi; LC_ALL=en_US.ISO-8859-1 LD_LIBRARY_PATH="$PWD/$1/bin" exec mono stubs/WebHost/bin/Release/WebHost.exe --root "$1" --port "$2" "${@:3}"; }
 
 case "${1:-}" in
   db) db ;;
   build) build ;;
-  web) site web "${PORT:-8080}" ;;
-  api) site api "${PORT:-8081}" ;;
+  web) site web "${PORT:-8080}" --user "${WEBHOST_USER:-SECURITY\\admin}" ;;
+  api) site api "${PORT:-8081}" --user "${WEBHOST_USER:-SECURITY\\admin}" ;;
   mobile) site mobile "${PORT:-8082}" ;;
   db-reset) pkill -f stubs/SqlServer/bin/ || true; sleep 1
     runuser -u postgres -- psql -qc "DROP DATABASE IF EXISTS passwordstate WITH (FORCE)"; db ;;
@@ -52,7 +66,7 @@ case "${1:-}" in
     up 25 || nohup dotnet stubs/Smtp/bin/Release/Smtp.dll >"$LOGS/smtp.log" 2>&1 &
     up 389 || nohup dotnet stubs/Directory/bin/Release/Directory.dll >"$LOGS/directory.log" 2>&1 &
     ss -lun | grep -q '127.0.0.1:514 ' || nohup dotnet stubs/Syslog/bin/Release/Syslog.dll >"$LOGS/syslog-standin.log" 2>&1 &
-    MONO_EVENTLOG_TYPE=local:$LOGS/eventlog exec mono 006_PasswordstateService/src/bin/Release/006_PasswordstateService.exe ;;
+    LC_ALL=en_US.ISO-8859-1 MONO_EVENTLOG_TYPE=local:$LOGS/eventlog exec mono 006_PasswordstateService/src/bin/Release/006_PasswordstateService.exe ;;
   test) build; pkill -f stubs/SqlServer/bin/ || true; sleep 1
     # The tests start from a database made anew from database/schema.sql.
     pg_lsclusters -h 2>/dev/null | grep -q online && runuser -u postgres -- psql -qc "DROP DATABASE IF EXISTS passwordstate WITH (FORCE)"

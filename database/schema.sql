@@ -251,7 +251,7 @@ CREATE TABLE [PasswordLists] (
   [AllowExport] bit NULL DEFAULT (0),
   [APIAllowedIPRanges] varbinary(max) NULL,
   [APIKey] varbinary(max) NULL,
-  [AuthenticationPassword] varbinary(max) NULL,
+  [AuthenticationPassword] nvarchar(max) NULL,
   [AuthenticationPerSession] bit NULL DEFAULT (0),
   [AuthenticationType] int NULL DEFAULT (0),
   [AuthorisedAPICalls] varbinary(max) NULL,
@@ -324,7 +324,7 @@ CREATE TABLE [PasswordListTemplates] (
   [PasswordListTemplateID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
   [AddDaysToExpiryDate] int NULL DEFAULT (0),
   [AllowExport] bit NULL DEFAULT (0),
-  [AuthenticationPassword] varbinary(max) NULL,
+  [AuthenticationPassword] nvarchar(max) NULL,
   [AuthenticationPerSession] bit NULL DEFAULT (0),
   [AuthenticationType] int NULL DEFAULT (0),
   [CodePage] int NULL DEFAULT (0),
@@ -750,8 +750,8 @@ CREATE TABLE [WordDictionary] (
 )
 GO
 
-INSERT INTO [SystemSettings] ([AllowPreventAuditing], [AttemptBrowserFormFill], [AuthAnvilSiteID], [AuthAnvilTokenType], [AuthAnvilURL], [BackgroundColor], [BadPasswordStrengthIndicator], [BaseColor], [BrowserBuildNo], [BuildNo], [CultureInfo], [DelayPasswordResetTasks], [FailedLoginAttemptsAlert], [FailedLoginThresholdCount], [FailedLoginThresholdTime], [FIPSMode], [ForceSSL], [FormsBasedAuthentication], [HOTPLookAheadWindowSize], [MailServer], [MailServerPort], [MailTLS], [MaintenanceModeUserID], [MB_DomainName], [MB_SendViaMB], [MB_SMTPAddress], [MB_UserName], [MobileAccessEnabled], [MobileAccessPermissionsDefault], [MobileAuthenticationOption], [MobileBrutForceAttempts], [MobileBuildNo], [MobileLogoFileName], [MobileTimeout], [MobileTitle], [NavigationMenuType], [PasswordGenComplianceRetries], [PreventAPIKeyQS], [ProxyServer], [ProxyUserName], [RADIUSReceiveTimeout], [RADIUSRetries], [RADIUSSendTimeout], [RADIUSServerIP], [RADIUSServerPort], [RADIUSTTL], [SiteURL], [SyncLinkedPasswordDeleteStatus], [TempPinCodeExpires], [TempPinCodeLength], [TOTPMaxClockDrift], [UseRegExMatchingBadPasswords], [ValidateADPasswordsInSync], [Version], [CheckForNewUpdates])
-VALUES (0, 0, 0, N'', N'', N'#FFFFFF', 5, N'#0080af', N'1', N'1', N'en-US', 0, 1, 3, 5, 0, 0, 0, 10, N'127.0.0.1', 25, 0, NULL, N'', 0, N'', N'', 1, 1, 0, 5, N'1', N'', 10, N'Security', N'H', 10, 0, N'', N'', 5, 3, 5, N'', 1812, 0, N'http://127.0.0.1:8080', 0, 10, 6, 1, 0, 0, N'1.0', 0)
+INSERT INTO [SystemSettings] ([AllowPreventAuditing], [AttemptBrowserFormFill], [AuthAnvilSiteID], [AuthAnvilTokenType], [AuthAnvilURL], [BackgroundColor], [BadPasswordStrengthIndicator], [BaseColor], [BrowserBuildNo], [BuildNo], [CultureInfo], [DelayPasswordResetTasks], [FailedLoginAttemptsAlert], [FailedLoginThresholdCount], [FailedLoginThresholdTime], [FIPSMode], [ForceSSL], [FormsBasedAuthentication], [HOTPLookAheadWindowSize], [MailServer], [MailServerPort], [MailTLS], [MaintenanceModeUserID], [MB_DomainName], [MB_SendViaMB], [MB_SMTPAddress], [MB_UserName], [MobileAccessEnabled], [MobileAccessPermissionsDefault], [MobileAuthenticationOption], [MobileBrutForceAttempts], [MobileBuildNo], [MobileLogoFileName], [MobileTimeout], [MobileTitle], [NavigationMenuType], [PasswordGenComplianceRetries], [PreventAPIKeyQS], [ProxyServer], [ProxyUserName], [RADIUSReceiveTimeout], [RADIUSRetries], [RADIUSSendTimeout], [RADIUSServerIP], [RADIUSServerPort], [RADIUSTTL], [SiteURL], [SyncLinkedPasswordDeleteStatus], [TempPinCodeExpires], [TempPinCodeLength], [TOTPMaxClockDrift], [UseRegExMatchingBadPasswords], [ValidateADPasswordsInSync], [Version], [CheckForNewUpdates], [Secret3], [Secret4])
+VALUES (0, 0, 0, N'', N'', N'#FFFFFF', 5, N'#0080af', N'1', N'1', N'en-US', 0, 1, 3, 5, 0, 0, 0, 10, N'127.0.0.1', 25, 0, NULL, N'', 0, N'', N'', 1, 1, 0, 5, N'7772', N'', 10, N'Security', N'H', 10, 0, N'', N'', 5, 3, 5, N'', 1812, 0, N'http://127.0.0.1:8080', 0, 10, 6, 1, 0, 0, N'1.0', 0, N'c81-2-584647b5690ac022092602f8742b09281c8f9ad4d906808e9cc6bea55e7b1419166b4c7d45fefd61c1e6975373ad5b1c2f0a2a29757bf84e1e549f84a3127ae0', N'b71-2-71c0bbbff34a80c56b240834d32d92033eb8eef8de242881725a9ce7bce581fabc23c6d303701816b1ae83b5b7f668a4340ea5ef1a73fe96334cb614c54c14c6')
 GO
 INSERT INTO [EmailTemplates] ([Category], [Enabled]) VALUES (N'Access to Password List Granted', 1)
 INSERT INTO [EmailTemplates] ([Category], [Enabled]) VALUES (N'Access to Password List Removed', 1)
@@ -769,5 +769,6 @@ INSERT INTO [EmailTemplates] ([Category], [Enabled]) VALUES (N'Password Viewed',
 INSERT INTO [EmailTemplates] ([Category], [Enabled]) VALUES (N'Self Destruct Message Read', 1)
 GO
 INSERT INTO [UserAccounts] ([UserID], [FirstName], [Surname], [EmailAddress], [Enabled]) VALUES (N'SECURITY\admin', N'Security', N'Admin', N'admin@security.test', 1)
+INSERT INTO [UserAccounts] ([UserID], [FirstName], [Surname], [Enabled]) VALUES (N'SECURITY\disabled', N'Disabled', N'User', 0)
 INSERT INTO [SecurityAdmins] ([UserID], [Role_UserAccounts]) VALUES (N'SECURITY\admin', 1)
 GO

@@ -1,0 +1,185 @@
+Imports System.Diagnostics
+Imports System.IO
+Imports System.Net.Sockets
+Imports System.Security.Cryptography
+Imports Org.BouncyCastle.Crypto.Engines
+Imports Org.BouncyCastle.Crypto.Modes
+Imports Org.BouncyCastle.Crypto.Paddings
+Imports Org.BouncyCastle.Crypto.Parameters
+
+''' <summary>Writes the test data, starts the mobile site with ./run.sh mobile (and the SMTP stand-in), and stops them after the tests.</summary>
+Public Class Site
+    Implements IDisposable
+
+    ''' <summary>The port is 8082, or PORT where several sites run side by side.</summary>
+    Public Shared ReadOnly Port As Integer = CInt(If(Environment.GetEnvironmentVariable("PORT"), "8082"))
+    Public Shared ReadOnly Root As String = "http://127.0.0.1:" & Port
+    Public Const SmtpPort As Integer = 2525
+    Public Shared ReadOnly Repo As String = FindRepo()
+    Public Shared ReadOnly MailDir As String = Path.Combine(Path.GetTempPath(), "mobile-tests", "mail")
+    Private ReadOnly processes As New List(Of Process)
+
+    Public Shared ReadOnly Work As String = Path.Combine(Path.GetTempPath(), "mobile-tests")
+
+    ''' <summary>
+    ''' The site trusts the HTTPS stand-ins' certificate through a Mono trust store of its own (XDG_CONFIG_HOME),
+    ''' and finds the SafeNet agent's registry values in a Mono registry of its own (MONO_REGISTRY_PATH).
+    ''' </summary>
+    Public Sub New()
+        Database.Execute("drop table if exists mobiletests_settings; create table mobiletests_settings as select * from systemsettings")
+        Database.Seed()
+        If Directory.Exists(Work) Then Directory.Delete(Work, True)
+        Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", Path.Combine(Work, "config"))
+        Environment.SetEnvironmentVariable("MONO_REGISTRY_PATH", Path.Combine(Work, "registry"))
+        Start("dotnet", "stubs/Smtp/bin/Release/Smtp.dll --port " & SmtpPort & " --dir " & MailDir, SmtpPort)
+        Start("dotnet", "stubs/TwoFactor/bin/Release/TwoFactor.dll --cert " & Path.Combine(Work, "localhost.pem"), 8093)
+        Diagnostics.Process.Start(New ProcessStartInfo("cert-sync", "--quiet --user " & Path.Combine(Work, "localhost.pem")) With {.UseShellExecute = False}).WaitForExit()
+        Start("bash", "run.sh mobile", Port)
+    End Sub
+
+    Private Sub Start(program As String, arguments As String, port As Integer)
+        If Open(port) Then Return
+        Dim process = Diagnostics.Process.Start(New ProcessStartInfo(program, arguments) With {.WorkingDirectory = Repo, .UseShellExecute = False})
+        processes.Add(process)
+        Dim until As DateTime = DateTime.Now.AddMinutes(5)
+        Do Until Open(port)
+            If DateTime.Now > until OrElse process.HasExited Then Throw New Exception(program & " " & arguments & " did not start")
+            Threading.Thread.Sleep(500)
+        Loop
+    End Sub
+
+    Private Shared Function Open(port As Integer) As Boolean
+        Try
+            Using client As New TcpClient("127.0.0.1", port)
+                Return True
+            End Using
+        Catch ex As SocketException
+            Return False
+        End Try
+    End Function
+
+    Private Shared Function FindRepo() As String
+        Dim dir As String = AppContext.BaseDirectory
+        Do Until File.Exists(Path.Combine(dir, "run.sh"))
+            dir = Path.GetDirectoryName(dir)
+        Loop
+        Return dir
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each process In processes
+            process.Kill(True)
+        Next
+        Database.Execute("delete from systemsettings; insert into systemsettings select * from mobiletests_settings; drop table mobiletests_settings")
+    End Sub
+
+End Class
+
+<CollectionDefinition("site")>
+Public Class SiteCollection
+    Implements ICollectionFixture(Of Site)
+End Class
+
+''' <summary>A phone's session with the mobile site: keeps its cookies.</summary>
+Public Class Phone
+
+    Private ReadOnly client As New HttpClient(New HttpClientHandler With {.AllowAutoRedirect = False, .CookieContainer = New CookieContainer()}) With {.BaseAddress = New Uri(Site.Root), .Timeout = TimeSpan.FromMinutes(2)}
+    Public Status As HttpStatusCode
+    Public Location As String
+
+    Public Function [Get](url As String) As String
+        Return Send(New HttpRequestMessage(HttpMethod.Get, url))
+    End Function
+
+    ''' <summary>Posts a JSON body, as the list pages' data sources do.</summary>
+    Public Function PostJson(url As String, json As String) As String
+        Return Send(New HttpRequestMessage(HttpMethod.Post, url) With {.Content = New StringContent(json, Encoding.UTF8, "application/json")})
+    End Function
+
+    Public Function Post(url As String, ParamArray fields() As String) As String
+        Dim values As New Dictionary(Of String, String)
+        For i As Integer = 0 To fields.Length - 1 Step 2
+            values(fields(i)) = fields(i + 1)
+        Next
+        Return Send(New HttpRequestMessage(HttpMethod.Post, url) With {.Content = New FormUrlEncodedContent(values)})
+    End Function
+
+    ''' <summary>Opens the login page (the gates and the settings are read there), then posts the login.</summary>
+    Public Function Login(action As String, ParamArray fields() As String) As String
+        [Get]("/Account/Login")
+        Return Post(action, fields)
+    End Function
+
+    Private Function Send(request As HttpRequestMessage) As String
+        Using response As HttpResponseMessage = client.Send(request)
+            Status = response.StatusCode
+            Location = If(response.Headers.Location?.OriginalString, "")
+            Return response.Content.ReadAsStringAsync().Result
+        End Using
+    End Function
+
+End Class
+
+''' <summary>The test data, written straight into the database behind the SQL Server stand-in.</summary>
+Public Module Database
+
+    ' The database's shares of the keys (the others are Secret1/Secret2 of mobile/web.config), the encryption key
+    ' they join to with Secret1, and the web.config GUID1.
+    Public Const Secret3 As String = "c81-2-584647b5690ac022092602f8742b09281c8f9ad4d906808e9cc6bea55e7b1419166b4c7d45fefd61c1e6975373ad5b1c2f0a2a29757bf84e1e549f84a3127ae0"
+    Public Const Secret4 As String = "b71-2-71c0bbbff34a80c56b240834d32d92033eb8eef8de242881725a9ce7bce581fabc23c6d303701816b1ae83b5b7f668a4340ea5ef1a73fe96334cb614c54c14c6"
+    Public Const EncryptionKey As String = "a351073cd4b0187e7da613212eb7a55d2305d2386f6b88a7de73a27f64b8d5a2"
+    Public Const GUID1 As String = "5d0c7b3e-6a1f-4c2e-9b8d-2f3a4e5b6c7d"
+    Public Const User As String = "mobileuser"
+    Public ReadOnly GoogleKey As Byte() = Encoding.ASCII.GetBytes("12345678901234567890")
+    Public Const OtpKey As String = "GEZDGNBVGY3TQOJQGEZDGNBVGY3TQOJQ" ' base32 of "12345678901234567890"
+
+    ''' <summary>AES_Encrypt of the site: Rijndael, 256-bit key and block, CBC, PKCS7, the IV after the ciphertext.</summary>
+    Public Function Encrypt(text As String) As Byte()
+        Dim iv = RandomNumberGenerator.GetBytes(32)
+        Dim cipher As New PaddedBufferedBlockCipher(New CbcBlockCipher(New RijndaelEngine(256)), New Pkcs7Padding())
+        cipher.Init(True, New ParametersWithIV(New KeyParameter(Convert.FromHexString(EncryptionKey)), iv))
+        Return cipher.DoFinal(Encoding.UTF8.GetBytes(text)).Concat(iv).ToArray()
+    End Function
+
+    Public Function Execute(sql As String, ParamArray values() As Object) As Object
+        Using connection As New Npgsql.NpgsqlConnection("Host=/var/run/postgresql;Username=root;Database=passwordstate")
+            connection.Open()
+            Using command As New Npgsql.NpgsqlCommand(sql, connection)
+                For Each value In values
+                    command.Parameters.Add(New Npgsql.NpgsqlParameter With {.Value = value})
+                Next
+                Return command.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    ''' <summary>Settings that let the mobile site in, with login option 0 (built-in PIN).</summary>
+    Public Sub Settings(Optional opt As Integer = 0, Optional extra As String = "")
+        Execute("update systemsettings set mobilebuildno = '7772', mobileaccessenabled = true, forcessl = false, mobilebrutforceattempts = 3, formsbasedauthentication = true, " &
+                "mailserver = '127.0.0.1', mailserverport = " & Site.SmtpPort & ", mb_smtpaddress = 'mobile@security.test', maintenancemodeuserid = null, mobileauthenticationoption = " & opt & extra)
+    End Sub
+
+    Public Sub Seed()
+        Settings()
+        Execute("update systemsettings set secret3 = $1, secret4 = $2", Secret3, Secret4)
+        Execute("delete from webservers")
+        Execute("insert into webservers (guid) values ($1)", Encrypt(Dns.GetHostName() & "¿" & GUID1))
+        Execute("update systemsettings set radiusserverip = '127.0.0.1', radiusserverport = 1812, radiussecret = $1, radiusretries = 2, radiussendtimeout = 5, radiusreceivetimeout = 5, radiusttl = 64, " &
+                "duointegrationkey = $2, duosecretkey = $3, duoapihostname = $4, authanvilurl = 'https://localhost:8093/TokenValidator.asmx', authanviltokentype = '1', authanvilsiteid = 1",
+                Encrypt("radius-shared-secret"), Encrypt("DIMOBILEINTEGRATION"), Encrypt("duo-secret-key"), Encrypt("localhost:8092"))
+        Execute("delete from useraccounts where userid = $1", User)
+        Execute("insert into useraccounts (userid, firstname, surname, emailaddress, enabled, mobilehomepage, mobilemaxrecords, cultureinfo, mobileaccesspin, tempPinCodeEmailAddress, " &
+                "googletfsecretkey, otpsecretkey, otptype, totptimestep, totpclockdrift, radiususername, duousername, safenetusername, authanvilusername, securiduserid) " &
+                "values ($1, 'Mo', 'Bile', 'mo@security.test', true, 'L', 50, 'en-US', $2, $3, $4, $5, '0', 30, 0, $1, $1, $1, $1, $1)",
+                User, Encrypt(User & "¿1234"), Encrypt(User & "¿mo@security.test"), Encrypt(User & "¿" & Convert.ToBase64String(GoogleKey)), Encrypt(User & "¿" & OtpKey))
+        Execute("delete from passwords where passwordlistid in (9001, 9002)")
+        Execute("delete from passwordlistsacl where passwordlistid in (9001, 9002)")
+        Execute("delete from passwordlists where passwordlistid in (9001, 9002)")
+        Execute("insert into passwordlists (passwordlistid, passwordlist, description, treepath, imagefilename, folder) values (9001, 'Mobile Servers', 'Servers for the phone', '\', 'servers.png', false), " &
+                "(9002, 'Hidden List', 'Not for the phone', '\', '', false)")
+        Execute("insert into passwordlistsacl (passwordlistid, userid, permissions, mobileaccess) values (9001, $1, 'A', true), (9002, $1, 'A', false)", User)
+        Execute("insert into passwords (passwordid, passwordlistid, title, username, description, accounttypeid, deleted, password) values (9101, 9001, 'Mail Server', 'root', 'the mail relay', 0, false, $1), " &
+                "(9102, 9002, 'Hidden', 'x', '', 0, false, $2)", Encrypt("9101¿S3cret!"), Encrypt("9102¿nope"))
+    End Sub
+
+End Module

@@ -38,7 +38,23 @@ copy() {
 markup() { local d="web/${2%/*}" cf; cf=$(grep -oi 'CodeFile="[^"]*"' "$1" | head -1 | cut -d'"' -f2)
   [[ $cf == "~/"* ]] && cf="web/${cf#\~/}" || cf="$d/$cf"; mkdir -p "$d"; cp -u "$1" "web/$2"; cp -u "$3" "$cf"; }
 markup_pages() {
+  markup 004_adminencryptionkeys/src/maintenancemode.aspx admin/encryptionkeys/maintenancemode.aspx 004_adminencryptionkeys/src/maintenancemode.aspx.vb
+  markup 009_adminbackups/src/settings.aspx admin/backups/settings.aspx 009_adminbackups/src/settings.aspx.vb
+  markup 012_ASP/src/admin/browserextension/default.aspx admin/browserextension/default.aspx 012_ASP/src/admin/browserextension/default.aspx.vb
+  markup 013_part/src/queuedpasswordresets.aspx passwords/shared/queuedpasswordresets.aspx 013_part/src/queuedpasswordresets.aspx.vb
+  markup 030_part/src/editscript.aspx passwords/scripts/editscript.aspx 030_part/src/editscript.aspx.vb
   markup 031_part/src/default.aspx admin/securityadmins/default.aspx 031_part/src/default.aspx.vb
+  markup 033_part/src/useraccountlocalloginstemplate.aspx admin/users/importlocalaccounts.aspx 033_part/src/useraccountlocalloginstemplate.csv.vb
+  markup 040_adminauditing/src/Default.aspx admin/auditing/default.aspx 040_adminauditing/src/default.aspx.vb
+  markup 049_ASP/src/passwords/shared/emailpasswordlink.aspx passwords/shared/emailpasswordlink.aspx 049_ASP/src/passwords/shared/emailpasswordlink.aspx.vb
+  markup 058_ASP/src/Default.aspx passwords/auditing/default.aspx 058_ASP/src/default.aspx.vb
+  markup 062_part/src/databasesettings.aspx setup/databasesettings.aspx 062_part/src/databasesettings.aspx.vb
+  markup 079_part/src/viewdependencies.aspx passwords/shared/viewdependencies.aspx 079_part/src/viewdependencies.aspx.vb
+  markup 081_passwordsshared/src/viewpasswordlistpermissions.aspx passwords/shared/viewpasswordlistpermissions.aspx 081_passwordsshared/src/viewpasswordlistpermissions.aspx.vb
+  markup 094_part/src/duoad.aspx logins/duoad.aspx 094_part/src/duoad.aspx.vb
+  markup 096_ASP/src/passwords/shared/edittbapassword.aspx passwords/shared/edittbapassword.aspx 096_ASP/src/passwords/shared/edittbapassword.aspx.vb
+  markup 098_upgrades/src/DefaultHA.aspx upgrades/DefaultHA.aspx 098_upgrades/src/DefaultHA.aspx.vb
+  markup 100_adminpasswords/src/bulkpermissionspasswords.aspx admin/passwords/bulkpermissionspasswords.aspx 100_adminpasswords/src/bulkpermissionspasswords.aspx.vb
 }
 
 db() {
@@ -59,7 +75,11 @@ case "${1:-}" in
   build) build ;;
   web) site web "${PORT:-8080}" --user "${WEBHOST_USER:-SECURITY\\admin}" ;;
   api) site api "${PORT:-8081}" --user "${WEBHOST_USER:-SECURITY\\admin}" ;;
-  mobile) site mobile "${PORT:-8082}" ;;
+  mobile) db; [ "${NO_BUILD:-}" ] || build
+    up 25 || nohup dotnet stubs/Smtp/bin/Release/Smtp.dll >"$LOGS/smtp.log" 2>&1 &
+    up 389 || nohup dotnet stubs/Directory/bin/Release/Directory.dll >"$LOGS/directory.log" 2>&1 &
+    up 8093 || nohup dotnet stubs/TwoFactor/bin/Release/TwoFactor.dll --cert "$LOGS/localhost.pem" >"$LOGS/twofactor.log" 2>&1 &
+    NO_BUILD=1 site mobile "${PORT:-8082}" ;;
   db-reset) pkill -f stubs/SqlServer/bin/ || true; sleep 1
     runuser -u postgres -- psql -qc "DROP DATABASE IF EXISTS passwordstate WITH (FORCE)"; db ;;
   service) db; [ "${NO_BUILD:-}" ] || build

@@ -1,5 +1,6 @@
 ' The start-up classes Global.asax.vb calls: Web API routes (api/{controller}/{id}, and
-' api/{controller}/{action}/{id} for the controllers that name their actions), the MVC route of the
+' api/{controller}/{action}/{id} for the controllers that name their actions; api/authenticate/{action} for
+' the mobile site's logins, which api/{controller}/{id} would take), the MVC route of the
 ' documentation page, its error filter, and the (empty) bundle registration.
 Imports System.Web.Http
 Imports System.Web.Mvc
@@ -8,6 +9,7 @@ Imports System.Web.Routing
 
 Public Module WebApiConfig
     Public Sub Register(ByVal config As HttpConfiguration)
+        config.Routes.MapHttpRoute(name:="AuthenticateApi", routeTemplate:="api/authenticate/{action}", defaults:=New With {.controller = "Authenticate"})
         config.Routes.MapHttpRoute(name:="DefaultApi", routeTemplate:="api/{controller}/{id}", defaults:=New With {.id = RouteParameter.Optional})
         config.Routes.MapHttpRoute(name:="ActionApi", routeTemplate:="api/{controller}/{action}/{id}", defaults:=New With {.id = RouteParameter.Optional})
     End Sub

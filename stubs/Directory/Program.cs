@@ -1,6 +1,8 @@
 // Directory stand-in (stubs/Directory): an LDAP v3 server (no TLS) for the Active Directory
-// callers, answering from its own data, an LDIF file (directory.ldif beside it). It accepts any
-// simple bind, and answers searches (base, one-level and subtree scope; and/or/not, equality,
+// callers, answering from its own data, an LDIF file (directory.ldif beside it). A simple bind
+// succeeds when anonymous (no name, no password) or when the password is the userPassword of the
+// entry the name gives (its DN, DOMAIN\sAMAccountName or userPrincipalName); userPassword is never
+// returned by a search. It answers searches (base, one-level and subtree scope; and/or/not, equality,
 // substring, presence and ordering filters, compared without case) with the entries' requested
 // attributes; each entry also has distinguishedName. Other requests get an error.
 // Usage: Directory [--port 389] [--data FILE.ldif]
@@ -118,7 +120,7 @@ static class Ldap
             var replies = new List<byte[]>();
             switch (op.Tag)
             {
-                case 0x60: replies.Add(Result(0x61, 0, "")); break;                 // bind: any simple bind succeeds
+                case 0x60: replies.Add(Bind(op.Kids, entries) ? Result(0x61, 0, "") : Result(0x61, 49, "invalid credentials")); break;
                 case 0x42: return;                                                     // unbind
                 case 0x50: break;                                                      // abandon
                 case 0x63: replies.AddRange(Search(op.Kids, entries)); break;
@@ -133,6 +135,15 @@ static class Ldap
         }
     }
 
+    // Simple bind: anonymous, or the named entry's userPassword.
+    static bool Bind(List<Ber> request, List<Entry> entries)
+    {
+        string name = request[1].Text, password = request[2].Tag == 0x80 ? request[2].Text : null, account = name[(name.IndexOf('\\') + 1)..];
+        if (name == "" && password == "") return true;
+        return password != "" && entries.Any(e => (Norm(e.Dn) == Norm(name) || Values(e, "sAMAccountName").Contains(account, StringComparer.OrdinalIgnoreCase) && name.Contains('\\')
+            || Values(e, "userPrincipalName").Contains(name, StringComparer.OrdinalIgnoreCase)) && Values(e, "userPassword").Contains(password));
+    }
+
     static string Norm(string dn) => Regex.Replace(dn, @"\s*,\s*", ",").ToLowerInvariant();
 
     static IEnumerable<byte[]> Search(List<Ber> request, List<Entry> entries)
@@ -145,7 +156,7 @@ static class Ldap
             string dn = Norm(e.Dn);
             bool inScope = scope == 0 ? dn == root : scope == 1 ? dn.EndsWith("," + root) && dn.IndexOf(',') == dn.Length - root.Length - 1 : dn == root || dn.EndsWith("," + root) || root == "";
             if (!inScope || !Match(e, request[6])) continue;
-            var attributes = e.Attributes.Where(a => wanted.Count == 0 || wanted.Contains("*") || wanted.Contains(a.Key, StringComparer.OrdinalIgnoreCase))
+            var attributes = e.Attributes.Where(a => !a.Key.Equals("userPassword", StringComparison.OrdinalIgnoreCase)).Where(a => wanted.Count == 0 || wanted.Contains("*") || wanted.Contains(a.Key, StringComparer.OrdinalIgnoreCase))
                 .Select(a => T(0x30, S(a.Key), T(0x31, a.Value.Select(S).ToArray())));
             yield return T(0x64, S(e.Dn), T(0x30, attributes.ToArray()));
         }

@@ -1,6 +1,7 @@
 // RADIUS server stand-in (RFC 2865, PAP): an Access-Request's User-Password, un-hidden with the shared
-// secret (accounts.txt "radius-secret"), is checked against the user's password ("radius USER PASSWORD");
-// the answer is Access-Accept or Access-Reject, signed with the Response Authenticator.
+// secret (accounts.txt "radius-secret"), is checked against the user's password ("radius USER PASSWORD"),
+// else against the user's SecurID token (SecurID.cs); the answer is Access-Accept, Access-Reject or
+// Access-Challenge (with a Reply-Message), signed with the Response Authenticator.
 using System.Net;
 using System.Net.Sockets;
 using System.Security.Cryptography;
@@ -33,14 +34,18 @@ static class Radius
                 for (int j = 0; j < 16; j++) password[b + j] = (byte)(hidden[b + j] ^ mask[j]);
                 previous = hidden[b..(b + 16)];
             }
-            bool accept = data.Any(d => d[0] == "radius" && d[1] == user && d[2] == Encoding.UTF8.GetString(password).TrimEnd('\0'));
-            var reply = new byte[20];
-            reply[0] = (byte)(accept ? 2 : 3);
+            string text = Encoding.UTF8.GetString(password).TrimEnd('\0');
+            var (code, message) = data.Any(d => d[0] == "radius" && d[1] == user && d[2] == text) ? ((byte)2, null) : SecurID.Check(data, user, text) ?? (3, null);
+            byte[] attributes = message == null ? [] : [18, (byte)(message.Length + 2), .. Encoding.UTF8.GetBytes(message)];
+            var reply = new byte[20 + attributes.Length];
+            reply[0] = code;
             reply[1] = p[1];
-            reply[3] = 20;
-            MD5.HashData(reply[..4].Concat(authenticator).Concat(secret).ToArray()).CopyTo(reply, 4);
+            reply[2] = (byte)(reply.Length >> 8);
+            reply[3] = (byte)reply.Length;
+            attributes.CopyTo(reply, 20);
+            MD5.HashData(reply[..4].Concat(authenticator).Concat(attributes).Concat(secret).ToArray()).CopyTo(reply, 4);
             udp.Send(reply, reply.Length, from);
-            Console.WriteLine($"RADIUS: {user} {(accept ? "accepted" : "rejected")}");
+            Console.WriteLine($"RADIUS: {user} {(code == 2 ? "accepted" : code == 3 ? "rejected" : "challenged: " + message)}");
         }
     }
 }

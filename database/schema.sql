@@ -73,6 +73,7 @@ CREATE TABLE [EmailNotificationGroupsACL] (
 )
 GO
 CREATE TABLE [EmailTemplates] (
+  [NotificationID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
   [Category] nvarchar(255) NULL,
   [Enabled] bit NULL DEFAULT (1),
   [EmailSubject] nvarchar(255) NULL,
@@ -108,8 +109,39 @@ CREATE TABLE [Hosts] (
   [LastOnline] datetime NULL
 )
 GO
+CREATE TABLE [EmailNotificationGroups] (
+  [EmailNotificationGroupID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+  [NotificationGroup] nvarchar(255) NULL
+)
+GO
+CREATE TABLE [FeaturePermissions] (
+  [Feature] nvarchar(255) NULL,
+  [UserID] nvarchar(255) NULL,
+  [SecurityGroupID] int NULL
+)
+GO
+CREATE TABLE [GridSettings] (
+  [UserID] nvarchar(255) NULL,
+  [GridName] nvarchar(255) NULL,
+  [ScreenResolution] nvarchar(255) NULL,
+  [PageSize] int NULL,
+  [HiddenColumns] nvarchar(max) NULL
+)
+GO
+CREATE TABLE [RemoteSessionCredentials] (
+  [CredentialID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+  [Description] nvarchar(255) NULL,
+  [HostName] nvarchar(255) NULL,
+  [HostType] nvarchar(1000) NULL,
+  [OperatingSystem] nvarchar(1000) NULL,
+  [RemoteConnectionType] nvarchar(255) NULL,
+  [RemoteConnectionPortNumber] int NULL DEFAULT (0),
+  [PasswordID] int NULL
+)
+GO
 CREATE TABLE [HostTypes] (
-  [HostTypeID] int IDENTITY(1,1) NOT NULL PRIMARY KEY
+  [HostTypeID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+  [HostType] nvarchar(255) NULL
 )
 GO
 CREATE TABLE [LinkedPasswordLists] (
@@ -539,7 +571,13 @@ CREATE TABLE [Scripts] (
 )
 GO
 CREATE TABLE [SecurityAdmins] (
+  [Role_SecurityGroups] bit NULL DEFAULT (0),
+  [Role_PasswordLists] bit NULL DEFAULT (0),
+  [Role_Auditing] bit NULL DEFAULT (0),
+  [Role_Reporting] bit NULL DEFAULT (0),
+  [Role_SystemSettings] bit NULL DEFAULT (0),
   [Role_UserAccounts] bit NULL DEFAULT (0),
+  [Role_EmailTemplates] bit NULL DEFAULT (0),
   [SecurityGroupID] int NULL,
   [UserID] nvarchar(255) NULL
 )
@@ -588,7 +626,26 @@ CREATE TABLE [SS_Statistics] (
   [TotalUsers] int NULL DEFAULT (0)
 )
 GO
+CREATE TABLE [BrowserExtensionAccess] (
+  [UserID] nvarchar(255) NULL,
+  [SecurityGroupID] int NULL
+)
+GO
+CREATE TABLE [BrowserExtensionIgnoredURLs] (
+  [SettingID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+  [URL] nvarchar(1000) NULL,
+  [UserID] nvarchar(255) NULL,
+  [SecurityGroupID] int NULL DEFAULT (0),
+  [SystemWide] bit NULL DEFAULT (0)
+)
+GO
 CREATE TABLE [SystemSettings] (
+  [ScramblePadMinPinLength] int NULL DEFAULT (4),
+  [MobileAccessPinCodeLength] int NULL DEFAULT (4),
+  [BEAutoLogoutIdle] int NULL DEFAULT (0),
+  [BEAutoLogoutAfterClose] bit NULL DEFAULT (0),
+  [ADAnonymousEnabled] bit NULL DEFAULT (0),
+  [DisableMenusWithNoAccess] bit NULL DEFAULT (0),
   [AllowPreventAuditing] bit NULL DEFAULT (0),
   [APIAllowedIPRanges] varbinary(max) NULL,
   [APIKey] varbinary(max) NULL,
@@ -674,6 +731,7 @@ CREATE TABLE [SystemSettings] (
 )
 GO
 CREATE TABLE [TreeViewState] (
+  [Expanded] bit NULL DEFAULT (1),
   [ParentListID] int NULL,
   [PasswordListID] int NULL
 )
@@ -690,10 +748,39 @@ CREATE TABLE [UserAccountPoliciesACL] (
 )
 GO
 CREATE TABLE [UserAccounts] (
+  [DockSettings] nvarchar(max) NULL,
+  [StatisticsGraphTheme] nvarchar(50) NULL DEFAULT ('Metro'),
+  [StatisticsGraphStacked] bit NULL DEFAULT (0),
+  [StatisticsGraphType] nvarchar(50) NULL DEFAULT ('Bar'),
+  [Statistics_Visible] bit NULL DEFAULT (1),
+  [PagerStyle] int NULL DEFAULT (0),
+  [HomePage_Records] int NULL DEFAULT (10),
+  [NavTreeNodeLimit] int NULL DEFAULT (0),
+  [HideNodes] bit NULL DEFAULT (0),
+  [CollapseTree] bit NULL DEFAULT (0),
+  [RememberLastPasswordList] bit NULL DEFAULT (0),
+  [BEAutoLogoutIdle] int NULL DEFAULT (0),
+  [BEAutoLogoutAfterClose] bit NULL DEFAULT (0),
+  [BackgroundColor] nvarchar(20) NULL DEFAULT (''),
+  [BaseColor] nvarchar(20) NULL DEFAULT (''),
+  [NavigationMenuType] nvarchar(10) NULL DEFAULT (''),
+  [SortHomeFolderGrids] nvarchar(255) NULL DEFAULT (''),
+  [SortPasswordListGrids] nvarchar(255) NULL DEFAULT (''),
+  [ClickToOpenNavMenu] bit NULL DEFAULT (0),
+  [ScramblePadPin] varbinary(max) NULL,
+  [SeparatePassword] varbinary(max) NULL,
+  [AuthenticationOption] nvarchar(10) NULL DEFAULT ('-1'),
+  [EnableSearchStickiness] bit NULL DEFAULT (0),
+  [DefaultPasswordListTemplatePermissions] int NULL DEFAULT (0),
+  [DefaultPasswordListTemplate] int NULL DEFAULT (0),
+  [ShowActionsToolbar] int NULL DEFAULT (1),
+  [AutoGeneratePasswords] bit NULL DEFAULT (0),
+  [PasswordVisibility] bit NULL DEFAULT (0),
+  [HP_PasswordListID] int NULL DEFAULT (0),
   [APIKey] varbinary(max) NULL,
-  [AuthAnvilUsername] nvarchar(255) NULL,
+  [AuthAnvilUsername] nvarchar(255) NULL DEFAULT (''),
   [CultureInfo] nvarchar(255) NULL,
-  [DuoUserName] nvarchar(255) NULL,
+  [DuoUserName] nvarchar(255) NULL DEFAULT (''),
   [EmailAddress] nvarchar(255) NULL,
   [Enabled] bit NULL DEFAULT (1),
   [FirstName] nvarchar(255) NULL,
@@ -701,10 +788,10 @@ CREATE TABLE [UserAccounts] (
   [HOTPOTPDigits] int NULL DEFAULT (0),
   [HOTPUserCounter] int NULL DEFAULT (0),
   [MobileAccessPin] varbinary(max) NULL,
-  [MobileHomePage] nvarchar(255) NULL,
+  [MobileHomePage] nvarchar(255) NULL DEFAULT ('L'),
   [MobileMaxRecords] int NULL DEFAULT (0),
   [OTPSecretKey] varbinary(max) NULL,
-  [OTPType] nvarchar(255) NULL,
+  [OTPType] nvarchar(255) NULL DEFAULT ('0'),
   [PG_AmbiguousChars] bit NULL DEFAULT (0),
   [PG_BracketChars] bit NULL DEFAULT (0),
   [PG_BracketCharsText] nvarchar(max) NULL,
@@ -725,10 +812,10 @@ CREATE TABLE [UserAccounts] (
   [PG_SpecialChars] bit NULL DEFAULT (0),
   [PG_SpecialCharsText] nvarchar(max) NULL,
   [PG_UpperCaseChars] bit NULL DEFAULT (0),
-  [RADIUSUserName] nvarchar(255) NULL,
+  [RADIUSUserName] nvarchar(255) NULL DEFAULT (''),
   [RemoteSessionAPIKey] varbinary(max) NULL,
-  [SafeNetUsername] nvarchar(255) NULL,
-  [SecurIDUserID] nvarchar(255) NULL,
+  [SafeNetUsername] nvarchar(255) NULL DEFAULT (''),
+  [SecurIDUserID] nvarchar(255) NULL DEFAULT (''),
   [Surname] nvarchar(255) NULL,
   [TempPinCodeEmailAddress] varbinary(max) NULL,
   [TOTPClockDrift] int NULL DEFAULT (0),
@@ -753,22 +840,27 @@ GO
 INSERT INTO [SystemSettings] ([AllowPreventAuditing], [AttemptBrowserFormFill], [AuthAnvilSiteID], [AuthAnvilTokenType], [AuthAnvilURL], [BackgroundColor], [BadPasswordStrengthIndicator], [BaseColor], [BrowserBuildNo], [BuildNo], [CultureInfo], [DelayPasswordResetTasks], [FailedLoginAttemptsAlert], [FailedLoginThresholdCount], [FailedLoginThresholdTime], [FIPSMode], [ForceSSL], [FormsBasedAuthentication], [HOTPLookAheadWindowSize], [MailServer], [MailServerPort], [MailTLS], [MaintenanceModeUserID], [MB_DomainName], [MB_SendViaMB], [MB_SMTPAddress], [MB_UserName], [MobileAccessEnabled], [MobileAccessPermissionsDefault], [MobileAuthenticationOption], [MobileBrutForceAttempts], [MobileBuildNo], [MobileLogoFileName], [MobileTimeout], [MobileTitle], [NavigationMenuType], [PasswordGenComplianceRetries], [PreventAPIKeyQS], [ProxyServer], [ProxyUserName], [RADIUSReceiveTimeout], [RADIUSRetries], [RADIUSSendTimeout], [RADIUSServerIP], [RADIUSServerPort], [RADIUSTTL], [SiteURL], [SyncLinkedPasswordDeleteStatus], [TempPinCodeExpires], [TempPinCodeLength], [TOTPMaxClockDrift], [UseRegExMatchingBadPasswords], [ValidateADPasswordsInSync], [Version], [CheckForNewUpdates], [Secret3], [Secret4])
 VALUES (0, 0, 0, N'', N'', N'#FFFFFF', 5, N'#0080af', N'1', N'1', N'en-US', 0, 1, 3, 5, 0, 0, 0, 10, N'127.0.0.1', 25, 0, NULL, N'', 0, N'', N'', 1, 1, 0, 5, N'7772', N'', 10, N'Security', N'H', 10, 0, N'', N'', 5, 3, 5, N'', 1812, 0, N'http://127.0.0.1:8080', 0, 10, 6, 1, 0, 0, N'1.0', 0, N'c81-2-584647b5690ac022092602f8742b09281c8f9ad4d906808e9cc6bea55e7b1419166b4c7d45fefd61c1e6975373ad5b1c2f0a2a29757bf84e1e549f84a3127ae0', N'b71-2-71c0bbbff34a80c56b240834d32d92033eb8eef8de242881725a9ce7bce581fabc23c6d303701816b1ae83b5b7f668a4340ea5ef1a73fe96334cb614c54c14c6')
 GO
-INSERT INTO [EmailTemplates] ([Category], [Enabled]) VALUES (N'Access to Password List Granted', 1)
-INSERT INTO [EmailTemplates] ([Category], [Enabled]) VALUES (N'Access to Password List Removed', 1)
-INSERT INTO [EmailTemplates] ([Category], [Enabled]) VALUES (N'Access to Password Removed', 1)
-INSERT INTO [EmailTemplates] ([Category], [Enabled]) VALUES (N'Failed Login Attempt', 1)
-INSERT INTO [EmailTemplates] ([Category], [Enabled]) VALUES (N'One-Time Access Permissions Removed', 1)
-INSERT INTO [EmailTemplates] ([Category], [Enabled]) VALUES (N'Password Access Expired - Password Changed', 1)
-INSERT INTO [EmailTemplates] ([Category], [Enabled]) VALUES (N'Password Added', 1)
-INSERT INTO [EmailTemplates] ([Category], [Enabled]) VALUES (N'Password Copied To Clipboard', 1)
-INSERT INTO [EmailTemplates] ([Category], [Enabled]) VALUES (N'Password Deleted', 1)
-INSERT INTO [EmailTemplates] ([Category], [Enabled]) VALUES (N'Password Reset Recommended - Password', 1)
-INSERT INTO [EmailTemplates] ([Category], [Enabled]) VALUES (N'Password Reset Recommended - Password List', 1)
-INSERT INTO [EmailTemplates] ([Category], [Enabled]) VALUES (N'Password Updated', 1)
-INSERT INTO [EmailTemplates] ([Category], [Enabled]) VALUES (N'Password Viewed', 1)
-INSERT INTO [EmailTemplates] ([Category], [Enabled]) VALUES (N'Self Destruct Message Read', 1)
+INSERT INTO [EmailTemplates] ([Category], [Enabled], [EmailSubject], [EmailBody]) VALUES (N'Access to Password List Granted', 1, N'Access to Password List Granted', N'Hello [ToFirstName],<br /><br />[AdditionalBodyText]')
+INSERT INTO [EmailTemplates] ([Category], [Enabled], [EmailSubject], [EmailBody]) VALUES (N'Access to Password List Removed', 1, N'Access to Password List Removed', N'Hello [ToFirstName],<br /><br />[AdditionalBodyText]')
+INSERT INTO [EmailTemplates] ([Category], [Enabled], [EmailSubject], [EmailBody]) VALUES (N'Access to Password Removed', 1, N'Access to Password Removed', N'Hello [ToFirstName],<br /><br />[AdditionalBodyText]')
+INSERT INTO [EmailTemplates] ([Category], [Enabled], [EmailSubject], [EmailBody]) VALUES (N'Failed Login Attempt', 1, N'Failed Login Attempt', N'Hello [ToFirstName],<br /><br />[AdditionalBodyText]')
+INSERT INTO [EmailTemplates] ([Category], [Enabled], [EmailSubject], [EmailBody]) VALUES (N'One-Time Access Permissions Removed', 1, N'One-Time Access Permissions Removed', N'Hello [ToFirstName],<br /><br />[AdditionalBodyText]')
+INSERT INTO [EmailTemplates] ([Category], [Enabled], [EmailSubject], [EmailBody]) VALUES (N'Password Access Expired - Password Changed', 1, N'Password Access Expired - Password Changed', N'Hello [ToFirstName],<br /><br />[AdditionalBodyText]')
+INSERT INTO [EmailTemplates] ([Category], [Enabled], [EmailSubject], [EmailBody]) VALUES (N'Password Added', 1, N'Password Added', N'Hello [ToFirstName],<br /><br />[AdditionalBodyText]')
+INSERT INTO [EmailTemplates] ([Category], [Enabled], [EmailSubject], [EmailBody]) VALUES (N'Password Copied To Clipboard', 1, N'Password Copied To Clipboard', N'Hello [ToFirstName],<br /><br />[AdditionalBodyText]')
+INSERT INTO [EmailTemplates] ([Category], [Enabled], [EmailSubject], [EmailBody]) VALUES (N'Password Deleted', 1, N'Password Deleted', N'Hello [ToFirstName],<br /><br />[AdditionalBodyText]')
+INSERT INTO [EmailTemplates] ([Category], [Enabled], [EmailSubject], [EmailBody]) VALUES (N'Password Reset Recommended - Password', 1, N'Password Reset Recommended - Password', N'Hello [ToFirstName],<br /><br />[AdditionalBodyText]')
+INSERT INTO [EmailTemplates] ([Category], [Enabled], [EmailSubject], [EmailBody]) VALUES (N'Password Reset Recommended - Password List', 1, N'Password Reset Recommended - Password List', N'Hello [ToFirstName],<br /><br />[AdditionalBodyText]')
+INSERT INTO [EmailTemplates] ([Category], [Enabled], [EmailSubject], [EmailBody]) VALUES (N'Password Updated', 1, N'Password Updated', N'Hello [ToFirstName],<br /><br />[AdditionalBodyText]')
+INSERT INTO [EmailTemplates] ([Category], [Enabled], [EmailSubject], [EmailBody]) VALUES (N'Password Viewed', 1, N'Password Viewed', N'Hello [ToFirstName],<br /><br />[AdditionalBodyText]')
+INSERT INTO [EmailTemplates] ([Category], [Enabled], [EmailSubject], [EmailBody]) VALUES (N'Self Destruct Message Read', 1, N'Self Destruct Message Read', N'Hello [ToFirstName],<br /><br />[AdditionalBodyText]')
 GO
 INSERT INTO [UserAccounts] ([UserID], [FirstName], [Surname], [EmailAddress], [Enabled]) VALUES (N'SECURITY\admin', N'Security', N'Admin', N'admin@security.test', 1)
 INSERT INTO [UserAccounts] ([UserID], [FirstName], [Surname], [Enabled]) VALUES (N'SECURITY\disabled', N'Disabled', N'User', 0)
-INSERT INTO [SecurityAdmins] ([UserID], [Role_UserAccounts]) VALUES (N'SECURITY\admin', 1)
+INSERT INTO [SecurityAdmins] ([UserID], [Role_UserAccounts], [Role_EmailTemplates], [Role_SystemSettings], [Role_Reporting]) VALUES (N'SECURITY\admin', 1, 1, 1, 1)
+GO
+INSERT INTO [HostTypes] ([HostType]) VALUES (N'Windows')
+INSERT INTO [HostTypes] ([HostType]) VALUES (N'Linux')
+INSERT INTO [OperatingSystems] ([HostTypeID], [OperatingSystem]) VALUES (1, N'Windows Server')
+INSERT INTO [OperatingSystems] ([HostTypeID], [OperatingSystem]) VALUES (2, N'Debian')
 GO

@@ -49,11 +49,14 @@ markup_pages() {
   markup 049_ASP/src/passwords/shared/emailpasswordlink.aspx passwords/shared/emailpasswordlink.aspx 049_ASP/src/passwords/shared/emailpasswordlink.aspx.vb
   markup 058_ASP/src/Default.aspx passwords/auditing/default.aspx 058_ASP/src/default.aspx.vb
   markup 062_part/src/databasesettings.aspx setup/databasesettings.aspx 062_part/src/databasesettings.aspx.vb
+  markup 071_ASP/src/mobile/recyclebin.aspx mobile/recyclebin.aspx 071_ASP/src/recyclebin.aspx.vb
+  mkdir -p web/masterpages; cp -u 071_ASP/src/masterpages/Mobile.Master web/masterpages/
   markup 079_part/src/viewdependencies.aspx passwords/shared/viewdependencies.aspx 079_part/src/viewdependencies.aspx.vb
   markup 081_passwordsshared/src/viewpasswordlistpermissions.aspx passwords/shared/viewpasswordlistpermissions.aspx 081_passwordsshared/src/viewpasswordlistpermissions.aspx.vb
   markup 094_part/src/duoad.aspx logins/duoad.aspx 094_part/src/duoad.aspx.vb
   markup 096_ASP/src/passwords/shared/edittbapassword.aspx passwords/shared/edittbapassword.aspx 096_ASP/src/passwords/shared/edittbapassword.aspx.vb
   markup 098_upgrades/src/DefaultHA.aspx upgrades/DefaultHA.aspx 098_upgrades/src/DefaultHA.aspx.vb
+  mkdir -p web/App_Browsers; cp -u 083_ASP/src/App_Browsers/Default.browser web/App_Browsers/  # 083's browser definition
   markup 100_adminpasswords/src/bulkpermissionspasswords.aspx admin/passwords/bulkpermissionspasswords.aspx 100_adminpasswords/src/bulkpermissionspasswords.aspx.vb
 }
 
@@ -73,7 +76,8 @@ site() { db; if [ "${NO_BUILD:-}" ]; then copy; else build; fi; LC_ALL=en_US.ISO
 case "${1:-}" in
   db) db ;;
   build) build ;;
-  web) site web "${PORT:-8080}" --user "${WEBHOST_USER:-SECURITY\\admin}" ;;
+  web) up 389 || nohup dotnet stubs/Directory/bin/Release/Directory.dll >"$LOGS/directory.log" 2>&1 &
+    site web "${PORT:-8080}" --user "${WEBHOST_USER:-SECURITY\\admin}" ;;
   api) site api "${PORT:-8081}" --user "${WEBHOST_USER:-SECURITY\\admin}" ;;
   mobile) db; [ "${NO_BUILD:-}" ] || build
     up 25 || nohup dotnet stubs/Smtp/bin/Release/Smtp.dll >"$LOGS/smtp.log" 2>&1 &

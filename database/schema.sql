@@ -82,7 +82,9 @@ CREATE TABLE [EmailTemplates] (
 )
 GO
 CREATE TABLE [FavoritePasswords] (
-  [PasswordID] int NULL
+  [FavoritePasswordID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+  [PasswordID] int NULL,
+  [UserID] nvarchar(255) NULL
 )
 GO
 CREATE TABLE [HandshakeRequests] (
@@ -288,7 +290,7 @@ CREATE TABLE [PasswordLists] (
   [AuthenticationType] int NULL DEFAULT (0),
   [AuthorisedAPICalls] varbinary(max) NULL,
   [CodePage] int NULL DEFAULT (0),
-  [Description] nvarchar(max) NULL,
+  [Description] nvarchar(max) NULL DEFAULT (''),
   [EnablePasswordResetSchedule] bit NULL DEFAULT (0),
   [Folder] bit NULL DEFAULT (0),
   [ForcePasswordGenerator] bit NULL DEFAULT (0),
@@ -639,7 +641,26 @@ CREATE TABLE [BrowserExtensionIgnoredURLs] (
   [SystemWide] bit NULL DEFAULT (0)
 )
 GO
+CREATE TABLE [HomePageColumns] (
+  [UserID] nvarchar(255) NULL,
+  [GridType] nvarchar(10) NULL,
+  [UserName_Visible] bit NULL DEFAULT (1),
+  [Description_Visible] bit NULL DEFAULT (1),
+  [AccountType_Visible] bit NULL DEFAULT (1),
+  [URL_Visible] bit NULL DEFAULT (1),
+  [Password_Visible] bit NULL DEFAULT (1),
+  [PasswordStrength_Visible] bit NULL DEFAULT (1),
+  [ExpiryDate_Visible] bit NULL DEFAULT (1),
+  [TreePath_Visible] bit NULL DEFAULT (1)
+)
+GO
 CREATE TABLE [SystemSettings] (
+  [WebCharts] bit NULL DEFAULT (1),
+  [ModifyPermissions] nvarchar(50) NULL DEFAULT ('True:True:True'),
+  [EnableCompareScreen] int NULL DEFAULT (0),
+  [AutoHidePasswordsLength] int NULL DEFAULT (0),
+  [AutoHidePasswordsComplexity] nvarchar(255) NULL DEFAULT (''),
+  [AutoHidePasswords] int NULL DEFAULT (0),
   [ScramblePadMinPinLength] int NULL DEFAULT (4),
   [MobileAccessPinCodeLength] int NULL DEFAULT (4),
   [BEAutoLogoutIdle] int NULL DEFAULT (0),
@@ -748,7 +769,8 @@ CREATE TABLE [UserAccountPoliciesACL] (
 )
 GO
 CREATE TABLE [UserAccounts] (
-  [DockSettings] nvarchar(max) NULL,
+  [ReturnRSLScreen] bit NULL DEFAULT (0),
+  [DockSettings] nvarchar(max) NULL DEFAULT (''),
   [StatisticsGraphTheme] nvarchar(50) NULL DEFAULT ('Metro'),
   [StatisticsGraphStacked] bit NULL DEFAULT (0),
   [StatisticsGraphType] nvarchar(50) NULL DEFAULT ('Bar'),
@@ -863,4 +885,6 @@ INSERT INTO [HostTypes] ([HostType]) VALUES (N'Windows')
 INSERT INTO [HostTypes] ([HostType]) VALUES (N'Linux')
 INSERT INTO [OperatingSystems] ([HostTypeID], [OperatingSystem]) VALUES (1, N'Windows Server')
 INSERT INTO [OperatingSystems] ([HostTypeID], [OperatingSystem]) VALUES (2, N'Debian')
+GO
+INSERT INTO [PasswordStrengthPolicies] ([PolicyName], [PolicyDescription], [MinimumLowerCaseCharacters], [MinimumUpperCaseCharacters], [MinimumNumericCharacters], [MinimumSymbolCharacters], [PreferredPasswordLength], [RequiresUpperAndLowerCase], [CalculationWeightings]) VALUES (N'Default Policy', N'The default password strength policy', 1, 1, 1, 1, 12, 1, N'')
 GO

@@ -17,9 +17,9 @@ Imports Passwordstate.FeaturePermission
 
 Partial Class preferences_default
     Inherits System.Web.UI.Page
+    Implements System.Web.SessionState.IRequiresSessionState
 
     Public Sub New()
-        AddHandler RadGrid1.ItemDataBound, AddressOf RadGrid1_ItemDataBound
     End Sub
 
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load

@@ -291,7 +291,6 @@ Public Class admin_backups_backupnow_aspx
         ctrl.Height = New System.Web.UI.WebControls.Unit(295.0, System.Web.UI.WebControls.UnitType.Pixel)
         ctrl.TextMode = System.Web.UI.WebControls.TextBoxMode.MultiLine
         ctrl.Rows = 14
-        ctrl.ValidateRequestMode = System.Web.UI.ValidateRequestMode.Disabled
         CType(ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("style", "line-height: 20px;")
         Return ctrl
     End Function

@@ -1338,7 +1338,6 @@ Namespace ASP
             ' Request validation is disabled for this page. Posted fields, including the hidden
             ' script text and the key and password boxes, reach the handlers without the framework
             ' rejecting markup characters.
-            Me.ValidateRequestMode = System.Web.UI.ValidateRequestMode.Disabled
         End Sub
 
         <DebuggerNonUserCode()>

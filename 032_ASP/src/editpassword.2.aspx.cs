@@ -559,11 +559,11 @@ public partial class passwords_Shared_editpassword : System.Web.UI.Page
 
 				if (UserName.Contains("@"))
 				{
-					search.Filter = "(&(objectClass=user) (userPrincipalName=" + EscapeLdapFilterValue(UserName) + "))";
+					search.Filter = "(&(objectClass=user)(userPrincipalName=" + EscapeLdapFilterValue(UserName) + "))";
                 }
                 else
                 {
-                    search.Filter = "(&(objectClass=user) (SAMAccountName=" + EscapeLdapFilterValue(UserName) + "))";
+                    search.Filter = "(&(objectClass=user)(SAMAccountName=" + EscapeLdapFilterValue(UserName) + "))";
                 }
 
                 SearchResult result = search.FindOne();
@@ -574,7 +574,7 @@ public partial class passwords_Shared_editpassword : System.Web.UI.Page
 				else
 				{
 					DirectoryEntry userProperties = result.GetDirectoryEntry();
-					int val = (int)userProperties.Properties["userAccountControl"].Value;
+					int val = Convert.ToInt32(userProperties.Properties["userAccountControl"].Value);
 					// Bit 0x0002 of userAccountControl is the disabled flag, so only accounts with
 					// that bit clear go on to the lockout and password checks; the else branch
 					// reports the account as disabled.

@@ -790,7 +790,6 @@ Namespace ASP
             Me.SetStringResourcePointer(logins_forms_scramble_aspx.__stringResource, 0)
             Me.__BuildControlTree(Me)
             Me.AddWrappedFileDependencies(logins_forms_scramble_aspx.__fileDependencies)
-            Me.ValidateRequestMode = Global.System.Web.UI.ValidateRequestMode.Disabled
         End Sub
 
         <System.Diagnostics.DebuggerNonUserCodeAttribute()>

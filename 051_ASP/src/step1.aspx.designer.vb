@@ -494,7 +494,6 @@ Public Class upgrades_step1_aspx
         ctrl.Height = New Unit(290.0R, UnitType.Pixel)
         ctrl.TextMode = TextBoxMode.MultiLine
         ctrl.Rows = 14
-        ctrl.ValidateRequestMode = Global.System.Web.UI.ValidateRequestMode.Disabled
         CType(ctrl, IAttributeAccessor).SetAttribute("style", "line-height: 20px;")
         Return ctrl
     End Function

@@ -336,7 +336,6 @@ Public Class setup_createadminaccount_aspx
         Me.SetStringResourcePointer(__stringResource, 0)
         Me.__BuildControlTree(Me)
         Me.AddWrappedFileDependencies(__fileDependencies)
-        ValidateRequestMode = ValidateRequestMode.Disabled
     End Sub
 
     <DebuggerNonUserCode()>

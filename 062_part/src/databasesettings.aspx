@@ -1,4 +1,4 @@
-<%@ Page Language="VB" AutoEventWireup="false" CodeFile="databasesettings.aspx.vb" Inherits="setup_databasesettings" ViewStateEncryptionMode="Always" ValidateRequestMode="Disabled" %>
+<%@ Page Language="VB" AutoEventWireup="false" CodeFile="databasesettings.aspx.vb" Inherits="setup_databasesettings" ViewStateEncryptionMode="Always" %>
 
 <!DOCTYPE html>
 
@@ -230,7 +230,7 @@
             <telerik:RadPageView ID="DatabaseCreationLog" runat="server">
                 <div style="padding: 10px;">
                     Creation of the database will be logged below, including any errors which may be experienced.<br /><br /> 
-                    <asp:TextBox ID="DebugLog" runat="server" Width="620px" Rows="14" TextMode="MultiLine" ValidateRequestMode="Disabled" />
+                    <asp:TextBox ID="DebugLog" runat="server" Width="620px" Rows="14" TextMode="MultiLine" />
                 </div>
             </telerik:RadPageView>
             <!-- End of Database Creation Log Tab -->

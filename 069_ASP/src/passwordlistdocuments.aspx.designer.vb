@@ -1020,7 +1020,6 @@ Public Class passwords_documents_passwordlistdocuments_aspx
         Me.SetStringResourcePointer(__stringResource, 0)
         __BuildControlTree(Me)
         Me.AddWrappedFileDependencies(__fileDependencies)
-        Me.ValidateRequestMode = System.Web.UI.ValidateRequestMode.Disabled
     End Sub
 
     <DebuggerNonUserCode>

@@ -355,7 +355,6 @@ Partial Public Class admin_systemsettings_default_aspx
         Me.SetStringResourcePointer(__stringResource, 0)
         __BuildControlTree(Me)
         AddWrappedFileDependencies(__fileDependencies)
-        Me.ValidateRequestMode = Global.System.Web.UI.ValidateRequestMode.Disabled
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()> _

@@ -940,7 +940,6 @@ Namespace ASP
             ' Request validation is off for this page. Posted values containing markup characters,
             ' for example in a password, reach the handlers instead of raising a request
             ' validation exception.
-            ValidateRequestMode = System.Web.UI.ValidateRequestMode.Disabled
         End Sub
 
         <System.Diagnostics.DebuggerNonUserCode()>

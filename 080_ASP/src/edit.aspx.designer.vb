@@ -1302,7 +1302,6 @@ Public Class admin_pstrength_edit_aspx
         Me.SetStringResourcePointer(__stringResource, 0)
         Me.__BuildControlTree(Me)
         Me.AddWrappedFileDependencies(__fileDependencies)
-        Me.ValidateRequestMode = Global.System.Web.UI.ValidateRequestMode.Disabled
     End Sub
 
     <DebuggerNonUserCode()>

@@ -44,6 +44,7 @@ namespace Telerik.Web.UI
     public delegate void RadComboBoxSelectedIndexChangedEventHandler(object sender, RadComboBoxSelectedIndexChangedEventArgs e);
 
     [ParseChildren(true), PersistChildren(false)]
+    [ValidationProperty("Text")]
     public class RadComboBox : ControlItemContainer, IPostBackDataHandler, IItemOwner
     {
         private readonly RadComboBoxItemCollection items;

@@ -17,7 +17,7 @@ Partial Public Class Common
     Public Shared Sub QuerySessionStatus(ByVal PageURL As String)
         Dim context As HttpContext = HttpContext.Current, session = context.Session
         session("LastActiveSessionTime") = Now
-        session("PassiveNode") = Not {"", "false", "active"}.Contains(LCase(ConfigurationManager.AppSettings("PassiveNode")))
+        session("PassiveNode") = Not {"", "false", "active"}.Contains(LCase(If(ConfigurationManager.AppSettings("PassiveNode"), "")))
         If CStr(session("UserID")) <> "" Then Exit Sub
 
         Dim logonUser As String = context.Request.ServerVariables("LOGON_USER")

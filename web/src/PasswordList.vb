@@ -56,7 +56,7 @@ Partial Public Class PasswordList
 
     ''' <summary>The navigation tree: the lists and folders the user can reach, with their parents.</summary>
     Public Shared Function QueryPasswordListsNavTree(ByVal SearchText As String, ByVal FoldersOnly As Boolean, ByVal IncludeHidden As String, ByVal NodeLimit As Object) As DataTable
-        Return Database.Query("SELECT DISTINCT PasswordLists.PasswordListID, PasswordLists.PasswordList, PasswordLists.Folder, PasswordLists.TreePath, PasswordLists.ImageFileName, TreeViewState.ParentListID FROM [PasswordLists] INNER JOIN [TreeViewState] ON TreeViewState.PasswordListID = PasswordLists.PasswordListID " &
+        Return Database.Query("SELECT DISTINCT PasswordLists.PasswordListID, PasswordLists.PasswordList, PasswordLists.Description, PasswordLists.Folder, PasswordLists.TreePath, PasswordLists.ImageFileName, TreeViewState.ParentListID, TreeViewState.Expanded FROM [PasswordLists] INNER JOIN [TreeViewState] ON TreeViewState.PasswordListID = PasswordLists.PasswordListID " &
             "WHERE (PasswordLists.PasswordListID IN (SELECT PasswordListID FROM [PasswordListsACL] WHERE UserID = @p0 OR SecurityGroupID IN " & Database.UserGroups & ") OR PasswordLists.Folder = 1) AND (@p1 = '' OR PasswordLists.PasswordList LIKE @p2) AND (@p3 = 0 OR PasswordLists.Folder = 1) ORDER BY PasswordLists.PasswordList",
             Database.ForUser(SearchText, "%" & SearchText & "%", FoldersOnly))
     End Function

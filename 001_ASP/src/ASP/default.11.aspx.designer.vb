@@ -11,15 +11,10 @@ Namespace ASP
 Partial Public Class passwords_shared_default_aspx
     Inherits Global.passwords_shared_default
 
-    Protected WithEvents Favorites_Div As Global.System.Web.UI.HtmlControls.HtmlGenericControl
 
-    Protected WithEvents RadDockColumn1 As Global.System.Web.UI.HtmlControls.HtmlTableCell
 
-    Protected WithEvents LoadingAnimation2 As Global.System.Web.UI.WebControls.Image
 
-    Protected WithEvents SearchButton2 As Global.System.Web.UI.WebControls.ImageButton
 
-    Protected WithEvents EraseButton2 As Global.System.Web.UI.WebControls.ImageButton
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlFavorites_Div() As HtmlGenericControl

@@ -203,7 +203,6 @@ Partial Public Class preferences_default_aspx
         ' Registers the shared dependency list with this page instance. The list lives in a shared
         ' field, so every instance registers the same files.
         Me.AddWrappedFileDependencies(Global.ASP.preferences_default_aspx.__fileDependencies)
-        Me.ValidateRequestMode = Global.System.Web.UI.ValidateRequestMode.Disabled
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

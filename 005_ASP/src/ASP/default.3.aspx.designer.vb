@@ -17,7 +17,6 @@ Partial Public Class preferences_default_aspx
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents AuthenticationOptionAlert As Global.System.Web.UI.WebControls.Image
 
     '''<summary>
     '''ScramblePadPin control.
@@ -26,7 +25,6 @@ Partial Public Class preferences_default_aspx
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents ScramblePadPin As Global.System.Web.UI.WebControls.TextBox
 
     '''<summary>
     '''GeneratePinButton control.
@@ -35,7 +33,6 @@ Partial Public Class preferences_default_aspx
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents GeneratePinButton As Global.System.Web.UI.WebControls.ImageButton
 
     '''<summary>
     '''ScramblePadMinPinLength control.
@@ -44,7 +41,6 @@ Partial Public Class preferences_default_aspx
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents ScramblePadMinPinLength As Global.System.Web.UI.WebControls.Label
 
     '''<summary>
     '''ScramblePadSettings control.
@@ -53,7 +49,6 @@ Partial Public Class preferences_default_aspx
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents ScramblePadSettings As Global.System.Web.UI.HtmlControls.HtmlGenericControl
 
     '''<summary>
     '''TOTPTimeStep control.
@@ -62,7 +57,6 @@ Partial Public Class preferences_default_aspx
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents TOTPTimeStep As Global.System.Web.UI.WebControls.TextBox
 
     '''<summary>
     '''TOTPClockDrift control.
@@ -71,7 +65,6 @@ Partial Public Class preferences_default_aspx
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents TOTPClockDrift As Global.System.Web.UI.WebControls.TextBox
 
     '''<summary>
     '''HOTPUserCounter control.
@@ -80,7 +73,6 @@ Partial Public Class preferences_default_aspx
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents HOTPUserCounter As Global.System.Web.UI.WebControls.TextBox
 
     '''<summary>
     '''HOTPOTPDigits control.
@@ -89,7 +81,6 @@ Partial Public Class preferences_default_aspx
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents HOTPOTPDigits As Global.System.Web.UI.WebControls.TextBox
 
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlBackgroundPalettePreview() As RadColorPicker

@@ -8,92 +8,74 @@ Partial Public Class preferences_default_aspx
     '''<summary>
     '''Image4 control.
     '''</summary>
-    Protected WithEvents Image4 As Global.System.Web.UI.WebControls.Image
 
     '''<summary>
     '''Label11 control.
     '''</summary>
-    Protected WithEvents Label11 As Global.System.Web.UI.WebControls.Label
 
     '''<summary>
     '''RemoteSessionAPIKey control.
     '''</summary>
-    Protected WithEvents RemoteSessionAPIKey As Global.System.Web.UI.WebControls.TextBox
 
     '''<summary>
     '''GenerateNewKeyButton2 control.
     '''</summary>
-    Protected WithEvents GenerateNewKeyButton2 As Global.System.Web.UI.WebControls.LinkButton
 
     '''<summary>
     '''SaveButton control.
     '''</summary>
-    Protected WithEvents SaveButton As Global.System.Web.UI.WebControls.LinkButton
 
     '''<summary>
     '''SaveCloseButton control.
     '''</summary>
-    Protected WithEvents SaveCloseButton As Global.System.Web.UI.WebControls.LinkButton
 
     '''<summary>
     '''RegularExpressionValidator1 control.
     '''</summary>
-    Protected WithEvents RegularExpressionValidator1 As Global.System.Web.UI.WebControls.RegularExpressionValidator
 
     '''<summary>
     '''RegularExpressionValidator2 control.
     '''</summary>
-    Protected WithEvents RegularExpressionValidator2 As Global.System.Web.UI.WebControls.RegularExpressionValidator
 
     '''<summary>
     '''RegularExpressionValidator3 control.
     '''</summary>
-    Protected WithEvents RegularExpressionValidator3 As Global.System.Web.UI.WebControls.RegularExpressionValidator
 
     '''<summary>
     '''RegularExpressionValidator4 control.
     '''</summary>
-    Protected WithEvents RegularExpressionValidator4 As Global.System.Web.UI.WebControls.RegularExpressionValidator
 
     '''<summary>
     '''RegularExpressionValidator5 control.
     '''</summary>
-    Protected WithEvents RegularExpressionValidator5 As Global.System.Web.UI.WebControls.RegularExpressionValidator
 
     '''<summary>
     '''RegularExpressionValidator6 control.
     '''</summary>
-    Protected WithEvents RegularExpressionValidator6 As Global.System.Web.UI.WebControls.RegularExpressionValidator
 
     '''<summary>
     '''RegularExpressionValidator7 control.
     '''</summary>
-    Protected WithEvents RegularExpressionValidator7 As Global.System.Web.UI.WebControls.RegularExpressionValidator
 
     '''<summary>
     '''RequiredFieldValidator1 control.
     '''</summary>
-    Protected WithEvents RequiredFieldValidator1 As Global.System.Web.UI.WebControls.RequiredFieldValidator
 
     '''<summary>
     '''RequiredFieldValidator2 control.
     '''</summary>
-    Protected WithEvents RequiredFieldValidator2 As Global.System.Web.UI.WebControls.RequiredFieldValidator
 
     '''<summary>
     '''RequiredFieldValidator3 control.
     '''</summary>
-    Protected WithEvents RequiredFieldValidator3 As Global.System.Web.UI.WebControls.RequiredFieldValidator
 
     '''<summary>
     '''RequiredFieldValidator4 control.
     '''</summary>
-    Protected WithEvents RequiredFieldValidator4 As Global.System.Web.UI.WebControls.RequiredFieldValidator
 
     '''<summary>
     '''ValidationSummary1 control.
     '''</summary>
-    Protected WithEvents ValidationSummary1 As Global.System.Web.UI.WebControls.ValidationSummary
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control250() As System.Web.UI.DataBoundLiteralControl

@@ -14,7 +14,6 @@ Partial Public Class preferences_default_aspx
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents MobileAccessEnabledDIV As Global.System.Web.UI.HtmlControls.HtmlGenericControl
 
     '''<summary>
     '''MobileAccessDisabledDIV control.
@@ -23,7 +22,6 @@ Partial Public Class preferences_default_aspx
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents MobileAccessDisabledDIV As Global.System.Web.UI.HtmlControls.HtmlGenericControl
 
     '''<summary>
     '''Image3 control.
@@ -32,7 +30,6 @@ Partial Public Class preferences_default_aspx
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents Image3 As Global.System.Web.UI.WebControls.Image
 
     '''<summary>
     '''MobileHomePageAlert control.
@@ -41,7 +38,6 @@ Partial Public Class preferences_default_aspx
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents MobileHomePageAlert As Global.System.Web.UI.WebControls.Image
 
     '''<summary>
     '''MobileHomePage control.
@@ -50,7 +46,6 @@ Partial Public Class preferences_default_aspx
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents MobileHomePage As Global.System.Web.UI.WebControls.RadioButtonList
 
     '''<summary>
     '''MobileMaxRecordsAlert control.
@@ -59,7 +54,6 @@ Partial Public Class preferences_default_aspx
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents MobileMaxRecordsAlert As Global.System.Web.UI.WebControls.Image
 
     '''<summary>
     '''MobileMaxRecords control.
@@ -68,7 +62,6 @@ Partial Public Class preferences_default_aspx
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents MobileMaxRecords As Global.System.Web.UI.WebControls.TextBox
 
     '''<summary>
     '''MobilePinNumberAlert control.
@@ -77,7 +70,6 @@ Partial Public Class preferences_default_aspx
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents MobilePinNumberAlert As Global.System.Web.UI.WebControls.Image
 
     '''<summary>
     '''MobileAccessPin control.
@@ -86,7 +78,6 @@ Partial Public Class preferences_default_aspx
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents MobileAccessPin As Global.System.Web.UI.WebControls.TextBox
 
     '''<summary>
     '''GenerateMobilePinButton control.
@@ -95,7 +86,6 @@ Partial Public Class preferences_default_aspx
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents GenerateMobilePinButton As Global.System.Web.UI.WebControls.ImageButton
 
     '''<summary>
     '''MobileAccessPinCodeLength control.
@@ -104,7 +94,6 @@ Partial Public Class preferences_default_aspx
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents MobileAccessPinCodeLength As Global.System.Web.UI.WebControls.Label
 
     '''<summary>
     '''Div1 control.
@@ -113,7 +102,6 @@ Partial Public Class preferences_default_aspx
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents Div1 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
 
     '''<summary>
     '''BEAutoLogoutAfterClose control.
@@ -122,7 +110,6 @@ Partial Public Class preferences_default_aspx
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents BEAutoLogoutAfterClose As Global.System.Web.UI.WebControls.RadioButtonList
 
     '''<summary>
     '''BEAutoLogoutIdle control.
@@ -131,7 +118,6 @@ Partial Public Class preferences_default_aspx
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents BEAutoLogoutIdle As Global.System.Web.UI.WebControls.TextBox
 
     '''<summary>
     '''Image5 control.
@@ -140,7 +126,6 @@ Partial Public Class preferences_default_aspx
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents Image5 As Global.System.Web.UI.WebControls.Image
 
     '''<summary>
     '''BrowserSystemSettingsApplied control.
@@ -149,7 +134,6 @@ Partial Public Class preferences_default_aspx
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents BrowserSystemSettingsApplied As Global.System.Web.UI.HtmlControls.HtmlGenericControl
 
     '''<summary>
     '''URL control.
@@ -158,7 +142,6 @@ Partial Public Class preferences_default_aspx
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents URL As Global.System.Web.UI.WebControls.TextBox
 
     '''<summary>
     '''AddButton control.
@@ -167,7 +150,6 @@ Partial Public Class preferences_default_aspx
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents AddButton As Global.System.Web.UI.WebControls.LinkButton
 
     <Global.System.Diagnostics.DebuggerNonUserCode()> _
     Private Function __BuildControlAuthenticationOptionsPage() As Global.Telerik.Web.UI.RadPageView

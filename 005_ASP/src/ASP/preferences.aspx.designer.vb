@@ -5,37 +5,30 @@ Partial Public Class preferences_default_aspx
     '''<summary>
     '''Label7 control.
     '''</summary>
-    Protected WithEvents Label7 As Global.System.Web.UI.WebControls.Label
 
     '''<summary>
     '''SortHomeFolderGridsAlert control.
     '''</summary>
-    Protected WithEvents SortHomeFolderGridsAlert As Global.System.Web.UI.WebControls.Image
 
     '''<summary>
     '''Label3 control.
     '''</summary>
-    Protected WithEvents Label3 As Global.System.Web.UI.WebControls.Label
 
     '''<summary>
     '''DefaultPasswordListTemplateAlert control.
     '''</summary>
-    Protected WithEvents DefaultPasswordListTemplateAlert As Global.System.Web.UI.WebControls.Image
 
     '''<summary>
     '''Label8 control.
     '''</summary>
-    Protected WithEvents Label8 As Global.System.Web.UI.WebControls.Label
 
     '''<summary>
     '''DefaultPasswordListTemplatePermissionsAlert control.
     '''</summary>
-    Protected WithEvents DefaultPasswordListTemplatePermissionsAlert As Global.System.Web.UI.WebControls.Image
 
     '''<summary>
     '''LocaleAlert control.
     '''</summary>
-    Protected WithEvents LocaleAlert As Global.System.Web.UI.WebControls.Image
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlSortPasswordListGrids() As Global.Telerik.Web.UI.RadComboBox

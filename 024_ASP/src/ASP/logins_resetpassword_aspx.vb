@@ -489,7 +489,6 @@ Namespace ASP
             ' Ties this page type to both files listed in the constructor, so a change to either
             ' one invalidates it.
             Me.AddWrappedFileDependencies(__fileDependencies)
-            Me.ValidateRequestMode = System.Web.UI.ValidateRequestMode.Disabled
         End Sub
 
         <DebuggerNonUserCode()>

@@ -1,0 +1,4 @@
+Partial Class admin_encryptionkeys_maintenancemode
+    Inherits System.Web.UI.Page
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class admin_backups_settings
+    Inherits System.Web.UI.Page
+
+End Class

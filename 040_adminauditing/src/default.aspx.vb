@@ -1,0 +1,4 @@
+Partial Class admin_auditing_default
+    Inherits System.Web.UI.Page
+
+End Class

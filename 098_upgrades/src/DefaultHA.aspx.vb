@@ -1,0 +1,4 @@
+Partial Class upgrades_DefaultHA
+    Inherits System.Web.UI.Page
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class admin_passwords_bulkpermissionspasswords
+    Inherits System.Web.UI.Page
+
+End Class

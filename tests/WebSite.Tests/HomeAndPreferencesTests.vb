@@ -1,0 +1,125 @@
+''' <summary>~/preferences/Default.aspx: the user's preferences, their PIN checks and the browser-extension ignored URLs.</summary>
+<Collection("site")>
+Public Class PreferencesTests
+
+    Private Const Url As String = "/preferences/Default.aspx"
+
+    Private Shared Function Open() As Browser
+        Dim browser As New Browser()
+        browser.Get(Url)
+        Assert.Equal(HttpStatusCode.OK, browser.Status)
+        Return browser
+    End Function
+
+    <Fact>
+    Public Sub SavingStoresThePreferences()
+        Dim browser = Open()
+        Assert.Contains("name=""RadioButtonList1""", browser.Page)
+        Database.Scalar("UPDATE useraccounts SET passwordvisibility = false WHERE userid = 'SECURITY\admin'")
+        browser.PostBack(Url, "SaveButton", "RadioButtonList1", "True", "AuthenticationOption", "-1")
+        Assert.Equal(True, Database.Scalar("SELECT passwordvisibility FROM useraccounts WHERE userid = 'SECURITY\admin'"))
+    End Sub
+
+    <Theory>
+    <InlineData("12a4")>
+    <InlineData("12")>
+    Public Sub AScramblePadPinThatIsNotNumericOrTooShortIsRefused(ByVal pin As String)
+        Dim browser = Open()
+        Database.Scalar("UPDATE useraccounts SET passwordvisibility = false WHERE userid = 'SECURITY\admin'")
+        browser.PostBack(Url, "SaveButton", "RadioButtonList1", "True", "AuthenticationOption", "4", "ScramblePadPin", pin)
+        Assert.Contains("ScramblePad Pin Number", browser.Page)
+        Assert.Equal(False, Database.Scalar("SELECT passwordvisibility FROM useraccounts WHERE userid = 'SECURITY\admin'"))
+    End Sub
+
+    <Fact>
+    Public Sub AnIgnoredUrlIsAddedAndDeleted()
+        Dim browser = Open()
+        Dim site As String = "ignored-" & Guid.NewGuid().ToString("N").Substring(0, 8) & ".test"
+        browser.PostBack(Url, "AddButton", "URL", site)
+        Assert.Equal(1L, Database.Scalar($"SELECT COUNT(*) FROM browserextensionignoredurls WHERE url = '{site}' AND userid = 'SECURITY\admin'"))
+        Assert.Contains(site, browser.Page)
+        ' The row menu's Delete item carries the row's SettingID and URL.
+        Dim id = Database.Scalar($"SELECT settingid FROM browserextensionignoredurls WHERE url = '{site}'")
+        Dim menu = Regex.Match(browser.Page, "__doPostBack\(&#39;([^&]*RadMenu1)&#39;,&#39;([^&]*)&#39;\)(?:(?!RadMenu1)[\s\S])*?" & Regex.Escape(site)).Groups
+        browser.PostBack(Url, menu(1).Value, "__EVENTARGUMENT", menu(2).Value)
+        Assert.Equal(0L, Database.Scalar($"SELECT COUNT(*) FROM browserextensionignoredurls WHERE settingid = {id}"))
+    End Sub
+
+    <Fact>
+    Public Sub KeysAreGenerated()
+        Dim browser = Open()
+        browser.PostBack(Url, "GenerateNewKeyButton2")
+        Assert.Matches("name=""RemoteSessionAPIKey""[^>]*value=""[0-9A-Za-z]{32}""|value=""[0-9A-Za-z]{32}""[^>]*name=""RemoteSessionAPIKey""", browser.Page)
+        browser.PostBack(Url, "", "GenerateButton", "New")
+        Assert.Contains("otpauth://totp/Passwordstate-SECURITY-admin?secret=", browser.Page)
+    End Sub
+
+End Class
+
+''' <summary>~/admin/systemsettings/menuaccess.aspx: security administrators only; the DisableMenusWithNoAccess setting and the feature links.</summary>
+<Collection("site")>
+Public Class MenuAccessTests
+
+    Private Const Url As String = "/admin/systemsettings/menuaccess.aspx"
+
+    <Fact>
+    Public Sub TheSettingIsSavedAndTheLinksOpenTheFeaturePermissions()
+        Dim browser As New Browser()
+        browser.Get(Url)
+        Assert.Equal(HttpStatusCode.OK, browser.Status)
+        browser.PostBack(Url, "DisableMenusWithNoAccess_0", "DisableMenusWithNoAccess", "True")
+        Assert.Equal(True, Database.Scalar("SELECT disablemenuswithnoaccess FROM systemsettings"))
+        browser.PostBack(Url, "DisableMenusWithNoAccess_1", "DisableMenusWithNoAccess", "False")
+        Assert.Equal(False, Database.Scalar("SELECT disablemenuswithnoaccess FROM systemsettings"))
+        browser.PostBack(Url, "LinkButton1")
+        Assert.Equal("/admin/systemsettings/featurepermissions.aspx?feature=Add Folder", Uri.UnescapeDataString(browser.Location))
+    End Sub
+
+    <Fact>
+    Public Sub OthersThanSecurityAdministratorsAreSentAway()
+        Database.Scalar("UPDATE securityadmins SET role_systemsettings = false WHERE userid = 'SECURITY\admin'")
+        Try
+            Dim browser As New Browser()
+            browser.Get(Url)
+            Assert.Equal("/error/nonsecurityadmin.aspx", browser.Location)
+        Finally
+            Database.Scalar("UPDATE securityadmins SET role_systemsettings = true WHERE userid = 'SECURITY\admin'")
+        End Try
+    End Sub
+
+End Class
+
+''' <summary>~/preferences/screenoptionshome.aspx: the home page's docks, columns, pager and statistics options.</summary>
+<Collection("site")>
+Public Class ScreenOptionsHomeTests
+
+    Private Const Url As String = "/preferences/screenoptionshome.aspx"
+
+    Private Shared Function Checked(ByVal page As String, ByVal id As String) As Boolean
+        Return Regex.IsMatch(page, "<input id=""" & id & """ type=""checkbox""[^>]*checked")
+    End Function
+
+    <Fact>
+    Public Sub TheOptionsAreSavedAndShownBack()
+        Dim browser As New Browser()
+        browser.Get(Url)
+        Assert.Equal(HttpStatusCode.OK, browser.Status)
+        browser.PostBack(Url, "SaveButton", "ShowRecentPasswords", "on", "NumberOfRecords", "25", "StatisticsGraphType", "Line")
+        Assert.Contains("SaveAndClose();", browser.Page)
+        Assert.Equal("Zone1:Search Passwords:False;Zone2:Search Hosts:False;Zone3:Favorite Passwords:False;Zone4:Recent Hosts:False;Zone5:Recent Passwords:True;Zone6:Favorite Password Lists:False",
+                     CStr(Database.Scalar("SELECT docksettings FROM useraccounts WHERE userid = 'SECURITY\admin'")))
+        Assert.Equal(25, Database.Scalar("SELECT homepage_records FROM useraccounts WHERE userid = 'SECURITY\admin'"))
+        Dim page As String = New Browser().Get(Url)
+        Assert.True(Checked(page, "ShowRecentPasswords"))
+        Assert.False(Checked(page, "ShowSearchPasswords"))
+    End Sub
+
+    <Fact>
+    Public Sub AnInvalidDockSettingsValueFallsBackToTheDefaultLayout()
+        Database.Scalar("UPDATE useraccounts SET docksettings = 'Zone1:Search Passwords:False;Zone2' WHERE userid = 'SECURITY\admin'")
+        Dim page As String = New Browser().Get(Url)
+        Assert.True(Checked(page, "ShowSearchPasswords"))
+        Assert.False(Checked(page, "ShowRecentPasswords"))
+    End Sub
+
+End Class

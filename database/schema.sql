@@ -397,6 +397,11 @@ CREATE TABLE [PasswordListTemplatesACL] (
 )
 GO
 CREATE TABLE [Passwords] (
+  [CheckOutUserName] nvarchar(255) NULL,
+  [CheckOutUserID] nvarchar(255) NULL,
+  [CheckInAt] datetime NULL,
+  [ChangeOnCheckin] bit NULL DEFAULT (0),
+  [RequiresCheckOut] bit NULL DEFAULT (0),
   [PasswordID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
   [AccountTypeID] int NULL,
   [AddDaysToExpiryDate] int NULL DEFAULT (0),
@@ -551,6 +556,18 @@ CREATE TABLE [ResetTasksQueue] (
 )
 GO
 CREATE TABLE [ScheduledReports] (
+  [AuditingQueryLastMins] int NULL DEFAULT (0),
+  [AuditingQueryLastHours] int NULL DEFAULT (0),
+  [RepeatReportMinute] int NULL DEFAULT (0),
+  [RepeatReportHour] int NULL DEFAULT (0),
+  [RepeatReport] bit NULL DEFAULT (0),
+  [QueryExpiredPasswords] bit NULL DEFAULT (0),
+  [AuditingHAInstance] nvarchar(50) NULL DEFAULT (''),
+  [AuditingPlatform] nvarchar(50) NULL DEFAULT (''),
+  [AuditingQueryLastDays] int NULL DEFAULT (0),
+  [AuditingActivity] nvarchar(max) NULL DEFAULT ('All Activities'),
+  [AuditingPasswordListID] int NULL DEFAULT (0),
+  [Description] nvarchar(max) NULL DEFAULT (''),
   [ReportID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
   [AppendDate] bit NULL DEFAULT (0),
   [CCEmailAddresses] nvarchar(1000) NULL,
@@ -652,6 +669,11 @@ CREATE TABLE [HomePageColumns] (
   [PasswordStrength_Visible] bit NULL DEFAULT (1),
   [ExpiryDate_Visible] bit NULL DEFAULT (1),
   [TreePath_Visible] bit NULL DEFAULT (1)
+)
+GO
+CREATE TABLE [FavoritePasswordLists] (
+  [UserID] nvarchar(255) NULL,
+  [PasswordListID] int NULL
 )
 GO
 CREATE TABLE [SystemSettings] (

@@ -123,3 +123,71 @@ Public Class ScreenOptionsHomeTests
     End Sub
 
 End Class
+
+''' <summary>~/passwords/shared/default.aspx: the home page's docks, the clipboard audit and the statistics refresh.</summary>
+<Collection("site")>
+Public Class PasswordsHomeTests
+
+    Private Const Url As String = "/passwords/shared/default.aspx"
+
+    <Theory>
+    <InlineData("Zone1:Recent Passwords:True;Zone2:Search Hosts:False;Zone3:Favorite Passwords:False;Zone4:Recent Hosts:False;Zone5:Search Passwords:False;Zone6:Favorite Password Lists:False", "RecentPasswordsDock", "SearchPasswordsDock")>
+    <InlineData("Zone1:Search Passwords:True;Zone2", "SearchPasswordsDock", "RecentPasswordsDock")>
+    Public Sub TheDocksAreLaidOutFromTheDockSettingsOrTheDefaultsWhenInvalid(ByVal settings As String, ByVal shown As String, ByVal hidden As String)
+        Database.Scalar($"UPDATE useraccounts SET docksettings = '{settings}' WHERE userid = 'SECURITY\admin'")
+        Dim page As String = New Browser().Get(Url)
+        Assert.Contains($"id=""{shown}""", page)
+        Assert.DoesNotContain($"id=""{hidden}""", page)
+    End Sub
+
+    <Fact>
+    Public Sub CopyingToTheClipboardIsAudited()
+        Dim browser As New Browser()
+        browser.Get(Url)
+        Dim title As String = "Clip-" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        browser.PostBack(Url, "AddAuditLink", "hiddenPasswordField", $"Password¿{title}¿Desc¿0¿Web¿0¿bob")
+        Assert.Equal(HttpStatusCode.OK, browser.Status)
+        Assert.Equal("Password Copied to Clipboard", CStr(Database.Scalar($"SELECT activity FROM auditing WHERE description LIKE '%''{title}''%UserName = bob%'")))
+    End Sub
+
+    <Fact>
+    Public Sub TheStatisticsRefreshTakesTheSavedChartOptions()
+        Dim browser As New Browser()
+        browser.Get("/preferences/screenoptionshome.aspx")
+        browser.PostBack("/preferences/screenoptionshome.aspx", "SaveButton", "ShowSearchPasswords", "on", "StatisticsGraphType", "Area")
+        browser.Get(Url)
+        browser.PostBack(Url, "RefreshChartButton")
+        Assert.Matches("value=""Area"" name=""graphType""", browser.Page)
+    End Sub
+
+End Class
+
+''' <summary>~/reports/edit.aspx: a scheduled report's type, schedule and saving.</summary>
+<Collection("site")>
+Public Class ReportEditTests
+
+    Private Const Url As String = "/reports/edit.aspx"
+
+    <Fact>
+    Public Sub AScheduledReportIsSaved()
+        Dim browser As New Browser()
+        browser.Get(Url)
+        Dim name As String = "Report-" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        browser.PostBack(Url, "SaveButton", "ReportName", name, "SecurityAdminsReports", "11", "Interval", "D", "ReportHour", "07")
+        Assert.Equal("default.aspx", browser.Location.Split("/"c).Last())
+        Assert.Equal("11|D|7|SECURITY\admin", CStr(Database.Scalar($"SELECT reporttype || '|' || interval || '|' || reporthour || '|' || userid FROM scheduledreports WHERE reportname = '{name}'")))
+    End Sub
+
+    <Fact>
+    Public Sub AReportTypeMustBeChosenAndTypesOutsideTheRolesAreFlagged()
+        Dim browser As New Browser()
+        browser.Get(Url)
+        ' The signed-in administrator lacks the auditing role: the report types are flagged.
+        Assert.Contains("id=""WarningDiv""", browser.Page)
+        Dim name As String = "Report-" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        browser.PostBack(Url, "SaveButton", "ReportName", name)
+        Assert.Contains("You must first select a Report Type", browser.Page)
+        Assert.Equal(0L, Database.Scalar($"SELECT COUNT(*) FROM scheduledreports WHERE reportname = '{name}'"))
+    End Sub
+
+End Class

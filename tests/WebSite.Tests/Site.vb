@@ -59,7 +59,7 @@ Public Class Browser
         Dim values As New Dictionary(Of String, String)
         For Each input As Match In Regex.Matches(Page, "<input[^>]*>")
             Dim name = Regex.Match(input.Value, "name=""([^""]*)""").Groups(1).Value
-            If name <> "" AndAlso Not Regex.IsMatch(input.Value, "type=""(checkbox|submit|image|button)""") AndAlso Not (input.Value.Contains("type=""radio""") AndAlso Not input.Value.Contains("checked")) Then values(name) = WebUtility.HtmlDecode(Regex.Match(input.Value, "value=""([^""]*)""").Groups(1).Value)
+            If name <> "" AndAlso Not Regex.IsMatch(input.Value, "type=""(checkbox|submit|image|button)""") AndAlso Not input.Value.Contains("disabled=""disabled""") AndAlso Not (input.Value.Contains("type=""radio""") AndAlso Not input.Value.Contains("checked")) Then values(name) = WebUtility.HtmlDecode(Regex.Match(input.Value, "value=""([^""]*)""").Groups(1).Value)
         Next
         For Each selectTag As Match In Regex.Matches(Page, "<select[^>]*name=""([^""]*)""[\s\S]*?</select>")
             values(selectTag.Groups(1).Value) = WebUtility.HtmlDecode(Regex.Match(selectTag.Value, "<option[^>]*selected[^>]*value=""([^""]*)""|<option[^>]*value=""([^""]*)""[^>]*selected").Groups.Cast(Of Group)().Skip(1).FirstOrDefault(Function(g) g.Success)?.Value)

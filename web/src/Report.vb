@@ -2,7 +2,7 @@
 Partial Public Class Report
 
     Public Shared Function QueryScheduledReports(ByVal ReportIDs As String()) As DataTable
-        Return Database.Query("SELECT * FROM [ScheduledReports] WHERE (@p0 = 0 OR ReportID = @p0) ORDER BY ReportName", CInt(Val(ReportIDs(0))))
+        Return Database.Query("SELECT * FROM [ScheduledReports] WHERE ReportID = @p0", CInt(Val(ReportIDs(0))))
     End Function
 
     ''' <summary>Saves a report's settings (a new report when there is no ID).</summary>

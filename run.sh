@@ -22,7 +22,7 @@ site_bin() {
   cp -u stubs/WebHost/bin/Release/WebHost.exe "$site"/*.compiled "$site/bin/" 2>/dev/null || true
 }
 
-build() { dotnet build Security.slnx -c Release -v q -nologo; copy; }
+build() { dotnet build Security.slnx -c Release -v q -nologo -clp:ErrorsOnly; copy; }
 
 copy() {
   local web_parts="web/" n

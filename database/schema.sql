@@ -173,6 +173,7 @@ GO
 CREATE TABLE [PasswordGenerators] (
   [PasswordGeneratorID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
   [GeneratorName] nvarchar(255) NULL,
+  [GeneratorDescription] nvarchar(max) NULL,
   [PG_AmbiguousChars] bit NULL DEFAULT (0),
   [PG_BracketChars] bit NULL DEFAULT (0),
   [PG_BracketCharsText] nvarchar(max) NULL,

@@ -16,7 +16,7 @@ Public Class Site
         Do Until File.Exists(Path.Combine(repo, "run.sh"))
             repo = Path.GetDirectoryName(repo)
         Loop
-        Dim start As New ProcessStartInfo("bash", "run.sh web") With {.WorkingDirectory = repo, .UseShellExecute = False}
+        Dim start As New ProcessStartInfo("bash", "-c ""exec ./run.sh web > ${LOGS:-/tmp/security-logs}/web.log 2>&1""") With {.WorkingDirectory = repo, .UseShellExecute = False}
         process = Process.Start(start)
         Dim until As DateTime = DateTime.Now.AddMinutes(5)
         Do

@@ -909,5 +909,5 @@ INSERT INTO [HostTypes] ([HostType]) VALUES (N'Linux')
 INSERT INTO [OperatingSystems] ([HostTypeID], [OperatingSystem]) VALUES (1, N'Windows Server')
 INSERT INTO [OperatingSystems] ([HostTypeID], [OperatingSystem]) VALUES (2, N'Debian')
 GO
-INSERT INTO [PasswordStrengthPolicies] ([PolicyName], [PolicyDescription], [MinimumLowerCaseCharacters], [MinimumUpperCaseCharacters], [MinimumNumericCharacters], [MinimumSymbolCharacters], [PreferredPasswordLength], [RequiresUpperAndLowerCase], [CalculationWeightings]) VALUES (N'Default Policy', N'The default password strength policy', 1, 1, 1, 1, 12, 1, N'')
+INSERT INTO [PasswordStrengthPolicies] ([PolicyName], [PolicyDescription], [MinimumLowerCaseCharacters], [MinimumUpperCaseCharacters], [MinimumNumericCharacters], [MinimumSymbolCharacters], [PreferredPasswordLength], [RequiresUpperAndLowerCase], [CalculationWeightings]) VALUES (N'Default Policy', N'The default password strength policy', 1, 1, 1, 1, 12, 1, N'25;25;25;25')
 GO

@@ -94,6 +94,6 @@ case "${1:-}" in
   test) build; pkill -f stubs/SqlServer/bin/ || true; sleep 1
     # The tests start from a database made anew from database/schema.sql.
     pg_lsclusters -h 2>/dev/null | grep -q online && runuser -u postgres -- psql -qc "DROP DATABASE IF EXISTS passwordstate WITH (FORCE)"
-    db; for t in tests/*/*.??proj; do NO_BUILD=1 dotnet test "$t" -nologo; done ;;
+    db; rc=0; for t in tests/*/*.??proj; do NO_BUILD=1 dotnet test "$t" -nologo || rc=1; done; exit $rc ;;
   *) echo "usage: ./run.sh db|web|api|mobile|service|build|test" >&2; exit 2 ;;
 esac

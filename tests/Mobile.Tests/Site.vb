@@ -29,6 +29,7 @@ Public Class Site
         Database.Execute("drop table if exists mobiletests_settings; create table mobiletests_settings as select * from systemsettings")
         Database.Seed()
         If Directory.Exists(Work) Then Directory.Delete(Work, True)
+        Directory.CreateDirectory(Work)
         Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", Path.Combine(Work, "config"))
         Environment.SetEnvironmentVariable("MONO_REGISTRY_PATH", Path.Combine(Work, "registry"))
         Start("dotnet", "stubs/Smtp/bin/Release/Smtp.dll --port " & SmtpPort & " --dir " & MailDir, SmtpPort)

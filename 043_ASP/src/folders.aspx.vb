@@ -5,6 +5,7 @@ Imports Telerik.Web.UI
 
 Public Class admin_passwords_folders
     Inherits System.Web.UI.Page
+    Implements System.Web.SessionState.IRequiresSessionState
 
     Protected WithEvents litHead As WebControls.Literal
     Protected WithEvents RadCodeBlock1 As RadCodeBlock
@@ -24,7 +25,7 @@ Public Class admin_passwords_folders
     Protected WithEvents PopUpMessage As HtmlControls.HtmlGenericControl
     Protected WithEvents form1 As HtmlControls.HtmlForm
 
-    ''' <summary>The row menu of a folder: Delete Folder (its nested items move up to its parent) or Delete Folder and all Nested Items.</summary>
+    ''' <summary>The row menu of a folder: Delete Folder (its nested items move up to its parent), Delete Folder and all Nested Items, View Nested Password Lists, Export All Passwords In Folder.</summary>
     Protected Sub RadMenu1_ItemClick(sender As Object, e As RadMenuEventArgs)
         Dim row As GridDataItem = DirectCast(DirectCast(sender, Control).NamingContainer, GridDataItem)
         Dim folderID As Integer = CInt(row("PasswordListID").Text)
@@ -34,6 +35,16 @@ Public Class admin_passwords_folders
                 DeleteNode(folderID)
             Case "Delete Folder and all Nested Items"
                 DeleteTree(folderID)
+            Case "View Nested Password Lists"
+                ' The passwords home opened at a folder shows the lists nested under it.
+                Session("PasswordListID") = folderID.ToString()
+                Response.Redirect("/passwords/shared/default.aspx", False)
+                Exit Sub
+            Case "Export All Passwords In Folder"
+                ' The passwords (with their values) of the folder and every list nested under it that the user can reach, as a CSV download.
+                Session("PasswordListID") = folderID.ToString()
+                Passwordstate.Common.CreateCSVfile(True, Passwordstate.Password.SearchAllPasswords("", Passwordstate.PasswordList.DetermineAllPasswordListIDValues()), "G", "", "", "", "", "", "", "", "", "", "", "", Response.Output, True, New String() {})
+                Exit Sub
         End Select
         RadGrid1.Rebind()
     End Sub

@@ -24,7 +24,7 @@ Public Class EditPasswordTests
         Dim browser As New Browser()
         browser.Get(Url)
         browser.PostBack(Url, "", "PG_IncludeAlphaSpecial", "on", "MinLength", "12", "MaxLength", "12", "LowerCaseChars", "on", "NumberChars", "on", "PG_NumberOfWords", "0", "PG_MaximumWordLength", "0", "PG_PrefixAppendWords", "A", "GeneratePasswordButton.x", "1", "GeneratePasswordButton.y", "1")
-        Dim generated As String = Regex.Match(browser.Page, "name=""Password""[^>]*value=""([^""]*)""").Groups(1).Value
+        Dim generated As String = Regex.Match(Regex.Match(browser.Page, "<input[^>]*name=""Password""[^>]*>").Value, "value=""([^""]*)""").Groups(1).Value
         Assert.Matches("^[a-z0-9]{12}$", generated)
         Assert.Contains("BeginPasswordCheckCompliance();", browser.Page)
     End Sub

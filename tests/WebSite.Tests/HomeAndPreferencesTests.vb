@@ -54,6 +54,40 @@ Public Class PreferencesTests
         Assert.Contains("otpauth://totp/Passwordstate-SECURITY-admin?secret=", browser.Page)
     End Sub
 
+    <Theory>
+    <InlineData("0", "otpauth://totp/Passwordstate-SECURITY-admin\?secret=([A-Z2-7]{32})&(amp;)?period=30")>
+    <InlineData("1", "otpauth://hotp/Passwordstate-SECURITY-admin\?secret=([A-Z2-7]{32})&(amp;)?period=")>
+    <InlineData("2", "otpauth://totp/Passwordstate-SECURITY-admin\?secret=([A-Z2-7]{16})[^&A-Z2-7]")>
+    Public Sub AnOtpSecretIsGeneratedWithItsQrCodeAndSaved(ByVal type As String, ByVal qrCode As String)
+        Dim browser = Open()
+        browser.PostBack(Url, "", "OTPType", type, "TOTPTimeStep", "30", "GenerateOTPSecretButton", "Generate")
+        Dim secret As String = Regex.Match(browser.Page, qrCode).Groups(1).Value
+        Assert.NotEqual("", secret)
+        browser.PostBack(Url, "SaveButton", "RadioButtonList1", "True", "AuthenticationOption", "-1", "OTPType", type, "TOTPTimeStep", "30", "OTPSecretKey", secret, "ScramblePadPin", "")
+        Assert.Equal(type, CStr(Database.Scalar("SELECT otptype FROM useraccounts WHERE userid = 'SECURITY\admin'")))
+        Assert.Contains($"value=""{secret}""", New Browser().Get(Url))
+    End Sub
+
+    <Theory>
+    <InlineData("GeneratePinButton", "ScramblePadPin", "scramblepadminpinlength")>
+    <InlineData("GenerateMobilePinButton", "MobileAccessPin", "mobileaccesspincodelength")>
+    Public Sub APinOfTheRequiredLengthIsGenerated(ByVal button As String, ByVal field As String, ByVal setting As String)
+        Dim browser = Open()
+        browser.PostBack(Url, "", button & ".x", "1", button & ".y", "1")
+        Dim length = CInt(Database.Scalar($"SELECT {setting} FROM systemsettings"))
+        Assert.Matches($"value=""[0-9]{{{length}}}"" name=""{field}""|name=""{field}""[^>]*value=""[0-9]{{{length}}}""", browser.Page)
+    End Sub
+
+    <Fact>
+    Public Sub AnOwnColourThemeIsSavedAndTheSystemWideOneClearsIt()
+        Dim browser = Open()
+        browser.PostBack(Url, "ChooseColorTheme_1", "ChooseColorTheme", "MyOwn")
+        browser.PostBack(Url, "SaveButton", "RadioButtonList1", "True", "AuthenticationOption", "-1", "ChooseColorTheme", "MyOwn", "BasePalettePreview", "#25a0da", "BackgroundPalettePreview", "#fafafa", "ScramblePadPin", "")
+        Assert.Equal("#25a0da|#fafafa", CStr(Database.Scalar("SELECT lower(basecolor || '|' || backgroundcolor) FROM useraccounts WHERE userid = 'SECURITY\admin'")))
+        browser.PostBack(Url, "SaveButton", "RadioButtonList1", "True", "AuthenticationOption", "-1", "ChooseColorTheme", "SystemWide", "ScramblePadPin", "")
+        Assert.Equal("|", CStr(Database.Scalar("SELECT basecolor || '|' || backgroundcolor FROM useraccounts WHERE userid = 'SECURITY\admin'")))
+    End Sub
+
 End Class
 
 ''' <summary>~/admin/systemsettings/menuaccess.aspx: security administrators only; the DisableMenusWithNoAccess setting and the feature links.</summary>

@@ -40,18 +40,96 @@ Public Class HomeSearchTests
     <InlineData("FavoritePasswords", "Toggle Favorite Status", "SELECT COUNT(*) = 0 FROM favoritepasswords WHERE passwordid = {0}")>
     <InlineData("RecentPasswords", "Expire Password Now", "SELECT expirydate IS NOT NULL FROM passwords WHERE passwordid = {0}")>
     <InlineData("RecentPasswords", "Delete", "SELECT deleted FROM passwords WHERE passwordid = {0}")>
+    <InlineData("RecentPasswords", "Check-In Password", "SELECT checkinat IS NULL AND checkoutuserid IS NULL FROM passwords WHERE passwordid = {0}")>
+    <InlineData("FavoritePasswords", "Unlink Password", "SELECT linkid = 0 AND NOT deleted FROM passwords WHERE passwordid = {0}")>
+    <InlineData("RecentPasswords", "Unlink & Delete Password", "SELECT linkid = 0 AND deleted FROM passwords WHERE passwordid = {0}")>
     Public Sub TheDocksRowMenusActOnTheirRow(ByVal dock As String, ByVal item As String, ByVal check As String)
+        Dim title As String = Nothing, listId As Integer
+        Dim id As Integer = Seed(title, listId)
+        ' Checked out by the user and linked, so Check-In shows and the unlink items act.
+        Database.Scalar($"UPDATE passwords SET linkid = {id}, requirescheckout = true, checkinat = now() + interval '1 hour', checkoutuserid = 'SECURITY\admin' WHERE passwordid = {id}")
+        Database.Scalar($"INSERT INTO favoritepasswords (passwordid, userid) VALUES ({id}, 'SECURITY\admin')")
+        Database.Scalar($"INSERT INTO auditing (activity, auditdate, passwordid, passwordlistid, userid) VALUES ('Password Viewed', now(), {id}, {listId}, 'SECURITY\admin')")
+        Dim browser As New Browser()
+        browser.Get(Url)
+        Dim menu = Regex.Match(browser.Page, "__doPostBack\(&#39;([^&]*" & dock & "RadMenu)&#39;,&#39;([^&]*)&#39;\)"" class=""rmLink""><img[^>]*/><span class=""rmText"">" & WebUtility.HtmlEncode(item) & "<(?:(?!RadMenu_\d)[\s\S])*?" & title).Groups
+        Assert.True(menu(1).Success, item)
+        browser.PostBack(Url, menu(1).Value, "__EVENTARGUMENT", menu(2).Value)
+        Assert.Equal(HttpStatusCode.OK, browser.Status)
+        Assert.Equal(True, Database.Scalar(String.Format(check, id)))
+    End Sub
+
+    <Theory>
+    <InlineData("FavoritePasswords", "Copy or Move to Different Password List", "top.openMyRadWindow('/passwords/shared/copymove.aspx?NavFrom=PasswordsHome', 580, 650);")>
+    <InlineData("RecentPasswords", "Send Self Destruct Message", "top.openMyRadWindow('/selfdestructcreate/createmessage.aspx?For=PasswordRecord', 815, 500);")>
+    <InlineData("RecentPasswords", "View Individual Password Permissions", "viewpasswordpermissions.aspx?NavFrom=PasswordsHome")>
+    <InlineData("FavoritePasswords", "View Password Reset Dependencies", "viewdependencies.aspx?NavFrom=PasswordsHome")>
+    Public Sub TheDocksPopUpAndRedirectItemsOpenTheirPage(ByVal dock As String, ByVal item As String, ByVal target As String)
         Dim title As String = Nothing, listId As Integer
         Dim id As Integer = Seed(title, listId)
         Database.Scalar($"INSERT INTO favoritepasswords (passwordid, userid) VALUES ({id}, 'SECURITY\admin')")
         Database.Scalar($"INSERT INTO auditing (activity, auditdate, passwordid, passwordlistid, userid) VALUES ('Password Viewed', now(), {id}, {listId}, 'SECURITY\admin')")
         Dim browser As New Browser()
         browser.Get(Url)
-        Dim menu = Regex.Match(browser.Page, "__doPostBack\(&#39;([^&]*" & dock & "RadMenu)&#39;,&#39;([^&]*)&#39;\)"" class=""rmLink""><img[^>]*/><span class=""rmText"">" & item & "<(?:(?!RadMenu_\d)[\s\S])*?" & title).Groups
+        Dim menu = Regex.Match(browser.Page, "__doPostBack\(&#39;([^&]*" & dock & "RadMenu)&#39;,&#39;([^&]*)&#39;\)"" class=""rmLink""><img[^>]*/><span class=""rmText"">" & WebUtility.HtmlEncode(item) & "<(?:(?!RadMenu_\d)[\s\S])*?" & title).Groups
         Assert.True(menu(1).Success, item)
         browser.PostBack(Url, menu(1).Value, "__EVENTARGUMENT", menu(2).Value)
-        Assert.Equal(HttpStatusCode.OK, browser.Status)
-        Assert.Equal(True, Database.Scalar(String.Format(check, id)))
+        Assert.Contains(target, browser.Page & browser.Location)
+    End Sub
+
+    <Theory>
+    <InlineData("FavoritePasswordsGrid", "OpenAddEditPasswordWindow('/passwords/shared/editpassword.aspx?NavFrom=PasswordsHome');")>
+    <InlineData("RecentPasswordsGrid", "OpenAddEditPasswordWindow('/passwords/shared/editpassword.aspx?NavFrom=PasswordsHome');")>
+    <InlineData("FavoritePasswordListsGrid", "/passwords/auth/auth_passwordlist.aspx?RefreshTree=True&NavFrom=")>
+    Public Sub TheGridsTitleLinksOpenTheRecordOrList(ByVal grid As String, ByVal target As String)
+        Dim title As String = Nothing, listId As Integer
+        Dim id As Integer = Seed(title, listId)
+        Database.Scalar($"INSERT INTO favoritepasswords (passwordid, userid) VALUES ({id}, 'SECURITY\admin'); INSERT INTO favoritepasswordlists (passwordlistid, userid) VALUES ({listId}, 'SECURITY\admin')")
+        Database.Scalar($"INSERT INTO auditing (activity, auditdate, passwordid, passwordlistid, userid) VALUES ('Password Viewed', now(), {id}, {listId}, 'SECURITY\admin')")
+        Dim browser As New Browser()
+        browser.Get(Url)
+        Dim link = Regex.Match(browser.Page, "__doPostBack\(&#39;([^&]*" & grid & "[^&]*LinkButton1)&#39;,&#39;&#39;\)"">L?" & title & "<").Groups(1)
+        Assert.True(link.Success, grid)
+        browser.PostBack(Url, link.Value)
+        Assert.Contains(target, browser.Page & browser.Location)
+    End Sub
+
+    <Fact>
+    public Sub AFavoriteListIsShownAndItsMenuRemovesIt()
+        Dim title As String = Nothing, listId As Integer
+        Seed(title, listId)
+        Database.Scalar($"INSERT INTO favoritepasswordlists (passwordlistid, userid) VALUES ({listId}, 'SECURITY\admin')")
+        Dim browser As New Browser()
+        browser.Get(Url)
+        Dim menu = Regex.Match(browser.Page, "__doPostBack\(&#39;([^&]*FavoritePasswordListsRadMenu)&#39;,&#39;([^&]*)&#39;\)""(?:(?!RadMenu_\d)[\s\S])*?>L" & title & "<").Groups
+        Assert.True(menu(1).Success)
+        browser.PostBack(Url, menu(1).Value, "__EVENTARGUMENT", menu(2).Value)
+        Assert.Equal(0L, Database.Scalar($"SELECT COUNT(*) FROM favoritepasswordlists WHERE passwordlistid = {listId}"))
+        Assert.DoesNotContain(">L" & title & "<", browser.Page)
+    End Sub
+
+    <Fact>
+    Public Sub AFoundHostIsLaunchedWithItsCredentialAuditedAndThenListedAsRecent()
+        Dim title As String = Nothing, listId As Integer
+        Dim id As Integer = Seed(title, listId)
+        Dim host As String = title.ToLower() & ".test"
+        Dim hostId = Database.Scalar($"INSERT INTO hosts (hostname, hosttype, operatingsystem, remoteconnectiontype, remoteconnectionportnumber) VALUES ('{host}', 'Windows', 'Windows Server', 'RDP', 3389) RETURNING hostid")
+        Dim browser As New Browser()
+        browser.Get(Url)
+        browser.PostBack(Url, "SearchHostsDock$SearchHostsTextbox", "SearchHostsDock$SearchHostsTextbox", host)
+        ' Without a credential the launch asks for one; the row menu's item does the same.
+        Dim page As String = browser.Page
+        browser.PostBack(Url, "SearchHostsDock$SearchHostsGrid$ctl00$ctl00$LinkButton1")
+        Assert.Contains($"OpenManualRemoteSession('HostID={hostId}&HostName={host}&RemoteConnectionType=RDP", browser.Page)
+        browser.Page = page
+        Dim menu = Regex.Match(page, "__doPostBack\(&#39;([^&]*SearchHostsRadMenu)&#39;,&#39;([^&]*)&#39;\)""[^>]*><img[^>]*/><span class=""rmText"">Manual Credentials").Groups
+        browser.PostBack(Url, menu(1).Value, "__EVENTARGUMENT", menu(2).Value)
+        Assert.Contains($"OpenManualRemoteSession('ManualLaunch=True&HostID={hostId}&", browser.Page)
+        Database.Scalar($"INSERT INTO remotesessioncredentials (description, hostname, hosttype, operatingsystem, remoteconnectiontype, remoteconnectionportnumber, passwordid) VALUES ('c', '{host}', '', '', 'RDP', 3389, {id})")
+        browser.Page = page
+        browser.PostBack(Url, "SearchHostsDock$SearchHostsGrid$ctl00$ctl00$LinkButton1")
+        Assert.Equal(1L, Database.Scalar($"SELECT COUNT(*) FROM auditing WHERE activity = 'Remote Session Connection' AND hostid = {hostId} AND description LIKE '%\\L{title} -> u{title}%'"))
+        Assert.Matches("RecentHostsGrid[\s\S]*" & host, browser.Page)
     End Sub
 
 End Class

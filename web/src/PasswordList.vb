@@ -14,9 +14,9 @@ Partial Public Class PasswordList
         Return Database.Query("SELECT PasswordLists.*, 'A' AS Permissions FROM [PasswordLists] WHERE @p1 = 1 AND (@p0 = 0 OR PasswordListID = @p0) ORDER BY TreePath, PasswordList", CInt(Val(PasswordListIDs(0))), HttpContext.Current.Session("Role_PasswordLists") = True)
     End Function
 
-    ''' <summary>Lists by ID (all when the ID is empty), with their encrypted settings in plain text.</summary>
+    ''' <summary>The list with this ID (none when the ID is empty), with its encrypted settings in plain text.</summary>
     Public Shared Function QueryPasswordLists(ByVal PasswordListIDs As String()) As DataTable
-        Return Crypto.Decrypted(Database.Query("SELECT * FROM [PasswordLists] WHERE (@p0 = 0 OR PasswordListID = @p0) ORDER BY TreePath, PasswordList", CInt(Val(PasswordListIDs(0)))), "APIKey", "APIAllowedIPRanges", "AuthenticationPassword")
+        Return Crypto.Decrypted(Database.Query("SELECT * FROM [PasswordLists] WHERE PasswordListID = @p0", CInt(Val(PasswordListIDs(0)))), "APIKey", "APIAllowedIPRanges", "AuthenticationPassword", "AuthorisedAPICalls")
     End Function
 
     ''' <summary>All shared (or all private) password lists, for administrators.</summary>
@@ -71,7 +71,7 @@ Partial Public Class PasswordList
             "ProvideAccessReason = @p21, ShowActiveDirectoryActions = @p22, EnablePasswordResetSchedule = @p23, PasswordResetSchedule = @p24, AddDaysToExpiryDate = @p25, APIKey = @p26, AuthorisedAPICalls = @p27, PasswordResetEnabled = @p28, ForcePasswordGenerator = @p29, HidePasswords = @p30, ShowGuide = @p31, APIAllowedIPRanges = @p32 WHERE PasswordListID = @p0",
             PasswordListID, PasswordList, Description, ImageFileName, Guide, AllowExport, TimeBasedAccessRequired, HandshakeApprovalRequired, PrivatePasswordList, PasswordStrengthPolicyID, PasswordGeneratorID, CodePage, PreventPasswordReuse, AuthenticationType, AuthenticationPerSession,
             Crypto.AES_Encrypt(AuthenticationPassword), PreventExpiryDateModification, CInt(Val(SetExpiryDate)), CInt(Val(ResetExpiryDate)), PreventDragDrop, PreventBadPasswordUse, ProvideAccessReason, ShowActiveDirectoryActions, EnablePasswordResetSchedule, PasswordResetSchedule, CInt(Val(AddDaysToExpiryDate)),
-            Crypto.AES_Encrypt(APIKey), AuthorisedAPICalls, PasswordResetEnabled, ForcePasswordGenerator, HidePasswords, ShowGuide, Crypto.AES_Encrypt(APIAllowedIPRanges))
+            Crypto.AES_Encrypt(APIKey), Crypto.AES_Encrypt(PasswordListID & "¿" & AuthorisedAPICalls), PasswordResetEnabled, ForcePasswordGenerator, HidePasswords, ShowGuide, Crypto.AES_Encrypt(APIAllowedIPRanges))
         Audit.AddAuditing("Password List Updated", "The settings of the password list '" & PasswordList & "' were updated.", PasswordListID, 0)
     End Sub
 

@@ -85,6 +85,7 @@ case "${1:-}" in
     up 8093 || nohup dotnet stubs/TwoFactor/bin/Release/TwoFactor.dll --cert "$LOGS/localhost.pem" >"$LOGS/twofactor.log" 2>&1 &
     NO_BUILD=1 site mobile "${PORT:-8082}" ;;
   db-reset) pkill -f stubs/SqlServer/bin/ || true; sleep 1
+    pg_lsclusters -h 2>/dev/null | grep -q online || pg_ctlcluster 15 main start
     runuser -u postgres -- psql -qc "DROP DATABASE IF EXISTS passwordstate WITH (FORCE)"; db ;;
   service) db; [ "${NO_BUILD:-}" ] || build
     up 25 || nohup dotnet stubs/Smtp/bin/Release/Smtp.dll >"$LOGS/smtp.log" 2>&1 &
@@ -93,7 +94,8 @@ case "${1:-}" in
     LC_ALL=en_US.ISO-8859-1 MONO_EVENTLOG_TYPE=local:$LOGS/eventlog exec mono 006_PasswordstateService/src/bin/Release/006_PasswordstateService.exe ;;
   test) build; pkill -f stubs/SqlServer/bin/ || true; sleep 1
     # The tests start from a database made anew from database/schema.sql.
-    pg_lsclusters -h 2>/dev/null | grep -q online && runuser -u postgres -- psql -qc "DROP DATABASE IF EXISTS passwordstate WITH (FORCE)"
+    pg_lsclusters -h 2>/dev/null | grep -q online || pg_ctlcluster 15 main start
+    runuser -u postgres -- psql -qc "DROP DATABASE IF EXISTS passwordstate WITH (FORCE)"
     db; rc=0; for t in tests/*/*.??proj; do NO_BUILD=1 dotnet test "$t" -nologo || rc=1; done; exit $rc ;;
   *) echo "usage: ./run.sh db|web|api|mobile|service|build|test" >&2; exit 2 ;;
 esac

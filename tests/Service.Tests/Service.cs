@@ -63,7 +63,7 @@ public sealed class Service : IDisposable
         var p = Start(command, environment);
         processes.Add(p);
         for (string line; (line = p.StandardOutput.ReadLine()) != null;)
-            if (line.Contains(readyText)) return p;
+            if (line.Contains(readyText)) { _ = p.StandardOutput.ReadToEndAsync(); return p; }   // keep draining, or a full pipe stalls it
         throw new Exception(command + " did not start");
     }
 
@@ -79,7 +79,10 @@ public sealed class Service : IDisposable
         if (localTime is TimeSpan time)
         {
             // A time zone file (TZif) whose offset puts the service's local time at the given time.
-            int offset = (int)((time - DateTime.UtcNow.TimeOfDay).TotalSeconds % 86400);
+            // Offsets are whole minutes, so the clock reads that minute plus the seconds of the real one.
+            if (DateTime.UtcNow.Second > 40) Thread.Sleep((61 - DateTime.UtcNow.Second) * 1000);
+            var now = DateTime.UtcNow.TimeOfDay;
+            int offset = (int)((time - new TimeSpan(now.Hours, now.Minutes, 0)).TotalSeconds % 86400);
             offset += offset > 43200 ? -86400 : offset < -43200 ? 86400 : 0;
             string file = Path.Combine(Path.GetTempPath(), $"service-tests-{offset}.tzif");
             using (var w = new BinaryWriter(File.Create(file)))

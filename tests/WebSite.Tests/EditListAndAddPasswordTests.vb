@@ -24,6 +24,7 @@ Public Class EditListAndAddPasswordTests
         Database.Scalar($"INSERT INTO passwordlistsacl (passwordlistid, userid, permissions) VALUES ({listId}, 'SECURITY\admin', 'A'); INSERT INTO passwordlistcolumns (passwordlistid) VALUES ({listId});
             INSERT INTO passwordlistcolumnsettings (passwordlistid, username_settings, genericfield1_settings) VALUES ({listId}, 'True;True;;;;;;', 'True;False;Colour;1;;;;False');
             INSERT INTO passwords (title, username, passwordlistid) VALUES ('{title}', 'u', {listId})")
+        Database.Scalar("UPDATE useraccounts SET docksettings = 'Zone1:Search Passwords:True' WHERE userid = 'SECURITY\admin'")
         Dim browser As New Browser()
         browser.Get("/passwords/shared/default.aspx")
         browser.PostBack("/passwords/shared/default.aspx", "", "SearchPasswordsDock$RadComboBox1", title, "SearchPasswordsDock$SearchButton.x", "1", "SearchPasswordsDock$SearchButton.y", "1")

@@ -22,6 +22,10 @@ Public Class HomeSearchTests
         browser.PostBack(Url, "", "SearchPasswordsDock$RadComboBox1", title, "SearchPasswordsDock$SearchButton.x", "1", "SearchPasswordsDock$SearchButton.y", "1")
         Assert.Equal(HttpStatusCode.OK, browser.Status)
         Assert.Matches("SearchPasswordsRadMenu[\s\S]*" & title, browser.Page)
+        ' Erasing the search clears the term and hides the erase button.
+        browser.PostBack(Url, "", "SearchPasswordsDock$EraseButton.x", "1", "SearchPasswordsDock$EraseButton.y", "1")
+        Assert.Contains("top.HideEraseButton();", browser.Page)
+        Assert.DoesNotContain("value=""" & title & """", browser.Page)
     End Sub
 
     <Fact>

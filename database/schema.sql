@@ -587,7 +587,8 @@ CREATE TABLE [ScheduledReports] (
 )
 GO
 CREATE TABLE [Scripts] (
-  [ScriptID] int IDENTITY(1,1) NOT NULL PRIMARY KEY
+  [ScriptID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+  [ScriptName] nvarchar(255) NULL
 )
 GO
 CREATE TABLE [SecurityAdmins] (

@@ -55,9 +55,6 @@ Namespace ASP
             ' The file dependencies are held in a shared field, so every instance of this page
             ' registers the same set.
             Me.AddWrappedFileDependencies(__fileDependencies)
-            ' This runs after the tree is built. Controls left at the default inherit the disabled
-            ' setting from the page.
-            Me.ValidateRequestMode = System.Web.UI.ValidateRequestMode.Disabled
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

@@ -340,7 +340,6 @@ Partial Public Class passwords_shared_addpassword_aspx
         Me.SetStringResourcePointer(__stringResource, 0)
         __BuildControlTree(Me)
         AddWrappedFileDependencies(__fileDependencies)
-        Me.ValidateRequestMode = System.Web.UI.ValidateRequestMode.Disabled
     End Sub
 
     <DebuggerNonUserCode()>

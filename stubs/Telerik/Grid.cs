@@ -137,8 +137,10 @@ namespace Telerik.Web.UI
             value is string s ? Type.GetType(s.Trim(), true, true) : base.ConvertFrom(c, culture, value);
     }
 
-    public abstract class GridColumn
+    public abstract class GridColumn : IParserAccessor
     {
+        /// <summary>Generated builders cast a column to IParserAccessor; a column holds no parsed children.</summary>
+        void IParserAccessor.AddParsedSubObject(object obj) { }
         private TableItemStyle headerStyle, itemStyle;
         public string UniqueName { get; set; } = "";
         public string HeaderText { get; set; } = "";

@@ -81,6 +81,20 @@ Public Class HomeSearchTests
         Assert.Contains(target, browser.Page & browser.Location)
     End Sub
 
+    <Fact>
+    Public Sub TheLinkedPasswordsOpenForTheRowChosen()
+        Dim title As String = Nothing, listId As Integer
+        Dim id As Integer = Seed(title, listId)
+        Database.Scalar($"UPDATE passwords SET linkid = {id} WHERE passwordid = {id}; INSERT INTO favoritepasswords (passwordid, userid) VALUES ({id}, 'SECURITY\admin')")
+        Dim browser As New Browser()
+        browser.Get(Url)
+        Dim menu = Regex.Match(browser.Page, "__doPostBack\(&#39;([^&]*FavoritePasswordsRadMenu)&#39;,&#39;([^&]*)&#39;\)"" class=""rmLink""><img[^>]*/><span class=""rmText"">View Linked Passwords<(?:(?!RadMenu_\d)[\s\S])*?" & title).Groups
+        browser.PostBack(Url, menu(1).Value, "__EVENTARGUMENT", menu(2).Value)
+        Assert.Contains("/passwords/shared/viewlinkedpasswords.aspx", browser.Page)
+        Assert.Contains(title, browser.Get("/passwords/shared/viewlinkedpasswords.aspx"))
+        Assert.Equal(HttpStatusCode.OK, browser.Status)
+    End Sub
+
     <Theory>
     <InlineData("FavoritePasswordsGrid", "OpenAddEditPasswordWindow('/passwords/shared/editpassword.aspx?NavFrom=PasswordsHome');")>
     <InlineData("RecentPasswordsGrid", "OpenAddEditPasswordWindow('/passwords/shared/editpassword.aspx?NavFrom=PasswordsHome');")>

@@ -17,6 +17,7 @@ Public Class PagesATests
     <InlineData("/remotesessionlauncher/default.aspx", "SearchHostsDock")>
     <InlineData("/admin/passwords/folders.aspx", "RadGrid1")>
     <InlineData("/passwords/shared/viewhistory.aspx", "CloseButton")>
+    <InlineData("/passwords/shared/bulkupdateresets.aspx", "PasswordResetOptionsTab")>
     <InlineData("/passwords/hosts/import.aspx", "SubmitButton")>
     Public Sub PageOpensWithItsControls(ByVal url As String, ByVal control As String)
         Dim browser As New Browser()

@@ -34,6 +34,7 @@ Public Class PagesBTests
     <InlineData("/passwords/shared/editfolder.aspx", "SaveButton")>
     <InlineData("/passwords/shared/addpasswordlist.aspx", "SelectField4Settings")>
     <InlineData("/admin/customimages/add.aspx", "SaveButton")>
+    <InlineData("/passwords/shared/viewpasswords.aspx", "RadGrid1")>
     Public Sub PageOpensWithItsControls(ByVal url As String, ByVal control As String)
         Dim browser As New Browser()
         browser.Get("/passwords/handshake/handshakealert.aspx")

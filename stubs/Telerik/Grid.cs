@@ -137,9 +137,10 @@ namespace Telerik.Web.UI
             value is string s ? Type.GetType(s.Trim(), true, true) : base.ConvertFrom(c, culture, value);
     }
 
+    /// <summary>Generated builders cast a column to IParserAccessor; its inner tags stay properties (templates), not parsed children.</summary>
+    [ParseChildren(true)]
     public abstract class GridColumn : IParserAccessor
     {
-        /// <summary>Generated builders cast a column to IParserAccessor; a column holds no parsed children.</summary>
         void IParserAccessor.AddParsedSubObject(object obj) { }
         private TableItemStyle headerStyle, itemStyle;
         public string UniqueName { get; set; } = "";

@@ -1,6 +1,5 @@
 Imports System.Diagnostics
 Imports System.IO
-Imports System.Net.Sockets
 Imports System.Security.Cryptography
 Imports System.Text.Json
 Imports Org.BouncyCastle.Crypto.Engines
@@ -21,19 +20,13 @@ Public Class Api
     Public Const SystemKey As String = "system-key-t1", ListKey As String = "list-key-t1", HostsKey As String = "hosts-key-t1",
                  GeneratorKey As String = "generator-key-t1", UserKey As String = "user-key-t1", SessionKey As String = "session-key-t1"
     Public Const User As String = "SECURITY\apitest"
-    Public Shared ReadOnly Repo As String = FindRepo()
     Public Shared ReadOnly Run As String = Guid.NewGuid().ToString("N").Substring(0, 8)
     Public ListID, GeneratorID, ScriptID As Integer
     Private ReadOnly process As Process
     Private Shared ReadOnly Http As New HttpClient With {.BaseAddress = New Uri(Root), .Timeout = TimeSpan.FromMinutes(3)}
 
     Public Sub New()
-        process = Diagnostics.Process.Start(New ProcessStartInfo("bash", "run.sh api") With {.WorkingDirectory = Repo, .UseShellExecute = False})
-        Dim until As DateTime = DateTime.Now.AddMinutes(8)
-        Do Until Open(Port)
-            If DateTime.Now > until OrElse process.HasExited Then Throw New Exception("./run.sh api did not start")
-            Threading.Thread.Sleep(500)
-        Loop
+        process = Start("bash", "run.sh api", Port)
         Seed()
     End Sub
 
@@ -118,24 +111,6 @@ Public Class Api
 
     Public Shared Function Json(text As String) As JsonElement
         Return JsonDocument.Parse(text).RootElement
-    End Function
-
-    Private Shared Function Open(port As Integer) As Boolean
-        Try
-            Using client As New TcpClient("127.0.0.1", port)
-                Return True
-            End Using
-        Catch ex As SocketException
-            Return False
-        End Try
-    End Function
-
-    Private Shared Function FindRepo() As String
-        Dim dir As String = AppContext.BaseDirectory
-        Do Until File.Exists(Path.Combine(dir, "run.sh"))
-            dir = Path.GetDirectoryName(dir)
-        Loop
-        Return dir
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -1,6 +1,5 @@
 Imports System.Diagnostics
 Imports System.IO
-Imports System.Net.Sockets
 Imports System.Security.Cryptography
 
 ''' <summary>
@@ -28,27 +27,8 @@ Public Class MobileApi
     End Sub
 
     Private Sub Start(program As String, arguments As String, port As Integer)
-        If Open(port) Then Return
-        Dim info As New ProcessStartInfo(program, arguments) With {.WorkingDirectory = Site.Repo, .UseShellExecute = False}
-        info.Environment("PORT") = CStr(port)
-        Dim process = Diagnostics.Process.Start(info)
-        processes.Add(process)
-        Dim until As DateTime = DateTime.Now.AddMinutes(8)
-        Do Until Open(port)
-            If DateTime.Now > until OrElse process.HasExited Then Throw New Exception(program & " " & arguments & " did not start")
-            Threading.Thread.Sleep(500)
-        Loop
+        If Not Open(port) Then processes.Add(Local.Start(program, arguments, port))
     End Sub
-
-    Private Shared Function Open(port As Integer) As Boolean
-        Try
-            Using client As New TcpClient("127.0.0.1", port)
-                Return True
-            End Using
-        Catch ex As SocketException
-            Return False
-        End Try
-    End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each process In processes
@@ -69,7 +49,7 @@ Public Class ADAndSecurIDTests
 
     ''' <summary>The SecurID passcode of the stand-in's token (stubs/TwoFactor/accounts.txt): PIN, then TOTP of the seed in 60 s steps.</summary>
     Private Shared Function Passcode(Optional pin As String = Nothing) As String
-        Dim token = File.ReadAllLines(Path.Combine(Site.Repo, "stubs", "TwoFactor", "accounts.txt")).Select(Function(l) l.Split(" "c, StringSplitOptions.RemoveEmptyEntries)).
+        Dim token = File.ReadAllLines(Path.Combine(Repo, "stubs", "TwoFactor", "accounts.txt")).Select(Function(l) l.Split(" "c, StringSplitOptions.RemoveEmptyEntries)).
             First(Function(d) d.Length = 4 AndAlso d(0) = "securid" AndAlso d(1) = User)
         Dim counter = BitConverter.GetBytes(DateTimeOffset.UtcNow.ToUnixTimeSeconds() \ 60)
         Array.Reverse(counter)

@@ -1,6 +1,5 @@
 Imports System.Diagnostics
 Imports System.IO
-Imports System.Net.Sockets
 Imports System.Security.Cryptography
 Imports Org.BouncyCastle.Crypto.Engines
 Imports Org.BouncyCastle.Crypto.Modes
@@ -15,7 +14,6 @@ Public Class Site
     Public Shared ReadOnly Port As Integer = CInt(If(Environment.GetEnvironmentVariable("PORT"), "8082"))
     Public Shared ReadOnly Root As String = "http://127.0.0.1:" & Port
     Public Const SmtpPort As Integer = 2525
-    Public Shared ReadOnly Repo As String = FindRepo()
     Public Shared ReadOnly MailDir As String = Path.Combine(Path.GetTempPath(), "mobile-tests", "mail")
     Private ReadOnly processes As New List(Of Process)
 
@@ -39,33 +37,8 @@ Public Class Site
     End Sub
 
     Private Sub Start(program As String, arguments As String, port As Integer)
-        If Open(port) Then Return
-        Dim process = Diagnostics.Process.Start(New ProcessStartInfo(program, arguments) With {.WorkingDirectory = Repo, .UseShellExecute = False})
-        processes.Add(process)
-        Dim until As DateTime = DateTime.Now.AddMinutes(5)
-        Do Until Open(port)
-            If DateTime.Now > until OrElse process.HasExited Then Throw New Exception(program & " " & arguments & " did not start")
-            Threading.Thread.Sleep(500)
-        Loop
+        If Not Open(port) Then processes.Add(Local.Start(program, arguments, port))
     End Sub
-
-    Private Shared Function Open(port As Integer) As Boolean
-        Try
-            Using client As New TcpClient("127.0.0.1", port)
-                Return True
-            End Using
-        Catch ex As SocketException
-            Return False
-        End Try
-    End Function
-
-    Private Shared Function FindRepo() As String
-        Dim dir As String = AppContext.BaseDirectory
-        Do Until File.Exists(Path.Combine(dir, "run.sh"))
-            dir = Path.GetDirectoryName(dir)
-        Loop
-        Return dir
-    End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each process In processes

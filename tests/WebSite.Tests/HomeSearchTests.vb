@@ -85,10 +85,12 @@ Public Class HomeSearchTests
     Public Sub TheLinkedPasswordsOpenForTheRowChosen()
         Dim title As String = Nothing, listId As Integer
         Dim id As Integer = Seed(title, listId)
-        Database.Scalar($"UPDATE passwords SET linkid = {id} WHERE passwordid = {id}; INSERT INTO favoritepasswords (passwordid, userid) VALUES ({id}, 'SECURITY\admin')")
+        ' Only this row among the favourites, so that it stands on the dock's first page.
+        Database.Scalar($"UPDATE passwords SET linkid = {id} WHERE passwordid = {id}; DELETE FROM favoritepasswords; INSERT INTO favoritepasswords (passwordid, userid) VALUES ({id}, 'SECURITY\admin')")
         Dim browser As New Browser()
         browser.Get(Url)
         Dim menu = Regex.Match(browser.Page, "__doPostBack\(&#39;([^&]*FavoritePasswordsRadMenu)&#39;,&#39;([^&]*)&#39;\)"" class=""rmLink""><img[^>]*/><span class=""rmText"">View Linked Passwords<(?:(?!RadMenu_\d)[\s\S])*?" & title).Groups
+        Assert.True(menu(1).Success)
         browser.PostBack(Url, menu(1).Value, "__EVENTARGUMENT", menu(2).Value)
         Assert.Contains("/passwords/shared/viewlinkedpasswords.aspx", browser.Page)
         Assert.Contains(title, browser.Get("/passwords/shared/viewlinkedpasswords.aspx"))

@@ -1,6 +1,4 @@
 Imports System.Diagnostics
-Imports System.IO
-Imports System.Net.Sockets
 
 ''' <summary>
 ''' Common.QuerySessionStatus: the page's first request sets up the signed-in Windows user's session
@@ -35,22 +33,8 @@ Public Class SessionTests
     <InlineData("SECURITY\disabled", "has been disabled")>
     Public Sub AnUnknownOrDisabledUserGoesToTheErrorPage(ByVal user As String, ByVal reason As String)
         ' A second host of the same site, signed in as the other Windows user.
-        Dim repo As String = AppContext.BaseDirectory
-        Do Until File.Exists(Path.Combine(repo, "run.sh"))
-            repo = Path.GetDirectoryName(repo)
-        Loop
-        Using host As Process = Process.Start(New ProcessStartInfo("mono", "stubs/WebHost/bin/Release/WebHost.exe --root web --port 8090 --user " & user) With {.WorkingDirectory = repo, .UseShellExecute = False})
+        Using host As Process = Start("mono", "stubs/WebHost/bin/Release/WebHost.exe --root web --port 8090 --user " & user, 8090)
             Try
-                Dim until As DateTime = DateTime.Now.AddMinutes(2)
-                Do
-                    Try
-                        Using client As New TcpClient("127.0.0.1", 8090)
-                            Exit Do
-                        End Using
-                    Catch ex As SocketException When DateTime.Now < until
-                        Threading.Thread.Sleep(500)
-                    End Try
-                Loop
                 Using client As New HttpClient(New HttpClientHandler With {.AllowAutoRedirect = False, .CookieContainer = New CookieContainer()}) With {.BaseAddress = New Uri("http://127.0.0.1:8090")}
                     Using response As HttpResponseMessage = client.GetAsync("/passwords/handshake/handshakealert.aspx").Result
                         Assert.Equal(HttpStatusCode.Redirect, response.StatusCode)

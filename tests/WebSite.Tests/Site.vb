@@ -1,6 +1,4 @@
 Imports System.Diagnostics
-Imports System.IO
-Imports System.Net.Sockets
 
 ''' <summary>Starts the web site with ./run.sh web for the tests and stops it after them.</summary>
 Public Class Site
@@ -12,23 +10,7 @@ Public Class Site
     Private ReadOnly process As Process
 
     Public Sub New()
-        Dim repo As String = AppContext.BaseDirectory
-        Do Until File.Exists(Path.Combine(repo, "run.sh"))
-            repo = Path.GetDirectoryName(repo)
-        Loop
-        Dim start As New ProcessStartInfo("bash", "-c ""exec ./run.sh web > ${LOGS:-/tmp/security-logs}/web.log 2>&1""") With {.WorkingDirectory = repo, .UseShellExecute = False}
-        process = Process.Start(start)
-        Dim until As DateTime = DateTime.Now.AddMinutes(5)
-        Do
-            Try
-                Using client As New TcpClient("127.0.0.1", Port)
-                    Exit Do
-                End Using
-            Catch ex As SocketException
-                If DateTime.Now > until OrElse process.HasExited Then Throw New Exception("the web site did not start")
-                Threading.Thread.Sleep(500)
-            End Try
-        Loop
+        process = Start("bash", "-c ""exec ./run.sh web > ${LOGS:-/tmp/security-logs}/web.log 2>&1""", Port)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -399,6 +399,10 @@ CREATE TABLE [PasswordListTemplatesACL] (
 GO
 CREATE TABLE [Passwords] (
   [CheckOutUserName] nvarchar(255) NULL,
+  [CheckInTime] nvarchar(255) NULL,
+  [WebOTP_ID] nvarchar(255) NULL,
+  [WebUser_ID] nvarchar(255) NULL,
+  [WebPassword_ID] nvarchar(255) NULL,
   [CheckOutUserID] nvarchar(255) NULL,
   [CheckInAt] datetime NULL,
   [ChangeOnCheckin] bit NULL DEFAULT (0),

@@ -1,4 +1,4 @@
-''' <summary>Edit password (032_ASP): generating, the copy audit, and the Active Directory account check against the directory stand-in.</summary>
+''' <summary>Edit password (032_ASP): generating, the copy audit, the Active Directory account check against the directory stand-in, and the save's error path.</summary>
 <Collection("site")>
 Public Class EditPasswordTests
 
@@ -62,6 +62,29 @@ Public Class EditPasswordTests
         Dim browser As New Browser()
         browser.Get(Url)
         Assert.Contains("You must first select an Active Directory Domain", browser.PostBack(Url, "", "UserName", "eenabled@security.test", "CheckPasswordButton.x", "1", "CheckPasswordButton.y", "1"))
+    End Sub
+
+    ''' <summary>Opens a password of a list of its own from the home page's favourites grid, as the site does.</summary>
+    Private Shared Sub OpenFromHome(ByVal browser As Browser)
+        Dim title As String = "Save-" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim listId As Integer = CInt(Database.Scalar($"INSERT INTO passwordlists (passwordlist, treepath, passwordstrengthpolicyid) VALUES ('L{title}', '\', 1) RETURNING passwordlistid"))
+        Database.Scalar($"INSERT INTO passwordlistsacl (passwordlistid, userid, permissions) VALUES ({listId}, 'SECURITY\admin', 'A')")
+        Dim id As Integer = CInt(Database.Scalar($"INSERT INTO passwords (title, username, passwordlistid) VALUES ('{title}', 'u{title}', {listId}) RETURNING passwordid"))
+        Database.Scalar($"INSERT INTO favoritepasswords (passwordid, userid) VALUES ({id}, 'SECURITY\admin')")
+        Database.Scalar("UPDATE useraccounts SET docksettings = 'Zone3:Favorite Passwords:True' WHERE userid = 'SECURITY\admin'")
+        browser.Get("/passwords/shared/default.aspx")
+        browser.PostBack("/passwords/shared/default.aspx", Regex.Match(browser.Page, "__doPostBack\(&#39;([^&]*FavoritePasswordsGrid[^&]*LinkButton1)&#39;,&#39;&#39;\)"">" & title & "<").Groups(1).Value)
+        browser.Get(Url & "?NavFrom=PasswordsHome")
+    End Sub
+
+    <Fact>
+    Public Sub AFailedSaveShowsNoSavedDialogAndRecordsTheError()
+        Dim browser As New Browser()
+        OpenFromHome(browser)
+        Dim lastDebug As Long = CLng(Database.Scalar("SELECT COALESCE(MAX(debugid), 0) FROM debuginfo"))
+        Dim page As String = browser.PostBack(Url & "?NavFrom=PasswordsHome", "SaveButton", "Title_Field", "Edited", "AddDaysToExpiryDate", "x")
+        Assert.DoesNotContain("SaveButtonClicked(", page)
+        Assert.Equal(1L, Database.Scalar($"SELECT COUNT(*) FROM debuginfo WHERE debugid > {lastDebug} AND category = 'General Error' AND debuginformation LIKE 'Error Code = %QueuePasswordReset%'"))
     End Sub
 
 End Class

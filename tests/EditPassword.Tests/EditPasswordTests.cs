@@ -20,12 +20,14 @@ public class EditPasswordTests
         return netbios;
     }
 
-    /// <summary>Checks an account's password on the page and returns the page.</summary>
+    /// <summary>Checks an account's password on the page and returns the page; the domain goes again after, as the service's tests sync every domain.</summary>
     private static string Check(string userName, string password)
     {
         var browser = new Browser();
         browser.Get(Url);
-        return browser.PostBack(Url, "", "DomainOrHost", NewDomain(), "UserName", userName, "Password", password, "CheckPasswordButton.x", "1", "CheckPasswordButton.y", "1");
+        string domain = NewDomain();
+        try { return browser.PostBack(Url, "", "DomainOrHost", domain, "UserName", userName, "Password", password, "CheckPasswordButton.x", "1", "CheckPasswordButton.y", "1"); }
+        finally { Database.Scalar($"DELETE FROM addomains WHERE addomainnetbios = '{domain}'"); }
     }
 
     [Fact]

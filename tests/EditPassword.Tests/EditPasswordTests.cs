@@ -86,7 +86,7 @@ public class EditPasswordTests
         Database.Scalar($"INSERT INTO passwordlistsacl (passwordlistid, userid, permissions) VALUES ({listId}, 'SECURITY\\admin', 'A')");
         object id = Database.Scalar($"INSERT INTO passwords (title, username, passwordlistid) VALUES ('{title}', 'u{title}', {listId}) RETURNING passwordid");
         Database.Scalar($"INSERT INTO favoritepasswords (passwordid, userid) VALUES ({id}, 'SECURITY\\admin')");
-        Database.Scalar("UPDATE useraccounts SET docksettings = 'Zone3:Favorite Passwords:True' WHERE userid = 'SECURITY\\admin'");
+        Database.Scalar("UPDATE useraccounts SET docksettings = 'Zone3:Favorite Passwords:True', homepage_records = 500 WHERE userid = 'SECURITY\\admin'");
         browser.Get("/passwords/shared/default.aspx");
         browser.PostBack("/passwords/shared/default.aspx", Regex.Match(browser.Page, "__doPostBack\\(&#39;([^&]*FavoritePasswordsGrid[^&]*LinkButton1)&#39;,&#39;&#39;\\)\">" + title + "<").Groups[1].Value);
         browser.Get(Url + "?NavFrom=PasswordsHome");

@@ -4,12 +4,12 @@ Public Class HomeSearchTests
 
     Private Const Url As String = "/passwords/shared/default.aspx"
 
-    ''' <summary>A list of its own (default strength policy, administrator access) holding one password enabled for resets; opens the home page with every dock shown.</summary>
+    ''' <summary>A list of its own (default strength policy, administrator access) holding one password enabled for resets; opens the home page with every dock shown, on a page long enough for every test's rows.</summary>
     Private Shared Function Seed(ByRef title As String, ByRef listId As Integer) As Integer
         title = "Home-" & Guid.NewGuid().ToString("N").Substring(0, 8)
         listId = CInt(Database.Scalar($"INSERT INTO passwordlists (passwordlist, treepath, passwordstrengthpolicyid) VALUES ('L{title}', '\L{title}', 1) RETURNING passwordlistid"))
         Database.Scalar($"INSERT INTO passwordlistsacl (passwordlistid, userid, permissions) VALUES ({listId}, 'SECURITY\admin', 'A')")
-        Database.Scalar("UPDATE useraccounts SET docksettings = 'Zone1:Search Passwords:True;Zone2:Search Hosts:True;Zone3:Favorite Passwords:True;Zone4:Recent Hosts:True;Zone5:Recent Passwords:True;Zone6:Favorite Password Lists:True' WHERE userid = 'SECURITY\admin'")
+        Database.Scalar("UPDATE useraccounts SET docksettings = 'Zone1:Search Passwords:True;Zone2:Search Hosts:True;Zone3:Favorite Passwords:True;Zone4:Recent Hosts:True;Zone5:Recent Passwords:True;Zone6:Favorite Password Lists:True', homepage_records = 500 WHERE userid = 'SECURITY\admin'")
         Return CInt(Database.Scalar($"INSERT INTO passwords (title, username, passwordlistid, passwordresetenabled) VALUES ('{title}', 'u{title}', {listId}, true) RETURNING passwordid"))
     End Function
 
@@ -85,8 +85,7 @@ Public Class HomeSearchTests
     Public Sub TheLinkedPasswordsOpenForTheRowChosen()
         Dim title As String = Nothing, listId As Integer
         Dim id As Integer = Seed(title, listId)
-        ' Only this row among the favourites, so that it stands on the dock's first page.
-        Database.Scalar($"UPDATE passwords SET linkid = {id} WHERE passwordid = {id}; DELETE FROM favoritepasswords; INSERT INTO favoritepasswords (passwordid, userid) VALUES ({id}, 'SECURITY\admin')")
+        Database.Scalar($"UPDATE passwords SET linkid = {id} WHERE passwordid = {id}; INSERT INTO favoritepasswords (passwordid, userid) VALUES ({id}, 'SECURITY\admin')")
         Dim browser As New Browser()
         browser.Get(Url)
         Dim menu = Regex.Match(browser.Page, "__doPostBack\(&#39;([^&]*FavoritePasswordsRadMenu)&#39;,&#39;([^&]*)&#39;\)"" class=""rmLink""><img[^>]*/><span class=""rmText"">View Linked Passwords<(?:(?!RadMenu_\d)[\s\S])*?" & title).Groups

@@ -40,6 +40,13 @@ Public Class HomeSearchTests
         Assert.Equal("admin@security.test", CStr(Database.Scalar($"SELECT toemailaddress FROM queuedemail WHERE category = 'Password Viewed' AND passwordid = {id}")))
     End Sub
 
+    ''' <summary>Clicks the item of a dock's row menu on the row of the title (the menu rendered just before it), and asserts it is there.</summary>
+    Private Shared Sub ClickRowMenu(ByVal browser As Browser, ByVal dock As String, ByVal item As String, ByVal title As String)
+        Dim menu = Regex.Match(browser.Page, "__doPostBack\(&#39;([^&]*" & dock & "RadMenu)&#39;,&#39;([^&]*)&#39;\)"" class=""rmLink""><img[^>]*/><span class=""rmText"">" & WebUtility.HtmlEncode(item) & "<(?:(?!RadMenu_\d)[\s\S])*?" & title).Groups
+        Assert.True(menu(1).Success, item)
+        browser.PostBack(Url, menu(1).Value, "__EVENTARGUMENT", menu(2).Value)
+    End Sub
+
     <Theory>
     <InlineData("FavoritePasswords", "Toggle Favorite Status", "SELECT COUNT(*) = 0 FROM favoritepasswords WHERE passwordid = {0}")>
     <InlineData("RecentPasswords", "Expire Password Now", "SELECT expirydate IS NOT NULL FROM passwords WHERE passwordid = {0}")>
@@ -56,9 +63,7 @@ Public Class HomeSearchTests
         Database.Scalar($"INSERT INTO auditing (activity, auditdate, passwordid, passwordlistid, userid) VALUES ('Password Viewed', now(), {id}, {listId}, 'SECURITY\admin')")
         Dim browser As New Browser()
         browser.Get(Url)
-        Dim menu = Regex.Match(browser.Page, "__doPostBack\(&#39;([^&]*" & dock & "RadMenu)&#39;,&#39;([^&]*)&#39;\)"" class=""rmLink""><img[^>]*/><span class=""rmText"">" & WebUtility.HtmlEncode(item) & "<(?:(?!RadMenu_\d)[\s\S])*?" & title).Groups
-        Assert.True(menu(1).Success, item)
-        browser.PostBack(Url, menu(1).Value, "__EVENTARGUMENT", menu(2).Value)
+        ClickRowMenu(browser, dock, item, title)
         Assert.Equal(HttpStatusCode.OK, browser.Status)
         Assert.Equal(True, Database.Scalar(String.Format(check, id)))
     End Sub
@@ -75,9 +80,7 @@ Public Class HomeSearchTests
         Database.Scalar($"INSERT INTO auditing (activity, auditdate, passwordid, passwordlistid, userid) VALUES ('Password Viewed', now(), {id}, {listId}, 'SECURITY\admin')")
         Dim browser As New Browser()
         browser.Get(Url)
-        Dim menu = Regex.Match(browser.Page, "__doPostBack\(&#39;([^&]*" & dock & "RadMenu)&#39;,&#39;([^&]*)&#39;\)"" class=""rmLink""><img[^>]*/><span class=""rmText"">" & WebUtility.HtmlEncode(item) & "<(?:(?!RadMenu_\d)[\s\S])*?" & title).Groups
-        Assert.True(menu(1).Success, item)
-        browser.PostBack(Url, menu(1).Value, "__EVENTARGUMENT", menu(2).Value)
+        ClickRowMenu(browser, dock, item, title)
         Assert.Contains(target, browser.Page & browser.Location)
     End Sub
 
@@ -88,9 +91,7 @@ Public Class HomeSearchTests
         Database.Scalar($"UPDATE passwords SET linkid = {id} WHERE passwordid = {id}; INSERT INTO favoritepasswords (passwordid, userid) VALUES ({id}, 'SECURITY\admin')")
         Dim browser As New Browser()
         browser.Get(Url)
-        Dim menu = Regex.Match(browser.Page, "__doPostBack\(&#39;([^&]*FavoritePasswordsRadMenu)&#39;,&#39;([^&]*)&#39;\)"" class=""rmLink""><img[^>]*/><span class=""rmText"">View Linked Passwords<(?:(?!RadMenu_\d)[\s\S])*?" & title).Groups
-        Assert.True(menu(1).Success)
-        browser.PostBack(Url, menu(1).Value, "__EVENTARGUMENT", menu(2).Value)
+        ClickRowMenu(browser, "FavoritePasswords", "View Linked Passwords", title)
         Assert.Contains("/passwords/shared/viewlinkedpasswords.aspx", browser.Page)
         Assert.Contains(title, browser.Get("/passwords/shared/viewlinkedpasswords.aspx"))
         Assert.Equal(HttpStatusCode.OK, browser.Status)

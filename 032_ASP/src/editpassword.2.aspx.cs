@@ -411,6 +411,8 @@ public partial class passwords_Shared_editpassword : System.Web.UI.Page
             using (DirectoryEntry entry = new DirectoryEntry("LDAP://" + FQDN, UserName, Password, AuthenticationTypes.Secure))
             {
                 DirectorySearcher search = new DirectorySearcher(entry);
+                using (search) // closed even when the bind fails: Mono's finalizer of an open LDAP connection aborts its reader thread and the process dies
+                {
 
                 if (UserName.Contains("@"))
                 {
@@ -435,6 +437,7 @@ public partial class passwords_Shared_editpassword : System.Web.UI.Page
                 result = null;
                 search.Dispose();
                 search = null;
+                }
             }
 		}
 		catch (Exception ex)
@@ -556,6 +559,8 @@ public partial class passwords_Shared_editpassword : System.Web.UI.Page
 			using (entry)
 			{
 				DirectorySearcher search = new DirectorySearcher(entry);
+				using (search) // closed even when the bind fails: Mono's finalizer of an open LDAP connection aborts its reader thread and the process dies
+				{
 
 				if (UserName.Contains("@"))
 				{
@@ -626,6 +631,7 @@ public partial class passwords_Shared_editpassword : System.Web.UI.Page
 				result = null;
 				search.Dispose();
 				search = null;
+				}
 			}
 
 		}

@@ -1,9 +1,11 @@
+using System.Net;
+using System.Net.NetworkInformation;
 using System.Text.RegularExpressions;
 using Xunit;
 
 namespace EditPassword.Tests;
 
-/// <summary>Edit password (032_ASP): generating, the copy audit, the Active Directory account check against the directory stand-in, and the save's error path.</summary>
+/// <summary>Edit password (032_ASP): opening a password from the home page, generating, saving, the copy audit, the Active Directory account check against the directory stand-in, and the save's error path.</summary>
 [Collection("site")]
 public class EditPasswordTests
 {
@@ -28,17 +30,6 @@ public class EditPasswordTests
         string domain = NewDomain();
         try { return browser.PostBack(Url, "", "DomainOrHost", domain, "UserName", userName, "Password", password, "CheckPasswordButton.x", "1", "CheckPasswordButton.y", "1"); }
         finally { Database.Scalar($"DELETE FROM addomains WHERE addomainnetbios = '{domain}'"); }
-    }
-
-    [Fact]
-    public void GeneratingFillsThePasswordWithTheGeneratorsSettings()
-    {
-        var browser = new Browser();
-        browser.Get(Url);
-        browser.PostBack(Url, "", "PG_IncludeAlphaSpecial", "on", "MinLength", "12", "MaxLength", "12", "LowerCaseChars", "on", "NumberChars", "on", "PG_NumberOfWords", "0", "PG_MaximumWordLength", "0", "PG_PrefixAppendWords", "A", "GeneratePasswordButton.x", "1", "GeneratePasswordButton.y", "1");
-        string generated = Regex.Match(Regex.Match(browser.Page, "<input[^>]*name=\"Password\"[^>]*>").Value, "value=\"([^\"]*)\"").Groups[1].Value;
-        Assert.Matches("^[a-z0-9]{12}$", generated);
-        Assert.Contains("BeginPasswordCheckCompliance();", browser.Page);
     }
 
     [Theory]
@@ -78,18 +69,104 @@ public class EditPasswordTests
         Assert.Contains("You must first select an Active Directory Domain", browser.PostBack(Url, "", "UserName", "eenabled@security.test", "CheckPasswordButton.x", "1", "CheckPasswordButton.y", "1"));
     }
 
-    /// <summary>Opens a password of a list of its own from the home page's favourites grid, as the site does.</summary>
-    private static void OpenFromHome(Browser browser)
+    /// <summary>Adds a password to a list of its own and the user's favourites (the given settings on each); returns its ID.</summary>
+    private static object NewPassword(string title, string list = null, string password = null)
     {
-        string title = NewId("Save-");
-        object listId = Database.Scalar($"INSERT INTO passwordlists (passwordlist, treepath, passwordstrengthpolicyid) VALUES ('L{title}', '\\', 1) RETURNING passwordlistid");
+        object listId = Database.Scalar($"INSERT INTO passwordlists (passwordlist, treepath, passwordstrengthpolicyid) VALUES ('L{title}', '\\Folder', 1) RETURNING passwordlistid");
+        if (list != null) Database.Scalar($"UPDATE passwordlists SET {list} WHERE passwordlistid = {listId}");
         Database.Scalar($"INSERT INTO passwordlistsacl (passwordlistid, userid, permissions) VALUES ({listId}, 'SECURITY\\admin', 'A')");
         object id = Database.Scalar($"INSERT INTO passwords (title, username, passwordlistid) VALUES ('{title}', 'u{title}', {listId}) RETURNING passwordid");
+        if (password != null) Database.Scalar($"UPDATE passwords SET {password} WHERE passwordid = {id}");
         Database.Scalar($"INSERT INTO favoritepasswords (passwordid, userid) VALUES ({id}, 'SECURITY\\admin')");
+        return id;
+    }
+
+    /// <summary>Opens a password from the home page's favourites grid, as the site does, and returns the edit page.</summary>
+    private static string OpenFromHome(Browser browser, string title)
+    {
         Database.Scalar("UPDATE useraccounts SET docksettings = 'Zone3:Favorite Passwords:True', homepage_records = 500 WHERE userid = 'SECURITY\\admin'");
         browser.Get("/passwords/shared/default.aspx");
         browser.PostBack("/passwords/shared/default.aspx", Regex.Match(browser.Page, "__doPostBack\\(&#39;([^&]*FavoritePasswordsGrid[^&]*LinkButton1)&#39;,&#39;&#39;\\)\">" + title + "<").Groups[1].Value);
-        browser.Get(Url + "?NavFrom=PasswordsHome");
+        return browser.Get(Url + "?NavFrom=PasswordsHome");
+    }
+
+    private static void OpenFromHome(Browser browser) { string title = NewId("Save-"); NewPassword(title); OpenFromHome(browser, title); }
+
+    /// <summary>The value of the page's input, or of the selected option of its list.</summary>
+    private static string Field(string page, string name)
+    {
+        string element = Regex.Match(page, $"<input[^>]*name=\"{name}\"[^>]*>|<select[^>]*name=\"{name}\"[\\s\\S]*?</select>").Value;
+        return WebUtility.HtmlDecode(Regex.Match(element, element.StartsWith("<input") ? "value=\"([^\"]*)\"" : "value=\"([^\"]*)\" selected").Groups[1].Value);
+    }
+
+    [Fact]
+    public void EachPasswordOpensWithItsOwnValues()
+    {
+        string first = NewId("One-"), second = NewId("Two-");
+        NewPassword(first, password: "description = 'first', url = 'http://one', checkintime = '10:35', allowexport = true");
+        NewPassword(second, password: "description = 'second', checkintime = '07:05'");
+        string page = OpenFromHome(new Browser(), first);
+        Assert.Equal((first, "first", "http://one", "10", "35"), (Field(page, "Title_Field"), Field(page, "Description"), Field(page, "URL"), Field(page, "CheckInHour"), Field(page, "CheckInMin")));
+        Assert.Matches("<input[^>]*name=\"AllowExport\"[^>]*checked", page);
+        page = OpenFromHome(new Browser(), second);
+        Assert.Equal((second, "second", "", "07", "05"), (Field(page, "Title_Field"), Field(page, "Description"), Field(page, "URL"), Field(page, "CheckInHour"), Field(page, "CheckInMin")));
+        Assert.DoesNotMatch("<input[^>]*name=\"AllowExport\"[^>]*checked", page);
+    }
+
+    [Fact]
+    public void GeneratingFillsThePasswordFromTheListsGenerator()
+    {
+        string title = NewId("Gen-");
+        object generator = Database.Scalar($"INSERT INTO passwordgenerators (generatorname, pg_includealphaspecial, pg_minlength, pg_maxlength, pg_numericchars, pg_prefixappendwords) VALUES ('{title}', true, 10, 10, true, 'A') RETURNING passwordgeneratorid");
+        NewPassword(title, $"passwordgeneratorid = {generator}");
+        var browser = new Browser();
+        OpenFromHome(browser, title);
+        string page = browser.PostBack(Url + "?NavFrom=PasswordsHome", "", "GeneratePasswordButton.x", "1", "GeneratePasswordButton.y", "1");
+        Assert.Matches("^[0-9]{10}$", Field(page, "Password"));
+        Assert.Contains("BeginPasswordCheckCompliance();", page);
+    }
+
+    [Fact]
+    public void SavingStoresTheEditsAndQueuesTheResetOfAHostAccount()
+    {
+        string title = NewId("Reset-");
+        object type = Database.Scalar($"INSERT INTO accounttypes (accounttype) VALUES ('{title}') RETURNING accounttypeid");
+        object script = Database.Scalar($"INSERT INTO scripts (scriptname) VALUES ('{title}') RETURNING scriptid");
+        object host = Database.Scalar($"INSERT INTO hosts (hostname) VALUES ('h{title}') RETURNING hostid");
+        object id = NewPassword(title, "passwordresetenabled = true", $"accounttypeid = {type}, scriptid = {script}, hostid = {host}, passwordresetenabled = true");
+        var browser = new Browser();
+        OpenFromHome(browser, title);
+        string page = browser.PostBack(Url + "?NavFrom=PasswordsHome", "SaveButton", "Title_Field", title + "x", "Password", "N3w-Passw0rd", "ConfirmPassword", "N3w-Passw0rd");
+        Assert.Contains("SaveButtonClicked('Password successfully Saved.'", page);
+        Assert.Equal(title + "x", Database.Scalar($"SELECT title FROM passwords WHERE passwordid = {id} AND accounttypeid = {type} AND scriptid = {script} AND hostid = {host}"));
+        Assert.Equal(1L, Database.Scalar($"SELECT COUNT(*) FROM resettasksqueue WHERE passwordid = {id} AND title = '{title}x' AND treepath = '\\Folder' AND hostname = 'h{title}' AND scriptid = {script}"));
+        Assert.Equal("N3w-Passw0rd", Field(OpenFromHome(browser, title + "x"), "Password"));
+    }
+
+    [Fact]
+    public void ASaveWithoutATitleIsRefusedWithItsMessage()
+    {
+        string title = NewId("Keep-");
+        object id = NewPassword(title);
+        var browser = new Browser();
+        OpenFromHome(browser, title);
+        string page = browser.PostBack(Url + "?NavFrom=PasswordsHome", "SaveButton", "Title_Field", "");
+        Assert.Contains("Title is a required field", page);
+        Assert.DoesNotContain("SaveButtonClicked(", page);
+        Assert.Equal(title, Database.Scalar($"SELECT title FROM passwords WHERE passwordid = {id}"));
+    }
+
+    /// <summary>Checks whose bind fails close their directory connection: Mono's finalizer of one left open (run by requests that make garbage) kills the site.</summary>
+    [Fact]
+    public void TheSiteKeepsServingAfterChecksWhoseBindFails()
+    {
+        var browser = new Browser();
+        for (int i = 0; i < 5; i++)
+        {
+            Assert.Contains("Password does not match", Check("eenabled@security.test", "wrong"));
+            Assert.DoesNotContain(IPGlobalProperties.GetIPGlobalProperties().GetActiveTcpConnections(), c => c.RemoteEndPoint.Port == 389 && c.State == TcpState.Established);
+            for (int j = 0; j < 30; j++) Assert.Contains("FavoritePasswordsGrid", browser.Get("/passwords/shared/default.aspx"));
+        }
     }
 
     [Fact]

@@ -31,7 +31,7 @@ public sealed class Site : IDisposable
 [CollectionDefinition("site")]
 public class SiteCollection : ICollectionFixture<Site> { }
 
-/// <summary>A browser session: keeps cookies, and posts a page's form back with its hidden and text fields.</summary>
+/// <summary>A browser session: keeps cookies, and posts a page's form back with its hidden and text fields, lists and ticked boxes.</summary>
 public class Browser
 {
     private readonly HttpClient client = new(new HttpClientHandler { AllowAutoRedirect = false, CookieContainer = new CookieContainer() }) { BaseAddress = new Uri("http://127.0.0.1:" + Site.Port), Timeout = TimeSpan.FromMinutes(2) };
@@ -45,7 +45,7 @@ public class Browser
         foreach (Match input in Regex.Matches(Page, "<input[^>]*>"))
         {
             string name = Regex.Match(input.Value, "name=\"([^\"]*)\"").Groups[1].Value;
-            if (name != "" && !Regex.IsMatch(input.Value, "type=\"(checkbox|submit|image|button)\"") && !input.Value.Contains("disabled=\"disabled\"") && !(input.Value.Contains("type=\"radio\"") && !input.Value.Contains("checked"))) values[name] = WebUtility.HtmlDecode(Regex.Match(input.Value, "value=\"([^\"]*)\"").Groups[1].Value);
+            if (name != "" && !Regex.IsMatch(input.Value, "type=\"(submit|image|button)\"") && !input.Value.Contains("disabled=\"disabled\"") && !(Regex.IsMatch(input.Value, "type=\"(checkbox|radio)\"") && !input.Value.Contains("checked"))) values[name] = Regex.Match(input.Value, "value=\"([^\"]*)\"") is { Success: true } value ? WebUtility.HtmlDecode(value.Groups[1].Value) : input.Value.Contains("type=\"checkbox\"") ? "on" : "";
         }
         foreach (Match select in Regex.Matches(Page, "<select[^>]*name=\"([^\"]*)\"[\\s\\S]*?</select>"))
             values[select.Groups[1].Value] = WebUtility.HtmlDecode(Regex.Match(select.Value, "<option[^>]*selected[^>]*value=\"([^\"]*)\"|<option[^>]*value=\"([^\"]*)\"[^>]*selected").Groups.Cast<Group>().Skip(1).FirstOrDefault(g => g.Success)?.Value);

@@ -131,6 +131,12 @@ Partial Public Class Password
         End If
     End Sub
 
+    ''' <summary>Stores a password's edited fields, the password encrypted with its ID in front (the mobile site's Common.UpdatePassword, without its generic fields and notices).</summary>
+    Public Shared Sub UpdatePassword(ByVal PasswordID As Integer, ByVal PasswordListID As Integer, ByVal Title As String, ByVal UserName As String, ByVal Description As String, ByVal URL As String, ByVal Password As String, ByVal AccountTypeID As Integer, ByVal Notes As String, ByVal ExpiryDate As Object)
+        Database.Execute("UPDATE [Passwords] SET Title = @p2, UserName = @p3, Description = @p4, URL = @p5, Password = @p6, AccountTypeID = @p7, Notes = @p8, ExpiryDate = @p9 WHERE PasswordID = @p0 AND PasswordListID = @p1",
+                         PasswordID, PasswordListID, Title, UserName, Description, URL, Crypto.AES_Encrypt(PasswordID & "¿" & Password), AccountTypeID, Notes, ExpiryDate)
+    End Sub
+
     Public Shared Sub UpdatePasswordSecuritySettings(ByVal PasswordID As Integer, ByVal PasswordListID As Integer, ByVal RequiresCheckOut As Boolean, ByVal ChangeOnCheckin As Boolean, ByVal CheckInTime As String, ByVal AllowExport As Boolean)
         Database.Execute("UPDATE [Passwords] SET RequiresCheckOut = @p1, ChangeOnCheckin = @p2, CheckInTime = @p3, AllowExport = @p4 WHERE PasswordID = @p0 AND PasswordListID = @p5", PasswordID, RequiresCheckOut, ChangeOnCheckin, CheckInTime, AllowExport, PasswordListID)
     End Sub

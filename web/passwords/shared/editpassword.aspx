@@ -1,6 +1,7 @@
-<%@ Page Language="C#" AutoEventWireup="false" Inherits="passwords_Shared_editpassword" %>
+<%@ Page Language="C#" AutoEventWireup="true" Inherits="passwords_Shared_editpassword" %>
 <%-- Plainest working form of the edit-password page (032_ASP): its generated class lacks most of its control
-     builders, so the page is these controls, the ones its code-behind names, over that code-behind. --%>
+     builders, so the page is these controls, the ones its code-behind names, over that code-behind, with the validators
+     of its generated class that the save honours (their messages as the same validators have them in 035). --%>
 <!DOCTYPE html>
 <html>
 <head runat="server"><title>Edit Password</title></head>
@@ -15,11 +16,11 @@
     <div id="AccountTypeDiv" runat="server">Account Type <telerik:RadComboBox ID="ImageComboBox" runat="server" /></div>
     <div id="DomainHostDiv" runat="server">Domain or Host <telerik:RadAutoCompleteBox ID="DomainOrHost" runat="server" /></div>
     <div>Password <asp:TextBox ID="Password" runat="server" /> Confirm <asp:TextBox ID="ConfirmPassword" runat="server" />
-      <asp:ImageButton ID="GeneratePasswordButton" runat="server" ImageUrl="~/images/generate-16.png" OnClick="GeneratePasswordButton_Click" AlternateText="Generate" />
-      <asp:ImageButton ID="CheckPasswordButton" runat="server" ImageUrl="~/images/black-confirm-16.png" OnClick="CheckPasswordButton_Click" AlternateText="Check" />
+      <asp:ImageButton ID="GeneratePasswordButton" runat="server" ImageUrl="~/images/generate-16.png" OnClick="GeneratePasswordButton_Click" AlternateText="Generate" CausesValidation="false" />
+      <asp:ImageButton ID="CheckPasswordButton" runat="server" ImageUrl="~/images/black-confirm-16.png" OnClick="CheckPasswordButton_Click" AlternateText="Check" CausesValidation="false" />
       <span id="CopyClipboard" runat="server">Copy</span>
       <input type="hidden" id="hiddenPasswordField" runat="server" />
-      <asp:LinkButton ID="AddAuditLink" runat="server" OnClick="AddAuditLink_Click" Text="" /></div>
+      <asp:LinkButton ID="AddAuditLink" runat="server" OnClick="AddAuditLink_Click" Text="" CausesValidation="false" /></div>
     <div>Expiry Date <telerik:RadDatePicker ID="Raddatepicker1" runat="server" /> Notes <telerik:RadEditor ID="RadEditor1" runat="server" /></div>
     <div><asp:Label ID="GenericField1Label" runat="server" /> <asp:TextBox ID="GenericField1FieldType" runat="server" /> <asp:TextBox ID="GenericField1" runat="server" /> <asp:TextBox ID="GenericField1FreeText" runat="server" TextMode="MultiLine" /> <asp:TextBox ID="GenericField1Password" runat="server" />
       <telerik:RadComboBox ID="GenericField1Select" runat="server" /> <asp:RadioButtonList ID="GenericField1Radio" runat="server" RepeatLayout="Flow" /> <telerik:RadDatePicker ID="GenericField1Date" runat="server" /></div>
@@ -47,6 +48,9 @@
     <div><asp:CheckBox ID="HeartbeatEnabled" runat="server" Text="HeartbeatEnabled" /> Validation Script <telerik:RadComboBox ID="ValidationScripts" runat="server" /> <telerik:RadComboBox ID="Val_HourRadComboBox" runat="server" />:<telerik:RadComboBox ID="Val_MinuteRadComboBox" runat="server" /></div>
     <div>Web user field <asp:TextBox ID="WebUser_ID" runat="server" /> Web password field <asp:TextBox ID="WebPassword_ID" runat="server" /></div>
     <div><asp:LinkButton ID="SaveButton" runat="server" OnClick="SaveButton_Click" Text="Save" /></div>
+    <asp:RequiredFieldValidator ID="Title_RequiredFieldValidator" runat="server" ControlToValidate="Title_Field" Display="None" ErrorMessage="Title is a required field" />
+    <asp:CompareValidator ID="CompareValidator1" runat="server" ControlToValidate="ConfirmPassword" ControlToCompare="Password" Display="None" ErrorMessage="The Password and Confirm Password fields must match." />
+    <asp:ValidationSummary ID="ValidationSummary1" runat="server" />
     <div style="display:none">
       <asp:TextBox ID="OriginalPassword" runat="server" /> <asp:TextBox ID="OriginalWebUser_ID" runat="server" /> <asp:TextBox ID="OriginalWebPassword_ID" runat="server" /> <asp:TextBox ID="BadPasswords" runat="server" />
       <asp:CheckBox ID="PG_IncludeAlphaSpecial" runat="server" Text="PG_IncludeAlphaSpecial" /> <asp:CheckBox ID="PG_IncludeWordPhrases" runat="server" Text="PG_IncludeWordPhrases" /> <asp:TextBox ID="MinLength" runat="server" /> <asp:TextBox ID="MaxLength" runat="server" /> <asp:CheckBox ID="LowerCaseChars" runat="server" Text="LowerCaseChars" /> <asp:CheckBox ID="UpperCaseChars" runat="server" Text="UpperCaseChars" /> <asp:CheckBox ID="NumberChars" runat="server" Text="NumberChars" />

@@ -126,6 +126,7 @@ public class EditPasswordTests
         Assert.Contains("BeginPasswordCheckCompliance();", page);
     }
 
+    /// <summary>The account type, script and host go again after, as other parts' tests read every one.</summary>
     [Fact]
     public void SavingStoresTheEditsAndQueuesTheResetOfAHostAccount()
     {
@@ -133,14 +134,18 @@ public class EditPasswordTests
         object type = Database.Scalar($"INSERT INTO accounttypes (accounttype) VALUES ('{title}') RETURNING accounttypeid");
         object script = Database.Scalar($"INSERT INTO scripts (scriptname) VALUES ('{title}') RETURNING scriptid");
         object host = Database.Scalar($"INSERT INTO hosts (hostname) VALUES ('h{title}') RETURNING hostid");
-        object id = NewPassword(title, "passwordresetenabled = true", $"accounttypeid = {type}, scriptid = {script}, hostid = {host}, passwordresetenabled = true");
-        var browser = new Browser();
-        OpenFromHome(browser, title);
-        string page = browser.PostBack(Url + "?NavFrom=PasswordsHome", "SaveButton", "Title_Field", title + "x", "Password", "N3w-Passw0rd", "ConfirmPassword", "N3w-Passw0rd");
-        Assert.Contains("SaveButtonClicked('Password successfully Saved.'", page);
-        Assert.Equal(title + "x", Database.Scalar($"SELECT title FROM passwords WHERE passwordid = {id} AND accounttypeid = {type} AND scriptid = {script} AND hostid = {host}"));
-        Assert.Equal(1L, Database.Scalar($"SELECT COUNT(*) FROM resettasksqueue WHERE passwordid = {id} AND title = '{title}x' AND treepath = '\\Folder' AND hostname = 'h{title}' AND scriptid = {script}"));
-        Assert.Equal("N3w-Passw0rd", Field(OpenFromHome(browser, title + "x"), "Password"));
+        try
+        {
+            object id = NewPassword(title, "passwordresetenabled = true", $"accounttypeid = {type}, scriptid = {script}, hostid = {host}, passwordresetenabled = true");
+            var browser = new Browser();
+            OpenFromHome(browser, title);
+            string page = browser.PostBack(Url + "?NavFrom=PasswordsHome", "SaveButton", "Title_Field", title + "x", "Password", "N3w-Passw0rd", "ConfirmPassword", "N3w-Passw0rd");
+            Assert.Contains("SaveButtonClicked('Password successfully Saved.'", page);
+            Assert.Equal(title + "x", Database.Scalar($"SELECT title FROM passwords WHERE passwordid = {id} AND accounttypeid = {type} AND scriptid = {script} AND hostid = {host}"));
+            Assert.Equal(1L, Database.Scalar($"SELECT COUNT(*) FROM resettasksqueue WHERE passwordid = {id} AND title = '{title}x' AND treepath = '\\Folder' AND hostname = 'h{title}' AND scriptid = {script}"));
+            Assert.Equal("N3w-Passw0rd", Field(OpenFromHome(browser, title + "x"), "Password"));
+        }
+        finally { Database.Scalar($"DELETE FROM hosts WHERE hostid = {host}; DELETE FROM scripts WHERE scriptid = {script}; DELETE FROM accounttypes WHERE accounttypeid = {type}"); }
     }
 
     [Fact]

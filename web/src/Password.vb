@@ -83,6 +83,25 @@ Partial Public Class Password
         Email.NotifySubscribers("Password Deleted", CInt(PasswordListID), PasswordList, CInt(PasswordID), Title, "")
     End Sub
 
+    ''' <summary>A list's recycle bin: its deleted passwords with their account type, the password in plain text.</summary>
+    Public Shared Function QueryRecycleBin(ByVal PasswordListID As String) As DataTable
+        Return Crypto.Decrypted(Database.Query("SELECT Passwords.*, AccountTypes.AccountType, AccountTypes.ImageFileName FROM [Passwords] LEFT OUTER JOIN [AccountTypes] ON AccountTypes.AccountTypeID = Passwords.AccountTypeID " &
+            "WHERE Passwords.Deleted = 1 AND Passwords.PasswordListID = @p0 ORDER BY Passwords.Title", CInt(Val(PasswordListID))), "Password")
+    End Function
+
+    ''' <summary>Takes a password out of the recycle bin (Restore), or deletes it for good with the rows that refer to it, as the API's DeletePassword does.</summary>
+    Public Shared Sub RestoreOrDeletePassword(ByVal Restore As Boolean, ByVal PasswordID As Integer, ByVal Title As String, ByVal PasswordList As String, ByVal PasswordListID As Integer, ByVal UserName As String, ByVal Description As String)
+        If Restore Then
+            Database.Execute("UPDATE [Passwords] SET Deleted = 0 WHERE PasswordID = @p0", PasswordID)
+        Else
+            For Each table As String In {"AccessRequests", "FavoritePasswords", "HandshakeRequests", "PasswordDocuments", "PasswordHistory", "PasswordsACL", "QueuedEmail", "ResetTasks", "ResetTasksQueue", "Passwords"}
+                Database.Execute("DELETE FROM [" & table & "] WHERE PasswordID = @p0", PasswordID)
+            Next
+            Database.Execute("UPDATE [PrivilegedAccounts] SET PasswordID = 0 WHERE PasswordID = @p0", PasswordID)
+        End If
+        Audit.AddAuditing(If(Restore, "Password Restored", "Password Deleted"), "The password '" & Title & "' (" & UserName & ", " & Description & ") in the list '" & PasswordList & "' was " & If(Restore, "restored from", "deleted from") & " the Recycle Bin.", PasswordListID, PasswordID)
+    End Sub
+
     ''' <summary>Adds the password to the user's favourites, or removes the favourite it already is.</summary>
     Public Shared Sub ToggleFavoriteStatus(ByVal PasswordID As String, ByVal FavoritePasswordID As String)
         If FavoritePasswordID = "" Then

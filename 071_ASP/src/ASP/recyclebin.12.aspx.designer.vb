@@ -265,7 +265,6 @@ Partial Public Class passwords_shared_recyclebin_aspx
         Me.SetStringResourcePointer(__stringResource, 0)
         __BuildControlTree(Me)
         Me.AddWrappedFileDependencies(__fileDependencies)
-        Me.ValidateRequestMode = System.Web.UI.ValidateRequestMode.Disabled
     End Sub
 
     <DebuggerNonUserCode()>

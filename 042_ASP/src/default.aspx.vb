@@ -90,6 +90,18 @@ Partial Public Class _default
     Protected WithEvents RadMenu5 As Telerik.Web.UI.RadMenu
     Protected WithEvents PopOutMenu_Reports As System.Web.UI.HtmlControls.HtmlGenericControl
 
+    Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+
+        If Not Page.IsPostBack Then
+
+            Passwordstate.Common.QuerySessionStatus(Page.Request.Url.AbsolutePath)
+
+            UserName.Text = Session("FirstName") & " " & Session("Surname")
+
+        End If
+
+    End Sub
+
     ''' <summary>The number of handshake requests outstanding on passwords in the signed-in user's password lists (written into the shell's script).</summary>
     Protected Function QueryHandshakeRequests() As Integer
         Dim table As System.Data.DataTable = Passwordstate.Database.Query("SELECT COUNT(*) FROM [HandshakeRequests] INNER JOIN [Passwords] ON Passwords.PasswordID = HandshakeRequests.PasswordID " &

@@ -4,8 +4,8 @@ Imports Telerik.Web.UI
 
 Namespace ASP
     ' The part holds no piece with the page's FrameworkInitialize and control tree (nor its form and
-    ' RadMultiPage1, which RadTabStrip1 names). This tail joins the builders the pieces hold, in the
-    ' order they stand, so that the page renders its controls; the markup text itself is not rebuilt.
+    ' RadMultiPage1, which RadTabStrip1 names). This tail joins the builders the pieces hold, the page
+    ' views in the order of their tabs, so that the page renders its controls; the markup text itself is not rebuilt.
     Partial Public Class admin_users_edit_aspx
 
         Protected Overrides Sub FrameworkInitialize()
@@ -19,7 +19,7 @@ Namespace ASP
                 f.AddParsedSubObject(c)
             Next
             Dim pages As New RadMultiPage() With {.ID = "RadMultiPage1"}
-            For Each c As Control In New Control() {__BuildControlAuthenticationOptionsPage(), __BuildControlAccountDetailsPage(), __BuildControlColorThemePage()}
+            For Each c As Control In New Control() {__BuildControlAccountDetailsPage(), __BuildControlMiscellaneousPage(), __BuildControlColorThemePage(), __BuildControlAuthenticationOptionsPage()}
                 pages.Controls.Add(c)
             Next
             f.AddParsedSubObject(pages)

@@ -431,7 +431,7 @@ Partial Public Class passwords_hosts_default
             Dim arrFilters() As String = data.Split("¿"c)
 
             HostName.Text = arrFilters(0)
-            HostTypes.SelectedValue = arrFilters(1)
+            HostTypes.SelectedValue = HostTypes.FindItemByText(arrFilters(1)).Value
             AdditionalFilters.Items(0).Selected = arrFilters(3)
             AdditionalFilters.Items(1).Selected = arrFilters(4)
             AdditionalFilters.Items(2).Selected = arrFilters(5)

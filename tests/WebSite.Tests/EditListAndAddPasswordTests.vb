@@ -61,4 +61,34 @@ Public Class EditListAndAddPasswordTests
         Assert.DoesNotMatch("<input[^>]*id=""API_RetrievePasswords""[^>]*checked", page)
     End Sub
 
+    ''' <summary>Issue 15: copying settings from another list takes its name and description, as the SystemSettings' CopyTemplateFields asks.</summary>
+    <Fact>
+    Public Sub CopyingFromAnotherListTakesItsNameAndDescription()
+        Dim sourceId, listId As Integer
+        Open(sourceId)
+        Dim browser As Browser = Open(listId)
+        browser.PostBack(Url, "CopyPasswordList", "CopyPasswordList", CStr(sourceId))
+        Dim source As String = CStr(Database.Scalar($"SELECT passwordlist FROM passwordlists WHERE passwordlistid = {sourceId}"))
+        Assert.Matches($"id=""PasswordList""[^>]*value=""{source}""|value=""{source}""[^>]*id=""PasswordList""", browser.Page)
+        Assert.Matches($"id=""Description""[^>]*>about {source.Substring(1)}<|value=""about {source.Substring(1)}""[^>]*id=""Description""|id=""Description""[^>]*value=""about {source.Substring(1)}""", browser.Page)
+    End Sub
+
+    ''' <summary>Issue 15: with the SystemSettings' APR_Shared_Enabled, a shared list's password resets can be turned on.</summary>
+    <Fact>
+    Public Sub PasswordResetsCanBeTurnedOnForASharedList()
+        Dim listId As Integer
+        Dim page As String = Open(listId).Page
+        Assert.DoesNotMatch("<input[^>]*id=""PasswordResetEnabled""[^>]*disabled", page)
+        Assert.DoesNotContain("have disabled this feature", page)
+    End Sub
+
+    ''' <summary>Issue 15: Page_Load runs once, so 072 offers each list once to copy from, and 095 each host type once.</summary>
+    <Fact>
+    Public Sub EachListAndHostTypeIsOfferedOnce()
+        Dim listId As Integer
+        Dim browser As Browser = Open(listId)
+        Assert.Single(Regex.Matches(Regex.Match(browser.Page, "id=""CopyPasswordList""[\s\S]*?</select>").Value, $"value=""{listId}"""))
+        Assert.Single(Regex.Matches(browser.Get("/passwords/hosts/default.aspx"), ">\s*Linux\s*</option>"))
+    End Sub
+
 End Class

@@ -21,10 +21,22 @@ Public Class PagesATests
     <InlineData("/passwords/hosts/import.aspx", "SubmitButton")>
     Public Sub PageOpensWithItsControls(ByVal url As String, ByVal control As String)
         Dim browser As New Browser()
-        browser.Get("/passwords/handshake/handshakealert.aspx")
+        browser.Get("/")
         Dim page As String = browser.Get(url)
         Assert.Equal(HttpStatusCode.OK, browser.Status)
         Assert.Contains("id=""" & control, page)
+    End Sub
+
+    ''' <summary>Issue 15: the start page (042) sets up a new session and shows its user's name; 002 and 038 then open.</summary>
+    <Fact>
+    Public Sub TheStartPageOpensANewSessionWithItsUsersName()
+        Dim browser As New Browser()
+        Dim name As String = CStr(Database.Scalar("SELECT firstname || ' ' || surname FROM useraccounts WHERE userid = 'SECURITY\admin'"))
+        Assert.Contains("id=""UserName"">" & name & "<", browser.Get("/"))
+        For Each url As String In {"/passwords/shared/viewpasswords.aspx", "/remotesessionlauncher/default.aspx"}
+            browser.Get(url)
+            Assert.Equal(HttpStatusCode.OK, browser.Status)
+        Next
     End Sub
 
     <Fact>

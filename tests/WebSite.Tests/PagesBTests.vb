@@ -58,6 +58,24 @@ Public Class PagesBTests
         Assert.Contains("id=""RadGrid1""", browser.PostBack(url, "OpenDocumentButton", "hiddenDocumentProperties", "-1¿"))
     End Sub
 
+    ''' <summary>Issue 15: the Google Authenticator barcode page (063), opened before sign-in, takes its titles from SystemSettings.</summary>
+    <Fact>
+    Public Sub TheBarcodePageShowsTheSitesTitles()
+        Dim page As String = New Browser().Get("/help/viewgooglebarcode.aspx?Secret=JBSWY3DPEHPK3PXP&UserID=u")
+        Assert.Matches("<title>\s*" & CStr(Database.Scalar("SELECT pagetitle FROM systemsettings")) & "\s*</title>", page)
+        Assert.Contains("id=""DialogTitleLabel"">" & CStr(Database.Scalar("SELECT dialogtitle FROM systemsettings")) & "<", page)
+    End Sub
+
+    ''' <summary>Issue 15: the user page's Miscellaneous tab (064) shows its own page view.</summary>
+    <Fact>
+    Public Sub TheMiscellaneousTabShowsItsPage()
+        Dim browser As New Browser()
+        browser.Get("/admin/users/edit.aspx")
+        browser.PostBack("/admin/users/edit.aspx", "RadTabStrip1", "__EVENTARGUMENT", "1")
+        Assert.Contains("<div id=""MiscellaneousPage"">", browser.Page)
+        Assert.Contains("id=""PasswordVisibilityRadio""", browser.Page)
+    End Sub
+
     <Fact>
     Public Sub TheTrialPageAcceptsNoKey()
         Dim browser As New Browser()

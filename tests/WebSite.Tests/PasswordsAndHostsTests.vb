@@ -26,6 +26,18 @@ Public Class PasswordsAndHostsTests
         Assert.Contains(name, browser.PostBack("/passwords/hosts/default.aspx", "SearchButton", "HostName", name))
     End Sub
 
+    ''' <summary>Issue 15: a search by host type keeps to that type.</summary>
+    <Fact>
+    Public Sub TheHostListSearchesByHostType()
+        Dim name As String = CStr(Database.Scalar("SELECT hostname FROM hosts WHERE hostid = " & NewHost()))
+        Database.Scalar("INSERT INTO hosts (hostname, hosttype, operatingsystem) VALUES ('" & name & "-win', 'Windows', 'Windows Server')")
+        Dim browser As New Browser()
+        browser.Get("/passwords/hosts/default.aspx")
+        Dim page As String = browser.PostBack("/passwords/hosts/default.aspx", "SearchButton", "HostName", name, "HostTypes", CStr(Database.Scalar("SELECT hosttypeid FROM hosttypes WHERE hosttype = 'Linux'")))
+        Assert.Contains(name, page)
+        Assert.DoesNotContain(name & "-win", page)
+    End Sub
+
     <Theory>
     <InlineData(True, "Host Heartbeat Succeeded")>
     <InlineData(False, "Host Heartbeat Failed")>

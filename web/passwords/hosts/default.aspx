@@ -1,4 +1,4 @@
-<%@ Page Language="C#" Inherits="passwords_hosts_default" %>
+<%@ Page Language="C#" AutoEventWireup="false" Inherits="passwords_hosts_default" %>
 <!DOCTYPE html>
 <html>
 <head id="Head1" runat="server">

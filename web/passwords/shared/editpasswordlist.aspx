@@ -1,4 +1,4 @@
-<%@ Page Language="C#" Inherits="passwords_shared_editpasswordlist" %>
+<%@ Page Language="C#" AutoEventWireup="false" Inherits="passwords_shared_editpasswordlist" %>
 <%-- Edit a password list's settings: the plainest working form of the controls its code names (the page's markup is not in the project). --%>
 <!DOCTYPE html>
 <html>

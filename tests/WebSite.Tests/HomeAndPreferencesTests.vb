@@ -203,22 +203,14 @@ Public Class ReportEditTests
     Private Const Url As String = "/reports/edit.aspx"
 
     <Fact>
-    Public Sub AScheduledReportIsSaved()
+    Public Sub AScheduledReportIsSavedAndOpensAgain()
         Dim browser As New Browser()
         browser.Get(Url)
         Dim name As String = "Report-" & Guid.NewGuid().ToString("N").Substring(0, 8)
         browser.PostBack(Url, "SaveButton", "ReportName", name, "SecurityAdminsReports", "11", "Interval", "D", "ReportHour", "07")
         Assert.Equal("default.aspx", browser.Location.Split("/"c).Last())
         Assert.Equal("11|D|7|SECURITY\admin", CStr(Database.Scalar($"SELECT reporttype || '|' || interval || '|' || reporthour || '|' || userid FROM scheduledreports WHERE reportname = '{name}'")))
-    End Sub
-
-    ''' <summary>Issue 15: a report saved with no activity ticked opens again.</summary>
-    <Fact>
-    Public Sub ASavedReportWithNoActivityOpensAgain()
-        Dim browser As New Browser()
-        browser.Get(Url)
-        Dim name As String = "Report-" & Guid.NewGuid().ToString("N").Substring(0, 8)
-        browser.PostBack(Url, "SaveButton", "ReportName", name, "SecurityAdminsReports", "11", "Interval", "D", "ReportHour", "07")
+        ' Issue 15: the report, saved with no activity ticked, opens again.
         browser.Get(Url & "?ReportID=" & CStr(Database.Scalar($"SELECT reportid FROM scheduledreports WHERE reportname = '{name}'")))
         Assert.Equal(HttpStatusCode.OK, browser.Status)
         Assert.Contains($"value=""{name}""", browser.Page)

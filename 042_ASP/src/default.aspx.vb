@@ -96,6 +96,8 @@ Partial Public Class _default
 
             Passwordstate.Common.QuerySessionStatus(Page.Request.Url.AbsolutePath)
 
+            litHead.Text = Environment.NewLine & Passwordstate.Common.ReturnCSSStyling()
+
             UserName.Text = Session("FirstName") & " " & Session("Surname")
 
         End If

@@ -69,8 +69,8 @@ Public Class EditListAndAddPasswordTests
         Dim browser As Browser = Open(listId)
         browser.PostBack(Url, "CopyPasswordList", "CopyPasswordList", CStr(sourceId))
         Dim source As String = CStr(Database.Scalar($"SELECT passwordlist FROM passwordlists WHERE passwordlistid = {sourceId}"))
-        Assert.Matches($"id=""PasswordList""[^>]*value=""{source}""|value=""{source}""[^>]*id=""PasswordList""", browser.Page)
-        Assert.Matches($"id=""Description""[^>]*>about {source.Substring(1)}<|value=""about {source.Substring(1)}""[^>]*id=""Description""|id=""Description""[^>]*value=""about {source.Substring(1)}""", browser.Page)
+        Assert.Matches($"value=""{source}""[^>]*id=""PasswordList""", browser.Page)
+        Assert.Matches($"value=""about {source.Substring(1)}""[^>]*id=""Description""", browser.Page)
     End Sub
 
     ''' <summary>Issue 15: with the SystemSettings' APR_Shared_Enabled, a shared list's password resets can be turned on.</summary>

@@ -60,7 +60,7 @@ namespace PasswordstateService
       Process_Timer = Every(minute, Process_Timer_Elapsed);
       ScheduledReportsTimer = Every(minute, ScheduledReportsTimer_Elapsed);
       FolderPermissionsTimer = Every(minute, FolderPermissionsTimer_Elapsed);
-      ADSyncTimer = Every(minute * (ADSyncInterval == 0 ? 1 : ADSyncInterval), ADSyncTimer_Elapsed);
+      ADSyncTimer = Every(minute * (ADSyncInterval == 0 ? 1 : ADSyncInterval), ADSyncTimer_Elapsed, false);   // its handler checks ADSyncInProgress itself
       BackupTimer = new System.Timers.Timer(3600000.0 * Math.Max(BackupInterval, 1)) { Enabled = false };
       BackupTimer.Elapsed += Guard(BackupTimer_Elapsed);
     }
@@ -71,24 +71,24 @@ namespace PasswordstateService
         t?.Stop();
     }
 
-    // A tick that comes while the last one of the same timer still runs is skipped, and an error
-    // goes to the event log rather than ending the process.
-    private ElapsedEventHandler Guard(ElapsedEventHandler handler)
+    // A tick that comes while the last one of the same timer still runs is skipped (unless
+    // skipWhileBusy is false), and an error goes to the event log rather than ending the process.
+    private ElapsedEventHandler Guard(ElapsedEventHandler handler, bool skipWhileBusy = true)
     {
       object busy = new object();
       return (s, e) =>
       {
-        if (!Monitor.TryEnter(busy)) return;
+        if (skipWhileBusy && !Monitor.TryEnter(busy)) return;
         try { handler(s, e); }
         catch (Exception ex) { LogError(handler.Method.Name, ex); }
-        finally { Monitor.Exit(busy); }
+        finally { if (skipWhileBusy) Monitor.Exit(busy); }
       };
     }
 
-    private System.Timers.Timer Every(double ms, ElapsedEventHandler handler)
+    private System.Timers.Timer Every(double ms, ElapsedEventHandler handler, bool skipWhileBusy = true)
     {
       var t = new System.Timers.Timer(ms);
-      t.Elapsed += Guard(handler);
+      t.Elapsed += Guard(handler, skipWhileBusy);
       t.Start();
       return t;
     }
@@ -101,7 +101,7 @@ namespace PasswordstateService
 
     private void LoadSystemSettings()
     {
-      DataRow r = Query("SELECT MailServer, MailServerPort, MailTLS, MB_DomainName, MB_UserName, MB_SendViaMB, MB_SMTPAddress, SiteURL, Version, CultureInfo, FormsBasedAuthentication, " +
+      DataRow r = Query("SELECT MailServer, MailServerPort, MailTLS, MB_DomainName, MB_UserName, MB_Password, MB_SendViaMB, MB_SMTPAddress, SiteURL, Version, CultureInfo, FormsBasedAuthentication, " +
         "SyslogServer, Excessive_Activity_Report, ExcessiveEvents, ExcessiveMinutes, ManagedHostOfflineDays, UnmanagedHostOfflineDays, BackupsEnabled, BackupFilePath, BackupUserName, BackupPassword, BackupStartTime, BackupInterval, " +
         "ADSyncInterval, ADSyncSchedule, EnableADSyncDebug FROM [SystemSettings]").Rows[0];
       string S(string c) => r[c].ToString();
@@ -109,6 +109,7 @@ namespace PasswordstateService
       int I(string c) => r[c] == DBNull.Value ? 0 : Convert.ToInt32(r[c]);
       strMailServer = S("MailServer"); strMailServerPort = I("MailServerPort"); boolMailTLS = B("MailTLS");
       strMB_DomainName = S("MB_DomainName"); strMB_UserName = S("MB_UserName"); boolMB_SendViaMB = B("MB_SendViaMB"); strMB_SMTPAddress = S("MB_SMTPAddress");
+      strMB_Password = Passwordstate.Crypto.AES_Decrypt(r["MB_Password"] as byte[]);   // stored encrypted, as the other programs read it
       strSiteURL = S("SiteURL"); strVersion = S("Version"); CultureInfo = S("CultureInfo"); boolFormsBasedAuthentication = B("FormsBasedAuthentication");
       strSyslogServer = S("SyslogServer");
       boolExcessive_Activity_Report = B("Excessive_Activity_Report"); ExcessiveEvents = I("ExcessiveEvents"); ExcessiveMinutes = I("ExcessiveMinutes");

@@ -176,46 +176,86 @@ namespace PasswordstateService
         }
     }
 
+    // The kinds of report the report page (039) offers, over the tables the code uses. Every query
+    // takes the report's settings: @p0 its owner, @p1 the expiring period in days, @p2 1 to include
+    // expired passwords, @p3 minus the auditing period in minutes (0: all records), @p4 the
+    // activities, @p5 the platform (-1: all), @p6 the password list (0: all).
+    private const string OwnersLists = "(SELECT PasswordListID FROM [PasswordListsACL] WHERE (UserID = @p0) OR (SecurityGroupID IN (SELECT SecurityGroupID FROM [SecurityGroupsMembership] WHERE UserID = @p0)))";
+    private const string PasswordColumns = "SELECT PasswordLists.TreePath, PasswordLists.PasswordList, Passwords.Title, Passwords.UserName";
+    private const string FromPasswords = " FROM [Passwords] INNER JOIN [PasswordLists] ON PasswordLists.PasswordListID = Passwords.PasswordListID ";
+    private const string SharedPasswords = " WHERE (Passwords.Deleted = 0) AND (PasswordLists.PrivatePasswordList = 0)";
+    private const string ByPassword = " ORDER BY PasswordLists.TreePath, PasswordLists.PasswordList, Passwords.Title";
+    private const string Expiring = PasswordColumns + ", Passwords.ExpiryDate" + FromPasswords + "WHERE (Passwords.Deleted = 0) AND (Passwords.ExpiryDate <= DATEADD(day, @p1, GETDATE())) " +
+      "AND (@p2 = 1 OR Passwords.ExpiryDate >= GETDATE()) AND (Passwords.PasswordListID IN " + OwnersLists + ") ORDER BY Passwords.ExpiryDate";
+    private const string Audits = "SELECT AuditDate, UserID, FirstName, Surname, Activity, Description, IPAddress, PasswordListID, PasswordID FROM [Auditing] WHERE (@p3 = 0 OR AuditDate >= DATEADD(minute, @p3, GETDATE())) " +
+      "AND (@p4 IN ('', 'All Activities') OR CHARINDEX(',' + Activity + ',', ',' + @p4 + ',') > 0) AND (@p5 = -1 OR Platform = @p5) AND (@p6 = 0 OR PasswordListID = @p6)";
+    // P: the permissions of lists (PasswordID 0) and of single passwords, or the security administrators;
+    // each one given to a user account, or to a security group and so to each of its members.
+    private const string Permissions = "(SELECT PasswordListID, 0 AS PasswordID, Permissions, UserID, SecurityGroupID FROM [PasswordListsACL] UNION ALL SELECT Passwords.PasswordListID, PasswordsACL.PasswordID, PasswordsACL.Permissions, " +
+      "PasswordsACL.UserID, PasswordsACL.SecurityGroupID FROM [PasswordsACL] INNER JOIN [Passwords] ON Passwords.PasswordID = PasswordsACL.PasswordID) P ";
+    private const string GroupName = "LEFT OUTER JOIN [SecurityGroups] ON SecurityGroups.SecurityGroupID = P.SecurityGroupID ";
+    private const string Members = "LEFT OUTER JOIN [SecurityGroupsMembership] ON SecurityGroupsMembership.SecurityGroupID = P.SecurityGroupID INNER JOIN [UserAccounts] ON UserAccounts.UserID = ISNULL(P.UserID, SecurityGroupsMembership.UserID) ";
+
     private static readonly Dictionary<string, string> ReportQueries = new Dictionary<string, string>
     {
-      ["0"] = "SELECT PasswordLists.PasswordList, Passwords.Title, Passwords.UserName, Passwords.ExpiryDate FROM [Passwords] INNER JOIN [PasswordLists] ON PasswordLists.PasswordListID = Passwords.PasswordListID " +
-              "WHERE (Passwords.Deleted = 0) AND (Passwords.ExpiryDate <= DATEADD(day, @p0, GETDATE())) AND (Passwords.PasswordListID IN (SELECT PasswordListID FROM [PasswordListsACL] WHERE UserID = @p1)) ORDER BY Passwords.ExpiryDate",
+      ["0"] = Expiring,
+      ["13"] = Expiring,   // the other general users' kind, which the page describes no further
+      ["1"] = Audits + " AND (PasswordListID IN " + OwnersLists + ") ORDER BY AuditDate",
+      ["2"] = Audits + " ORDER BY AuditDate",
       ["3"] = "SELECT AuditDate, UserID, Activity, Description FROM [Auditing] WHERE (PasswordID IS NULL) AND (PasswordListID IS NULL) ORDER BY AuditDate",
       ["4"] = "SELECT AuditDate, UserID, Activity, Description, PasswordListID, PasswordID FROM [Auditing] WHERE ((PasswordID IS NOT NULL) OR (PasswordListID IS NOT NULL)) ORDER BY AuditDate",
+      ["5"] = "SELECT PasswordLists.TreePath, PasswordLists.PasswordList, ISNULL(Passwords.Title, '') AS Title, ISNULL(P.UserID, '') AS UserID, ISNULL(SecurityGroups.SecurityGroupName, '') AS SecurityGroupName, P.Permissions FROM " + Permissions +
+              "INNER JOIN [PasswordLists] ON PasswordLists.PasswordListID = P.PasswordListID LEFT OUTER JOIN [Passwords] ON Passwords.PasswordID = P.PasswordID " + GroupName + "ORDER BY PasswordLists.TreePath, PasswordLists.PasswordList, Title",
+      ["6"] = PasswordColumns + ", ISNULL(Passwords.LinkID, 0) AS LinkedPassword, Passwords.PasswordID, Passwords.Password" + FromPasswords + "WHERE (Passwords.Deleted = 0)" + ByPassword,
+      ["7"] = PasswordColumns + ", (SELECT MAX(AuditDate) FROM [Auditing] WHERE Auditing.PasswordID = Passwords.PasswordID) AS LastActivity" + FromPasswords + SharedPasswords + " ORDER BY LastActivity",
+      ["8"] = PasswordColumns + ", UserAccounts.UserID, UserAccounts.FirstName, UserAccounts.Surname, P.Permissions, ISNULL(SecurityGroups.SecurityGroupName, '') AS SecurityGroupName" + FromPasswords + "INNER JOIN " + Permissions +
+              "ON (P.PasswordID = Passwords.PasswordID) OR (P.PasswordID = 0 AND P.PasswordListID = Passwords.PasswordListID) " + GroupName + Members + SharedPasswords + ByPassword + ", UserAccounts.UserID",
+      ["9"] = PasswordColumns + ", PasswordStrengthPolicies.PolicyName, PasswordStrengthPolicies.PasswordStrengthCompliance, Passwords.PasswordID, Passwords.Password, PasswordStrengthPolicies.CalculationWeightings, PasswordStrengthPolicies.PreferredPasswordLength, " +
+              "PasswordStrengthPolicies.MinimumLowerCaseCharacters, PasswordStrengthPolicies.MinimumNumericCharacters, PasswordStrengthPolicies.MinimumSymbolCharacters, PasswordStrengthPolicies.MinimumUpperCaseCharacters, PasswordStrengthPolicies.RequiresUpperAndLowerCase" +
+              FromPasswords + "INNER JOIN [PasswordStrengthPolicies] ON PasswordStrengthPolicies.PasswordStrengthPolicyID = PasswordLists.PasswordStrengthPolicyID WHERE (Passwords.Deleted = 0)" + ByPassword,
       ["10"] = "SELECT SecurityGroups.SecurityGroupName, UserAccounts.UserID, UserAccounts.FirstName, UserAccounts.Surname FROM [SecurityGroups] INNER JOIN [SecurityGroupsMembership] ON SecurityGroupsMembership.SecurityGroupID = SecurityGroups.SecurityGroupID " +
                "INNER JOIN [UserAccounts] ON UserAccounts.UserID = SecurityGroupsMembership.UserID ORDER BY SecurityGroups.SecurityGroupName, UserAccounts.UserID",
       ["11"] = "SELECT UserID, FirstName, Surname, EmailAddress, Enabled FROM [UserAccounts] ORDER BY UserID",
+      ["12"] = "SELECT UserAccounts.UserID, UserAccounts.FirstName, UserAccounts.Surname, ISNULL(SecurityGroups.SecurityGroupName, '') AS SecurityGroupName, P.Role_SecurityGroups, P.Role_PasswordLists, P.Role_Auditing, P.Role_Reporting, " +
+               "P.Role_SystemSettings, P.Role_UserAccounts, P.Role_EmailTemplates FROM [SecurityAdmins] P " + GroupName + Members + "ORDER BY UserAccounts.UserID",
+      ["14"] = PasswordColumns + ", Passwords.LastUpdated" + FromPasswords + SharedPasswords + ByPassword,
     };
 
-    // Runs each scheduled report due this minute and mails it to its owner and CC addresses, as
-    // a CSV attachment when it has a file name, else as a table in the body.
+    // Runs each scheduled report due this minute (at its time, and with RepeatReport every
+    // RepeatReportHour:RepeatReportMinute after it that day) and mails it to its owner and CC
+    // addresses, as a CSV attachment when it has a file name, else as a table in the body.
     public void QueryScheduledReports()
     {
       DateTime now = DateTime.Now;
       foreach (DataRow r in Query("SELECT ScheduledReports.*, ISNULL(UserAccounts.EmailAddress, '') AS OwnerEmailAddress FROM [ScheduledReports] LEFT OUTER JOIN [UserAccounts] ON UserAccounts.UserID = ScheduledReports.UserID").Rows)
       {
-        string interval = r["Interval"].ToString();
+        int I(string c) => r[c] == DBNull.Value ? 0 : Convert.ToInt32(r[c]);
+        bool B(string c) => r[c] != DBNull.Value && Convert.ToBoolean(r[c]);
+        string interval = r["Interval"].ToString(), kind = r["ReportType"].ToString();
         DateTime? last = r["LastRun"] == DBNull.Value ? (DateTime?)null : Convert.ToDateTime(r["LastRun"]);
-        bool due = Convert.ToInt32(r["ReportHour"]) == now.Hour && Convert.ToInt32(r["ReportMinute"]) == now.Minute
+        int start = I("ReportHour") * 60 + I("ReportMinute"), at = now.Hour * 60 + now.Minute, every = I("RepeatReportHour") * 60 + I("RepeatReportMinute");
+        bool due = (at == start || B("RepeatReport") && every > 0 && at > start && (at - start) % every == 0)
           && (interval == "D" || interval == "O" && last == null || interval == "W" && string.Equals(r["DayOfWeek"].ToString(), now.DayOfWeek.ToString(), StringComparison.OrdinalIgnoreCase)
               || interval == "M" && r["DayOfMonth"].ToString() == now.Day.ToString())
           && !(last.HasValue && last.Value.ToString("yyyyMMddHHmm") == now.ToString("yyyyMMddHHmm"));
         if (!due) continue;
         Execute("UPDATE [ScheduledReports] SET LastRun = @p0 WHERE (ReportID = @p1)", now, r["ReportID"]);
-        if (!ReportQueries.TryGetValue(r["ReportType"].ToString(), out string sql))
+        if (!ReportQueries.TryGetValue(kind, out string sql))
         {
-          EventLog.WriteEntry("The scheduled report '" + r["ReportName"] + "' is of a type (" + r["ReportType"] + ") this service does not produce.", System.Diagnostics.EventLogEntryType.Warning);
+          EventLog.WriteEntry("The scheduled report '" + r["ReportName"] + "' is of a type (" + kind + ") this service does not produce.", System.Diagnostics.EventLogEntryType.Warning);
           continue;
         }
-        DataTable data = r["ReportType"].ToString() == "0" ? Query(sql, r["ExpiringPasswordsPeriod"] == DBNull.Value ? 0 : r["ExpiringPasswordsPeriod"], r["UserID"].ToString()) : Query(sql);
-        if (data.Rows.Count == 0 && r["DoNotSendEmailNoResults"] != DBNull.Value && Convert.ToBoolean(r["DoNotSendEmailNoResults"])) continue;
+        DataTable data = Query(sql, r["UserID"].ToString(), I("ExpiringPasswordsPeriod"), B("QueryExpiredPasswords") ? 1 : 0, -(I("AuditingQueryLastDays") * 1440 + I("AuditingQueryLastHours") * 60 + I("AuditingQueryLastMins")),
+          r["AuditingActivity"].ToString(), int.TryParse(r["AuditingPlatform"].ToString(), out int platform) ? platform : -1, I("AuditingPasswordListID"));
+        if (kind == "6" || kind == "9") RatePasswords(kind == "6", data);
+        if (data.Rows.Count == 0 && B("DoNotSendEmailNoResults")) continue;
         var text = new StringBuilder();
         string fileName = r["FileName"].ToString();
         if (fileName != "")
         {
           text.AppendLine(string.Join(",", data.Columns.Cast<DataColumn>().Select(c => Csv(c.ColumnName))));
           foreach (DataRow d in data.Rows) text.AppendLine(string.Join(",", d.ItemArray.Select(v => Csv(v.ToString()))));
-          if (r["AppendDate"] != DBNull.Value && Convert.ToBoolean(r["AppendDate"])) fileName += "_" + now.ToString("yyyyMMdd");
+          if (B("AppendDate")) fileName += "_" + now.ToString("yyyyMMdd");
           var attachment = new Attachment(new MemoryStream(Encoding.UTF8.GetBytes(text.ToString())), fileName + ".csv", "text/csv");
           SendMail(r["OwnerEmailAddress"] + ";" + r["CCEmailAddresses"], r["ReportName"].ToString(), WebUtility.HtmlEncode(r["ReportName"].ToString()) + ": " + data.Rows.Count + " records attached.", attachment);
         }
@@ -226,6 +266,36 @@ namespace PasswordstateService
           SendMail(r["OwnerEmailAddress"] + ";" + r["CCEmailAddresses"], r["ReportName"].ToString(), text.Append("</table>").ToString());
         }
       }
+    }
+
+    // The reuse and strength kinds read each password in plain text, as ExtractPasswordValue takes
+    // it from its record; reuse keeps the records whose password another one has too, numbered
+    // alike, and strength rates each against its list's policy. The columns from PasswordID on go.
+    private void RatePasswords(bool reuse, DataTable data)
+    {
+      var plain = data.AsEnumerable().ToDictionary(d => d, d => ExtractPasswordValue("Passwords", "PasswordID", d["PasswordID"].ToString(), "Password", Passwordstate.Crypto.AES_Decrypt(d["Password"] as byte[])));
+      int first = data.Columns["PasswordID"].Ordinal, end = data.Columns.Count;
+      if (reuse)
+      {
+        data.Columns.Add("DuplicationID", typeof(int));
+        var ids = plain.Values.Where(v => v != "").GroupBy(v => v).Where(g => g.Count() > 1).Select((g, i) => new { g.Key, ID = i + 1 }).ToDictionary(g => g.Key, g => g.ID);
+        foreach (var p in plain)
+          if (ids.TryGetValue(p.Value, out int id)) p.Key["DuplicationID"] = id; else p.Key.Delete();
+        data.AcceptChanges();
+      }
+      else
+      {
+        data.Columns.Add("Strength", typeof(int));
+        data.Columns.Add("Compliant", typeof(bool));
+        foreach (var p in plain)
+        {
+          int I(string c) => Convert.ToInt32(p.Key[c]);
+          p.Key["Strength"] = Passwordstate.Common.GetPasswordStrength(p.Value, p.Key["CalculationWeightings"].ToString(), I("PreferredPasswordLength"), I("MinimumLowerCaseCharacters"), I("MinimumNumericCharacters"),
+            I("MinimumSymbolCharacters"), I("MinimumUpperCaseCharacters"), Convert.ToBoolean(p.Key["RequiresUpperAndLowerCase"]));
+          p.Key["Compliant"] = (int)p.Key["Strength"] >= I("PasswordStrengthCompliance");
+        }
+      }
+      for (int i = end - 1; i >= first; i--) data.Columns.RemoveAt(i);
     }
 
     private static string Csv(string value) => "\"" + value.Replace("\"", "\"\"") + "\"";

@@ -4,6 +4,10 @@ using System.Net.Sockets;
 using System.Text;
 using System.Text.RegularExpressions;
 using Npgsql;
+using Org.BouncyCastle.Crypto.Engines;
+using Org.BouncyCastle.Crypto.Modes;
+using Org.BouncyCastle.Crypto.Paddings;
+using Org.BouncyCastle.Crypto.Parameters;
 using Xunit;
 
 namespace Service.Tests;
@@ -11,10 +15,13 @@ namespace Service.Tests;
 /// <summary>
 /// Starts the stand-ins the service talks to (unless already running), sets the settings the tests
 /// need, and starts the service with ./run.sh service, one "minute" of its schedules lasting a second.
+/// Its mail goes through the SMTP stand-in's mailbox account (stubs/Smtp/accounts.txt).
 /// The tests read and write the database directly in PostgreSQL, under the stand-in.
 /// </summary>
 public sealed class Service : IDisposable
 {
+    // The key that App.config's Secret1 and SystemSettings.Secret3 join to.
+    private const string EncryptionKey = "a351073cd4b0187e7da613212eb7a55d2305d2386f6b88a7de73a27f64b8d5a2";
     public static readonly string Repo = FindRepo(AppContext.BaseDirectory);
     public static readonly string Logs = Environment.GetEnvironmentVariable("LOGS") ?? "/tmp/security-logs";
     public readonly string MailDir = Path.Combine(Logs, "mail"), SyslogFile = Path.Combine(Logs, "syslog.log"), BackupDir = Path.Combine(Logs, "backups");
@@ -33,8 +40,9 @@ public sealed class Service : IDisposable
         // The backup is due in the minute the service starts in.
         Exec("UPDATE systemsettings SET mailserver = '127.0.0.1', mailserverport = 25, mb_smtpaddress = 'service@security.test', syslogserver = '127.0.0.1:514', maintenancemodeuserid = NULL, " +
              "excessive_activity_report = true, excessiveevents = 3, excessiveminutes = 60, managedhostofflinedays = 7, unmanagedhostofflinedays = 7, adsyncinterval = 1, " +
-             "backupsenabled = true, backupfilepath = $1, backupusername = 'backup', backuppassword = 'backup', backupstarttime = $2",
-             BackupDir, DateTime.Now.AddSeconds(10).ToString("HH:mm"));
+             "backupsenabled = true, backupfilepath = $1, backupusername = 'backup', backuppassword = 'backup', backupstarttime = $2, " +
+             "mb_sendviamb = true, mb_domainname = 'SECURITY', mb_username = 'mailer', mb_password = $3",
+             BackupDir, DateTime.Now.AddSeconds(10).ToString("HH:mm"), Encrypt("Mailb0x-Pass"));
         Run(null);
     }
 
@@ -112,6 +120,15 @@ public sealed class Service : IDisposable
         using var c = new NpgsqlConnection(connection);
         c.Open();
         return Command(c, sql, args).ExecuteScalar();
+    }
+
+    /// <summary>AES_Encrypt of the programs: Rijndael, 256-bit key and block, CBC, PKCS7, the IV after the ciphertext.</summary>
+    public static byte[] Encrypt(string text)
+    {
+        byte[] iv = System.Security.Cryptography.RandomNumberGenerator.GetBytes(32);
+        var cipher = new PaddedBufferedBlockCipher(new CbcBlockCipher(new RijndaelEngine(256)), new Pkcs7Padding());
+        cipher.Init(true, new ParametersWithIV(new KeyParameter(Convert.FromHexString(EncryptionKey)), iv));
+        return cipher.DoFinal(Encoding.UTF8.GetBytes(text)).Concat(iv).ToArray();
     }
 
     public long Count(string sql, params object[] args) => Convert.ToInt64(Exec("SELECT COUNT(*) FROM " + sql, args));

@@ -96,14 +96,133 @@ public class TaskTests(Service service)
     }
 
     [Fact]
-    public void ScheduledReportsAreMailedToTheirOwner()
+    public void MailIsSentThroughTheMailboxAccountWithItsStoredPassword()
     {
-        string owner = "SECURITY\\owner" + Tag, address = $"owner{Tag}@security.test";
-        service.Exec("INSERT INTO useraccounts (userid, firstname, surname, emailaddress, enabled) VALUES ($1, 'Report', 'Owner', $2, true)", owner, address);
-        Service.Within(15, () => DateTime.Now.Second < 50);   // due in the minute it is added in
-        service.Exec("INSERT INTO scheduledreports (reportname, reporttype, userid, filename, interval, reporthour, reportminute) VALUES ($1, 11, $2, 'users', 'D', $3, $4)",
-                     "Users " + Tag, owner, DateTime.Now.Hour, DateTime.Now.Minute);
-        Assert.True(Service.Within(20, () => service.Mails().Any(m => m.Contains("To: " + address) && m.Contains("Subject: Users " + Tag) && m.Contains("users.csv") && m.Contains(owner))));
+        string address = $"mb{Tag}@security.test";
+        service.Exec("INSERT INTO queuedemail (category, toemailaddress, tofirstname, touserid, passwordlistid, passwordid, emaildate) VALUES ('Password Added', $1, 'Mo', 'SECURITY\\admin', 0, 0, $2)", address, DateTime.Now);
+        Assert.True(Service.Within(20, () => service.Mails().Any(m => m.Contains("To: " + address) && m.Contains("X-Envelope-Login: SECURITY\\mailer"))));
+    }
+
+    // Scheduled reports: a user with an address who owns them, a time they are all due at (in
+    // this minute), each report (its name) and its mail, and a row of its table by its cells.
+    private string Owner()
+    {
+        string owner = "SECURITY\\owner" + Guid.NewGuid().ToString("N")[..8];
+        service.Exec("INSERT INTO useraccounts (userid, firstname, surname, emailaddress, enabled) VALUES ($1, 'Report', 'Owner', $2, true)", owner, owner[9..] + "@security.test");
+        return owner;
+    }
+
+    private static DateTime DueNow()
+    {
+        Service.Within(15, () => DateTime.Now.Second < 50);
+        return DateTime.Now;
+    }
+
+    private string Report(string owner, DateTime at, int kind, string settings = "", params object[] values)
+    {
+        string name = $"Report {kind} {Guid.NewGuid():N}";
+        service.Exec($"INSERT INTO scheduledreports (reportname, reporttype, userid, interval, reporthour, reportminute{settings}) VALUES ($1, $2, $3, 'D', $4, $5{string.Concat(values.Select((_, i) => $", ${i + 6}"))})",
+                     new object[] { name, kind, owner, at.Hour, at.Minute }.Concat(values).ToArray());
+        return name;
+    }
+
+    private string Mailed(string report)
+    {
+        string mail = null;
+        Service.Within(30, () => (mail = service.Mails().FirstOrDefault(m => m.Contains("Subject: " + report))) != null);
+        return mail ?? "";
+    }
+
+    private static string Row(string mail, params string[] cells) => mail.Split("<tr>").Select(r => r.Split("</tr>")[0]).FirstOrDefault(r => cells.All(c => r.Contains($"<td>{c}</td>"))) ?? "";
+
+    [Fact]
+    public void PasswordReportsListTheirRecords()
+    {
+        string owner = Owner(), member = "SECURITY\\member" + Tag, guest = "SECURITY\\guest" + Tag, alpha = "Alpha" + Tag, beta = "Beta" + Tag, gamma = "Gamma" + Tag;
+        int policy = Insert("INSERT INTO passwordstrengthpolicies (policyname, calculationweightings, preferredpasswordlength, minimumlowercasecharacters, minimumuppercasecharacters, minimumnumericcharacters, " +
+                            "minimumsymbolcharacters, requiresupperandlowercase, passwordstrengthcompliance) VALUES ($1, '25;25;25;25', 12, 1, 1, 1, 1, true, 3) RETURNING passwordstrengthpolicyid", "Strict " + Tag);
+        int list = Insert("INSERT INTO passwordlists (passwordlist, treepath, passwordstrengthpolicyid) VALUES ($1, '\\Reports', $2) RETURNING passwordlistid", "Reports " + Tag, policy);
+        int Password(string title, string password, DateTime? expiry)
+        {
+            int id = Insert("INSERT INTO passwords (passwordlistid, title, username, expirydate, lastupdated) VALUES ($1, $2, 'svc', $3, $4) RETURNING passwordid", list, title, expiry, DateTime.Now);
+            service.Exec("UPDATE passwords SET password = $1 WHERE passwordid = $2", Service.Encrypt(id + "¿" + password), id);
+            return id;
+        }
+        int alphaID = Password(alpha, "Same-Secret1!" + Tag, DateTime.Now.AddDays(3)), gammaID = Password(gamma, "weak" + Tag, null);
+        Password(beta, "Same-Secret1!" + Tag, DateTime.Now.AddDays(-1));
+        int group = Insert("INSERT INTO securitygroups (securitygroupname) VALUES ($1) RETURNING securitygroupid", "Readers " + Tag);
+        service.Exec("INSERT INTO useraccounts (userid, firstname, surname) VALUES ($1, 'Mem', 'Ber'), ($2, 'Gue', 'St')", member, guest);
+        service.Exec("INSERT INTO securitygroupsmembership (securitygroupid, userid) VALUES ($1, $2)", group, member);
+        service.Exec("INSERT INTO passwordlistsacl (passwordlistid, permissions, userid, securitygroupid) VALUES ($1, 'A', $2, NULL), ($1, 'V', NULL, $3)", list, owner, group);
+        service.Exec("INSERT INTO passwordsacl (passwordid, permissions, userid) VALUES ($1, 'M', $2)", gammaID, guest);
+        DateTime viewed = DateTime.Now.AddDays(-9);
+        service.Exec("INSERT INTO auditing (activity, auditdate, passwordid, passwordlistid) VALUES ('Password Viewed', $1, $2, $3)", viewed, alphaID, list);
+        DateTime at = DueNow();
+        string expiring = Report(owner, at, 0, ", expiringpasswordsperiod", 7), alsoExpired = Report(owner, at, 13, ", expiringpasswordsperiod, queryexpiredpasswords", 7, true);
+        var mails = new[] { 5, 6, 7, 8, 9, 14 }.ToDictionary(kind => kind, kind => Report(owner, at, kind)).ToDictionary(r => r.Key, r => Mailed(r.Value));
+
+        string mail = Mailed(expiring);
+        Assert.True(Row(mail, alpha) != "" && Row(mail, beta) == "");
+        mail = Mailed(alsoExpired);
+        Assert.True(Row(mail, alpha) != "" && Row(mail, beta) != "");
+        Assert.Contains("<td>V</td>", Row(mails[5], "Reports " + Tag, "", "", "Readers " + Tag));   // list permissions, and a password's
+        Assert.Contains("<td>M</td>", Row(mails[5], gamma, guest));
+        string duplication(string title) => Row(mails[6], title).Split("<td>").Last();
+        Assert.True(duplication(alpha) == duplication(beta) && Row(mails[6], gamma) == "" && !mails[6].Contains("Same-Secret1!"));
+        Assert.Contains(viewed.ToString("M/d/yyyy"), Row(mails[7], alpha));
+        Assert.True(Row(mails[8], alpha, member, "Readers " + Tag) != "" && Row(mails[8], gamma, guest) != "" && Row(mails[8], alpha, guest) == "");
+        Assert.True(Row(mails[9], alpha).Contains("<td>4</td><td>True</td>") && Row(mails[9], gamma).Contains("<td>False</td>") && !mails[9].Contains("Same-Secret1!"));
+        Assert.NotEqual("", Row(mails[14], alpha));
+    }
+
+    [Fact]
+    public void AuditingReportsFollowTheirFiltersAndAnEmptyOneIsNotSentWhenSoSet()
+    {
+        string owner = Owner();
+        int mine = Insert("INSERT INTO passwordlists (passwordlist) VALUES ($1) RETURNING passwordlistid", "Mine " + Tag), other = Insert("INSERT INTO passwordlists (passwordlist) VALUES ($1) RETURNING passwordlistid", "Other " + Tag);
+        service.Exec("INSERT INTO passwordlistsacl (passwordlistid, permissions, userid) VALUES ($1, 'V', $2)", mine, owner);
+        string Audit(string what, string activity, int platform, int? list, int daysAgo)
+        {
+            service.Exec("INSERT INTO auditing (activity, description, platform, passwordlistid, auditdate) VALUES ($1, $2, $3, $4, $5)", activity, what + Tag, platform, list, DateTime.Now.AddDays(-daysAgo));
+            return what + Tag;
+        }
+        string mobile = Audit("viewed on mobile ", "Password Viewed", 1, mine, 0), old = Audit("viewed long ago ", "Password Viewed", 1, mine, 3), web = Audit("viewed on the web ", "Password Viewed", 0, mine, 0),
+               updated = Audit("updated ", "Password Updated", 1, mine, 0), elsewhere = Audit("viewed elsewhere ", "Password Viewed", 1, other, 0), general = Audit("general ", "Login Attempt Succeeded", 0, null, 0);
+        DateTime at = DueNow();
+        string nothing = Report(owner, at, 2, ", auditingactivity, donotsendemailnoresults", "No Such Activity", true);
+        var mails = new Dictionary<string, string[]>
+        {
+            [Report(owner, at, 2, ", auditingactivity, auditingplatform, auditingquerylastdays", "Password Copied,Password Viewed", "1", 1)] = [mobile, elsewhere],
+            [Report(owner, at, 1)] = [mobile, old, web, updated],   // the owner's lists
+            [Report(owner, at, 3)] = [general],
+            [Report(owner, at, 4)] = [mobile, old, web, updated, elsewhere],
+        };
+        foreach (var (report, shown) in mails)
+        {
+            string mail = Mailed(report);
+            Assert.All(new[] { mobile, old, web, updated, elsewhere, general }, a => Assert.Equal(shown.Contains(a), mail.Contains(a)));
+        }
+        Assert.True(Service.Within(20, () => service.Count("scheduledreports WHERE reportname = $1 AND lastrun IS NOT NULL", nothing) == 1));
+        Assert.DoesNotContain(service.Mails(), m => m.Contains("Subject: " + nothing));
+    }
+
+    [Fact]
+    public void AccountReportsListGroupsUsersAndAdministrators()
+    {
+        string owner = Owner(), member = "SECURITY\\gm" + Tag, admin = "SECURITY\\sa" + Tag;
+        service.Exec("INSERT INTO useraccounts (userid, firstname, surname, enabled) VALUES ($1, 'Group', 'Member', true), ($2, 'Direct', 'Admin', true)", member, admin);
+        int group = Insert("INSERT INTO securitygroups (securitygroupname) VALUES ($1) RETURNING securitygroupid", "Auditors " + Tag);
+        service.Exec("INSERT INTO securitygroupsmembership (securitygroupid, userid) VALUES ($1, $2)", group, member);
+        service.Exec("INSERT INTO securityadmins (securitygroupid, userid, role_auditing) VALUES ($1, NULL, true), (NULL, $2, false)", group, admin);
+        DateTime at = DueNow();
+        string groups = Report(owner, at, 10), admins = Report(owner, at, 12);
+        // As a CSV file, from midnight every minute.
+        string users = Report(owner, at.Date, 11, ", filename, appenddate, repeatreport, repeatreporthour, repeatreportminute", "users", true, true, 0, 1);
+        Assert.NotEqual("", Row(Mailed(groups), "Auditors " + Tag, member));
+        string mail = Mailed(admins);
+        Assert.True(Row(mail, member).Contains($"<td>Auditors {Tag}</td><td>False</td><td>False</td><td>True</td>") && Row(mail, admin, "") != "");
+        mail = Mailed(users);
+        Assert.True(mail.Contains("To: " + owner[9..] + "@security.test") && mail.Contains($"users_{at:yyyyMMdd}.csv") && mail.Contains(member));
     }
 
     [Fact]
@@ -166,6 +285,25 @@ public class TaskTests(Service service)
         Assert.True(Service.Within(20, () => service.Count("securitygroupsmembership WHERE securitygroupid = $1 AND userid IN ('SECURITY\\jdoe', 'SECURITY\\asmith')", group) == 2
                                               && service.Count("securitygroupsmembership WHERE securitygroupid = $1", group) == 2));
         Assert.Equal("asmith@security.test", service.Exec("SELECT emailaddress FROM useraccounts WHERE userid = 'SECURITY\\asmith'").ToString());
+    }
+
+    [Fact]
+    public void AnAdSyncDueWhileOneRunsSendsTheInProgressAlert()
+    {
+        // A domain controller that takes the connection and never answers keeps a sync running.
+        var silent = new System.Net.Sockets.TcpListener(System.Net.IPAddress.Loopback, 0);
+        silent.Start();
+        int alerts() => service.Mails().Count(m => m.Contains("Subject: Active Directory Synchronization In Progress"));
+        int before = alerts();
+        int domain = Insert("INSERT INTO addomains (addomainnetbios, addomainldap, fqdn) VALUES ('SILENT', 'DC=silent,DC=test', $1) RETURNING addomainid", "127.0.0.1:" + ((System.Net.IPEndPoint)silent.LocalEndpoint).Port);
+        int group = Insert("INSERT INTO securitygroups (securitygroupname, adsecuritygroup) VALUES ($1, true) RETURNING securitygroupid", "Silent " + Tag);
+        try { Assert.True(Service.Within(30, () => alerts() > before)); }
+        finally
+        {
+            service.Exec("DELETE FROM addomains WHERE addomainid = $1", domain);
+            service.Exec("DELETE FROM securitygroups WHERE securitygroupid = $1", group);
+            silent.Stop();
+        }
     }
 
     [Fact]

@@ -244,7 +244,7 @@
     <asp:CheckBox ID="QueryExpiredPasswords" runat="server" Text="Include expired passwords" />
 </telerik:RadPageView>
 <telerik:RadPageView ID="AuditingPage" runat="server">
-    <asp:RadioButtonList ID="Platform" runat="server"><asp:ListItem Value="" Text="All" Selected="True" /><asp:ListItem Value="Web" /><asp:ListItem Value="API" /><asp:ListItem Value="Mobile" /><asp:ListItem Value="Browser Extension" /></asp:RadioButtonList>
+    <asp:RadioButtonList ID="Platform" runat="server"><asp:ListItem Value="" Text="All" Selected="True" /><asp:ListItem Value="0" Text="Web" /><asp:ListItem Value="2" Text="API" /><asp:ListItem Value="1" Text="Mobile" /><asp:ListItem Value="4" Text="Browser Extension" /></asp:RadioButtonList>
     <asp:RadioButtonList ID="Instance" runat="server"><asp:ListItem Value="" Text="All" Selected="True" /><asp:ListItem Value="Primary" /><asp:ListItem Value="HA" /></asp:RadioButtonList>
     <telerik:RadComboBox ID="PasswordListComboBox" runat="server" />
     <telerik:RadComboBox ID="ActivityTypeComboBox" runat="server" CheckBoxes="true"><Items>

@@ -139,8 +139,8 @@ public class TaskTests(Service service)
     public void PasswordReportsListTheirRecords()
     {
         string owner = Owner(), member = "SECURITY\\member" + Tag, guest = "SECURITY\\guest" + Tag, alpha = "Alpha" + Tag, beta = "Beta" + Tag, gamma = "Gamma" + Tag;
-        int policy = Insert("INSERT INTO passwordstrengthpolicies (policyname, calculationweightings, preferredpasswordlength, minimumlowercasecharacters, minimumuppercasecharacters, minimumnumericcharacters, " +
-                            "minimumsymbolcharacters, requiresupperandlowercase, passwordstrengthcompliance) VALUES ($1, '25;25;25;25', 12, 1, 1, 1, 1, true, 3) RETURNING passwordstrengthpolicyid", "Strict " + Tag);
+        int policy = Insert("INSERT INTO passwordstrengthpolicies (policyname, policydescription, calculationweightings, preferredpasswordlength, minimumlowercasecharacters, minimumuppercasecharacters, " +
+                            "minimumnumericcharacters, minimumsymbolcharacters, requiresupperandlowercase, passwordstrengthcompliance) VALUES ($1, '', '25;25;25;25', 12, 1, 1, 1, 1, true, 3) RETURNING passwordstrengthpolicyid", "Strict " + Tag);
         int list = Insert("INSERT INTO passwordlists (passwordlist, treepath, passwordstrengthpolicyid) VALUES ($1, '\\Reports', $2) RETURNING passwordlistid", "Reports " + Tag, policy);
         int Password(string title, string password, DateTime? expiry)
         {

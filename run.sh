@@ -22,7 +22,18 @@ site_bin() {
   cp -u stubs/WebHost/bin/Release/WebHost.exe "$site"/*.compiled "$site/bin/" 2>/dev/null || true
 }
 
-build() { dotnet build Security.slnx -c Release -v q -nologo -clp:ErrorsOnly; copy; }
+build() { dotnet build Security.slnx -c Release -v q -nologo -clp:ErrorsOnly; kendo; copy; }
+
+# The scripts and styles the mobile views load, from the npm package kendo-ui-core when missing: its jQuery, its flat
+# mobile theme, and its mobile modules, each after the modules its define([...]) names, as kendo.mobile.min.js.
+kendo() { local js=mobile/Scripts/Kendo/2013.2.1021 css=mobile/Content/Kendo/2013.2.1021 pkg seen=""
+  [ -f $js/kendo.mobile.min.js ] && return 0
+  pkg=$(mktemp -d); (cd "$pkg" && npm pack -q kendo-ui-core@1.0.2 >/dev/null && tar xzf kendo-ui-core-1.0.2.tgz 2>/dev/null)
+  mkdir -p $js $css; cp "$pkg/package/src/jquery.min.js" $js/; cp -r "$pkg"/package/dist/styles/mobile/{kendo.mobile.flat.min.css,images} $css/
+  module() { [[ " $seen " == *" $1 "* ]] && return; seen+=" $1"
+    for m in $(sed -n 2p "$pkg/package/src/$1.js" | grep -o 'kendo\.[a-z.]*'); do module "$m"; done; cat "$pkg/package/src/$1.js"; }
+  for m in "$pkg"/package/src/kendo.mobile.*.js; do m=${m##*/}; module "${m%.js}"; done > $js/kendo.mobile.js
+  mv $js/kendo.mobile.js $js/kendo.mobile.min.js; rm -rf "$pkg"; }
 
 copy() {
   local web_parts="web/" n
@@ -77,12 +88,15 @@ case "${1:-}" in
   db) db ;;
   build) build ;;
   web) up 389 || nohup dotnet stubs/Directory/bin/Release/Directory.dll >"$LOGS/directory.log" 2>&1 &
-    site web "${PORT:-8080}" --user "${WEBHOST_USER:-SECURITY\\admin}" ;;
+    site web "${PORT:-8080}" --user "${WEBHOST_USER:-SECURITY\\admin}" --app /api/=api ;;  # the API's routes too, as in one IIS site
   api) site api "${PORT:-8081}" --user "${WEBHOST_USER:-SECURITY\\admin}" ;;
   mobile) db; [ "${NO_BUILD:-}" ] || build
     up 25 || nohup dotnet stubs/Smtp/bin/Release/Smtp.dll >"$LOGS/smtp.log" 2>&1 &
     up 389 || nohup dotnet stubs/Directory/bin/Release/Directory.dll >"$LOGS/directory.log" 2>&1 &
-    up 8093 || nohup dotnet stubs/TwoFactor/bin/Release/TwoFactor.dll --cert "$LOGS/localhost.pem" >"$LOGS/twofactor.log" 2>&1 &
+    # The SafeNet agent's registry values (the stand-in writes them), and a trust store that holds the stand-ins' new certificate.
+    export MONO_REGISTRY_PATH=$LOGS/registry XDG_CONFIG_HOME=$LOGS/config
+    up 8093 || { nohup dotnet stubs/TwoFactor/bin/Release/TwoFactor.dll --cert "$LOGS/localhost.pem" >"$LOGS/twofactor.log" 2>&1 &
+      wait_port 8093; rm -rf "$XDG_CONFIG_HOME/.mono"; cert-sync --quiet --user "$LOGS/localhost.pem"; }
     NO_BUILD=1 site mobile "${PORT:-8082}" ;;
   db-reset) pkill -f stubs/SqlServer/bin/ || true; sleep 1
     pg_lsclusters -h 2>/dev/null | grep -q online || pg_ctlcluster 15 main start

@@ -22,7 +22,11 @@ Console.WriteLine($"SMTP stand-in listening on 127.0.0.1:{port}, recording to {d
 while (true)
 {
     var client = listener.AcceptTcpClient();
-    new Thread(() => Serve(client, dir, accounts)) { IsBackground = true }.Start();
+    new Thread(() =>
+    {
+        try { Serve(client, dir, accounts); }
+        catch (IOException e) { Console.WriteLine($"SMTP stand-in: connection lost ({e.Message})"); } // one session ends, the server goes on
+    }) { IsBackground = true }.Start();
 }
 
 static void Serve(TcpClient client, string dir, Dictionary<string, string> accounts)

@@ -2,7 +2,9 @@
 // over HttpListener, through ApplicationHost.CreateApplicationHost and HttpRuntime.ProcessRequest.
 // The signed-in Windows user (--user or WEBHOST_USER) is handed over as IIS does with Windows
 // authentication: LOGON_USER/AUTH_USER/REMOTE_USER, AUTH_TYPE "Negotiate", and Context.User.
-// Usage: mono WebHost.exe --root <site dir> --port <n> [--user <DOMAIN\name>]
+// --app <path>=<dir> adds another application of the same site, as one IIS site holds the web site
+// and the API: requests under <path> go to the site in <dir>, which sees the whole URL.
+// Usage: mono WebHost.exe --root <site dir> --port <n> [--user <DOMAIN\name>] [--app <path>=<dir>]
 using System;
 using System.Collections.Generic;
 using System.Diagnostics;
@@ -21,40 +23,50 @@ namespace WebHost
 {
     static class Program
     {
-        static string root, user;
-        static Host host;
+        static string user;
+        static readonly List<App> apps = new List<App>(); // the site's root application last
         static readonly object gate = new object();
+
+        class App { public string Prefix, Root; public Host Host; }
 
         static int Main(string[] args)
         {
             int port = 0;
+            string root = null;
             for (int i = 0; i + 1 < args.Length; i += 2)
             {
                 if (args[i] == "--root") root = Path.GetFullPath(args[i + 1]);
                 else if (args[i] == "--port") port = int.Parse(args[i + 1]);
                 else if (args[i] == "--user") user = args[i + 1];
+                else if (args[i] == "--app") apps.Add(new App { Prefix = args[i + 1].Split('=')[0], Root = Path.GetFullPath(args[i + 1].Split('=')[1]) });
             }
             if (string.IsNullOrEmpty(user)) user = Environment.GetEnvironmentVariable("WEBHOST_USER");
             if (string.IsNullOrEmpty(user)) user = null;
             if (root == null || port == 0 || !Directory.Exists(root))
             {
-                Console.Error.WriteLine("usage: mono WebHost.exe --root <site dir> --port <n> [--user <DOMAIN\\name>]");
+                Console.Error.WriteLine("usage: mono WebHost.exe --root <site dir> --port <n> [--user <DOMAIN\\name>] [--app <path>=<dir>]");
                 return 2;
             }
 
+            apps.Add(new App { Prefix = "/", Root = root });
+
             // The new AppDomain loads the Host type from the site's bin/.
-            string self = typeof(Program).Assembly.Location, copy = Path.Combine(root, "bin", Path.GetFileName(self));
-            if (!File.Exists(copy) || File.GetLastWriteTimeUtc(copy) < File.GetLastWriteTimeUtc(self))
+            string self = typeof(Program).Assembly.Location;
+            foreach (var app in apps)
             {
-                Directory.CreateDirectory(Path.GetDirectoryName(copy));
-                File.Copy(self, copy, true);
+                string copy = Path.Combine(app.Root, "bin", Path.GetFileName(self));
+                if (!File.Exists(copy) || File.GetLastWriteTimeUtc(copy) < File.GetLastWriteTimeUtc(self))
+                {
+                    Directory.CreateDirectory(Path.GetDirectoryName(copy));
+                    File.Copy(self, copy, true);
+                }
             }
 
             var listener = new HttpListener();
             listener.Prefixes.Add("http://127.0.0.1:" + port + "/");
             listener.Start();
-            GetHost();
-            Console.WriteLine("WebHost: serving " + root + " at http://127.0.0.1:" + port + "/" + (user != null ? " as " + user : ""));
+            foreach (var app in apps) GetHost(app);
+            Console.WriteLine("WebHost: serving " + string.Join(", ", apps.Select(a => a.Root + " at " + a.Prefix)) + " at http://127.0.0.1:" + port + "/" + (user != null ? " as " + user : ""));
             while (true)
             {
                 var ctx = listener.GetContext();
@@ -62,16 +74,16 @@ namespace WebHost
             }
         }
 
-        static Host GetHost()
+        static Host GetHost(App app)
         {
             lock (gate)
             {
-                if (host == null)
+                if (app.Host == null)
                 {
-                    host = (Host)ApplicationHost.CreateApplicationHost(typeof(Host), "/", root);
-                    host.Start(user);
+                    app.Host = (Host)ApplicationHost.CreateApplicationHost(typeof(Host), "/", app.Root);
+                    app.Host.Start(user);
                 }
-                return host;
+                return app.Host;
             }
         }
 
@@ -97,15 +109,16 @@ namespace WebHost
                     Headers = q.Headers.AllKeys.Select(k => new[] { k, q.Headers[k] }).ToArray(),
                     Body = body.ToArray(),
                 };
+                App app = apps.First(a => req.Path.StartsWith(a.Prefix, StringComparison.OrdinalIgnoreCase));
                 // Mono unloads the site's AppDomain when bin/ or web.config changes: start a new one and retry.
                 for (int attempt = 1; res == null; attempt++)
                 {
-                    Host h = GetHost();
+                    Host h = GetHost(app);
                     try { res = h.Process(req); }
                     catch (Exception e) when (attempt < 4 && (e is AppDomainUnloadedException || e is RemotingException))
                     {
                         Console.WriteLine("WebHost: site domain unloaded (" + e.GetType().Name + "), restarting it");
-                        lock (gate) if (host == h) host = null;
+                        lock (gate) if (app.Host == h) app.Host = null;
                     }
                 }
 

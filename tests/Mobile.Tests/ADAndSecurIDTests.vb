@@ -3,38 +3,27 @@ Imports System.IO
 Imports System.Security.Cryptography
 
 ''' <summary>
-''' The logins the mobile site hands on to the API (SystemSettings.SiteURL): starts the directory stand-in and
-''' ./run.sh api on 8081, points SiteURL at it, and puts SiteURL back after the tests.
+''' The logins the mobile site hands on to the API at SystemSettings.SiteURL, the web site (http://127.0.0.1:8080), which
+''' serves the API's routes: starts ./run.sh web, with the directory's domain and user; takes the user away after the tests.
 ''' </summary>
 Public Class MobileApi
     Implements IDisposable
 
-    Public Const ApiPort As Integer = 8081
+    Public Const WebPort As Integer = 8080
     Public Const ADUser As String = "SECURITY\jdoe", ADPassword As String = "Jd0e-Passw0rd" ' stubs/Directory/directory.ldif
-    Private ReadOnly processes As New List(Of Process)
-    Private ReadOnly siteUrl As Object
+    Private ReadOnly process As Process
 
     Public Sub New()
-        siteUrl = Database.Execute("select siteurl from systemsettings")
-        Database.Execute("update systemsettings set siteurl = $1", "http://127.0.0.1:" & ApiPort)
         If CLng(Database.Execute("select count(*) from addomains where addomainnetbios = 'SECURITY'")) = 0 Then
             Database.Execute("insert into addomains (addomainnetbios, addomainldap, fqdn) values ('SECURITY', 'DC=security,DC=test', '127.0.0.1')")
         End If
         Database.Execute("delete from useraccounts where userid = $1", ADUser)
         Database.Execute("insert into useraccounts (userid, firstname, surname, emailaddress, enabled, mobilehomepage, mobilemaxrecords, cultureinfo) values ($1, 'Jane', 'Doe', 'jdoe@security.test', true, 'L', 50, 'en-US')", ADUser)
-        Start("dotnet", "stubs/Directory/bin/Release/Directory.dll", 389)
-        Start("bash", "run.sh api", ApiPort)
-    End Sub
-
-    Private Sub Start(program As String, arguments As String, port As Integer)
-        If Not Open(port) Then processes.Add(Local.Start(program, arguments, port))
+        If Not Open(WebPort) Then process = Local.Start("bash", "run.sh web", WebPort)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each process In processes
-            process.Kill(True)
-        Next
-        Database.Execute("update systemsettings set siteurl = $1", If(siteUrl, DBNull.Value))
+        process?.Kill(True)
         Database.Execute("delete from useraccounts where userid = $1", ADUser)
     End Sub
 
@@ -61,33 +50,23 @@ Public Class ADAndSecurIDTests
     <Fact>
     Public Sub ActiveDirectoryLoginBindsToTheDomain()
         Database.Settings(1)
+        Dim answer = New Phone().Login("/Account/LoginAD", "UserID", MobileApi.ADUser, "Password", "not-" & MobileApi.ADPassword)
+        Assert.DoesNotContain(Success, answer)
+        Assert.Contains("Incorrect Login Details", answer)
         Dim phone As New Phone()
         Assert.Contains(Success, phone.Login("/Account/LoginAD", "UserID", MobileApi.ADUser, "Password", MobileApi.ADPassword))
         Assert.Contains("passwordlists", phone.Get("/"))
     End Sub
 
     <Fact>
-    Public Sub ActiveDirectoryLoginWithAWrongPasswordIsDenied()
-        Database.Settings(1)
-        Dim answer = New Phone().Login("/Account/LoginAD", "UserID", MobileApi.ADUser, "Password", "not-" & MobileApi.ADPassword)
-        Assert.DoesNotContain(Success, answer)
-        Assert.Contains("Incorrect Login Details", answer)
-    End Sub
-
-    <Fact>
     Public Sub SecurIDLoginTakesTheTokensPasscode()
-        Database.Settings(9)
-        Dim phone As New Phone()
-        Assert.Contains(Success, phone.Login("/Account/LoginSecurID", "Username", User, "Passcode", Passcode()))
-        Assert.Contains("passwordlists", phone.Get("/"))
-    End Sub
-
-    <Fact>
-    Public Sub SecurIDLoginWithAWrongPinIsDenied()
         Database.Settings(9)
         Dim answer = New Phone().Login("/Account/LoginSecurID", "Username", User, "Passcode", Passcode("9999"))
         Assert.DoesNotContain(Success, answer)
         Assert.Contains("Check Username or Passcode", answer)
+        Dim phone As New Phone()
+        Assert.Contains(Success, phone.Login("/Account/LoginSecurID", "Username", User, "Passcode", Passcode()))
+        Assert.Contains("passwordlists", phone.Get("/"))
     End Sub
 
 End Class

@@ -89,8 +89,25 @@ Public Class MobileTests
     End Sub
 
     <Fact>
+    Public Sub ScriptsAndStylesTheViewsLoadAreServed()
+        Database.Settings(4)
+        Dim phone As New Phone()
+        Dim files = Regex.Matches(phone.Get("/Account/Login"), "(?:src|href)=""(/[^""]+\.(?:js|css))""").Select(Function(m) m.Groups(1).Value).ToList()
+        Assert.Equal(3, files.Count)
+        For Each file In files
+            phone.Get(file)
+            Assert.Equal(HttpStatusCode.OK, phone.Status)
+        Next
+    End Sub
+
+    <Fact>
     Public Sub EmailedTemporaryPinLogsIn()
         Database.Settings(2)
+        ' A connection the SMTP stand-in sees reset first: the mail still goes through.
+        Using reset As New Sockets.TcpClient("127.0.0.1", 25)
+            reset.LingerState = New Sockets.LingerOption(True, 0)
+        End Using
+        Assert.DoesNotContain(Success, New Phone().Login("/Account/LoginTempPinCode", "UserID", User, "PinNumber", "WRONG"))
         Dim phone As New Phone()
         Assert.Contains(Success, phone.Login("/Account/InitiateEmailPinCode", "UserID", User))
         Dim pin = Directory.GetFiles(Site.MailDir).Order().Select(Function(f) Regex.Match(File.ReadAllText(f), "Temporary Pin Code: <strong>(\w+)<").Groups(1).Value).Last(Function(p) p <> "")
@@ -100,30 +117,35 @@ Public Class MobileTests
     <Fact>
     Public Sub GoogleAuthenticatorCodeLogsIn()
         Database.Settings(4)
+        Assert.DoesNotContain(Success, New Phone().Login("/Account/LoginGoogle", "UserID", User, "GoogleVerificationCode", Totp(Encoding.ASCII.GetBytes("not the user's key"))))
         Assert.Contains(Success, New Phone().Login("/Account/LoginGoogle", "UserID", User, "GoogleVerificationCode", Totp(GoogleKey)))
     End Sub
 
     <Fact>
     Public Sub OneTimePasswordLogsIn()
         Database.Settings(7)
+        Assert.DoesNotContain(Success, New Phone().Login("/Account/LoginOtp", "UserID", User, "OneTimePassword", Totp(Encoding.ASCII.GetBytes("not the user's key"))))
         Assert.Contains(Success, New Phone().Login("/Account/LoginOtp", "UserID", User, "OneTimePassword", Totp(Convert.FromHexString("3132333435363738393031323334353637383930"))))
     End Sub
 
     <Fact>
     Public Sub RadiusPasswordLogsIn()
         Database.Settings(8)
+        Assert.DoesNotContain(Success, New Phone().Login("/Account/LoginRADIUS", "UserName", User, "Password", "not-radius-pass"))
         Assert.Contains(Success, New Phone().Login("/Account/LoginRADIUS", "UserName", User, "Password", "radius-pass"))
     End Sub
 
     <Fact>
     Public Sub SafeNetPasscodeLogsIn()
         Database.Settings(6)
+        Assert.DoesNotContain(Success, New Phone().Login("/Account/LoginSafeNet", "Username", User, "Passcode", "000000"))
         Assert.Contains(Success, New Phone().Login("/Account/LoginSafeNet", "Username", User, "Passcode", "246810"))
     End Sub
 
     <Fact>
     Public Sub AuthAnvilPasscodeLogsIn()
         Database.Settings(3)
+        Assert.DoesNotContain(Success, New Phone().Login("/Account/LoginAuthAnvil", "Username", User, "Passcode", "000000"))
         Assert.Contains(Success, New Phone().Login("/Account/LoginAuthAnvil", "Username", User, "Passcode", "135790"))
     End Sub
 
@@ -155,11 +177,13 @@ Public Class MobileTests
 
     <Fact>
     Public Sub UnregisteredWebServerIsRefused()
+        Call New Phone().Get("/Account/Login")
+        Dim registered = Database.Execute("select guid from webservers") ' the site's own registration at its start
         Database.Execute("update webservers set guid = $1", Database.Encrypt(Dns.GetHostName() & "¿another-guid"))
         Try
             Assert.Contains("not registered", New Phone().Get("/Account/Login"))
         Finally
-            Database.Execute("update webservers set guid = $1", Database.Encrypt(Dns.GetHostName() & "¿" & GUID1))
+            Database.Execute("update webservers set guid = $1", registered)
         End Try
     End Sub
 

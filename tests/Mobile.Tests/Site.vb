@@ -6,44 +6,25 @@ Imports Org.BouncyCastle.Crypto.Modes
 Imports Org.BouncyCastle.Crypto.Paddings
 Imports Org.BouncyCastle.Crypto.Parameters
 
-''' <summary>Writes the test data, starts the mobile site with ./run.sh mobile (and the SMTP stand-in), and stops them after the tests.</summary>
+''' <summary>Writes the test data, starts the mobile site the README way (./run.sh mobile, which starts the stand-ins it calls), and stops it after the tests.</summary>
 Public Class Site
     Implements IDisposable
 
     ''' <summary>The port is 8082, or PORT where several sites run side by side.</summary>
     Public Shared ReadOnly Port As Integer = CInt(If(Environment.GetEnvironmentVariable("PORT"), "8082"))
     Public Shared ReadOnly Root As String = "http://127.0.0.1:" & Port
-    Public Const SmtpPort As Integer = 2525
-    Public Shared ReadOnly MailDir As String = Path.Combine(Path.GetTempPath(), "mobile-tests", "mail")
-    Private ReadOnly processes As New List(Of Process)
+    ''' <summary>Where the SMTP stand-in that ./run.sh mobile starts records the mail.</summary>
+    Public Shared ReadOnly MailDir As String = Path.Combine(If(Environment.GetEnvironmentVariable("LOGS"), "/tmp/security-logs"), "mail")
+    Private ReadOnly process As Process
 
-    Public Shared ReadOnly Work As String = Path.Combine(Path.GetTempPath(), "mobile-tests")
-
-    ''' <summary>
-    ''' The site trusts the HTTPS stand-ins' certificate through a Mono trust store of its own (XDG_CONFIG_HOME),
-    ''' and finds the SafeNet agent's registry values in a Mono registry of its own (MONO_REGISTRY_PATH).
-    ''' </summary>
     Public Sub New()
         Database.Execute("drop table if exists mobiletests_settings; create table mobiletests_settings as select * from systemsettings")
         Database.Seed()
-        If Directory.Exists(Work) Then Directory.Delete(Work, True)
-        Directory.CreateDirectory(Work)
-        Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", Path.Combine(Work, "config"))
-        Environment.SetEnvironmentVariable("MONO_REGISTRY_PATH", Path.Combine(Work, "registry"))
-        Start("dotnet", "stubs/Smtp/bin/Release/Smtp.dll --port " & SmtpPort & " --dir " & MailDir, SmtpPort)
-        Start("dotnet", "stubs/TwoFactor/bin/Release/TwoFactor.dll --cert " & Path.Combine(Work, "localhost.pem"), 8093)
-        Diagnostics.Process.Start(New ProcessStartInfo("cert-sync", "--quiet --user " & Path.Combine(Work, "localhost.pem")) With {.UseShellExecute = False}).WaitForExit()
-        Start("bash", "run.sh mobile", Port)
-    End Sub
-
-    Private Sub Start(program As String, arguments As String, port As Integer)
-        If Not Open(port) Then processes.Add(Local.Start(program, arguments, port))
+        If Not Open(Port) Then process = Local.Start("bash", "run.sh mobile", Port)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each process In processes
-            process.Kill(True)
-        Next
+        process?.Kill(True)
         Database.Execute("delete from systemsettings; insert into systemsettings select * from mobiletests_settings; drop table mobiletests_settings")
     End Sub
 
@@ -97,12 +78,8 @@ End Class
 ''' <summary>The test data, written straight into the database behind the SQL Server stand-in.</summary>
 Public Module Database
 
-    ' The database's shares of the keys (the others are Secret1/Secret2 of mobile/web.config), the encryption key
-    ' they join to with Secret1, and the web.config GUID1.
-    Public Const Secret3 As String = "c81-2-584647b5690ac022092602f8742b09281c8f9ad4d906808e9cc6bea55e7b1419166b4c7d45fefd61c1e6975373ad5b1c2f0a2a29757bf84e1e549f84a3127ae0"
-    Public Const Secret4 As String = "b71-2-71c0bbbff34a80c56b240834d32d92033eb8eef8de242881725a9ce7bce581fabc23c6d303701816b1ae83b5b7f668a4340ea5ef1a73fe96334cb614c54c14c6"
+    ' The encryption key that the database's share Secret3 and mobile/web.config's Secret1 join to.
     Public Const EncryptionKey As String = "a351073cd4b0187e7da613212eb7a55d2305d2386f6b88a7de73a27f64b8d5a2"
-    Public Const GUID1 As String = "5d0c7b3e-6a1f-4c2e-9b8d-2f3a4e5b6c7d"
     Public Const User As String = "mobileuser"
     Public ReadOnly GoogleKey As Byte() = Encoding.ASCII.GetBytes("12345678901234567890")
     Public Const OtpKey As String = "GEZDGNBVGY3TQOJQGEZDGNBVGY3TQOJQ" ' base32 of "12345678901234567890"
@@ -127,20 +104,14 @@ Public Module Database
         End Using
     End Function
 
-    ''' <summary>Settings that let the mobile site in, with login option 0 (built-in PIN).</summary>
-    Public Sub Settings(Optional opt As Integer = 0, Optional extra As String = "")
+    ''' <summary>Forms-based sign-in with the login option under test (0, the built-in PIN, by default), and the gates open.</summary>
+    Public Sub Settings(Optional opt As Integer = 0)
         Execute("update systemsettings set mobilebuildno = '7772', mobileaccessenabled = true, forcessl = false, mobilebrutforceattempts = 3, formsbasedauthentication = true, " &
-                "mailserver = '127.0.0.1', mailserverport = " & Site.SmtpPort & ", mb_smtpaddress = 'mobile@security.test', maintenancemodeuserid = null, mobileauthenticationoption = " & opt & extra)
+                "maintenancemodeuserid = null, mobileauthenticationoption = " & opt)
     End Sub
 
     Public Sub Seed()
         Settings()
-        Execute("update systemsettings set secret3 = $1, secret4 = $2", Secret3, Secret4)
-        Execute("delete from webservers")
-        Execute("insert into webservers (guid) values ($1)", Encrypt(Dns.GetHostName() & "¿" & GUID1))
-        Execute("update systemsettings set radiusserverip = '127.0.0.1', radiusserverport = 1812, radiussecret = $1, radiusretries = 2, radiussendtimeout = 5, radiusreceivetimeout = 5, radiusttl = 64, " &
-                "duointegrationkey = $2, duosecretkey = $3, duoapihostname = $4, authanvilurl = 'https://localhost:8093/TokenValidator.asmx', authanviltokentype = '1', authanvilsiteid = 1",
-                Encrypt("radius-shared-secret"), Encrypt("DIMOBILEINTEGRATION"), Encrypt("duo-secret-key"), Encrypt("localhost:8092"))
         Execute("delete from useraccounts where userid = $1", User)
         Execute("insert into useraccounts (userid, firstname, surname, emailaddress, enabled, mobilehomepage, mobilemaxrecords, cultureinfo, mobileaccesspin, tempPinCodeEmailAddress, " &
                 "googletfsecretkey, otpsecretkey, otptype, totptimestep, totpclockdrift, radiususername, duousername, safenetusername, authanvilusername, securiduserid) " &

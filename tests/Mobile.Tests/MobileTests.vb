@@ -152,6 +152,7 @@ Public Class MobileTests
     <Fact>
     Public Sub DuoPushAcceptedLogsIn()
         Database.Settings(5)
+        Assert.DoesNotContain("Push Notification Sent", New Phone().Login("/Account/SendDuoPush", "Username", User, "DeviceName", "not-phone1"))
         Dim phone As New Phone()
         Assert.Contains("Push Notification Sent", phone.Login("/Account/SendDuoPush", "Username", User, "DeviceName", "phone1"))
         Assert.Contains("Login Successful", phone.Post("/Account/LoginDuoPush"))

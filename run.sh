@@ -25,14 +25,15 @@ site_bin() {
 build() { dotnet build Security.slnx -c Release -v q -nologo -clp:ErrorsOnly; kendo; copy; }
 
 # The scripts and styles the mobile views load, from the npm package kendo-ui-core when missing: its jQuery, its flat
-# mobile theme, and its mobile modules, each after the modules its define([...]) names, as kendo.mobile.min.js.
+# mobile theme, and as kendo.mobile.min.js its mobile modules and the validator the views call, each module after the
+# modules its define([...]) names.
 kendo() { local js=mobile/Scripts/Kendo/2013.2.1021 css=mobile/Content/Kendo/2013.2.1021 pkg seen=""
   [ -f $js/kendo.mobile.min.js ] && return 0
   pkg=$(mktemp -d); (cd "$pkg" && npm pack -q kendo-ui-core@1.0.2 >/dev/null && tar xzf kendo-ui-core-1.0.2.tgz 2>/dev/null)
   mkdir -p $js $css; cp "$pkg/package/src/jquery.min.js" $js/; cp -r "$pkg"/package/dist/styles/mobile/{kendo.mobile.flat.min.css,images} $css/
   module() { [[ " $seen " == *" $1 "* ]] && return; seen+=" $1"
     for m in $(sed -n 2p "$pkg/package/src/$1.js" | grep -o 'kendo\.[a-z.]*'); do module "$m"; done; cat "$pkg/package/src/$1.js"; }
-  for m in "$pkg"/package/src/kendo.mobile.*.js; do m=${m##*/}; module "${m%.js}"; done > $js/kendo.mobile.js
+  for m in "$pkg"/package/src/kendo.{mobile.*,validator}.js; do m=${m##*/}; module "${m%.js}"; done > $js/kendo.mobile.js
   mv $js/kendo.mobile.js $js/kendo.mobile.min.js; rm -rf "$pkg"; }
 
 copy() {

@@ -65,7 +65,7 @@ namespace WebHost
             var listener = new HttpListener();
             listener.Prefixes.Add("http://127.0.0.1:" + port + "/");
             listener.Start();
-            foreach (var app in apps) GetHost(app);
+            GetHost(apps.Last()); // the root application; another starts at its first request
             Console.WriteLine("WebHost: serving " + string.Join(", ", apps.Select(a => a.Root + " at " + a.Prefix)) + " at http://127.0.0.1:" + port + "/" + (user != null ? " as " + user : ""));
             while (true)
             {

@@ -286,7 +286,7 @@ CREATE TABLE [PasswordLists] (
   [AllowExport] bit NULL DEFAULT (0),
   [APIAllowedIPRanges] varbinary(max) NULL,
   [APIKey] varbinary(max) NULL,
-  [AuthenticationPassword] nvarchar(max) NULL,
+  [AuthenticationPassword] varbinary(max) NULL,
   [AuthenticationPerSession] bit NULL DEFAULT (0),
   [AuthenticationType] int NULL DEFAULT (0),
   [AuthorisedAPICalls] varbinary(max) NULL,
@@ -791,6 +791,14 @@ CREATE TABLE [TreeViewState] (
   [PasswordListID] int NULL
 )
 GO
+-- A list placed in the tree with no column settings (one the API adds without copying settings) gets those of a
+-- new list, as the list settings page resets and writes them. Not on the PasswordLists insert: @@IDENTITY, read
+-- after it, would take the settings row's identity, and a copy of settings is written after that insert.
+CREATE TRIGGER [TreeViewStateColumnSettings] ON [TreeViewState] AFTER INSERT AS
+INSERT INTO [PasswordListColumnSettings] ([PasswordListID], [UserName_Settings], [Description_Settings], [AccountType_Settings], [URL_Settings], [Password_Settings], [PasswordStrength_Settings], [ExpiryDate_Settings], [Notes_Settings], [GenericField1_Settings], [GenericField2_Settings], [GenericField3_Settings], [GenericField4_Settings], [GenericField5_Settings], [GenericField6_Settings], [GenericField7_Settings], [GenericField8_Settings], [GenericField9_Settings], [GenericField10_Settings])
+SELECT inserted.PasswordListID, N'True;False;;;;;', N'True;False;;;;;', N'False;False;;;;;', N'False;False;;;;;', N'True;True;;;;;', N'True;False;;;;;', N'True;False;;;;;', N'True;False;;;;;', N'False;False;;1;;;;False', N'False;False;;1;;;;False', N'False;False;;1;;;;False', N'False;False;;1;;;;False', N'False;False;;1;;;;False', N'False;False;;1;;;;False', N'False;False;;1;;;;False', N'False;False;;1;;;;False', N'False;False;;1;;;;False', N'False;False;;1;;;;False'
+FROM inserted WHERE NOT EXISTS (SELECT 1 FROM [PasswordListColumnSettings] WHERE PasswordListColumnSettings.PasswordListID = inserted.PasswordListID)
+GO
 CREATE TABLE [UserAccountPolicies] (
   [UserAccountPolicyID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
   [Enabled] bit NULL DEFAULT (1)
@@ -921,7 +929,8 @@ INSERT INTO [EmailTemplates] ([Category], [Enabled], [EmailSubject], [EmailBody]
 INSERT INTO [EmailTemplates] ([Category], [Enabled], [EmailSubject], [EmailBody]) VALUES (N'Password Viewed', 1, N'Password Viewed', N'Hello [ToFirstName],<br /><br />[AdditionalBodyText]')
 INSERT INTO [EmailTemplates] ([Category], [Enabled], [EmailSubject], [EmailBody]) VALUES (N'Self Destruct Message Read', 1, N'Self Destruct Message Read', N'Hello [ToFirstName],<br /><br />[AdditionalBodyText]')
 GO
-INSERT INTO [UserAccounts] ([UserID], [FirstName], [Surname], [EmailAddress], [Enabled]) VALUES (N'SECURITY\admin', N'Security', N'Admin', N'admin@security.test', 1)
+INSERT INTO [UserAccounts] ([UserID], [FirstName], [Surname], [EmailAddress], [Enabled], [PG_IncludeAlphaSpecial], [PG_MinLength], [PG_MaxLength], [PG_LowerCaseChars], [PG_UpperCaseChars], [PG_NumericChars], [PG_SpecialChars], [PG_SpecialCharsText], [PG_BracketCharsText], [PG_PrefixAppendWords], [PG_SeparateWordsWith])
+VALUES (N'SECURITY\admin', N'Security', N'Admin', N'admin@security.test', 1, 1, 12, 16, 1, 1, 1, 1, N'!@#$%^&*', N'', N'A', N'')
 INSERT INTO [UserAccounts] ([UserID], [FirstName], [Surname], [Enabled]) VALUES (N'SECURITY\disabled', N'Disabled', N'User', 0)
 INSERT INTO [SecurityAdmins] ([UserID], [Role_UserAccounts], [Role_EmailTemplates], [Role_SystemSettings], [Role_Reporting]) VALUES (N'SECURITY\admin', 1, 1, 1, 1)
 GO

@@ -115,7 +115,7 @@ static class Translator
         var cur = new List<Tok>();
         int depth = 0;
         string kind = null, prev = null;
-        bool insSrc = false, updSet = false, withMain = false;
+        bool insSrc = false, updSet = false, withMain = false, trigger = false;
         void Flush()
         {
             if (cur.Count > 0) res.Add(cur);
@@ -123,6 +123,7 @@ static class Translator
         }
         foreach (var t in toks)
         {
+            if (trigger) { cur.Add(t); continue; }   // a CREATE TRIGGER runs to the end of its batch
             if (t.Kind == K.Sym && t.Text == "(") depth++;
             if (t.Kind == K.Sym && t.Text == ")") depth--;
             if (depth == 0 && t.Kind == K.Sym && t.Text == ";") { Flush(); continue; }
@@ -150,6 +151,7 @@ static class Translator
             }
             kind ??= t.Kind == K.Word ? t.Text.ToLowerInvariant() : "?";
             cur.Add(t);
+            trigger = kind == "create" && cur.Count == 2 && t.Text.Equals("trigger", StringComparison.OrdinalIgnoreCase);
             prev = t.Kind == K.Word ? t.Text.ToLowerInvariant() : t.Text;
         }
         Flush();
@@ -192,6 +194,20 @@ static class Translator
         "smallmoney" => "numeric(10,4)",
         _ => throw new TdsError(2715, $"Column, parameter, or variable: cannot find data type {name}."),
     };
+
+    // CREATE TRIGGER name ON table AFTER|FOR INSERT AS statements: a PostgreSQL statement-level trigger whose function
+    // runs the statements, with the rows inserted as the transition table "inserted"
+    static Stmt Trigger(List<Tok> t, Stmt st)
+    {
+        int body = t.FindIndex(x => x.Kind == K.Word && x.Text.Equals("as", StringComparison.OrdinalIgnoreCase));
+        string when = string.Join(" ", t.Skip(5).Take(body - 5).Select(x => x.Text.ToLowerInvariant()));
+        if (body < 0 || !t[3].Text.Equals("on", StringComparison.OrdinalIgnoreCase) || when is not ("after insert" or "for insert"))
+            throw new TdsError(50000, "The stand-in carries CREATE TRIGGER name ON table AFTER INSERT AS statements only.");
+        string name = Ident(t[2].Text), statements = string.Join("; ", Split(t.Skip(body + 1).ToList()).Select(s => Translate(s).Sql));
+        st.Sql = $"CREATE FUNCTION {name}() RETURNS trigger LANGUAGE plpgsql AS $tds$BEGIN {statements}; RETURN NULL; END$tds$; " +
+                 $"CREATE TRIGGER {name} AFTER INSERT ON {Ident(t[4].Text)} REFERENCING NEW TABLE AS inserted FOR EACH STATEMENT EXECUTE FUNCTION {name}()";
+        return st;
+    }
 
     public static Stmt Translate(List<Tok> t)
     {
@@ -238,6 +254,7 @@ static class Translator
             st.SetValue = t.Count > 2 ? t[^1].Text.ToLowerInvariant() : "";
             return st;
         }
+        if (st.Verb == "create" && W(1) == "trigger") return Trigger(t, st);
         bool ddl = st.Verb == "create" && W(1) == "table", hasUnion = false, unionOrder = false;
         var o = new List<string>();
         var limits = new Dictionary<int, string>();   // paren depth of a SELECT TOP -> LIMIT text

@@ -8,7 +8,7 @@ Imports Org.BouncyCastle.Crypto.Paddings
 Imports Org.BouncyCastle.Crypto.Parameters
 
 ''' <summary>Starts the API with ./run.sh api, writes the test data before its first request (it reads
-''' SystemSettings at start), and stops it after the tests.</summary>
+''' SystemSettings at start), then the web site (./run.sh web) that writes some of the data the API reads; stops both after the tests.</summary>
 Public Class Api
     Implements IDisposable
 
@@ -22,12 +22,13 @@ Public Class Api
     Public Const User As String = "SECURITY\apitest"
     Public Shared ReadOnly Run As String = Guid.NewGuid().ToString("N").Substring(0, 8)
     Public ListID, GeneratorID, ScriptID As Integer
-    Private ReadOnly process As Process
+    Private ReadOnly process As Process, web As Site
     Private Shared ReadOnly Http As New HttpClient With {.BaseAddress = New Uri(Root), .Timeout = TimeSpan.FromMinutes(3)}
 
     Public Sub New()
         process = Start("bash", "run.sh api", Port)
         Seed()
+        web = New Site()
     End Sub
 
     Private Sub Seed()
@@ -36,23 +37,22 @@ Public Class Api
                 Encrypt("GodMode¿" & SystemKey), Encrypt(HostsKey), Encrypt(GeneratorKey))
         Dim policy = Execute("insert into passwordstrengthpolicies (policyname, policydescription, calculationweightings, compliancemandatory, passwordstrengthcompliance, preferredpasswordlength) " &
                              "values ('API tests', '', '1;1;1;1;1', false, 0, 12) returning passwordstrengthpolicyid")
-        GeneratorID = Execute("insert into passwordgenerators (generatorname, pg_minlength, pg_maxlength, pg_lowercasechars, pg_uppercasechars, pg_numericchars, pg_specialchars, pg_includealphaspecial, " &
+        GeneratorID = Execute("insert into passwordgenerators (generatorname, generatordescription, pg_minlength, pg_maxlength, pg_lowercasechars, pg_uppercasechars, pg_numericchars, pg_specialchars, pg_includealphaspecial, " &
                               "pg_specialcharstext, pg_bracketcharstext, pg_excludechars, pg_pattern, pg_prefixappendwords, pg_separatewordswith, pg_numberofwords, pg_maximumwordlength) " &
-                              "values ('API tests', 12, 16, true, true, true, false, true, '', '', '', '', 'A', '', 0, 0) returning passwordgeneratorid")
+                              "values ('API tests', '', 12, 16, true, true, true, false, true, '', '', '', '', 'A', '', 0, 0) returning passwordgeneratorid")
         ListID = Execute("insert into passwordlists (passwordlist, description, treepath, allowexport, passwordstrengthpolicyid, passwordgeneratorid, passwordresetenabled, passwordresetschedule, addDaysToExpiryDate) " &
                          "values ($1, 'seeded', '\', true, $2, $3, true, '00:00', 0) returning passwordlistid", "API tests " & Run, policy, GeneratorID)
         ListSettings("True:True:True:True:False:False")
-        Execute("insert into treeviewstate (passwordlistid, parentlistid) values ($1, 0)", ListID)
         Dim field = "False;False;;1;;;;False"
         Execute("insert into passwordlistcolumnsettings (passwordlistid, username_settings, description_settings, accounttype_settings, url_settings, password_settings, passwordstrength_settings, expirydate_settings, notes_settings, " &
                 String.Join(", ", Enumerable.Range(1, 10).Select(Function(n) "genericfield" & n & "_settings")) & ") values ($1, 'True;False', 'True;False', 'True;False', 'True;False', 'True;True', 'True', 'True;False', 'True;False'" &
                 String.Concat(Enumerable.Repeat(", '" & field & "'", 10)) & ")", ListID)
+        ' Into the tree after its column settings, as the API adds a list (a list placed there without them gets the defaults).
+        Execute("insert into treeviewstate (passwordlistid, parentlistid) values ($1, 0)", ListID)
         Execute("delete from useraccounts where userid = $1", User)
         Execute("insert into useraccounts (userid, firstname, surname, emailaddress, apikey, remotesessionapikey) values ($1, 'Api', 'Tester', 'apitest@example.com', $2, $3)",
                 User, Encrypt(User & "¿" & UserKey), Encrypt(User & "¿" & SessionKey))
-        ' Lists other suites write without these columns get the values a list made by the product has:
-        ' no generator or policy (0), and per-list API calls all off.
-        Execute("update passwordlists set passwordgeneratorid = coalesce(passwordgeneratorid, 0), passwordstrengthpolicyid = coalesce(passwordstrengthpolicyid, 0)")
+        ' Lists other suites write without API rights get per-list API calls all off.
         For Each id In CStr(Execute("select string_agg(passwordlistid::text, ',') from passwordlists where authorisedapicalls is null") & "").Split(",", StringSplitOptions.RemoveEmptyEntries)
             Execute("update passwordlists set authorisedapicalls = $1 where passwordlistid = $2", Encrypt(id & "¿False:False:False:False:False:False"), CInt(id))
         Next
@@ -114,6 +114,7 @@ Public Class Api
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        web.Dispose()
         process.Kill(True)
     End Sub
 

@@ -57,6 +57,62 @@ Public Class ApiTests
         Assert.Contains("Added " & Run, [Call]("GET", "/api/searchpasswordlists?PasswordList=Added " & Run, SystemKey).Body)
     End Sub
 
+    ''' <summary>A list the API adds (copying the settings of another list when given one), with the admin's rights.</summary>
+    Private Shared Function NewList(name As String, Optional copyFrom As Integer = 0) As Integer
+        Dim r = [Call]("POST", "/api/passwordlists", SystemKey, "{""PasswordList"":""" & name & """,""Description"":""d"",""NestUnderFolderID"":""0"",""ApplyPermissionsForUserID"":""SECURITY\\admin"",""Permission"":""A""" &
+                       If(copyFrom = 0, "", ",""CopySettingsFromPasswordListID"":""" & copyFrom & """") & "}")
+        Assert.Equal(HttpStatusCode.Created, r.Status)
+        Return Json(r.Body).GetProperty("PasswordListID").GetInt32()
+    End Function
+
+    ''' <summary>A list the API adds, with a password of the same title, saved by the admin on the web site's list settings page with these fields.</summary>
+    Private Shared Function WebSavedList(name As String, ParamArray fields() As String) As Integer
+        Dim id = NewList(name)
+        [Call]("POST", "/api/passwords", SystemKey, "{""PasswordListID"":""" & id & """,""Title"":""" & name & """,""Password"":""Tr1cky!Secret#77""}")
+        Dim browser As New Browser()
+        browser.OpenListSettings(name)
+        browser.PostBack("/passwords/shared/editpasswordlist.aspx", "SaveButton", fields)
+        Assert.Contains("PasswordListSettingsSaved(", browser.Page)
+        Return id
+    End Function
+
+    <Fact>
+    Public Sub PasswordLists_AListTheApiAddsTakesPasswords()
+        Dim id = NewList("Takes " & Run)
+        For Each title In {"One ", "Two "}
+            Assert.Equal(HttpStatusCode.Created, [Call]("POST", "/api/passwords", SystemKey, "{""PasswordListID"":""" & id & """,""Title"":""" & title & Run & """,""Password"":""Tr1cky!Secret#77""}").Status)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub PasswordLists_TheKeySavedOnTheWebSiteOpensTheListAndItsRemoteDesktopManagerEntry()
+        Dim key = "web-key-" & Run
+        Dim id = WebSavedList("Keyed " & Run, "APIKey", key)
+        Assert.Contains("Keyed " & Run, [Call]("GET", "/api/passwordlists/" & id, key).Body)
+        Assert.Contains("Keyed " & Run, [Call]("GET", "/api/remotedesktopmanager?APIKey=" & key).Body)
+    End Sub
+
+    ''' <summary>The source has a separate password and no API key; the copy takes its settings and column settings, and no default ones besides.</summary>
+    <Fact>
+    Public Sub PasswordLists_SettingsAreCopiedFromAListSavedOnTheWebSite()
+        Dim source = WebSavedList("Source " & Run, "AuthenticationType", "1", "Password", "list-secret", "GenericField1CheckBox", "on", "GenericField1Textbox", "Size")
+        Dim copy = NewList("Copy " & Run, source)
+        Assert.Equal(1, CInt(Execute("select authenticationtype from passwordlists where passwordlistid = $1", copy)))
+        Dim columnSettings = Function(id As Integer) CStr(Execute("select string_agg(genericfield1_settings, '|') from passwordlistcolumnsettings where passwordlistid = $1", id))
+        Assert.StartsWith("True;False;Size;", columnSettings(source))
+        Assert.Equal(columnSettings(source), columnSettings(copy))
+        ' A list saved with no key is left out of the Remote Desktop Manager's key lookup.
+        Assert.Equal(HttpStatusCode.OK, [Call]("GET", "/api/remotedesktopmanager?APIKey=" & SystemKey).Status)
+    End Sub
+
+    <Fact>
+    Public Sub PasswordLists_EverySharedListIsListed()
+        WebSavedList("Listed " & Run)
+        Dim r = [Call]("GET", "/api/passwordlists", SystemKey)
+        Assert.Equal(HttpStatusCode.OK, r.Status)
+        Assert.Equal(CLng(Execute("select count(*) from passwordlists where not privatepasswordlist and not folder")), CLng(Json(r.Body).GetArrayLength()))
+    End Sub
+
     <Fact>
     Public Sub Folders_AddAndGet()
         Dim r = [Call]("POST", "/api/folders", SystemKey, "{""FolderName"":""Folder " & Run & """,""Description"":""f"",""NestUnderFolderID"":""0""}")
@@ -114,6 +170,12 @@ Public Class ApiTests
         Assert.Equal(3, passwords.GetArrayLength())
         Assert.All(passwords.EnumerateArray(), Sub(p) Assert.InRange(p.GetProperty("Password").GetString().Length, 12, 16))
         Assert.Equal(1, Json([Call]("GET", "/api/generatepasswordwebtier?PasswordGeneratorID=" & api.GeneratorID, GeneratorKey).Body).GetArrayLength())
+    End Sub
+
+    <Fact>
+    Public Sub GeneratePasswordWebTier_TheSeededAdminsOwnOptions()
+        Dim password = Json([Call]("GET", "/api/generatepasswordwebtier/SECURITY-admin", GeneratorKey).Body)(0).GetProperty("Password").GetString()
+        Assert.InRange(password.Length, 12, 16)
     End Sub
 
     <Fact>

@@ -72,7 +72,7 @@ public class EditPasswordTests
     /// <summary>Adds a password to a list of its own and the user's favourites (the given settings on each); returns its ID.</summary>
     private static object NewPassword(string title, string list = null, string password = null)
     {
-        object listId = Database.Scalar($"INSERT INTO passwordlists (passwordlist, treepath, passwordstrengthpolicyid) VALUES ('L{title}', '\\Folder', 1) RETURNING passwordlistid");
+        object listId = Database.Scalar($"INSERT INTO passwordlists (passwordlist, treepath, passwordstrengthpolicyid, passwordgeneratorid) VALUES ('L{title}', '\\Folder', 1, 0) RETURNING passwordlistid");
         if (list != null) Database.Scalar($"UPDATE passwordlists SET {list} WHERE passwordlistid = {listId}");
         Database.Scalar($"INSERT INTO passwordlistsacl (passwordlistid, userid, permissions) VALUES ({listId}, 'SECURITY\\admin', 'A')");
         object id = Database.Scalar($"INSERT INTO passwords (title, username, passwordlistid) VALUES ('{title}', 'u{title}', {listId}) RETURNING passwordid");

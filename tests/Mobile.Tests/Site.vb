@@ -120,8 +120,8 @@ Public Module Database
         Execute("delete from passwords where passwordlistid in (9001, 9002)")
         Execute("delete from passwordlistsacl where passwordlistid in (9001, 9002)")
         Execute("delete from passwordlists where passwordlistid in (9001, 9002)")
-        Execute("insert into passwordlists (passwordlistid, passwordlist, description, treepath, imagefilename, folder) values (9001, 'Mobile Servers', 'Servers for the phone', '\', 'servers.png', false), " &
-                "(9002, 'Hidden List', 'Not for the phone', '\', '', false)")
+        Execute("insert into passwordlists (passwordlistid, passwordlist, description, treepath, imagefilename, folder, passwordstrengthpolicyid, passwordgeneratorid) values (9001, 'Mobile Servers', 'Servers for the phone', '\', 'servers.png', false, 1, 0), " &
+                "(9002, 'Hidden List', 'Not for the phone', '\', '', false, 1, 0)")
         Execute("insert into passwordlistsacl (passwordlistid, userid, permissions, mobileaccess) values (9001, $1, 'A', true), (9002, $1, 'A', false)", User)
         Execute("insert into passwords (passwordid, passwordlistid, title, username, description, accounttypeid, deleted, password) values (9101, 9001, 'Mail Server', 'root', 'the mail relay', 0, false, $1), " &
                 "(9102, 9002, 'Hidden', 'x', '', 0, false, $2)", Encrypt("9101¿S3cret!"), Encrypt("9102¿nope"))

@@ -57,8 +57,8 @@ public class TaskTests(Service service)
     [Fact]
     public void GhostedFolderPermissionsAreRemovedAfterAccessChanges()
     {
-        int folder = Insert("INSERT INTO passwordlists (passwordlist, folder, manualfolderpermissions, propagatepermissions) VALUES ($1, true, false, false) RETURNING passwordlistid", "Folder " + Tag);
-        int list = Insert("INSERT INTO passwordlists (passwordlist, folder) VALUES ($1, false) RETURNING passwordlistid", "List " + Tag);
+        int folder = Insert("INSERT INTO passwordlists (passwordlist, folder, manualfolderpermissions, propagatepermissions, passwordstrengthpolicyid, passwordgeneratorid) VALUES ($1, true, false, false, 1, 0) RETURNING passwordlistid", "Folder " + Tag);
+        int list = Insert("INSERT INTO passwordlists (passwordlist, folder, passwordstrengthpolicyid, passwordgeneratorid) VALUES ($1, false, 1, 0) RETURNING passwordlistid", "List " + Tag);
         service.Exec("INSERT INTO treeviewstate (parentlistid, passwordlistid) VALUES (0, $1), ($1, $2)", folder, list);
         int ghost = Insert("INSERT INTO passwordlistsacl (passwordlistid, permissions, userid) VALUES ($1, 'V', 'SECURITY\\ghost') RETURNING passwordlistaclid", folder);
         service.Exec("INSERT INTO passwordlistsacl (passwordlistid, permissions, userid) VALUES ($1, 'A', 'SECURITY\\kept'), ($2, 'A', 'SECURITY\\kept')", folder, list);
@@ -79,7 +79,7 @@ public class TaskTests(Service service)
     [Fact]
     public void TimeBasedAccessToPasswordListsIsRemoved()
     {
-        int list = Insert("INSERT INTO passwordlists (passwordlist) VALUES ($1) RETURNING passwordlistid", "Timed " + Tag);
+        int list = Insert("INSERT INTO passwordlists (passwordlist, passwordstrengthpolicyid, passwordgeneratorid) VALUES ($1, 1, 0) RETURNING passwordlistid", "Timed " + Tag);
         int acl = Insert("INSERT INTO passwordlistsacl (passwordlistid, permissions, userid, accessexpiresat) VALUES ($1, 'V', 'SECURITY\\timed', $2) RETURNING passwordlistaclid", list, MinutesAgo(1));
         Assert.True(Gone("passwordlistsacl", "passwordlistaclid", acl));
         Assert.Equal(1, service.Count("auditing WHERE activity = 'Access Removed' AND passwordlistid = $1", list));
@@ -88,7 +88,7 @@ public class TaskTests(Service service)
     [Fact]
     public void TimeBasedAccessToPasswordsIsRemoved()
     {
-        int list = Insert("INSERT INTO passwordlists (passwordlist) VALUES ($1) RETURNING passwordlistid", "Timed " + Tag);
+        int list = Insert("INSERT INTO passwordlists (passwordlist, passwordstrengthpolicyid, passwordgeneratorid) VALUES ($1, 1, 0) RETURNING passwordlistid", "Timed " + Tag);
         int password = Insert("INSERT INTO passwords (passwordlistid, title) VALUES ($1, 'Timed') RETURNING passwordid", list);
         int acl = Insert("INSERT INTO passwordsacl (passwordid, permissions, userid, accessexpiresat) VALUES ($1, 'V', 'SECURITY\\timed', $2) RETURNING passwordaclid", password, MinutesAgo(1));
         Assert.True(Gone("passwordsacl", "passwordaclid", acl));

@@ -31,7 +31,7 @@ Public Class AddPasswordTests
     Public Sub ChoosingAFolderListsThePrivilegedAccountsKeptInsideIt()
         Dim tag As String = Guid.NewGuid().ToString("N").Substring(0, 8)
         Dim NewList = Function(name As String, isFolder As Integer, parent As Integer) As Integer
-                          Dim listId = Id("INSERT INTO passwordlists (passwordlist, folder) VALUES ('" & name & tag & "', " & isFolder & "::boolean) RETURNING passwordlistid")
+                          Dim listId = Id("INSERT INTO passwordlists (passwordlist, folder, passwordstrengthpolicyid, passwordgeneratorid) VALUES ('" & name & tag & "', " & isFolder & "::boolean, 1, 0) RETURNING passwordlistid")
                           If parent > 0 Then Database.Scalar("INSERT INTO treeviewstate (parentlistid, passwordlistid) VALUES (" & parent & ", " & listId & ")")
                           Return listId
                       End Function

@@ -20,18 +20,12 @@ Public Class EditListAndAddPasswordTests
         Dim title As String = "EditList-" & Guid.NewGuid().ToString("N").Substring(0, 8)
         ' The page needs a generator, each with a description (as the generators page writes it; a row added elsewhere may lack one).
         Database.Scalar("UPDATE passwordgenerators SET generatordescription = '' WHERE generatordescription IS NULL; INSERT INTO passwordgenerators (generatorname, generatordescription) SELECT 'Default', '' WHERE NOT EXISTS (SELECT 1 FROM passwordgenerators)")
-        listId = CInt(Database.Scalar($"INSERT INTO passwordlists (passwordlist, description, treepath, passwordstrengthpolicyid, passwordresetschedule, authorisedapicalls) VALUES ('L{title}', 'about {title}', '\L{title}', 1, '00:00', decode('128f560f875071e5b831a5653de13af21c58c232ad9df8029bf62bb69ae664854587dcb1dfd370620ac876c1e803877e4edae8f37cf67fa04db218e0d00ab564a440a307560554356cbfe56aa081b205025541aa569062ab539a2c0717985834', 'hex')) RETURNING passwordlistid"))
+        listId = CInt(Database.Scalar($"INSERT INTO passwordlists (passwordlist, description, treepath, passwordstrengthpolicyid, passwordgeneratorid, passwordresetschedule, authorisedapicalls) VALUES ('L{title}', 'about {title}', '\L{title}', 1, 0, '00:00', decode('128f560f875071e5b831a5653de13af21c58c232ad9df8029bf62bb69ae664854587dcb1dfd370620ac876c1e803877e4edae8f37cf67fa04db218e0d00ab564a440a307560554356cbfe56aa081b205025541aa569062ab539a2c0717985834', 'hex')) RETURNING passwordlistid"))
         Database.Scalar($"INSERT INTO passwordlistsacl (passwordlistid, userid, permissions) VALUES ({listId}, 'SECURITY\admin', 'A'); INSERT INTO passwordlistcolumns (passwordlistid) VALUES ({listId});
             INSERT INTO passwordlistcolumnsettings (passwordlistid, username_settings, genericfield1_settings) VALUES ({listId}, 'True;True;;;;;;', 'True;False;Colour;1;;;;False');
             INSERT INTO passwords (title, username, passwordlistid) VALUES ('{title}', 'u', {listId})")
-        Database.Scalar("UPDATE useraccounts SET docksettings = 'Zone1:Search Passwords:True' WHERE userid = 'SECURITY\admin'")
         Dim browser As New Browser()
-        browser.Get("/passwords/shared/default.aspx")
-        browser.PostBack("/passwords/shared/default.aspx", "", "SearchPasswordsDock$RadComboBox1", title, "SearchPasswordsDock$SearchButton.x", "1", "SearchPasswordsDock$SearchButton.y", "1")
-        Dim menu = Regex.Match(browser.Page, "__doPostBack\(&#39;([^&]*SearchPasswordsRadMenu)&#39;,&#39;([^&]*)&#39;\)"" class=""rmLink""><img[^>]*/><span class=""rmText"">View Individual Password Permissions<").Groups
-        Assert.True(menu(1).Success)
-        browser.PostBack("/passwords/shared/default.aspx", menu(1).Value, "__EVENTARGUMENT", menu(2).Value)
-        browser.Get(Url)
+        browser.OpenListSettings(title)
         Return browser
     End Function
 

@@ -7,7 +7,7 @@ Public Class HomeSearchTests
     ''' <summary>A list of its own (default strength policy, administrator access) holding one password enabled for resets; opens the home page with every dock shown, on a page long enough for every test's rows.</summary>
     Private Shared Function Seed(ByRef title As String, ByRef listId As Integer) As Integer
         title = "Home-" & Guid.NewGuid().ToString("N").Substring(0, 8)
-        listId = CInt(Database.Scalar($"INSERT INTO passwordlists (passwordlist, treepath, passwordstrengthpolicyid) VALUES ('L{title}', '\L{title}', 1) RETURNING passwordlistid"))
+        listId = CInt(Database.Scalar($"INSERT INTO passwordlists (passwordlist, treepath, passwordstrengthpolicyid, passwordgeneratorid) VALUES ('L{title}', '\L{title}', 1, 0) RETURNING passwordlistid"))
         Database.Scalar($"INSERT INTO passwordlistsacl (passwordlistid, userid, permissions) VALUES ({listId}, 'SECURITY\admin', 'A')")
         Database.Scalar("UPDATE useraccounts SET docksettings = 'Zone1:Search Passwords:True;Zone2:Search Hosts:True;Zone3:Favorite Passwords:True;Zone4:Recent Hosts:True;Zone5:Recent Passwords:True;Zone6:Favorite Password Lists:True', homepage_records = 500 WHERE userid = 'SECURITY\admin'")
         Return CInt(Database.Scalar($"INSERT INTO passwords (title, username, passwordlistid, passwordresetenabled) VALUES ('{title}', 'u{title}', {listId}, true) RETURNING passwordid"))

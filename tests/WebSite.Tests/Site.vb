@@ -53,6 +53,20 @@ Public Class Browser
         Return Send(New HttpRequestMessage(HttpMethod.Post, url) With {.Content = New FormUrlEncodedContent(values)})
     End Function
 
+    ''' <summary>
+    ''' Opens ~/passwords/shared/editpasswordlist.aspx for the list of the password with this title, as a user reaches it: the home
+    ''' page's search finds the password and its row menu chooses the list for the session.
+    ''' </summary>
+    Public Function OpenListSettings(ByVal title As String) As String
+        Database.Scalar("UPDATE useraccounts SET docksettings = 'Zone1:Search Passwords:True' WHERE userid = 'SECURITY\admin'")
+        [Get]("/passwords/shared/default.aspx")
+        PostBack("/passwords/shared/default.aspx", "", "SearchPasswordsDock$RadComboBox1", title, "SearchPasswordsDock$SearchButton.x", "1", "SearchPasswordsDock$SearchButton.y", "1")
+        Dim menu = Regex.Match(Page, "__doPostBack\(&#39;([^&]*SearchPasswordsRadMenu)&#39;,&#39;([^&]*)&#39;\)"" class=""rmLink""><img[^>]*/><span class=""rmText"">View Individual Password Permissions<").Groups
+        Assert.True(menu(1).Success)
+        PostBack("/passwords/shared/default.aspx", menu(1).Value, "__EVENTARGUMENT", menu(2).Value)
+        Return [Get]("/passwords/shared/editpasswordlist.aspx")
+    End Function
+
     Private Function Send(ByVal request As HttpRequestMessage) As String
         Using response As HttpResponseMessage = client.Send(request)
             Status = response.StatusCode

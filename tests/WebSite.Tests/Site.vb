@@ -13,8 +13,10 @@ Public Class Site
         process = Start("bash", "-c ""exec ./run.sh web > ${LOGS:-/tmp/security-logs}/web.log 2>&1""", Port)
     End Sub
 
+    ''' <summary>Stops the site and waits until it is gone, so that a site started next does not find the port still open.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
         process.Kill(True)
+        process.WaitForExit()
     End Sub
 
 End Class

@@ -5,7 +5,7 @@ Public Class RecycleBinTests
     <Fact>
     Public Sub TheBinListsTheListsDeletedPasswordsAndItsRowMenuRestoresOne()
         Dim title As String = "Bin-" & Guid.NewGuid().ToString("N").Substring(0, 8)
-        Dim listId = Database.Scalar($"INSERT INTO passwordlists (passwordlist, treepath, passwordstrengthpolicyid) VALUES ('L{title}', '\L{title}', 1) RETURNING passwordlistid")
+        Dim listId = Database.Scalar($"INSERT INTO passwordlists (passwordlist, treepath, passwordstrengthpolicyid, passwordgeneratorid) VALUES ('L{title}', '\L{title}', 1, 0) RETURNING passwordlistid")
         Dim liveId = Database.Scalar($"INSERT INTO passwordlistsacl (passwordlistid, userid, permissions) VALUES ({listId}, 'SECURITY\admin', 'A'); INSERT INTO passwords (title, passwordlistid) VALUES ('Live{title}', {listId}) RETURNING passwordid")
         Dim deletedId = Database.Scalar($"INSERT INTO passwords (title, username, passwordlistid, deleted) VALUES ('{title}', 'u{title}', {listId}, true) RETURNING passwordid")
         Database.Scalar($"INSERT INTO auditing (activity, auditdate, passwordid, passwordlistid, userid) VALUES ('Password Viewed', now(), {liveId}, {listId}, 'SECURITY\admin'); UPDATE useraccounts SET docksettings = 'Zone1:Search Passwords:True;Zone2:Search Hosts:True;Zone3:Favorite Passwords:True;Zone4:Recent Hosts:True;Zone5:Recent Passwords:True;Zone6:Favorite Password Lists:True', homepage_records = 500 WHERE userid = 'SECURITY\admin'")

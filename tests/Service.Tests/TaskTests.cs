@@ -141,7 +141,7 @@ public class TaskTests(Service service)
         string owner = Owner(), member = "SECURITY\\member" + Tag, guest = "SECURITY\\guest" + Tag, alpha = "Alpha" + Tag, beta = "Beta" + Tag, gamma = "Gamma" + Tag;
         int policy = Insert("INSERT INTO passwordstrengthpolicies (policyname, policydescription, calculationweightings, preferredpasswordlength, minimumlowercasecharacters, minimumuppercasecharacters, " +
                             "minimumnumericcharacters, minimumsymbolcharacters, requiresupperandlowercase, passwordstrengthcompliance) VALUES ($1, '', '25;25;25;25', 12, 1, 1, 1, 1, true, 3) RETURNING passwordstrengthpolicyid", "Strict " + Tag);
-        int list = Insert("INSERT INTO passwordlists (passwordlist, treepath, passwordstrengthpolicyid) VALUES ($1, '\\Reports', $2) RETURNING passwordlistid", "Reports " + Tag, policy);
+        int list = Insert("INSERT INTO passwordlists (passwordlist, treepath, passwordstrengthpolicyid, passwordgeneratorid) VALUES ($1, '\\Reports', $2, 0) RETURNING passwordlistid", "Reports " + Tag, policy);
         int Password(string title, string password, DateTime? expiry)
         {
             int id = Insert("INSERT INTO passwords (passwordlistid, title, username, expirydate, lastupdated) VALUES ($1, $2, 'svc', $3, $4) RETURNING passwordid", list, title, expiry, DateTime.Now);
@@ -179,7 +179,7 @@ public class TaskTests(Service service)
     public void AuditingReportsFollowTheirFiltersAndAnEmptyOneIsNotSentWhenSoSet()
     {
         string owner = Owner();
-        int mine = Insert("INSERT INTO passwordlists (passwordlist) VALUES ($1) RETURNING passwordlistid", "Mine " + Tag), other = Insert("INSERT INTO passwordlists (passwordlist) VALUES ($1) RETURNING passwordlistid", "Other " + Tag);
+        int mine = Insert("INSERT INTO passwordlists (passwordlist, passwordstrengthpolicyid, passwordgeneratorid) VALUES ($1, 1, 0) RETURNING passwordlistid", "Mine " + Tag), other = Insert("INSERT INTO passwordlists (passwordlist, passwordstrengthpolicyid, passwordgeneratorid) VALUES ($1, 1, 0) RETURNING passwordlistid", "Other " + Tag);
         service.Exec("INSERT INTO passwordlistsacl (passwordlistid, permissions, userid) VALUES ($1, 'V', $2)", mine, owner);
         string Audit(string what, string activity, int platform, int? list, int daysAgo)
         {

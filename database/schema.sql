@@ -940,4 +940,7 @@ INSERT INTO [OperatingSystems] ([HostTypeID], [OperatingSystem]) VALUES (1, N'Wi
 INSERT INTO [OperatingSystems] ([HostTypeID], [OperatingSystem]) VALUES (2, N'Debian')
 GO
 INSERT INTO [PasswordStrengthPolicies] ([PolicyName], [PolicyDescription], [MinimumLowerCaseCharacters], [MinimumUpperCaseCharacters], [MinimumNumericCharacters], [MinimumSymbolCharacters], [PreferredPasswordLength], [RequiresUpperAndLowerCase], [CalculationWeightings]) VALUES (N'Default Policy', N'The default password strength policy', 1, 1, 1, 1, 12, 1, N'25;25;25;25')
+-- Generator 1, the one the API falls back to (GetRandomPassword, GetUserPassword); the list settings page needs one to open.
+INSERT INTO [PasswordGenerators] ([GeneratorName], [GeneratorDescription], [PG_IncludeAlphaSpecial], [PG_MinLength], [PG_MaxLength], [PG_LowerCaseChars], [PG_UpperCaseChars], [PG_NumericChars], [PG_SpecialChars], [PG_SpecialCharsText], [PG_BracketCharsText], [PG_PrefixAppendWords], [PG_SeparateWordsWith])
+VALUES (N'Default Generator', N'The default password generator', 1, 12, 16, 1, 1, 1, 1, N'!@#$%^&*', N'', N'A', N'')
 GO

@@ -18,8 +18,8 @@ Public Class EditListAndAddPasswordTests
     ''' </summary>
     Private Shared Function Open(ByRef listId As Integer) As Browser
         Dim title As String = "EditList-" & Guid.NewGuid().ToString("N").Substring(0, 8)
-        ' The page needs a generator, each with a description (as the generators page writes it; a row added elsewhere may lack one).
-        Database.Scalar("UPDATE passwordgenerators SET generatordescription = '' WHERE generatordescription IS NULL; INSERT INTO passwordgenerators (generatorname, generatordescription) SELECT 'Default', '' WHERE NOT EXISTS (SELECT 1 FROM passwordgenerators)")
+        ' The page lists every generator with its description (as the generators page writes it; a row added elsewhere may lack one).
+        Database.Scalar("UPDATE passwordgenerators SET generatordescription = '' WHERE generatordescription IS NULL")
         listId = CInt(Database.Scalar($"INSERT INTO passwordlists (passwordlist, description, treepath, passwordstrengthpolicyid, passwordgeneratorid, passwordresetschedule, authorisedapicalls) VALUES ('L{title}', 'about {title}', '\L{title}', 1, 0, '00:00', decode('128f560f875071e5b831a5653de13af21c58c232ad9df8029bf62bb69ae664854587dcb1dfd370620ac876c1e803877e4edae8f37cf67fa04db218e0d00ab564a440a307560554356cbfe56aa081b205025541aa569062ab539a2c0717985834', 'hex')) RETURNING passwordlistid"))
         Database.Scalar($"INSERT INTO passwordlistsacl (passwordlistid, userid, permissions) VALUES ({listId}, 'SECURITY\admin', 'A'); INSERT INTO passwordlistcolumns (passwordlistid) VALUES ({listId});
             INSERT INTO passwordlistcolumnsettings (passwordlistid, username_settings, genericfield1_settings) VALUES ({listId}, 'True;True;;;;;;', 'True;False;Colour;1;;;;False');

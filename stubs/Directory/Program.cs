@@ -23,7 +23,7 @@ Console.WriteLine($"Directory stand-in listening on 127.0.0.1:{port}, {entries.C
 while (true)
 {
     var client = listener.AcceptTcpClient();
-    new Thread(() => Ldap.Serve(client, entries)) { IsBackground = true }.Start();
+    new Thread(() => { try { Ldap.Serve(client, entries); } catch (IOException) { } }) { IsBackground = true }.Start(); // a client that resets its connection ends only its own
 }
 
 // A BER element: its tag and content; constructed elements list their children.

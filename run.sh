@@ -4,6 +4,7 @@ set -euo pipefail
 cd "$(dirname "$0")"
 export MONO_IOMAP=all DOTNET_CLI_TELEMETRY_OPTOUT=1 DOTNET_NOLOGO=1
 export PATH="$PWD/stubs/vbnc:$PATH"  # Mono compiles the VB CodeFile pages with `vbnc`: the Roslyn wrapper
+export MONO_PATH="$PWD/stubs/NovellLdap/bin/lib"; mkdir -p "$MONO_PATH"  # Mono's LDAP client with its closing of a connection mended (stubs/NovellLdap)
 LOGS=${LOGS:-/tmp/security-logs}; mkdir -p "$LOGS"
 # The code turns encrypted bytes into text with the system's default encoding, Windows-1252 on
 # Windows; Mono takes it from an ISO-8859-1 locale.
@@ -22,7 +23,8 @@ site_bin() {
   cp -u stubs/WebHost/bin/Release/WebHost.exe "$site"/*.compiled "$site/bin/" 2>/dev/null || true
 }
 
-build() { dotnet build Security.slnx -c Release -v q -nologo -clp:ErrorsOnly; kendo; copy; }
+build() { dotnet build Security.slnx -c Release -v q -nologo -clp:ErrorsOnly; kendo
+  mono stubs/NovellLdap/bin/Release/NovellLdap.exe /usr/lib/mono/4.5/Novell.Directory.Ldap.dll "$MONO_PATH"; copy; }
 
 # The scripts and styles the mobile views load, from the npm package kendo-ui-core when missing: its jQuery, its flat
 # mobile theme, and as kendo.mobile.min.js its mobile modules and the validator the views call, each module after the

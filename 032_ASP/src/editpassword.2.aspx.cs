@@ -411,7 +411,7 @@ public partial class passwords_Shared_editpassword : System.Web.UI.Page
             using (DirectoryEntry entry = new DirectoryEntry("LDAP://" + FQDN, UserName, Password, AuthenticationTypes.Secure))
             {
                 DirectorySearcher search = new DirectorySearcher(entry);
-                using (search) // closed even when the bind fails: Mono's finalizer of an open LDAP connection aborts its reader thread and the process dies
+                using (search) // closed even when the bind fails
                 {
 
                 if (UserName.Contains("@"))
@@ -559,7 +559,7 @@ public partial class passwords_Shared_editpassword : System.Web.UI.Page
 			using (entry)
 			{
 				DirectorySearcher search = new DirectorySearcher(entry);
-				using (search) // closed even when the bind fails: Mono's finalizer of an open LDAP connection aborts its reader thread and the process dies
+				using (search) // closed even when the bind fails
 				{
 
 				if (UserName.Contains("@"))

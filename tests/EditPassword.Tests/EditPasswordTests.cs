@@ -161,7 +161,7 @@ public class EditPasswordTests
         Assert.Equal(title, Database.Scalar($"SELECT title FROM passwords WHERE passwordid = {id}"));
     }
 
-    /// <summary>Checks whose bind fails close their directory connection: Mono's finalizer of one left open (run by requests that make garbage) kills the site.</summary>
+    /// <summary>Checks whose bind fails close their directory connection, rather than leave it to Mono's finalizer (run by requests that make garbage), and the site keeps serving.</summary>
     [Fact]
     public void TheSiteKeepsServingAfterChecksWhoseBindFails()
     {
@@ -172,6 +172,14 @@ public class EditPasswordTests
             Assert.DoesNotContain(IPGlobalProperties.GetIPGlobalProperties().GetActiveTcpConnections(), c => c.RemoteEndPoint.Port == 389 && c.State == TcpState.Established);
             for (int j = 0; j < 30; j++) Assert.Contains("FavoritePasswordsGrid", browser.Get("/passwords/shared/default.aspx"));
         }
+    }
+
+    /// <summary>Checks of the right password close a connection bound with it: Mono's LDAP client closed its socket under the reader thread, then aborted that thread, and about one close in a hundred killed the site (stubs/NovellLdap).</summary>
+    [Fact]
+    public void TheSiteKeepsServingAfterChecksOfTheRightPassword()
+    {
+        for (int i = 0; i < 100; i++)
+            Assert.Contains("UserName and Password matches", Check("eenabled@security.test", "Ev3-Passw0rd"));
     }
 
     [Fact]

@@ -82,8 +82,11 @@ db() {
     runuser -u postgres -- psql -qc "CREATE ROLE root SUPERUSER LOGIN"
   nohup dotnet stubs/SqlServer/bin/Release/SqlServer.dll --pg "Host=/var/run/postgresql;Username=root;Database=postgres" \
     --create-from database/schema.sql >"$LOGS/db.log" 2>&1 &
-  wait_port 1433
+  echo $! >"$LOGS/db.pid"; wait_port 1433
 }
+# Stops the SQL Server stand-in that db() started (its pid file under LOGS).
+db_stop() { local p; p=$(cat "$LOGS/db.pid" 2>/dev/null) && grep -qs SqlServer "/proc/$p/cmdline" && kill "$p" || true
+  rm -f "$LOGS/db.pid"; sleep 1; }
 
 site() { db; if [ "${NO_BUILD:-}" ]; then copy; else build; fi; LC_ALL=en_US.ISO-8859-1 LD_LIBRARY_PATH="$PWD/$1/bin" exec mono stubs/WebHost/bin/Release/WebHost.exe --root "$1" --port "$2" "${@:3}"; }
 
@@ -101,7 +104,7 @@ case "${1:-}" in
     up 8093 || { nohup dotnet stubs/TwoFactor/bin/Release/TwoFactor.dll --cert "$LOGS/localhost.pem" >"$LOGS/twofactor.log" 2>&1 &
       wait_port 8093; rm -rf "$XDG_CONFIG_HOME/.mono"; cert-sync --quiet --user "$LOGS/localhost.pem"; }
     NO_BUILD=1 site mobile "${PORT:-8082}" ;;
-  db-reset) pkill -f stubs/SqlServer/bin/ || true; sleep 1
+  db-reset) db_stop
     pg_lsclusters -h 2>/dev/null | grep -q online || pg_ctlcluster 15 main start
     runuser -u postgres -- psql -qc "DROP DATABASE IF EXISTS passwordstate WITH (FORCE)"; db ;;
   service) db; [ "${NO_BUILD:-}" ] || build
@@ -109,7 +112,7 @@ case "${1:-}" in
     up 389 || nohup dotnet stubs/Directory/bin/Release/Directory.dll >"$LOGS/directory.log" 2>&1 &
     ss -lun | grep -q '127.0.0.1:514 ' || nohup dotnet stubs/Syslog/bin/Release/Syslog.dll >"$LOGS/syslog-standin.log" 2>&1 &
     LC_ALL=en_US.ISO-8859-1 MONO_EVENTLOG_TYPE=local:$LOGS/eventlog exec mono 006_PasswordstateService/src/bin/Release/006_PasswordstateService.exe ;;
-  test) build; pkill -f stubs/SqlServer/bin/ || true; sleep 1
+  test) build; db_stop
     # The tests start from a database made anew from database/schema.sql.
     pg_lsclusters -h 2>/dev/null | grep -q online || pg_ctlcluster 15 main start
     runuser -u postgres -- psql -qc "DROP DATABASE IF EXISTS passwordstate WITH (FORCE)"

@@ -17,7 +17,6 @@ Imports Passwordstate.FeaturePermission
 
 Partial Class preferences_default
     Inherits System.Web.UI.Page
-    Implements System.Web.SessionState.IRequiresSessionState
 
     Public Sub New()
     End Sub

@@ -3,8 +3,9 @@ Imports Telerik.Web.UI
 
 ' Page members the code-behind names that are not in the part: the tree-view item and the
 ' ignored-URL grid's row binding (the row menu's Delete item carries "SettingID¿URL", as
-' RadMenu1_ItemClick reads it).
+' RadMenu1_ItemClick reads it); and the session it reads.
 Partial Class preferences_default
+    Implements System.Web.SessionState.IRequiresSessionState
 
     Protected Sub RadGrid1_ItemDataBound(ByVal sender As Object, ByVal e As GridItemEventArgs) Handles RadGrid1.ItemDataBound
         If TypeOf e.Item Is GridDataItem Then

@@ -184,10 +184,7 @@ namespace PasswordstateService
                     System.Data.OleDb.OleDbDataReader DBCommand_Reader = DBCommand.ExecuteReader();
                     if (DBCommand_Reader.HasRows)
                         while (DBCommand_Reader.Read())
-                        {
                             PermissionChanges = DBCommand_Reader["PermissionChanges"].ToString();
-                            FoldersToProcess = DBCommand_Reader["FoldersToProcess"].ToString();
-                        }
 
                     DBCommand_Reader.Dispose();
                     DBCommand.Dispose();

@@ -4,7 +4,6 @@ Imports Passwordstate
 
 Partial Public Class error_bruteforcelockout
     Inherits System.Web.UI.Page
-    Implements System.Web.SessionState.IRequiresSessionState
 
     Protected ReadOnly Property Profile() As System.Web.Profile.DefaultProfile
         Get

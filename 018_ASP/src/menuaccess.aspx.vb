@@ -1,9 +1,8 @@
 Imports System.Web
 Imports Passwordstate
 
-Partial Public Class admin_systemsettings_menuaccess
+Partial Class admin_systemsettings_menuaccess
     Inherits System.Web.UI.Page
-    Implements System.Web.SessionState.IRequiresSessionState
 
     ''' <summary>
     ''' These fields must match the control IDs in the page markup. WithEvents is what lets the

@@ -9,6 +9,5 @@ Imports System.Web
 ''' </summary>
 Public Class passwords_shared_viewlinkedpasswords
     Inherits System.Web.UI.Page
-    Implements System.Web.SessionState.IRequiresSessionState
 
 End Class

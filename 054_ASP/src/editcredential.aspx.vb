@@ -3,7 +3,6 @@ Imports Telerik.Web.UI
 
 Public Class remotesessionlauncher_editcredential
     Inherits System.Web.UI.Page
-    Implements System.Web.SessionState.IRequiresSessionState
 
     Protected WithEvents litHead As System.Web.UI.WebControls.Literal
     Protected WithEvents RadCodeBlock1 As Telerik.Web.UI.RadCodeBlock

@@ -3,7 +3,6 @@ Imports System.Web.UI
 
 Partial Public Class passwords_hosts_edit
     Inherits System.Web.UI.Page
-    Implements System.Web.SessionState.IRequiresSessionState
 
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         

@@ -4,7 +4,7 @@ Imports System.Security.Cryptography
 Imports System.Text
 
 
-Partial Public Class admin_encryptionkeys_keyrotation2
+Partial Class admin_encryptionkeys_keyrotation2
     Inherits System.Web.UI.Page
 
     Protected WithEvents Head1 As System.Web.UI.HtmlControls.HtmlHead

@@ -36,8 +36,8 @@ Public Class passwords_shared_provideaccessreason_aspx
     Private Function __BuildControl__control2() As HtmlLink
         Dim ctrl As New HtmlLink()
         ctrl.Href = "~/App_Themes/stylesheet-7721.css"
-        CType(ctrl, IAttributeAccessor).SetAttribute("rel", "stylesheet")
-        CType(ctrl, IAttributeAccessor).SetAttribute("type", "text/css")
+        ctrl.SetAttribute("rel", "stylesheet")
+        ctrl.SetAttribute("type", "text/css")
         Return ctrl
     End Function
 
@@ -266,12 +266,12 @@ Public Class passwords_shared_provideaccessreason_aspx
         Dim ctrl As New HtmlGenericControl("div")
         CopyClipboard = ctrl
         ctrl.ID = "CopyClipboard"
-        CType(ctrl, IAttributeAccessor).SetAttribute("class", "multiple")
-        CType(ctrl, IAttributeAccessor).SetAttribute("clipValue", "")
-        CType(ctrl, IAttributeAccessor).SetAttribute("commandargument", "Password¿Filler_So_Split_Works_In_Clipboard.js")
-        CType(ctrl, IAttributeAccessor).SetAttribute("passwordvalue", "")
-        CType(ctrl, IAttributeAccessor).SetAttribute("title", "Copy to clipboard")
-        CType(ctrl, IAttributeAccessor).SetAttribute("style", "margin-left: 5px;")
+        ctrl.SetAttribute("class", "multiple")
+        ctrl.SetAttribute("clipValue", "")
+        ctrl.SetAttribute("commandargument", "Password¿Filler_So_Split_Works_In_Clipboard.js")
+        ctrl.SetAttribute("passwordvalue", "")
+        ctrl.SetAttribute("title", "Copy to clipboard")
+        ctrl.SetAttribute("style", "margin-left: 5px;")
         Return ctrl
     End Function
 
@@ -612,7 +612,7 @@ Public Class passwords_shared_provideaccessreason_aspx
         Dim ctrl As New HtmlInputHidden()
         hiddenPasswordField = ctrl
         ctrl.ID = "hiddenPasswordField"
-        CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
+        ctrl.SetAttribute("type", "hidden")
         Return ctrl
     End Function
 
@@ -621,7 +621,7 @@ Public Class passwords_shared_provideaccessreason_aspx
         Dim ctrl As New HtmlInputHidden()
         hidingClass = ctrl
         ctrl.ID = "hidingClass"
-        CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
+        ctrl.SetAttribute("type", "hidden")
         Return ctrl
     End Function
 
@@ -630,7 +630,7 @@ Public Class passwords_shared_provideaccessreason_aspx
         Dim ctrl As New HtmlInputHidden()
         DomainorHostField = ctrl
         ctrl.ID = "DomainorHostField"
-        CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
+        ctrl.SetAttribute("type", "hidden")
         Return ctrl
     End Function
 
@@ -692,7 +692,7 @@ Public Class passwords_shared_provideaccessreason_aspx
         Dim ctrl As New HtmlGenericControl("div")
         PopUpMessage = ctrl
         ctrl.ID = "PopUpMessage"
-        CType(ctrl, IAttributeAccessor).SetAttribute("class", "popupmessage")
+        ctrl.SetAttribute("class", "popupmessage")
         Return ctrl
     End Function
 

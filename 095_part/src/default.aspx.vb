@@ -7,7 +7,7 @@ Imports System.Text
 Imports System.Web
 Imports Passwordstate
 
-Partial Public Class passwords_hosts_default
+Partial Class passwords_hosts_default
     Inherits System.Web.UI.Page
     Implements System.Web.SessionState.IRequiresSessionState
 

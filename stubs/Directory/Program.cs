@@ -1,7 +1,7 @@
 // Directory stand-in (stubs/Directory): an LDAP v3 server (no TLS) for the Active Directory
 // callers, answering from its own data, an LDIF file (directory.ldif beside it). A simple bind
 // succeeds when anonymous (no name, no password) or when the password is the userPassword of the
-// entry the name gives (its DN, DOMAIN\sAMAccountName or userPrincipalName); userPassword is never
+// entry the name gives (its DN, sAMAccountName, DOMAIN\sAMAccountName or userPrincipalName); userPassword is never
 // returned by a search. It answers searches (base, one-level and subtree scope; and/or/not, equality,
 // substring, presence and ordering filters, compared without case) with the entries' requested
 // attributes; each entry also has distinguishedName. Other requests get an error.
@@ -140,7 +140,7 @@ static class Ldap
     {
         string name = request[1].Text, password = request[2].Tag == 0x80 ? request[2].Text : null, account = name[(name.IndexOf('\\') + 1)..];
         if (name == "" && password == "") return true;
-        return password != "" && entries.Any(e => (Norm(e.Dn) == Norm(name) || Values(e, "sAMAccountName").Contains(account, StringComparer.OrdinalIgnoreCase) && name.Contains('\\')
+        return password != "" && entries.Any(e => (Norm(e.Dn) == Norm(name) || Values(e, "sAMAccountName").Contains(account, StringComparer.OrdinalIgnoreCase)
             || Values(e, "userPrincipalName").Contains(name, StringComparer.OrdinalIgnoreCase)) && Values(e, "userPassword").Contains(password));
     }
 

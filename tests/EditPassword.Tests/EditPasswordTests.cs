@@ -45,10 +45,12 @@ public class EditPasswordTests
         Assert.Equal(1L, Database.Scalar($"SELECT COUNT(*) FROM auditing WHERE activity = '{activity}' AND description LIKE '%''{title}''%'"));
     }
 
-    [Fact]
-    public void TheCheckConfirmsAMatchingPasswordInTheDirectory()
+    [Theory]
+    [InlineData("eenabled@security.test")]
+    [InlineData("SECURITY\\eenabled")]
+    public void TheCheckConfirmsAMatchingPasswordInTheDirectory(string userName)
     {
-        string page = Check("eenabled@security.test", "Ev3-Passw0rd");
+        string page = Check(userName, "Ev3-Passw0rd");
         Assert.Contains("ShowVerifyStatus('UserName and Password matches');", page);
         Assert.Contains("checkpassword_ok.png", page);
     }

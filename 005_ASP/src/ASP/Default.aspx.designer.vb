@@ -36,8 +36,8 @@ Partial Public Class preferences_default_aspx
     Private Function __BuildControl__control2() As System.Web.UI.HtmlControls.HtmlLink
         Dim __ctrl As System.Web.UI.HtmlControls.HtmlLink = New System.Web.UI.HtmlControls.HtmlLink()
         __ctrl.Href = "~/App_Themes/stylesheet-7721.css"
-        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("rel", "stylesheet")
-        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("type", "text/css")
+        __ctrl.SetAttribute("rel", "stylesheet")
+        __ctrl.SetAttribute("type", "text/css")
         Return __ctrl
     End Function
 

@@ -1,0 +1,4 @@
+' The page reads Session: the compiled page class gets it through its base, as a generated page class would.
+Partial Class error_bruteforcelockout
+    Implements System.Web.SessionState.IRequiresSessionState
+End Class

@@ -217,6 +217,36 @@ namespace Telerik.Web.UI
         public bool ShowChooser { get; set; }
     }
 
-    /// <summary>Registered by the App_Browsers file as the page adapter; keeps the page state as ASP.NET does.</summary>
-    public class RadHiddenFieldPageStateCompression : System.Web.UI.Adapters.PageAdapter { }
+    /// <summary>Registered by the App_Browsers file as every page's adapter: the page keeps its state in its hidden
+    /// field, GZip-compressed.</summary>
+    public class RadHiddenFieldPageStateCompression : System.Web.UI.Adapters.PageAdapter
+    {
+        public override PageStatePersister GetStatePersister() => new CompressedPersister(Page);
+
+        // The view and control state go into the page's hidden field as the GZip-compressed bytes of their serialized
+        // form (the page's own formatter then signs them there); a postback's are decompressed and deserialized back.
+        class CompressedPersister : HiddenFieldPageStatePersister
+        {
+            public CompressedPersister(Page page) : base(page) { }
+
+            public override void Load()
+            {
+                base.Load();
+                if (!(ViewState is byte[] compressed)) return;
+                var state = (Pair)new ObjectStateFormatter().Deserialize(new System.IO.Compression.GZipStream(new System.IO.MemoryStream(compressed), System.IO.Compression.CompressionMode.Decompress));
+                ViewState = state.First;
+                ControlState = state.Second;
+            }
+
+            public override void Save()
+            {
+                var compressed = new System.IO.MemoryStream();
+                using (var gzip = new System.IO.Compression.GZipStream(compressed, System.IO.Compression.CompressionMode.Compress))
+                    new ObjectStateFormatter().Serialize(gzip, new Pair(ViewState, ControlState));
+                ViewState = compressed.ToArray();
+                ControlState = null;
+                base.Save();
+            }
+        }
+    }
 }

@@ -4,6 +4,7 @@
 // authentication: LOGON_USER/AUTH_USER/REMOTE_USER, AUTH_TYPE "Negotiate", and Context.User.
 // --app <path>=<dir> adds another application of the same site, as one IIS site holds the web site
 // and the API: requests under <path> go to the site in <dir>, which sees the whole URL.
+// Pages get the control adapters of the site's App_Browsers files, as ASP.NET under IIS gives them.
 // Usage: mono WebHost.exe --root <site dir> --port <n> [--user <DOMAIN\name>] [--app <path>=<dir>]
 using System;
 using System.Collections.Generic;
@@ -16,6 +17,7 @@ using System.Security.Principal;
 using System.Text;
 using System.Threading;
 using System.Web;
+using System.Web.Configuration;
 using System.Web.Hosting;
 using Microsoft.Win32.SafeHandles;
 
@@ -184,6 +186,7 @@ namespace WebHost
         {
             User = user;
             if (user != null) HttpApplication.RegisterModule(typeof(SignInModule));
+            HttpCapabilitiesBase.BrowserCapabilitiesProvider = new AppBrowsersCapabilities();
         }
 
         public Response Process(Request req)
@@ -193,6 +196,14 @@ namespace WebHost
             if (!wr.Done.WaitOne(TimeSpan.FromMinutes(10))) wr.Res.Status = 504;
             return wr.Res;
         }
+    }
+
+    /// <summary>A request's browser capabilities as ASP.NET makes them from the site's App_Browsers files, control adapters
+    /// included: Mono's default provider keeps only their capabilities, so no page would get the adapter a site assigns.</summary>
+    public class AppBrowsersCapabilities : HttpCapabilitiesProvider
+    {
+        public override HttpBrowserCapabilities GetBrowserCapabilities(HttpRequest request) =>
+            (HttpBrowserCapabilities)HttpCapabilitiesBase.GetConfigCapabilities(null, request);
     }
 
     /// <summary>Sets Context.User to the host's Windows user, as IIS's Windows authentication does.</summary>

@@ -37,6 +37,9 @@ public class Browser
     private readonly HttpClient client = new(new HttpClientHandler { AllowAutoRedirect = false, CookieContainer = new CookieContainer() }) { BaseAddress = new Uri("http://127.0.0.1:" + Site.Port), Timeout = TimeSpan.FromMinutes(2) };
     public string Page;
 
+    /// <summary>Names itself as a browser does: the site's browser definitions (App_Browsers) match its User-Agent.</summary>
+    public Browser() => client.DefaultRequestHeaders.UserAgent.ParseAdd("Mozilla/5.0 (X11; Linux x86_64; rv:115.0) Gecko/20100101 Firefox/115.0");
+
     public string Get(string url) => Send(new HttpRequestMessage(HttpMethod.Get, url));
 
     public string PostBack(string url, string eventTarget, params string[] fields)

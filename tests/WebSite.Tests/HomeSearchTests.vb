@@ -29,6 +29,23 @@ Public Class HomeSearchTests
     End Sub
 
     <Fact>
+    Public Sub ThePageStateRoundTripsCompressedThroughThePageAdapter()
+        ' 083's page adapter (App_Browsers) keeps a browser's page state compressed in __VIEWSTATE, shorter than that of a
+        ' request no browser definition matches (no User-Agent); a search postback reads it back: the title set on the first load.
+        Dim title As String = Nothing, listId As Integer
+        Seed(title, listId)
+        Dim state = Function(page As String) Regex.Match(page, "id=""__VIEWSTATE"" value=""([^""]*)""").Groups(1).Value.Length
+        Dim titleLabel = Function(page As String) Regex.Match(page, "<span id=""TitleLabel""[^>]*>([^<]+)<").Groups(1).Value
+        Dim browser As New Browser()
+        Dim first As String = browser.Get(Url)
+        Assert.True(state(first) < state(New Browser(userAgent:=Nothing).Get(Url)))
+        browser.PostBack(Url, "", "SearchPasswordsDock$RadComboBox1", title, "SearchPasswordsDock$SearchButton.x", "1", "SearchPasswordsDock$SearchButton.y", "1")
+        Assert.Matches("SearchPasswordsRadMenu[\s\S]*" & title, browser.Page)
+        Assert.NotEqual("", titleLabel(first))
+        Assert.Equal(titleLabel(first), titleLabel(browser.Page))
+    End Sub
+
+    <Fact>
     Public Sub RevealingAValueIsAuditedAndMailedToTheSubscribers()
         Dim title As String = Nothing, listId As Integer
         Dim id As Integer = Seed(title, listId)

@@ -34,6 +34,11 @@ Public Class Browser
     Public Status As HttpStatusCode
     Public Location As String
 
+    ''' <summary>Names itself as a browser does: the site's browser definitions (App_Browsers) match its User-Agent.</summary>
+    Public Sub New(Optional ByVal userAgent As String = "Mozilla/5.0 (X11; Linux x86_64; rv:115.0) Gecko/20100101 Firefox/115.0")
+        If userAgent IsNot Nothing Then client.DefaultRequestHeaders.UserAgent.ParseAdd(userAgent)
+    End Sub
+
     Public Function [Get](ByVal url As String) As String
         Return Send(New HttpRequestMessage(HttpMethod.Get, url))
     End Function

@@ -1,14 +1,12 @@
-''' <summary>The Active Directory domains the site knows (ADDomains), as the API's Common queries them.</summary>
+''' <summary>The Active Directory domains the site knows (ADDomains), the API's Common queries.</summary>
 Partial Public Class ActiveDirectory
 
-    Private Const Domains As String = "SELECT ADDomains.*, PA1.UserName AS PAReadUserID FROM [ADDomains] INNER JOIN [PrivilegedAccounts] PA1 ON PA1.PrivilegedAccountID = ADDomains.PAReadID "
-
     Public Shared Function QueryADDomainByNetBIOSName(ByVal ADDomainNetBIOS As String) As DataTable
-        Return Database.Query(Domains & "WHERE (ADDomains.ADDomainNetBIOS = @p0)", ADDomainNetBIOS)
+        Return PasswordstateAPI.Common.QueryADDomainByNetBIOSName(ADDomainNetBIOS)
     End Function
 
     Public Shared Function QueryADDomainByFQDN(ByVal FQDN As String) As DataTable
-        Return Database.Query(Domains & "WHERE (ADDomains.FQDN = @p0)", FQDN)
+        Return PasswordstateAPI.Common.QueryADDomainByFQDN(FQDN)
     End Function
 
     ''' <summary>A domain's FQDN with the privileged account that reads it (user name and password in plain text).</summary>

@@ -2,8 +2,8 @@ Partial Public Class Authenticate
 
     ''' <summary>
     ''' Counts a failed sign-in in the session; once the count passes FailedLoginThresholdCount
-    ''' within FailedLoginThresholdTime minutes (or at once when the count is 0), the security
-    ''' administrators with the user-accounts role get a "Failed Login Attempt" e-mail.
+    ''' within FailedLoginThresholdTime minutes (or at once when the count is 0), the API's
+    ''' Common.SendFailedLoginAttemptAlert mails the security administrators with the user-accounts role.
     ''' </summary>
     Public Shared Sub SendFailedLoginAttemptAlert(ByVal strUserID As String, ByVal LoginType As String)
         Dim settings As DataRow = SystemSetting.Settings()
@@ -22,12 +22,8 @@ Partial Public Class Authenticate
         End If
         If Not blnSendAlert Then Exit Sub
 
-        Dim strMessage As String = "<strong>UserID:</strong> " & strUserID & "<br /><strong>IP Address:</strong> " & HttpContext.Current.Request.UserHostAddress & "<br /><strong>Login Type:</strong> " & LoginType & "<br />"
-        Dim admins As DataTable = Database.Query("SELECT UserAccounts.UserID, UserAccounts.FirstName, UserAccounts.EmailAddress FROM [SecurityAdmins] INNER JOIN [UserAccounts] ON UserAccounts.UserID = SecurityAdmins.UserID WHERE (SecurityAdmins.Role_UserAccounts = 1) " &
-            "UNION SELECT UserAccounts.UserID, UserAccounts.FirstName, UserAccounts.EmailAddress FROM [SecurityAdmins] INNER JOIN [SecurityGroupsMembership] ON SecurityAdmins.SecurityGroupID = SecurityGroupsMembership.SecurityGroupID INNER JOIN [UserAccounts] ON UserAccounts.UserID = SecurityGroupsMembership.UserID WHERE (SecurityAdmins.Role_UserAccounts = 1)")
-        For Each admin As DataRow In admins.Rows
-            Email.QueueEmail("Failed Login Attempt", admin("UserID").ToString(), admin("EmailAddress").ToString(), admin("FirstName").ToString(), strMessage)
-        Next
+        Crypto.LoadApiSettings()
+        PasswordstateAPI.Common.SendFailedLoginAttemptAlert(strUserID, LoginType, PasswordstateAPI.Common.GetIPAddress(), True, session("FirstName") & "", session("Surname") & "")
     End Sub
 
     ''' <summary>

@@ -118,33 +118,16 @@ Partial Public Class Common
         HttpContext.Current.ApplicationInstance.CompleteRequest()
     End Sub
 
-    ''' <summary>Strength 0 (very poor) to 4 (excellent) against a strength policy (ported from the API's Common).</summary>
+    ''' <summary>Strength 0 (very poor) to 4 (excellent) against a strength policy: the API's Common.GetPasswordStrength.</summary>
     Public Shared Function GetPasswordStrength(ByVal strPassword As String, ByVal strWeightings As String, ByVal intPreferredPasswordLength As Integer, ByVal intMinLowerCaseChars As Integer, ByVal intMinimumNumericCharacters As Integer, ByVal intMinimumSymbolCharacters As Integer, ByVal intMinUpperCaseChars As Integer, ByVal boolRequiresUpperAndLowerCaseCharacters As Boolean) As Integer
-        Dim weight As Integer() = strWeightings.Split(";"c).Select(Function(w) CInt(w)).ToArray()
-        Dim count = Function(pattern As String) If(String.IsNullOrEmpty(strPassword), 0, Regex.Matches(strPassword, pattern).Count)
-        Dim ratio As Double = Math.Min(strPassword.Length / intPreferredPasswordLength, 1)
-        Dim strength As Decimal = CDec(ratio * weight(0))
-        strength += If(intMinimumNumericCharacters > 0, If(count("[0-9]") >= intMinimumNumericCharacters, weight(1), 0), ratio * weight(1))
-        If boolRequiresUpperAndLowerCaseCharacters Then
-            Dim lower As Integer = count("[a-z]"), upper As Integer = count("[A-Z]")
-            If (lower > 0 Or upper > 0) AndAlso lower >= intMinLowerCaseChars AndAlso upper >= intMinUpperCaseChars Then strength += weight(2)
-        Else
-            strength += CDec(ratio * weight(2))
-        End If
-        strength += If(intMinimumSymbolCharacters > 0, If(count("[^a-z,A-Z,0-9,\x20]") >= intMinimumSymbolCharacters, weight(3), 0), ratio * weight(3))
-        Return CInt(Math.Floor(strength / 100 * 4))
+        Return PasswordstateAPI.Common.GetPasswordStrength(strPassword, strWeightings, intPreferredPasswordLength, intMinLowerCaseChars, intMinimumNumericCharacters, intMinimumSymbolCharacters, intMinUpperCaseChars, boolRequiresUpperAndLowerCaseCharacters)
     End Function
 
-    ''' <summary>The strength policy of a password list, for RandomPassword.Generate (as the API's Common has it).</summary>
+    ''' <summary>The strength policy of a password list, as the API's Common reads it, in the site's copy of its class (RandomPassword.Generate takes that).</summary>
     Public Shared Function QueryPasswordStrengthPolicyByPasswordListID(ByVal PasswordListID As Integer) As List(Of PasswordStrengthPolicy)
-        Dim policies As New List(Of PasswordStrengthPolicy)
-        For Each row As DataRow In Database.Query("SELECT PasswordStrengthPolicies.* FROM [PasswordStrengthPolicies] INNER JOIN [PasswordLists] ON PasswordLists.PasswordStrengthPolicyID = PasswordStrengthPolicies.PasswordStrengthPolicyID WHERE PasswordLists.PasswordListID = @p0", PasswordListID).Rows
-            policies.Add(New PasswordStrengthPolicy With {.PasswordStrengthPolicyID = CInt(row("PasswordStrengthPolicyID")), .PolicyName = row("PolicyName").ToString(), .PolicyDescription = row("PolicyDescription").ToString(),
-                .MinimumLowerCaseCharacters = CInt(row("MinimumLowerCaseCharacters")), .MinimumNumericCharacters = CInt(row("MinimumNumericCharacters")), .MinimumSymbolCharacters = CInt(row("MinimumSymbolCharacters")),
-                .MinimumUpperCaseCharacters = CInt(row("MinimumUpperCaseCharacters")), .PreferredPasswordLength = CInt(row("PreferredPasswordLength")), .RequiresUpperAndLowerCase = CBool(row("RequiresUpperAndLowerCase")),
-                .CalculationWeightings = row("CalculationWeightings").ToString(), .PasswordStrengthCompliance = CInt(row("PasswordStrengthCompliance")), .ComplianceMandatory = CBool(row("ComplianceMandatory"))})
-        Next
-        Return policies
+        Return PasswordstateAPI.Common.QueryPasswordStrengthPolicyByPasswordListID(PasswordListID).Select(Function(p) New PasswordStrengthPolicy With {.PasswordStrengthPolicyID = p.PasswordStrengthPolicyID, .PolicyName = p.PolicyName, .PolicyDescription = p.PolicyDescription,
+            .MinimumLowerCaseCharacters = p.MinimumLowerCaseCharacters, .MinimumNumericCharacters = p.MinimumNumericCharacters, .MinimumSymbolCharacters = p.MinimumSymbolCharacters, .MinimumUpperCaseCharacters = p.MinimumUpperCaseCharacters,
+            .PreferredPasswordLength = p.PreferredPasswordLength, .RequiresUpperAndLowerCase = p.RequiresUpperAndLowerCase, .CalculationWeightings = p.CalculationWeightings, .PasswordStrengthCompliance = p.PasswordStrengthCompliance, .ComplianceMandatory = p.ComplianceMandatory}).ToList()
     End Function
 
 End Class

@@ -24,12 +24,10 @@ Partial Public Class PasswordList
         Return Database.Query("SELECT * FROM [PasswordLists] WHERE Folder = 0 AND PrivatePasswordList = @p0 ORDER BY TreePath, PasswordList", ListType <> "Shared")
     End Function
 
-    ''' <summary>The lists a search covers, comma-separated: all the user can reach on the home view, else the current folder and everything under it.</summary>
+    ''' <summary>The lists a search covers, comma-separated: all the user can reach on the home view, else the current folder and everything under it (the API's).</summary>
     Public Shared Function DetermineAllPasswordListIDValues() As String
-        Dim lists As DataTable = Database.Query(";WITH cteTreeViewState(PasswordListID) AS (SELECT PasswordListID FROM [TreeViewState] WHERE PasswordListID = @p1 UNION ALL SELECT n.PasswordListID FROM [TreeViewState] AS n INNER JOIN cteTreeViewState AS a ON n.ParentListID = a.PasswordListID) " &
-            "SELECT DISTINCT PasswordLists.PasswordListID FROM [PasswordLists] INNER JOIN [PasswordListsACL] ON PasswordListsACL.PasswordListID = PasswordLists.PasswordListID WHERE (PasswordListsACL.UserID = @p0 OR PasswordListsACL.SecurityGroupID IN " & Database.UserGroups & ") " &
-            "AND (@p1 = 0 OR PasswordLists.PasswordListID IN (SELECT PasswordListID FROM cteTreeViewState)) OPTION (MAXRECURSION 0)", Database.ForUser(CInt(Val(HttpContext.Current.Session("PasswordListID")))))
-        Return String.Join(",", lists.Rows.Cast(Of DataRow)().Select(Function(r) r("PasswordListID").ToString()))
+        Dim session = HttpContext.Current.Session
+        Return PasswordstateAPI.WebChartsController.DetermineAllPasswordListIDValues(session("UserID") & "", CStr(CInt(Val(session("PasswordListID")))))
     End Function
 
     ''' <summary>The user's visible columns of a home-page grid (S = search results); no row keeps the grid's own columns.</summary>
@@ -46,12 +44,9 @@ Partial Public Class PasswordList
         If Favorite Then Database.Execute("INSERT INTO [FavoritePasswordLists] (UserID, PasswordListID) VALUES (@p0, @p1)", Database.ForUser(CInt(PasswordListID)))
     End Sub
 
-    ''' <summary>The topmost folder above a list (the API's Common.QueryTopFolderPropagatingPermissions, same query).</summary>
+    ''' <summary>The topmost folder above a list: the API's Common.QueryTopFolderPropagatingPermissions.</summary>
     Public Shared Function QueryTopFolderPropagatingPermissions(ByVal PasswordListID As Integer) As DataTable
-        Return Database.Query(";WITH cteTreeViewState(PasswordListID, ParentListID, PasswordList, Folder, PropagatePermissions) AS ( " &
-            "SELECT TreeViewState.PasswordListID, TreeViewState.ParentListID, PasswordLists.PasswordList, PasswordLists.Folder, PasswordLists.PropagatePermissions FROM [TreeViewState] INNER JOIN [PasswordLists] ON PasswordLists.PasswordListID = TreeViewState.PasswordListID WHERE (PasswordLists.PasswordListID = @p0) " &
-            "UNION ALL SELECT a.PasswordListID, a.ParentListID, PasswordLists.PasswordList, PasswordLists.Folder, PasswordLists.PropagatePermissions FROM [TreeViewState] AS a INNER JOIN [cteTreeViewState] AS T ON a.PasswordListID = T.ParentListID INNER JOIN [PasswordLists] ON PasswordLists.PasswordListID = a.PasswordListID ) " &
-            "SELECT DISTINCT PasswordListID, ParentListID, PasswordList, PropagatePermissions FROM [cteTreeViewState] WHERE ParentListID = 0 OPTION (MAXRECURSION 0);", PasswordListID)
+        Return PasswordstateAPI.Common.QueryTopFolderPropagatingPermissions(PasswordListID)
     End Function
 
     ''' <summary>The navigation tree: the lists and folders the user can reach, with their parents.</summary>
@@ -82,9 +77,9 @@ Partial Public Class PasswordList
             PasswordListID, UserName_Settings, Description_Settings, AccountType_Settings, URL_Settings, Password_Settings, PasswordStrength_Settings, ExpiryDate_Settings, Notes_Settings, GenericField1_Settings, GenericField2_Settings, GenericField3_Settings, GenericField4_Settings, GenericField5_Settings, GenericField6_Settings, GenericField7_Settings, GenericField8_Settings, GenericField9_Settings, GenericField10_Settings)
     End Sub
 
-    ''' <summary>Links a list to a template (as the API's Common.LinkPasswordListToTemplate does) and, unless the list is private, copies the template's permissions to it.</summary>
+    ''' <summary>Links a list to a template (the API's Common.LinkPasswordListToTemplate) and, unless the list is private, copies the template's permissions to it.</summary>
     Public Shared Sub LinkPasswordListToTemplate(ByVal PasswordListTemplateID As String, ByVal PasswordListID As String, ByVal PasswordList As String, ByVal CopyPermissions As Boolean, ByVal PrivatePasswordList As Boolean)
-        Database.Execute("INSERT INTO [LinkedPasswordLists] (PasswordListTemplateID, PasswordListID) VALUES (@p0, @p1)", CInt(PasswordListTemplateID), CInt(PasswordListID))
+        PasswordstateAPI.Common.LinkPasswordListToTemplate(PasswordListTemplateID, PasswordListID)
         If CopyPermissions AndAlso Not PrivatePasswordList Then PasswordListTemplate.CopyTemplatePermissions(PasswordListTemplateID, PasswordListID, PasswordList)
     End Sub
 
@@ -137,18 +132,9 @@ Partial Public Class PasswordList
         Next
     End Sub
 
-    ''' <summary>Rewrites the tree path of a list and everything under it (the API's Common.UpdateTreePath): \ then the names of its parents.</summary>
+    ''' <summary>Rewrites the tree path of a list and everything under it: the API's Common.UpdateTreePath.</summary>
     Public Shared Sub UpdateTreePath(ByVal PasswordListID As Integer)
-        Dim tree As DataTable = Database.Query("SELECT TreeViewState.PasswordListID, TreeViewState.ParentListID, PasswordLists.PasswordList FROM [TreeViewState] INNER JOIN [PasswordLists] ON PasswordLists.PasswordListID = TreeViewState.PasswordListID")
-        Dim parentOf = tree.Rows.Cast(Of DataRow)().ToDictionary(Function(r) CInt(r("PasswordListID")))
-        For Each node As DataRow In Database.Query(";WITH cteTreeViewState(PasswordListID, ParentListID) AS ( SELECT PasswordListID, ParentListID FROM [TreeViewState] WHERE (TreeViewState.PasswordListID = @p0) UNION ALL SELECT n.PasswordListID, n.ParentListID FROM [TreeViewState] AS n INNER JOIN cteTreeViewState AS a ON n.ParentListID = a.PasswordListID ) SELECT DISTINCT cteTreeViewState.PasswordListID FROM [cteTreeViewState] OPTION (MAXRECURSION 0);", PasswordListID).Rows
-            Dim path As String = "", parent As Integer = CInt(parentOf(CInt(node("PasswordListID")))("ParentListID"))
-            Do While parentOf.ContainsKey(parent)
-                path = parentOf(parent)("PasswordList").ToString() & "\" & path
-                parent = CInt(parentOf(parent)("ParentListID"))
-            Loop
-            Database.Execute("UPDATE [PasswordLists] SET TreePath = @p0 WHERE PasswordListID = @p1", "\" & path.TrimEnd("\"c), node("PasswordListID"))
-        Next
+        PasswordstateAPI.Common.UpdateTreePath(PasswordListID)
     End Sub
 
 End Class

@@ -1,13 +1,23 @@
+Imports Moserware.Security.Cryptography
+
 ''' <summary>
-''' The site's encryption is the API's Passwordstate.Crypto (034), with the key its own start
-''' (Common.QuerySystemSettings) joins from the shares of web.config and SystemSettings; an empty value
-''' stays empty, as the pages hand it over.
+''' The site's encryption is the API's Passwordstate.Crypto (034). Its key is joined here, as the API's
+''' JoinSplitSecrets(_FIPS) joins it, from Secret1 (the program's appSettings: the site's web.config or the
+''' service's App.config) and SystemSettings.Secret3; an empty value stays empty, as the pages hand it over.
 ''' </summary>
 Partial Public Class Crypto
 
-    ''' <summary>The API's settings that its members read (the key, FIPS mode, the mail server), loaded once per application.</summary>
+    ''' <summary>Loads once per application the API's settings that its members read: the key, FIPS mode and the mail server.</summary>
     Friend Shared Sub LoadApiSettings()
-        If PasswordstateAPI.SystemSettings.EncryptionKey.Length = 0 Then PasswordstateAPI.Common.QuerySystemSettings()
+        If PasswordstateAPI.SystemSettings.EncryptionKey.Length > 0 Then Exit Sub
+        Dim settings As DataRow = SystemSetting.Settings()
+        Dim fips As Boolean = CBool(settings("FIPSMode"))
+        Dim secret1 As String = ConfigurationManager.AppSettings("Secret1"), secret3 As String = settings("Secret3").ToString()
+        Dim joined As String = If(fips, secret1 & secret3, SecretCombiner.Combine(secret1 & Environment.NewLine & secret3 & Environment.NewLine).RecoveredTextString)
+        If joined.Any(Function(c) Char.IsControl(c) AndAlso Not Char.IsWhiteSpace(c)) Then Throw New Security.Cryptography.CryptographicException("The encryption key shares do not join into a key.")
+        PasswordstateAPI.SystemSettings.FIPSMode = fips
+        PasswordstateAPI.SystemSettings.MailServer = settings("MailServer").ToString()
+        PasswordstateAPI.SystemSettings.EncryptionKey = PasswordstateAPI.Passwordstate.Crypto.ToHexBytes(joined.Trim())
     End Sub
 
     Public Shared Function AES_Encrypt(ByVal myString As String) As Byte()

@@ -55,7 +55,11 @@ Public Class ErrorPagesTests
         Dim browser As New Browser()
         browser.Get(BruteForcePage)
         SubmitCode(browser, "WRONG")
-        SubmitCode(browser, ReadCaptcha(browser))
+        ' As a person who misreads a code reads the new one (tesseract now and then takes an S for a 5): three reads, below the alert's threshold.
+        For read As Integer = 1 To 3
+            SubmitCode(browser, ReadCaptcha(browser))
+            If browser.Status = HttpStatusCode.Redirect Then Exit For
+        Next
         Assert.Equal(HttpStatusCode.Redirect, browser.Status)
         Assert.Equal("/", browser.Location)
         ' Without the reset, the third failure after it would be the fourth and send an alert.

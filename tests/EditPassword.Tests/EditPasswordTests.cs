@@ -150,6 +150,44 @@ public class EditPasswordTests
         finally { Database.Scalar($"DELETE FROM hosts WHERE hostid = {host}; DELETE FROM scripts WHERE scriptid = {script}; DELETE FROM accounttypes WHERE accounttypeid = {type}"); }
     }
 
+    /// <summary>A text field and an encrypted password field, as the list's column settings have them; the others are not visible.</summary>
+    [Fact]
+    public void GenericFieldsShowWithTheirLabelsAndSave()
+    {
+        string title = NewId("Generic-");
+        object id = NewPassword(title, password: "genericfield1 = 'red'");
+        Database.Scalar($"INSERT INTO passwordlistcolumnsettings (passwordlistid, {string.Join(", ", Enumerable.Range(1, 10).Select(n => $"genericfield{n}_settings"))}) " +
+                        $"SELECT passwordlistid, 'True;False;Colour;1;;;;False', 'True;False;Secret;3;;;;True'{string.Concat(Enumerable.Repeat(", 'False;False;;1;;;;False'", 8))} FROM passwords WHERE passwordid = {id}");
+        var browser = new Browser();
+        string page = OpenFromHome(browser, title);
+        Assert.Contains(">Colour</span>", page);
+        Assert.Contains(">Secret</span>", page);
+        Assert.Equal("red", Field(page, "GenericField1"));
+        Assert.DoesNotContain("name=\"GenericField3\"", page);
+        page = browser.PostBack(Url + "?NavFrom=PasswordsHome", "SaveButton", "GenericField1", "blue", "GenericField2Password", "S3cret");
+        Assert.Contains("SaveButtonClicked('Password successfully Saved.'", page);
+        Assert.Equal(1L, Database.Scalar($"SELECT COUNT(*) FROM passwords WHERE passwordid = {id} AND genericfield1 = 'blue' AND genericfield2 <> 'S3cret'"));
+        page = OpenFromHome(browser, title);
+        Assert.Equal(("blue", "S3cret"), (Field(page, "GenericField1"), Field(page, "GenericField2Password")));
+    }
+
+    [Fact]
+    public void ASaveKeepsThePasswordsValidationScript()
+    {
+        string title = NewId("Validate-");
+        int script = Random.Shared.Next(100000, int.MaxValue);
+        Database.Scalar($"INSERT INTO validationscripts (scriptid) VALUES ({script})");
+        try
+        {
+            object id = NewPassword(title, password: $"validationscriptid = {script}");
+            var browser = new Browser();
+            Assert.Equal(script.ToString(), Field(OpenFromHome(browser, title), "ValidationScripts"));
+            Assert.Contains("SaveButtonClicked('Password successfully Saved.'", browser.PostBack(Url + "?NavFrom=PasswordsHome", "SaveButton"));
+            Assert.Equal(script, Database.Scalar($"SELECT validationscriptid FROM passwords WHERE passwordid = {id}"));
+        }
+        finally { Database.Scalar($"DELETE FROM validationscripts WHERE scriptid = {script}"); }
+    }
+
     [Fact]
     public void ASaveWithoutATitleIsRefusedWithItsMessage()
     {

@@ -73,7 +73,7 @@ public class TaskTests(Service service)
         string user = "SECURITY\\old" + Tag;
         service.Exec("INSERT INTO useraccounts (userid, firstname, surname, enabled, accountexpirydate) VALUES ($1, 'Old', 'Account', true, $2)", user, MinutesAgo(60));
         Assert.True(Service.Within(20, () => service.Count("useraccounts WHERE userid = $1 AND enabled = false", user) == 1));
-        Assert.Equal(1, service.Count("auditing WHERE activity = 'User Account Disabled' AND strpos(description, $1) > 0", user));
+        Assert.True(Service.Within(5, () => service.Count("auditing WHERE activity = 'User Account Disabled' AND strpos(description, $1) > 0", user) == 1));  // audited just after
     }
 
     [Fact]

@@ -150,11 +150,31 @@ Partial Public Class Password
         End If
     End Sub
 
-    ''' <summary>Stores a password's edited fields, the password encrypted with its ID in front (the mobile site's Common.UpdatePassword, without its generic fields and notices).</summary>
-    Public Shared Sub UpdatePassword(ByVal PasswordID As Integer, ByVal PasswordListID As Integer, ByVal Title As String, ByVal UserName As String, ByVal Description As String, ByVal URL As String, ByVal Password As String, ByVal AccountTypeID As Integer, ByVal Notes As String, ByVal ExpiryDate As Object)
+    ''' <summary>Stores a password's edited fields, the password encrypted with its ID in front (the mobile site's Common.UpdatePassword, without its notices),
+    ''' and the ten generic fields given (Nothing leaves one as it is), a password-type or encrypted one hex-encrypted with the ID in front, as the API's update writes them.</summary>
+    Public Shared Sub UpdatePassword(ByVal PasswordID As Integer, ByVal PasswordListID As Integer, ByVal Title As String, ByVal UserName As String, ByVal Description As String, ByVal URL As String, ByVal Password As String, ByVal AccountTypeID As Integer, ByVal Notes As String, ByVal ExpiryDate As Object, ByVal GenericFields As Object())
         Database.Execute("UPDATE [Passwords] SET Title = @p2, UserName = @p3, Description = @p4, URL = @p5, Password = @p6, AccountTypeID = @p7, Notes = @p8, ExpiryDate = @p9 WHERE PasswordID = @p0 AND PasswordListID = @p1",
                          PasswordID, PasswordListID, Title, UserName, Description, URL, Crypto.AES_Encrypt(PasswordID & "¿" & Password), AccountTypeID, Notes, ExpiryDate)
+        Dim Settings As String()() = QueryGenericFieldSettings(PasswordListID)
+        For n As Integer = 1 To 10
+            Dim Value As Object = GenericFields(n - 1)
+            If IsNothing(Value) Then Continue For
+            If Settings(n - 1)(3) = "3" Or Settings(n - 1)(7) = "True" Then Value = PasswordstateAPI.Passwordstate.Crypto.ToHexString(Crypto.AES_Encrypt(PasswordID & "¿" & Value))
+            Database.Execute("UPDATE [Passwords] SET GenericField" & n & " = @p1 WHERE PasswordID = @p0", PasswordID, Value)
+        Next
     End Sub
+
+    ''' <summary>The list's ten GenericFieldN_Settings, each split on ";": visible;required;label;field type;strength policy;generator;list values;encrypted
+    ''' (all empty for a list without column settings, as the mobile site's UpdatePassword takes them).</summary>
+    Public Shared Function QueryGenericFieldSettings(ByVal PasswordListID As Integer) As String()()
+        Dim dt As DataTable = Database.Query("SELECT * FROM [PasswordListColumnSettings] WHERE PasswordListID = @p0", PasswordListID)
+        Return Enumerable.Range(1, 10).Select(Function(n) If(dt.Rows.Count = 0, ";;;;;;;", dt.Rows(0)("GenericField" & n & "_Settings").ToString()).Split(";"c)).ToArray()
+    End Function
+
+    ''' <summary>A stored generic field's value as the API reads it: decrypted when its settings mark it encrypted, Nothing when empty.</summary>
+    Public Shared Function ExtractGenericFieldValue(ByVal PasswordID As String, ByVal GenericFieldValue As Object, ByVal GenericFieldName As String, ByVal EncryptedField As String) As String
+        Return PasswordstateAPI.Common.ExtractGenericFieldValue(PasswordID, GenericFieldValue, GenericFieldName, EncryptedField)
+    End Function
 
     Public Shared Sub UpdatePasswordSecuritySettings(ByVal PasswordID As Integer, ByVal PasswordListID As Integer, ByVal RequiresCheckOut As Boolean, ByVal ChangeOnCheckin As Boolean, ByVal CheckInTime As String, ByVal AllowExport As Boolean)
         Database.Execute("UPDATE [Passwords] SET RequiresCheckOut = @p1, ChangeOnCheckin = @p2, CheckInTime = @p3, AllowExport = @p4 WHERE PasswordID = @p0 AND PasswordListID = @p5", PasswordID, RequiresCheckOut, ChangeOnCheckin, CheckInTime, AllowExport, PasswordListID)

@@ -64,7 +64,10 @@ public partial class passwords_Shared_editpassword
         ((TextBox)FindControl("GenericField" + n + "FieldType")).Text = settings[3];
         Control field = GenericFieldControl(n);
         foreach (string part in new[] { "Label", "", "FreeText", "Password", "Select", "Radio", "Date" })
-            FindControl("GenericField" + n + part).Visible = settings[0] == "True" && (part == "Label" || FindControl("GenericField" + n + part) == field);
+        {
+            Control control = FindControl("GenericField" + n + part);
+            control.Visible = settings[0] == "True" && (part == "Label" || control == field);
+        }
         if (field is TextBox text) text.Text = value;
         else if (field is RadDatePicker date) date.DbSelectedDate = value;
         else if (field is RadComboBox select)

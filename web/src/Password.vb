@@ -153,15 +153,17 @@ Partial Public Class Password
     ''' <summary>Stores a password's edited fields, the password encrypted with its ID in front (the mobile site's Common.UpdatePassword, without its notices),
     ''' and the ten generic fields given (Nothing leaves one as it is), a password-type or encrypted one hex-encrypted with the ID in front, as the API's update writes them.</summary>
     Public Shared Sub UpdatePassword(ByVal PasswordID As Integer, ByVal PasswordListID As Integer, ByVal Title As String, ByVal UserName As String, ByVal Description As String, ByVal URL As String, ByVal Password As String, ByVal AccountTypeID As Integer, ByVal Notes As String, ByVal ExpiryDate As Object, ByVal GenericFields As Object())
-        Database.Execute("UPDATE [Passwords] SET Title = @p2, UserName = @p3, Description = @p4, URL = @p5, Password = @p6, AccountTypeID = @p7, Notes = @p8, ExpiryDate = @p9 WHERE PasswordID = @p0 AND PasswordListID = @p1",
-                         PasswordID, PasswordListID, Title, UserName, Description, URL, Crypto.AES_Encrypt(PasswordID & "¿" & Password), AccountTypeID, Notes, ExpiryDate)
+        Dim SQL As String = "UPDATE [Passwords] SET Title = @p2, UserName = @p3, Description = @p4, URL = @p5, Password = @p6, AccountTypeID = @p7, Notes = @p8, ExpiryDate = @p9"
+        Dim Values As New List(Of Object) From {PasswordID, PasswordListID, Title, UserName, Description, URL, Crypto.AES_Encrypt(PasswordID & "¿" & Password), AccountTypeID, Notes, ExpiryDate}
         Dim Settings As String()() = QueryGenericFieldSettings(PasswordListID)
         For n As Integer = 1 To 10
             Dim Value As Object = GenericFields(n - 1)
             If IsNothing(Value) Then Continue For
             If Settings(n - 1)(3) = "3" Or Settings(n - 1)(7) = "True" Then Value = PasswordstateAPI.Passwordstate.Crypto.ToHexString(Crypto.AES_Encrypt(PasswordID & "¿" & Value))
-            Database.Execute("UPDATE [Passwords] SET GenericField" & n & " = @p1 WHERE PasswordID = @p0", PasswordID, Value)
+            SQL &= ", GenericField" & n & " = @p" & Values.Count
+            Values.Add(Value)
         Next
+        Database.Execute(SQL & " WHERE PasswordID = @p0 AND PasswordListID = @p1", Values.ToArray())
     End Sub
 
     ''' <summary>The list's ten GenericFieldN_Settings, each split on ";": visible;required;label;field type;strength policy;generator;list values;encrypted

@@ -97,15 +97,15 @@ namespace ASP
             base.WriteLiteral(" type=\"text/x-kendo-tmpl\"");
             base.WriteLiteral(" id=\"load-more-template\"");
             // The #...# blocks are Kendo template syntax that runs in the browser. #= inserts raw
-            // and #: inserts HTML-encoded, so Title and Description are encoded while PasswordList
-            // and ImageFileName are not.
+            // and #: inserts HTML-encoded, so Title, Description, PasswordList and ImageFileName
+            // are all encoded.
             base.WriteLiteral(">\r\n        <a id=\"navTag\">\r\n            <div class=\"passwordList\">\r\n                #if(ImageFileName == ''){#\r\n                <img src=\"");
             base.Write(this.Url.Content("~/images/bullet_key.png"));
-            base.WriteLiteral("\" alt=\"#=PasswordList#\" class=\"pullImage\" />\r\n                #}else{#\r\n                <img src=\"");
+            base.WriteLiteral("\" alt=\"#:PasswordList#\" class=\"pullImage\" />\r\n                #}else{#\r\n                <img src=\"");
             // The Kendo placeholder sits inside the server-resolved path, so the image file name
             // is filled in per item in the browser.
-            base.Write(this.Url.Content("~/images/lookupimages/#=ImageFileName#"));
-            base.WriteLiteral("\" alt=\"#=PasswordList#\" class=\"pullImage\" />\r\n                #}#  \r\n                <h2>#:Title#</h2>\r\n                <p>\r\n                    #if(Description != ''){#\r\n                    #:Description#\r\n                    #}#\r\n                </p>\r\n            </div>\r\n        </a>\r\n    </script>\r\n\r\n    <script>\r\n\r\n    var logoutTimer; //Used so we can clear/reset the time if needed\r\n\r\n    //This function is being called from the read operation in the kendo datasource, and it's required to reset the timer if a user is searching through different Password Lists,\r\n    //otherwise it could timeout why the user is active on the screen\r\n    function setLogoutTimer() {\r\n\r\n        clearTimeout(logoutTimer);\r\n\r\n        var mobileTimeout = '");
+            base.Write(this.Url.Content("~/images/lookupimages/#:ImageFileName#"));
+            base.WriteLiteral("\" alt=\"#:PasswordList#\" class=\"pullImage\" />\r\n                #}#  \r\n                <h2>#:Title#</h2>\r\n                <p>\r\n                    #if(Description != ''){#\r\n                    #:Description#\r\n                    #}#\r\n                </p>\r\n            </div>\r\n        </a>\r\n    </script>\r\n\r\n    <script>\r\n\r\n    var logoutTimer; //Used so we can clear/reset the time if needed\r\n\r\n    //This function is being called from the read operation in the kendo datasource, and it's required to reset the timer if a user is searching through different Password Lists,\r\n    //otherwise it could timeout why the user is active on the screen\r\n    function setLogoutTimer() {\r\n\r\n        clearTimeout(logoutTimer);\r\n\r\n        var mobileTimeout = '");
             // The timeout is read as minutes. The script multiplies it by 60000 ms, so a value of
             // 5 logs the user out after 300000 ms without a read.
             base.Write(SystemSettings.MobileTimeout);

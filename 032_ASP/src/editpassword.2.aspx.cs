@@ -455,7 +455,7 @@ public partial class passwords_Shared_editpassword : System.Web.UI.Page
 		string DisplayMessageFriendlyTemplate;
 		bool bReturnValue;
 		string script;
-		string UsernameToSearchFor = "";
+		string UsernameToSearchFor = UserName.Text;
 		string[] accountdetails;
 
 		try
@@ -471,13 +471,13 @@ public partial class passwords_Shared_editpassword : System.Web.UI.Page
 			{
 				DirectorySearcher search = new DirectorySearcher(entry);
 
-				if (UserName.Text.Contains("\\"))
-				{
-					search.Filter = "(SAMAccountName=" + EscapeLdapFilterValue(UsernameToSearchFor) + ")";
-				}
 				if (UserName.Text.Contains("@"))
 				{
 					search.Filter = "(userPrincipalName=" + EscapeLdapFilterValue(UserName.Text) + ")";
+				}
+				else
+				{
+					search.Filter = "(SAMAccountName=" + EscapeLdapFilterValue(UsernameToSearchFor) + ")";
 				}
 				search.PropertiesToLoad.Add("cn");
 

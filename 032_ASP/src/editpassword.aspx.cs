@@ -421,7 +421,7 @@ public partial class passwords_Shared_editpassword : System.Web.UI.Page, System.
                 // ID. With no entry, both stay "0".
                 if (DomainOrHost.Entries.Count != 0)
                 {
-                    if (ImageComboBox.SelectedItem.Text == "Active Directory")
+                    if (ImageComboBox.SelectedItem != null && ImageComboBox.SelectedItem.Text == "Active Directory")
                         HostLDAPPrefix = DomainOrHost.Entries[0].Value.ToString();       // Active Directory Domain
                     else
                         SiteID = DomainOrHost.Entries[0].Value.ToString();        // desktop/Server/Device
@@ -460,7 +460,7 @@ public partial class passwords_Shared_editpassword : System.Web.UI.Page, System.
                 // content is truncated.
                 Passwordstate.ResetTask.QueueNewResetTask(Session["PasswordID"].ToString(), Title_Field.Text, UserName.Text, Description.Text, Raddatepicker1.DbSelectedDate, URL.Text, EnteredPassword, OriginalPassword.Text,
                                                             GenericField1Value, GenericField2Value, GenericField3Value, GenericField4Value, GenericField5Value, GenericField6Value, GenericField7Value, GenericField8Value,
-                                                            GenericField9Value, GenericField10Value, GF.ToString(), ImageComboBox.SelectedItem.Text, Strings.Left(RadEditor1.Content, 8000), Session["PasswordListID"].ToString(), Session["PasswordList"].ToString(),
+                                                            GenericField9Value, GenericField10Value, GF.ToString(), ImageComboBox.SelectedItem != null ? ImageComboBox.SelectedItem.Text : "", Strings.Left(RadEditor1.Content, 8000), Session["PasswordListID"].ToString(), Session["PasswordList"].ToString(),
                                                             Session["TreePath"].ToString(), IsActiveDirectory, DomainNetBIOS, DomainFQDN, DomainLDAP, reset, Scripts.SelectedValue, PrivilegedAccounts.SelectedValue, SiteID, HostName, HostType, OperatingSystem,
                                                             SQLInstanceName, DatabasePortNumber, RemoteConnectionPortNumber.ToString(), Session["DelayPasswordResetTasks"].ToString());
 

@@ -417,9 +417,9 @@ namespace ASP {
             __ctrl.SetDataBoundString(0, System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(Container.DataItem, "FileName")), System.Globalization.CultureInfo.CurrentCulture));
             __ctrl.SetDataBoundString(1, System.Convert.ToString((System.Web.UI.DataBinder.Eval(Container.DataItem, "ContentLength").ToString() 
                                 + " bytes"), System.Globalization.CultureInfo.CurrentCulture));
-            // The content type is written without encoding; it comes from the posted request, so
-            // any markup in it reaches the page as is.
-            __ctrl.SetDataBoundString(2, System.Convert.ToString(System.Web.UI.DataBinder.Eval(Container.DataItem, "ContentType").ToString(), System.Globalization.CultureInfo.CurrentCulture));
+            // The content type is HTML encoded before output, since it comes from the posted
+            // request and could contain markup.
+            __ctrl.SetDataBoundString(2, System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(Container.DataItem, "ContentType").ToString()), System.Globalization.CultureInfo.CurrentCulture));
         }
         
         /// <summary>

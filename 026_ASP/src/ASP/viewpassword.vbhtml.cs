@@ -139,7 +139,7 @@ WriteLiteral("\'); background-repeat: no-repeat; background-position: left cente
 
             
             #line 89 "..\..\Views\Passwords\viewpassword.vbhtml"
-                                                                                                                                                   Write(Url.Content("~/images/lookupimages/#=ImageFileName#"));
+                                                                                                                                                   Write(Url.Content("~/images/lookupimages/#:ImageFileName#"));
 
             
             #line default

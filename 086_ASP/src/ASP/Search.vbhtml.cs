@@ -160,18 +160,18 @@ Write(Url.Content("~/images/bullet_key.png"));
             
             #line default
             #line hidden
-WriteLiteral("\" alt=\"#=PasswordList#\" class=\"pullImage\" />\r\n                #}else{#\r\n                <img src=\"");
+WriteLiteral("\" alt=\"#:PasswordList#\" class=\"pullImage\" />\r\n                #}else{#\r\n                <img src=\"");
 
             
             #line 38 "..\..\Views\Passwords\Search.vbhtml"
-// The #=ImageFileName# placeholder is passed through Url.Content unchanged and filled in by the
+// The #:ImageFileName# placeholder is passed through Url.Content unchanged and filled in by the
 // Kendo template on the client, so the image path is resolved per row in the browser.
-Write(Url.Content("~/images/lookupimages/#=ImageFileName#"));
+Write(Url.Content("~/images/lookupimages/#:ImageFileName#"));
 
             
             #line default
             #line hidden
-WriteLiteral("\" alt=\"#=PasswordList#\" class=\"pullImage\" />\r\n                #}#  \r\n                <h2>#:PasswordList#</h2>\r\n         " +
+WriteLiteral("\" alt=\"#:PasswordList#\" class=\"pullImage\" />\r\n                #}#  \r\n                <h2>#:PasswordList#</h2>\r\n         " +
 "       <p>#:CombinedTreePath#</p>\r\n                <p>                    \r\n      " +
 "              <strong>Title:</strong> #:Title#<br />\r\n                    #if(Descr" +
 "iption != \'\'){#\r\n                    <strong>Description:</strong> #:Description#\r\n   " +

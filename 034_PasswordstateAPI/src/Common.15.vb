@@ -310,7 +310,7 @@ Partial Public Class Common
     Public Shared Function CheckADAccountExists(FQDN As String, ADDomainLDAP As String, UserName As String, Password As String, PrivilegedAccountUserName As String, PrivilegedAccountPassword As String, ValidateCurrentPassword As Boolean) As String
 
         Dim results As String = "True"
-        Dim CleanUserName As String = ""
+        Dim CleanUserName As String = UserName
 
         ' Attempt to shorten amount of code in the LDAP Filter, by removing Domain portion of UserID if it contains a "\" 
         Try
@@ -326,7 +326,7 @@ Partial Public Class Common
             Using ADEntry As New DirectoryServices.DirectoryEntry("LDAP://" & FQDN, PrivilegedAccountUserName, PrivilegedAccountPassword, AuthenticationTypes.Secure)
 
                 Dim ADSearcher As DirectorySearcher = New DirectorySearcher(ADEntry)
-                If UserName.Contains("\") = True Then
+                If UserName.Contains("@") = False Then
                     ADSearcher.Filter = "(&(objectClass=user) (SAMAccountName=" & EscapeLdapFilterValue(CleanUserName) & "))"
                 End If
                 If UserName.Contains("@") = True Then

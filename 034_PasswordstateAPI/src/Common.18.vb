@@ -252,7 +252,7 @@ Partial Public Class Common
 
         Dim SyncSuccessful As Boolean = False
         Dim ErrorMessage As String = ""
-        Dim UserAccountName As String = ""
+        Dim UserAccountName As String = UserName
 
         Try
             ' Only the segment after the first backslash is kept. For example, "CORP\svc_app"
@@ -265,9 +265,8 @@ Partial Public Class Common
 
                 Dim adSearcher As New DirectorySearcher(entry)
 
-                ' A name that contains both a backslash and an at sign ends up with the
-                ' userPrincipalName filter, because that assignment comes second.
-                If UserName.Contains("\") Then
+                ' A name with an at sign is searched by userPrincipalName, any other by SAMAccountName.
+                If Not UserName.Contains("@") Then
                     adSearcher.Filter = "(SAMAccountName=" & UserAccountName & ")"
                 End If
                 If UserName.Contains("@") Then

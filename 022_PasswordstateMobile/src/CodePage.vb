@@ -1,12 +1,12 @@
 Public Class CodePage
-    Public Property aw As String
+    Public Property Codepage As String
     Public Property Description As String
 
     ''' <summary>
-    ''' Stores the code-page argument in aw, and both values unchecked.
+    ''' Stores the code-page argument in Codepage, and both values unchecked.
     ''' </summary>
     Public Sub New(NewCodePage As String, NewDescription As String)
-        aw = NewCodePage
+        Codepage = NewCodePage
         Description = NewDescription
     End Sub
 End Class

@@ -335,7 +335,7 @@ Public Class Common
         AllCodingPages.Add(New CodePage("Windows-1252", "Western European (Windows)"))
 
         For Each objCodePage As CodePage In AllCodingPages
-            If objCodePage.aw = CodePage Then
+            If objCodePage.Codepage = CodePage Then
                 strCodePageName = objCodePage.Description
             End If
         Next

@@ -55,7 +55,7 @@ Public Class EditListAndAddPasswordTests
         Assert.DoesNotMatch("<input[^>]*id=""API_RetrievePasswords""[^>]*checked", page)
     End Sub
 
-    ''' <summary>Issue 15: copying settings from another list takes its name and description, as the SystemSettings' CopyTemplateFields asks.</summary>
+    ''' <summary>Copying settings from another list takes its name and description, as the SystemSettings' CopyTemplateFields asks.</summary>
     <Fact>
     Public Sub CopyingFromAnotherListTakesItsNameAndDescription()
         Dim sourceId, listId As Integer
@@ -67,7 +67,7 @@ Public Class EditListAndAddPasswordTests
         Assert.Matches($"value=""about {source.Substring(1)}""[^>]*id=""Description""", browser.Page)
     End Sub
 
-    ''' <summary>Issue 15: with the SystemSettings' APR_Shared_Enabled, a shared list's password resets can be turned on.</summary>
+    ''' <summary>With the SystemSettings' APR_Shared_Enabled, a shared list's password resets can be turned on.</summary>
     <Fact>
     Public Sub PasswordResetsCanBeTurnedOnForASharedList()
         Dim listId As Integer
@@ -76,7 +76,7 @@ Public Class EditListAndAddPasswordTests
         Assert.DoesNotContain("have disabled this feature", page)
     End Sub
 
-    ''' <summary>Issue 15: Page_Load runs once, so 072 offers each list once to copy from, and 095 each host type once.</summary>
+    ''' <summary>Page_Load runs once, so 072 offers each list once to copy from, and 095 each host type once.</summary>
     <Fact>
     Public Sub EachListAndHostTypeIsOfferedOnce()
         Dim listId As Integer

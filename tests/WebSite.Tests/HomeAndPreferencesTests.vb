@@ -210,7 +210,7 @@ Public Class ReportEditTests
         browser.PostBack(Url, "SaveButton", "ReportName", name, "SecurityAdminsReports", "11", "Interval", "D", "ReportHour", "07")
         Assert.Equal("default.aspx", browser.Location.Split("/"c).Last())
         Assert.Equal("11|D|7|SECURITY\admin", CStr(Database.Scalar($"SELECT reporttype || '|' || interval || '|' || reporthour || '|' || userid FROM scheduledreports WHERE reportname = '{name}'")))
-        ' Issue 15: the report, saved with no activity ticked, opens again.
+        ' The report, saved with no activity ticked, opens again.
         browser.Get(Url & "?ReportID=" & CStr(Database.Scalar($"SELECT reportid FROM scheduledreports WHERE reportname = '{name}'")))
         Assert.Equal(HttpStatusCode.OK, browser.Status)
         Assert.Contains($"value=""{name}""", browser.Page)

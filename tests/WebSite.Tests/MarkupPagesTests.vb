@@ -1,4 +1,4 @@
-''' <summary>Issue 8, pages that stand as .aspx markup with a VB CodeFile, compiled by Mono at run time (through
+''' <summary>Pages that stand as .aspx markup with a VB CodeFile, compiled by Mono at run time (through
 ''' stubs/vbnc): each opens at its URL for the signed-in user with its main controls.</summary>
 <Collection("site")>
 Public Class MarkupPagesTests

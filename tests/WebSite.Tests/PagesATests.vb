@@ -1,4 +1,4 @@
-''' <summary>Issue 8, compiled pages (parts 003–045): each opens at its URL for the signed-in user with its main controls.</summary>
+''' <summary>Compiled pages (parts 003–045): each opens at its URL for the signed-in user with its main controls.</summary>
 <Collection("site")>
 Public Class PagesATests
 
@@ -27,7 +27,7 @@ Public Class PagesATests
         Assert.Contains("id=""" & control, page)
     End Sub
 
-    ''' <summary>Issue 15: the start page (042) sets up a new session and shows its user's name; 002 and 038 then open.</summary>
+    ''' <summary>The start page (042) sets up a new session and shows its user's name; 002 and 038 then open.</summary>
     <Fact>
     Public Sub TheStartPageOpensANewSessionWithItsUsersName()
         Dim browser As New Browser()

@@ -1,4 +1,4 @@
-''' <summary>Issue 8, compiled pages (parts 046–099): each opens at its URL for the signed-in user with its main controls.</summary>
+''' <summary>Compiled pages (parts 046–099): each opens at its URL for the signed-in user with its main controls.</summary>
 <Collection("site")>
 Public Class PagesBTests
 
@@ -58,7 +58,7 @@ Public Class PagesBTests
         Assert.Contains("id=""RadGrid1""", browser.PostBack(url, "OpenDocumentButton", "hiddenDocumentProperties", "-1¿"))
     End Sub
 
-    ''' <summary>Issue 15: the Google Authenticator barcode page (063), opened before sign-in, takes its titles from SystemSettings.</summary>
+    ''' <summary>The Google Authenticator barcode page (063), opened before sign-in, takes its titles from SystemSettings.</summary>
     <Fact>
     Public Sub TheBarcodePageShowsTheSitesTitles()
         Dim page As String = New Browser().Get("/help/viewgooglebarcode.aspx?Secret=JBSWY3DPEHPK3PXP&UserID=u")
@@ -66,7 +66,7 @@ Public Class PagesBTests
         Assert.Contains("id=""DialogTitleLabel"">" & CStr(Database.Scalar("SELECT dialogtitle FROM systemsettings")) & "<", page)
     End Sub
 
-    ''' <summary>Issue 15: the user page's Miscellaneous tab (064) shows its own page view.</summary>
+    ''' <summary>The user page's Miscellaneous tab (064) shows its own page view.</summary>
     <Fact>
     Public Sub TheMiscellaneousTabShowsItsPage()
         Dim browser As New Browser()

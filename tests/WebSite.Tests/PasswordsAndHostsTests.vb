@@ -26,7 +26,7 @@ Public Class PasswordsAndHostsTests
         Assert.Contains(name, browser.PostBack("/passwords/hosts/default.aspx", "SearchButton", "HostName", name))
     End Sub
 
-    ''' <summary>Issue 15: a search by host type keeps to that type.</summary>
+    ''' <summary>A search by host type keeps to that type.</summary>
     <Fact>
     Public Sub TheHostListSearchesByHostType()
         Dim name As String = CStr(Database.Scalar("SELECT hostname FROM hosts WHERE hostid = " & NewHost()))

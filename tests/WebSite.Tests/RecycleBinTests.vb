@@ -1,4 +1,4 @@
-''' <summary>Issue 15, item 7: 071's recycle bin (~/passwords/shared/recyclebin.aspx), its compiled page.</summary>
+''' <summary>071's recycle bin (~/passwords/shared/recyclebin.aspx), its compiled page.</summary>
 <Collection("site")>
 Public Class RecycleBinTests
 

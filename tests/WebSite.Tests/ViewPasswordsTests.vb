@@ -1,4 +1,4 @@
-''' <summary>Issue 8, part 002 (~/passwords/shared/viewpasswords.aspx): the copy-to-clipboard audit its AddAuditLink posts.</summary>
+''' <summary>Part 002 (~/passwords/shared/viewpasswords.aspx): the copy-to-clipboard audit its AddAuditLink posts.</summary>
 <Collection("site")>
 Public Class ViewPasswordsTests
 

@@ -1,6 +1,6 @@
 Imports System.Runtime.CompilerServices
 
-''' <summary>The decompiled builders in ASP/Default.3.aspx.vb call SetAttribute on the control itself, where the
+''' <summary>The decompiled builders in ASP/Default.popoutmenus.aspx.vb call SetAttribute on the control itself, where the
 ''' generated code goes through IAttributeAccessor: this hands the call on to that interface.</summary>
 Public Module AttributeAccessor
     <Extension()>

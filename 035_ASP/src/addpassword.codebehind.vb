@@ -4,7 +4,7 @@ Imports System.Web.UI.WebControls
 Imports Telerik.Web.UI
 
 ' The rest of the code-behind of ~/passwords/shared/addpassword.aspx: the control fields its generated class assigns,
-' the ucInfo user control that addpassword.4.aspx.vb handles, and the first-load filling of its lists.
+' the ucInfo user control that addpassword.dropdowns.aspx.vb handles, and the first-load filling of its lists.
 Partial Public Class passwords_shared_addpassword
     Implements System.Web.SessionState.IRequiresSessionState
 

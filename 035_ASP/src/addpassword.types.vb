@@ -4,7 +4,7 @@ Imports System.Web.UI.WebControls
 Imports Telerik.Web.UI
 Imports Passwordstate
 
-' Types that addpassword.4.aspx.vb names, with the members it calls, over the site's database.
+' Types that addpassword.dropdowns.aspx.vb names, with the members it calls, over the site's database.
 
 ''' <summary>The base page of the signed-in pages: a plain page.</summary>
 Public Class BaseSecuredPage

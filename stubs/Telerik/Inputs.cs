@@ -583,7 +583,7 @@ namespace Telerik.Web.UI
         {
             base.AddAttributesToRender(w);
             var s = QRCodeSettings;
-            var ecc = (QRCoder.QRCodeGenerator.ECCLevel)(int)s.ErrorCorrectionLevel;
+            var ecc = (QRCoder.QRCodeGenerator.ECCLevel)s.ErrorCorrectionLevel;
             using (var gen = new QRCoder.QRCodeGenerator())
             using (var data = gen.CreateQrCode(Text, ecc, false, false, QRCoder.QRCodeGenerator.EciMode.Default, s.Version > 0 ? s.Version : -1))
                 w.AddAttribute(HtmlTextWriterAttribute.Src, "data:image/png;base64," + Convert.ToBase64String(new QRCoder.PngByteQRCode(data).GetGraphic(Math.Max(1, s.DotSize))));

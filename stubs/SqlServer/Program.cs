@@ -347,7 +347,7 @@ sealed class Session
                 {
                     "smallint" or "integer" or "bigint" or "real" or "double precision" => (NpgsqlDbType.Integer, 0),
                     "boolean" => (NpgsqlDbType.Boolean, false),
-                    "timestamp without time zone" or "date" => (NpgsqlDbType.Timestamp, new DateTime(1900, 1, 1)),
+                    "timestamp without time zone" or "date" => (NpgsqlDbType.Timestamp, Tds.Base1900),
                     _ => (type, value),
                 };
             }

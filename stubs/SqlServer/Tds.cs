@@ -111,7 +111,7 @@ static class Tds
         return (proc, ps);
     }
 
-    static readonly DateTime Base1900 = new(1900, 1, 1);
+    public static readonly DateTime Base1900 = new(1900, 1, 1);
 
     static (NpgsqlDbType, object) ReadValue(Reader r)
     {
@@ -381,7 +381,7 @@ sealed class TokenWriter
             case CK.Dt:
             {
                 var d = (DateTime)v;
-                int days = (d.Date - new DateTime(1900, 1, 1)).Days;
+                int days = (d.Date - Tds.Base1900).Days;
                 long t = (long)Math.Round((d - d.Date).Ticks * 300.0 / TimeSpan.TicksPerSecond);
                 if (t >= 300L * 86400) { days++; t = 0; }
                 w.Write((byte)8); w.Write(days); w.Write((uint)t);

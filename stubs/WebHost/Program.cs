@@ -92,23 +92,23 @@ namespace WebHost
         static void Serve(HttpListenerContext ctx)
         {
             var watch = Stopwatch.StartNew();
-            HttpListenerRequest q = ctx.Request;
-            HttpListenerResponse p = ctx.Response;
+            HttpListenerRequest incoming = ctx.Request;
+            HttpListenerResponse outgoing = ctx.Response;
             Response res = null;
             try
             {
                 var body = new MemoryStream();
-                if (q.HasEntityBody) q.InputStream.CopyTo(body);
-                string raw = q.RawUrl;
+                if (incoming.HasEntityBody) incoming.InputStream.CopyTo(body);
+                string raw = incoming.RawUrl;
                 int mark = raw.IndexOf('?');
                 var req = new Request
                 {
-                    Verb = q.HttpMethod, RawUrl = raw, Version = "HTTP/" + q.ProtocolVersion,
+                    Verb = incoming.HttpMethod, RawUrl = raw, Version = "HTTP/" + incoming.ProtocolVersion,
                     Path = Uri.UnescapeDataString(mark < 0 ? raw : raw.Substring(0, mark)),
                     Query = mark < 0 ? "" : raw.Substring(mark + 1),
-                    ServerName = q.Url.Host, LocalPort = q.LocalEndPoint.Port,
-                    RemoteAddress = q.RemoteEndPoint.Address.ToString(), RemotePort = q.RemoteEndPoint.Port,
-                    Headers = q.Headers.AllKeys.Select(k => new[] { k, q.Headers[k] }).ToArray(),
+                    ServerName = incoming.Url.Host, LocalPort = incoming.LocalEndPoint.Port,
+                    RemoteAddress = incoming.RemoteEndPoint.Address.ToString(), RemotePort = incoming.RemoteEndPoint.Port,
+                    Headers = incoming.Headers.AllKeys.Select(k => new[] { k, incoming.Headers[k] }).ToArray(),
                     Body = body.ToArray(),
                 };
                 App app = apps.First(a => req.Path.StartsWith(a.Prefix, StringComparison.OrdinalIgnoreCase));
@@ -124,32 +124,32 @@ namespace WebHost
                     }
                 }
 
-                p.StatusCode = res.Status;
-                if (!string.IsNullOrEmpty(res.Reason)) p.StatusDescription = res.Reason;
+                outgoing.StatusCode = res.Status;
+                if (!string.IsNullOrEmpty(res.Reason)) outgoing.StatusDescription = res.Reason;
                 long length = res.Body.Length;
                 foreach (var hd in res.Headers)
                 {
                     switch (hd[0].ToLowerInvariant())
                     {
-                        case "content-length": if (q.HttpMethod == "HEAD") long.TryParse(hd[1], out length); break;
+                        case "content-length": if (incoming.HttpMethod == "HEAD") long.TryParse(hd[1], out length); break;
                         case "transfer-encoding": case "connection": case "keep-alive": break;
-                        case "content-type": p.ContentType = hd[1]; break;
-                        default: p.Headers.Add(hd[0], hd[1]); break;
+                        case "content-type": outgoing.ContentType = hd[1]; break;
+                        default: outgoing.Headers.Add(hd[0], hd[1]); break;
                     }
                 }
-                p.KeepAlive = false;
-                p.ContentLength64 = length;
-                if (q.HttpMethod != "HEAD") p.OutputStream.Write(res.Body, 0, res.Body.Length);
+                outgoing.KeepAlive = false;
+                outgoing.ContentLength64 = length;
+                if (incoming.HttpMethod != "HEAD") outgoing.OutputStream.Write(res.Body, 0, res.Body.Length);
             }
             catch (Exception e)
             {
                 Console.WriteLine("WebHost: " + e);
-                try { p.StatusCode = 500; } catch { }
+                try { outgoing.StatusCode = 500; } catch { }
             }
             finally
             {
-                try { p.Close(); } catch { }
-                Console.WriteLine(DateTime.Now.ToString("HH:mm:ss") + " " + q.HttpMethod + " " + q.RawUrl + " " +
+                try { outgoing.Close(); } catch { }
+                Console.WriteLine(DateTime.Now.ToString("HH:mm:ss") + " " + incoming.HttpMethod + " " + incoming.RawUrl + " " +
                     (res != null ? res.Status + " " + res.Body.Length : "500 0") + " " + watch.ElapsedMilliseconds + "ms");
             }
         }

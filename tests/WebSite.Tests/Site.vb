@@ -43,7 +43,7 @@ Public Class Browser
         Return Send(New HttpRequestMessage(HttpMethod.Get, url))
     End Function
 
-    ''' <summary>Posts the current page's form: its hidden and text inputs, the given fields, and __EVENTTARGET.</summary>
+    ''' <summary>Posts the current page's form: its hidden and text inputs, chosen radio buttons and lists' selected options, the given fields, and __EVENTTARGET.</summary>
     Public Function PostBack(ByVal url As String, ByVal eventTarget As String, ParamArray fields() As String) As String
         Dim values As New Dictionary(Of String, String)
         For Each input As Match In Regex.Matches(Page, "<input[^>]*>")

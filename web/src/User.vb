@@ -42,17 +42,17 @@ Partial Public Class User
                                             ByVal DefaultPasswordListTemplatePermissions As Integer, ByVal AuthAnvilUsername As String, ByVal NavigationMenuType As String, ByVal BaseColor As String, ByVal BackgroundColor As String, ByVal RemoteSessionAPIKey As String,
                                             ByVal DuoUserName As String, ByVal BEAutoLogoutAfterClose As String, ByVal BEAutoLogoutIdle As String, ByVal RememberLastPasswordList As String, ByVal SafeNetUsername As String, ByVal CollapseTree As String, ByVal HideNodes As String,
                                             ByVal OTPType As String, ByVal TOTPTimeStep As String, ByVal TOTPClockDrift As String, ByVal HOTPUserCounter As String, ByVal HOTPOTPDigits As String, ByVal OTPSecretKey As String, ByVal RADIUSUserName As String, ByVal NavTreeNodeLimit As String)
-        Dim u As String = HttpContext.Current.Session("UserID")
+        Dim userID As String = HttpContext.Current.Session("UserID")
         Dim googleKey As String = If(TypeOf GoogleTFSecretKey Is Byte(), Convert.ToBase64String(CType(GoogleTFSecretKey, Byte())), "")
         Database.Execute("UPDATE [UserAccounts] SET HP_PasswordListID = @p1, PasswordVisibility = @p2, AutoGeneratePasswords = @p3, CultureInfo = @p4, ShowActionsToolbar = @p5, DefaultPasswordListTemplate = @p6, EnableSearchStickiness = @p7, AuthenticationOption = @p8, SeparatePassword = @p9, " &
             "ClickToOpenNavMenu = @p10, GoogleTFSecretKey = @p11, MobileHomePage = @p12, MobileMaxRecords = @p13, MobileAccessPin = @p14, SecurIDUserID = @p15, TempPinCodeEmailAddress = @p16, SortPasswordListGrids = @p17, SortHomeFolderGrids = @p18, DefaultPasswordListTemplatePermissions = @p19, " &
             "AuthAnvilUsername = @p20, NavigationMenuType = @p21, BaseColor = @p22, BackgroundColor = @p23, RemoteSessionAPIKey = @p24, DuoUserName = @p25, BEAutoLogoutAfterClose = @p26, BEAutoLogoutIdle = @p27, RememberLastPasswordList = @p28, SafeNetUsername = @p29, CollapseTree = @p30, " &
             "HideNodes = @p31, OTPType = @p32, TOTPTimeStep = @p33, TOTPClockDrift = @p34, HOTPUserCounter = @p35, HOTPOTPDigits = @p36, OTPSecretKey = @p37, RADIUSUserName = @p38, NavTreeNodeLimit = @p39 WHERE UserID = @p0",
-            u, CInt(Val(HP_PasswordListID)), PasswordVisibility, AutoGeneratePasswords, CultureInfo, ShowActionsToolbar, DefaultPasswordListTemplate, EnableSearchStickiness, AuthenticationOption, Secret(u, SeparatePassword), ClickToOpenNavMenu, Secret(u, googleKey), MobileHomePage,
-            MobileMaxRecords, Secret(u, MobileAccessPin), SecurIDUserID, Secret(u, TempPinCodeEmailAddress), SortPasswordListGrids, SortHomeFolderGrids, DefaultPasswordListTemplatePermissions, AuthAnvilUsername, NavigationMenuType, BaseColor, BackgroundColor, Secret(u, RemoteSessionAPIKey),
-            DuoUserName, BEAutoLogoutAfterClose, CInt(Val(BEAutoLogoutIdle)), RememberLastPasswordList, SafeNetUsername, CollapseTree, HideNodes, OTPType, CInt(Val(TOTPTimeStep)), CInt(Val(TOTPClockDrift)), CInt(Val(HOTPUserCounter)), CInt(Val(HOTPOTPDigits)), Secret(u, OTPSecretKey), RADIUSUserName, CInt(Val(NavTreeNodeLimit)))
+            userID, CInt(Val(HP_PasswordListID)), PasswordVisibility, AutoGeneratePasswords, CultureInfo, ShowActionsToolbar, DefaultPasswordListTemplate, EnableSearchStickiness, AuthenticationOption, Secret(userID, SeparatePassword), ClickToOpenNavMenu, Secret(userID, googleKey), MobileHomePage,
+            MobileMaxRecords, Secret(userID, MobileAccessPin), SecurIDUserID, Secret(userID, TempPinCodeEmailAddress), SortPasswordListGrids, SortHomeFolderGrids, DefaultPasswordListTemplatePermissions, AuthAnvilUsername, NavigationMenuType, BaseColor, BackgroundColor, Secret(userID, RemoteSessionAPIKey),
+            DuoUserName, BEAutoLogoutAfterClose, CInt(Val(BEAutoLogoutIdle)), RememberLastPasswordList, SafeNetUsername, CollapseTree, HideNodes, OTPType, CInt(Val(TOTPTimeStep)), CInt(Val(TOTPClockDrift)), CInt(Val(HOTPUserCounter)), CInt(Val(HOTPOTPDigits)), Secret(userID, OTPSecretKey), RADIUSUserName, CInt(Val(NavTreeNodeLimit)))
         QueryUserSettings()
-        QueryUsersPasswordsKeys(u)
+        QueryUsersPasswordsKeys(userID)
     End Sub
 
     ''' <summary>Remembers the list the user last had open (0 = Passwords Home).</summary>

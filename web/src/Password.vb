@@ -55,8 +55,7 @@ Partial Public Class Password
 
     Public Shared Function SearchAllPasswords(ByVal SearchText As String, ByVal PasswordListIDs As String) As DataTable
         Dim ids As Object() = Nothing
-        Dim condition As String = InLists(PasswordListIDs, 2, ids)
-        Return QueryAccessible(condition & " AND (Passwords.Title LIKE @p1 OR Passwords.UserName LIKE @p1 OR Passwords.Description LIKE @p1 OR Passwords.Notes LIKE @p1 OR Passwords.URL LIKE @p1)", New Object() {"%" & SearchText & "%"}.Concat(ids).ToArray())
+        Return QueryAccessible(InLists(PasswordListIDs, 2, ids) & " AND (Passwords.Title LIKE @p1 OR Passwords.UserName LIKE @p1 OR Passwords.Description LIKE @p1 OR Passwords.Notes LIKE @p1 OR Passwords.URL LIKE @p1)", New Object() {"%" & SearchText & "%"}.Concat(ids).ToArray())
     End Function
 
     Public Shared Function QueryAllFavoritePasswords(ByVal PasswordListIDs As String) As DataTable

@@ -42,12 +42,12 @@ Partial Public Class passwords_documents_passwordlistdocuments
 
     ''' <summary>Sends the document whose ID the row link put in hiddenDocumentProperties, as an attachment.</summary>
     Protected Sub OpenDocument(ByVal sender As Object, ByVal e As EventArgs)
-        Dim rows As System.Data.DataTable = Database.Query("SELECT DocumentName, DocumentContent FROM [PasswordListDocuments] WHERE DocumentID = @p0", hiddenDocumentProperties.Value.Split("¿"c)(0))
-        If rows.Rows.Count = 0 Then Return
-        Dim content As Byte() = System.Text.Encoding.Default.GetBytes(Crypto.AES_Decrypt(TryCast(rows.Rows(0)("DocumentContent"), Byte())))
+        Dim documents As System.Data.DataTable = Database.Query("SELECT DocumentName, DocumentContent FROM [PasswordListDocuments] WHERE DocumentID = @p0", hiddenDocumentProperties.Value.Split("¿"c)(0))
+        If documents.Rows.Count = 0 Then Return
+        Dim content As Byte() = System.Text.Encoding.Default.GetBytes(Crypto.AES_Decrypt(TryCast(documents.Rows(0)("DocumentContent"), Byte())))
         Response.Clear()
         Response.ContentType = "application/octet-stream"
-        Response.AddHeader("Content-Disposition", "attachment; filename=""" & rows.Rows(0)("DocumentName").ToString() & """")
+        Response.AddHeader("Content-Disposition", "attachment; filename=""" & documents.Rows(0)("DocumentName").ToString() & """")
         If content.Length > 0 Then Response.BinaryWrite(content)
         Response.End()
     End Sub

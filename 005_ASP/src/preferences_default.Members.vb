@@ -9,9 +9,8 @@ Partial Class preferences_default
 
     Protected Sub RadGrid1_ItemDataBound(ByVal sender As Object, ByVal e As GridItemEventArgs) Handles RadGrid1.ItemDataBound
         If TypeOf e.Item Is GridDataItem Then
-            Dim item As GridDataItem = CType(e.Item, GridDataItem)
             Dim rm As RadMenu = CType(e.Item.FindControl("RadMenu1"), RadMenu)
-            Dim keys = item.OwnerTableView.DataKeyValues(e.Item.ItemIndex)
+            Dim keys = e.Item.OwnerTableView.DataKeyValues(e.Item.ItemIndex)
             rm.FindItemByText("Delete").Value = keys("SettingID").ToString & "¿" & keys("URL").ToString
         End If
     End Sub

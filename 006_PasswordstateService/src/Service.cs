@@ -51,8 +51,8 @@ namespace PasswordstateService
     {
       strDBConnectionString = ConfigurationManager.ConnectionStrings["PasswordstateConnectionString"].ConnectionString;
       PassiveNode = (ConfigurationManager.AppSettings["PassiveNode"] ?? "false").ToLower();
-      // One "minute" of the schedules, in seconds: 60 unless the TimerSeconds setting (or the
-      // environment variable of that name) shortens it.
+      // One "minute" of the schedules, in milliseconds: 60 seconds unless the TimerSeconds environment
+      // variable (or else the setting of that name) shortens it.
       double minute = 1000 * Conversions.ToDouble(Environment.GetEnvironmentVariable("TimerSeconds") ?? ConfigurationManager.AppSettings["TimerSeconds"] ?? "60");
       LoadSystemSettings();
       MaintenanceModeTimer = Every(minute, MaintenanceModeTimer_Elapsed);

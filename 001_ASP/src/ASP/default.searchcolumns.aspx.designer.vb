@@ -248,7 +248,7 @@ Partial Public Class passwords_shared_default_aspx
         target = CType(sender, System.Web.UI.DataBoundLiteralControl)
         Container = CType(target.BindingContainer, Telerik.Web.UI.GridItem)
 
-        target.SetDataBoundString(0, System.Convert.ToString(IIf(System.Web.HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "TreePath").ToString()) Is DBNull.Value Or System.Web.HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "TreePath").ToString()) = "", "&nbsp;", System.Web.HttpUtility.HtmlEncode(ReturnFullTreePath(CStr(Eval("TreePath")), CStr(Eval("PasswordList"))))), System.Globalization.CultureInfo.CurrentCulture))
+        target.SetDataBoundString(0, System.Convert.ToString(If(System.Web.HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "TreePath").ToString()) Is DBNull.Value Or System.Web.HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "TreePath").ToString()) = "", "&nbsp;", System.Web.HttpUtility.HtmlEncode(ReturnFullTreePath(CStr(Eval("TreePath")), CStr(Eval("PasswordList"))))), System.Globalization.CultureInfo.CurrentCulture))
     End Sub
 
     '''<summary>

@@ -287,7 +287,7 @@ Namespace ASP
             Dim container As GridItem
             Dim img As WebControls.Image = CType(sender, WebControls.Image)
             container = CType(img.BindingContainer, GridItem)
-            img.ImageUrl = Convert.ToString(GetPasswordStrengthImage(HttpUtility.HtmlEncode(Me.Eval("Password").ToString()), CStr(Me.Eval("MinimumLowerCaseCharacters")), CStr(Me.Eval("MinimumNumericCharacters")), CStr(Me.Eval("MinimumSymbolCharacters")), CStr(Me.Eval("MinimumUpperCaseCharacters")), CStr(Me.Eval("PreferredPasswordLength")), CStr(Me.Eval("RequiresUpperAndLowerCase")), CStr(Me.Eval("CalculationWeightings"))), CultureInfo.CurrentCulture)
+            img.ImageUrl = Convert.ToString(GetPasswordStrengthImage(Me.Eval("Password").ToString(), CStr(Me.Eval("MinimumLowerCaseCharacters")), CStr(Me.Eval("MinimumNumericCharacters")), CStr(Me.Eval("MinimumSymbolCharacters")), CStr(Me.Eval("MinimumUpperCaseCharacters")), CStr(Me.Eval("PreferredPasswordLength")), CStr(Me.Eval("RequiresUpperAndLowerCase")), CStr(Me.Eval("CalculationWeightings"))), CultureInfo.CurrentCulture)
         End Sub
 
         <DebuggerNonUserCode>

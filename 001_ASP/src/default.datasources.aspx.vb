@@ -114,7 +114,7 @@ Partial Class passwords_shared_default
 
                 Dim launchURLManual As String = "HostID=" & hostID & "&HostName=" & HttpContext.Current.Server.UrlEncode(hostName) & "&RemoteConnectionType=" & remoteConnectionType & "&RemoteConnectionPortNumber=" & remoteConnectionPortNumber & "&RemoteConnectionParameters=" & remoteConnectionParameters
 
-                Dim javascipt As String = "OpenManualRemoteSession('" & launchURLManual & "');"
+                Dim javascipt As String = "OpenManualRemoteSession('" & HttpUtility.JavaScriptStringEncode(launchURLManual) & "');"
                 ScriptManager.RegisterStartupScript(Me, Me.GetType(), "OpenWindow", javascipt.ToString, True)
 
             Else
@@ -123,7 +123,7 @@ Partial Class passwords_shared_default
 
                     Dim launchURLMultipleCredentials As String = "HostID=" & hostID & "&HostName=" & HttpContext.Current.Server.UrlEncode(hostName) & "&HostType=" & hostType & "&OperatingSystem=" & operatingSystem & "&RemoteConnectionType=" & remoteConnectionType & "&RemoteConnectionPortNumber=" & remoteConnectionPortNumber & "&RemoteConnectionParameters=" & remoteConnectionParameters
 
-                    Dim javascipt As String = "OpenRemoteSessionMultipleCredentials('" & launchURLMultipleCredentials & "');"
+                    Dim javascipt As String = "OpenRemoteSessionMultipleCredentials('" & HttpUtility.JavaScriptStringEncode(launchURLMultipleCredentials) & "');"
                     ScriptManager.RegisterStartupScript(Me, Me.GetType(), "OpenWindow", javascipt.ToString, True)
 
                 Else
@@ -189,7 +189,7 @@ Partial Class passwords_shared_default
 
                 Dim launchURLManual As String = "HostID=" & hostID & "&HostName=" & HttpContext.Current.Server.UrlEncode(hostName) & "&RemoteConnectionType=" & remoteConnectionType & "&RemoteConnectionPortNumber=" & remoteConnectionPortNumber & "&RemoteConnectionParameters=" & remoteConnectionParameters
 
-                Dim javascipt As String = "OpenManualRemoteSession('" & launchURLManual & "');"
+                Dim javascipt As String = "OpenManualRemoteSession('" & HttpUtility.JavaScriptStringEncode(launchURLManual) & "');"
                 ScriptManager.RegisterStartupScript(Me, Me.GetType(), "OpenWindow", javascipt.ToString, True)
 
             Else
@@ -198,7 +198,7 @@ Partial Class passwords_shared_default
 
                     Dim launchURLMultipleCredentials As String = "HostID=" & hostID & "&HostName=" & HttpContext.Current.Server.UrlEncode(hostName) & "&HostType=" & hostType & "&OperatingSystem=" & operatingSystem & "&RemoteConnectionType=" & remoteConnectionType & "&RemoteConnectionPortNumber=" & remoteConnectionPortNumber & "&RemoteConnectionParameters=" & remoteConnectionParameters
 
-                    Dim javascipt As String = "OpenRemoteSessionMultipleCredentials('" & launchURLMultipleCredentials & "');"
+                    Dim javascipt As String = "OpenRemoteSessionMultipleCredentials('" & HttpUtility.JavaScriptStringEncode(launchURLMultipleCredentials) & "');"
                     ScriptManager.RegisterStartupScript(Me, Me.GetType(), "OpenWindow", javascipt.ToString, True)
 
                 Else
@@ -270,7 +270,7 @@ Partial Class passwords_shared_default
 
         Dim strJavaScript As String = "HideLoadingAnimation2();"
 
-        ScriptManager.RegisterStartupScript(Me, Me.GetType(), "myJavaScript", strJavaScript, True)
+        ScriptManager.RegisterStartupScript(Me, Me.GetType(), "myJavaScript2", strJavaScript, True)
 
     End Sub
 

@@ -368,7 +368,7 @@ Partial Public Class passwords_shared_default
         Select Case e.Item.Text
             Case "Manual Credentials for Remote Session Launch"
                 URL = "ManualLaunch=True&HostID=" & HostID + "&HostName=" + System.Web.HttpContext.Current.Server.UrlEncode(HostName) + "&RemoteConnectionType=" + RemoteConnectionType + "&RemoteConnectionPortNumber=" + RemoteConnectionPortNumber + "&RemoteConnectionParameters=" + RemoteConnectionParameters
-                sb = "OpenManualRemoteSession('" & URL & "');"
+                sb = "OpenManualRemoteSession('" & System.Web.HttpUtility.JavaScriptStringEncode(URL) & "');"
                 ScriptManager.RegisterStartupScript(Me, Me.GetType(), "OpenWindow", sb.ToString(), True)
         End Select
 
@@ -395,7 +395,7 @@ Partial Public Class passwords_shared_default
         Select Case e.Item.Text
             Case "Manual Credentials for Remote Session Launch"
                 URL = "ManualLaunch=True&HostID=" & HostID + "&HostName=" + System.Web.HttpContext.Current.Server.UrlEncode(HostName) + "&RemoteConnectionType=" + RemoteConnectionType + "&RemoteConnectionPortNumber=" + RemoteConnectionPortNumber + "&RemoteConnectionParameters=" + RemoteConnectionParameters
-                sb = "OpenManualRemoteSession('" & URL & "');"
+                sb = "OpenManualRemoteSession('" & System.Web.HttpUtility.JavaScriptStringEncode(URL) & "');"
                 ScriptManager.RegisterStartupScript(Me, Me.GetType(), "OpenWindow", sb.ToString(), True)
         End Select
     End Sub

@@ -107,6 +107,7 @@ Partial Public Class passwords_shared_default
             Session("PasswordList") = PasswordList
             Session("PasswordListID") = PasswordListID
             Session("PasswordID") = PasswordID
+            Session("Permission") = PasswordPermission
 
             Dim navPath As String = "/passwords/shared/editpassword.aspx?NavFrom=PasswordsHome"
             Dim sb As New StringBuilder

@@ -335,10 +335,10 @@ Partial Class passwords_shared_default
                                 ' CDate parses checkInAt with the thread's current culture. Only
                                 ' the display uses the user's culture. For en-US the format
                                 ' becomes "M/d/yyyy h:mm:ss tt".
-                                checkInDateTime = String.Format("{0:" & dateTimeFormatInfo.ShortDatePattern & " " & dateTimeFormatInfo.LongTimePattern & "}", CDate(checkInAt))
+                                checkInDateTime = String.Format(dateTimeFormatInfo, "{0:" & dateTimeFormatInfo.ShortDatePattern & " " & dateTimeFormatInfo.LongTimePattern & "}", CDate(checkInAt))
                             Else
                                 Dim dateTimeFormatInfo As Globalization.DateTimeFormatInfo = New Globalization.CultureInfo(Session("CultureInfo").ToString(), False).DateTimeFormat
-                                checkInDateTime = String.Format("{0:" & dateTimeFormatInfo.ShortDatePattern & " " & dateTimeFormatInfo.LongTimePattern & "}", CDate(checkInAt))
+                                checkInDateTime = String.Format(dateTimeFormatInfo, "{0:" & dateTimeFormatInfo.ShortDatePattern & " " & dateTimeFormatInfo.LongTimePattern & "}", CDate(checkInAt))
                             End If
 
                             toolTipHtml += "Auto Check-In Time: " + checkInDateTime + "<br>"

@@ -294,7 +294,7 @@ Partial Class passwords_shared_default
         Dim splitString() As String
         Dim provider As RadFilterSqlQueryProvider
 
-        splitString = strSearchTerm.Split(New Char() {" "c})
+        splitString = strSearchTerm.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
 
         RadFilter1.RootGroup.GroupOperation = RadFilterGroupOperation.Or
 

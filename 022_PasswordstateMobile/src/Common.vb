@@ -147,7 +147,8 @@ Public Class Common
             oleDbConnection.Dispose()
 
         Catch ex As Exception
-            ' don't do anything here.
+            ' record the error; the web server remains unregistered.
+            System.Diagnostics.Trace.TraceError("ValidateWebServerHostName: " & ex.ToString())
         End Try
     End Sub
 
@@ -463,6 +464,9 @@ Public Class Common
                             blnDoSendFailedLoginAttemptAlert = False
                         End If
                     Else
+                        ' threshold window has expired, so start a new window from this failure
+                        HttpContext.Current.Session("LoginFailureCount") = 1
+                        HttpContext.Current.Session("FirstLoginFailureTime") = timeNow
                         blnDoSendFailedLoginAttemptAlert = False
                     End If
                 End If

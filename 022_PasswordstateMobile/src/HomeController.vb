@@ -70,7 +70,7 @@ Public Class HomeController
                     pwdList.PasswordListID = CInt(reader("PasswordListID"))
                     pwdList.PasswordList = reader("PasswordList").ToString()
                     pwdList.Description = reader("Description").ToString()
-                    pwdList.CombinedTreePath = reader("CombinedTreePath").ToString()
+                    pwdList.CombinedTreePath = combined
                     pwdList.ImageFileName = reader("ImageFileName").ToString()
                     PasswordLists.Add(pwdList)
                     counter = counter + 1

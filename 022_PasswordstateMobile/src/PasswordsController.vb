@@ -886,6 +886,12 @@ Public Class PasswordsController
         Dim JsonResponse = New JsonResponse
         Dim CultureInfo As New CultureInfo(SystemSettings.CultureInfo)
 
+        If Not Common.QueryIfUserHasPermissions(PasswordListID) Then
+            JsonResponse.Success = False
+            JsonResponse.Message = ""
+            Return Json(JsonResponse, JsonRequestBehavior.AllowGet)
+        End If
+
         If Not Session("UserCultureInfo").ToString = "" Then
             CultureInfo = New CultureInfo(Session("UserCultureInfo").ToString)
         End If
@@ -1367,6 +1373,7 @@ Public Class PasswordsController
     Public Shared Function BuildSearchPhrase(ByVal SearchValue As String) As String
         Dim Value As String = ""
         Dim Filters() As String = SearchValue.Split(New String() {" "}, StringSplitOptions.RemoveEmptyEntries)
+        If Filters.Length = 0 Then Return "1=1"
 
         For i As Integer = 0 To Filters.Length - 1
             Value = Value & "((Passwords.Title + ' ' + ISNULL(Passwords.UserName, '') + ' ' + ISNULL(Passwords.Description, '') + ' ' + ISNULL(Passwords.GenericField1, '') + ' ' + ISNULL(Passwords.GenericField2, '') + ' ' + ISNULL(Passwords.GenericField3, '') + ' ' + ISNULL(Passwords.GenericField4, '') + ' ' + ISNULL(Passwords.GenericField5, '') + ' ' + ISNULL(Passwords.GenericField6, '') + ' ' + ISNULL(Passwords.GenericField7, '') + ' ' "

@@ -18,9 +18,9 @@ Namespace Passwordstate
 
         Public Shared Function GenerateKey(ByVal KeySize As Integer) As Byte()
             Using RandomNumberGenerator As New System.Security.Cryptography.RNGCryptoServiceProvider()
-                ' VB sizes arrays by upper bound, so this holds KeySize + 1 bytes. GenerateKey(32)
-                ' returns 33 bytes.
-                Dim tempKey(KeySize) As Byte
+                ' VB sizes arrays by upper bound, so the bound is KeySize - 1 to hold KeySize bytes.
+                ' GenerateKey(32) returns 32 bytes.
+                Dim tempKey(KeySize - 1) As Byte
                 RandomNumberGenerator.GetBytes(tempKey)
                 Return tempKey
             End Using
@@ -158,28 +158,36 @@ Namespace Passwordstate
 
             ' Open a connection to the database
             Dim conPasswords As New OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
-            conPasswords.Open()
+            Dim cmdGetSettings As OleDbCommand = Nothing
+            Dim ManageSettingsReader As OleDbDataReader = Nothing
+            Try
+                conPasswords.Open()
 
-            Dim SQL As String = ""
+                Dim SQL As String = ""
 
-            ' Get our first API key
-            SQL = "SELECT Secret3, Secret4 FROM [SystemSettings]"
-            Dim cmdGetSettings As New OleDbCommand(SQL, conPasswords)
+                ' Get our first API key
+                SQL = "SELECT Secret3, Secret4 FROM [SystemSettings]"
+                cmdGetSettings = New OleDbCommand(SQL, conPasswords)
 
-            ' Run our query, and fill the object with the retrieved values
-            Dim ManageSettingsReader As OleDbDataReader = cmdGetSettings.ExecuteReader()
+                ' Run our query, and fill the object with the retrieved values
+                ManageSettingsReader = cmdGetSettings.ExecuteReader()
 
-            ' With several rows the last row wins. With none, the database shares stay empty.
-            If (ManageSettingsReader.HasRows) Then
-                While ManageSettingsReader.Read()
-                    Secret3 = ManageSettingsReader("Secret3").ToString()
-                    Secret4 = ManageSettingsReader("Secret4").ToString()
-                End While
-            End If
-
-            ManageSettingsReader.Dispose()
-            cmdGetSettings.Dispose()
-            conPasswords.Dispose()
+                ' With several rows the last row wins. With none, the database shares stay empty.
+                If (ManageSettingsReader.HasRows) Then
+                    While ManageSettingsReader.Read()
+                        Secret3 = ManageSettingsReader("Secret3").ToString()
+                        Secret4 = ManageSettingsReader("Secret4").ToString()
+                    End While
+                End If
+            Finally
+                If Not ManageSettingsReader Is Nothing Then
+                    ManageSettingsReader.Dispose()
+                End If
+                If Not cmdGetSettings Is Nothing Then
+                    cmdGetSettings.Dispose()
+                End If
+                conPasswords.Dispose()
+            End Try
 
             ' Now get the split bits from the Web.Config file
             Dim section As AppSettingsSection = CType(WebConfigurationManager.OpenWebConfiguration("~").GetSection("appSettings"), AppSettingsSection)
@@ -257,27 +265,35 @@ Namespace Passwordstate
 
             ' Open a connection to the database
             Dim conPasswords As New OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
-            conPasswords.Open()
+            Dim cmdGetSettings As OleDbCommand = Nothing
+            Dim ManageSettingsReader As OleDbDataReader = Nothing
+            Try
+                conPasswords.Open()
 
-            Dim SQL As String = ""
+                Dim SQL As String = ""
 
-            ' Get our first API key
-            SQL = "SELECT Secret3, Secret4 FROM [SystemSettings]"
-            Dim cmdGetSettings As New OleDbCommand(SQL, conPasswords)
+                ' Get our first API key
+                SQL = "SELECT Secret3, Secret4 FROM [SystemSettings]"
+                cmdGetSettings = New OleDbCommand(SQL, conPasswords)
 
-            ' Run our query, and fill the object with the retrieved values
-            Dim ManageSettingsReader As OleDbDataReader = cmdGetSettings.ExecuteReader()
+                ' Run our query, and fill the object with the retrieved values
+                ManageSettingsReader = cmdGetSettings.ExecuteReader()
 
-            If (ManageSettingsReader.HasRows) Then
-                While ManageSettingsReader.Read()
-                    Secret3 = ManageSettingsReader("Secret3").ToString()
-                    Secret4 = ManageSettingsReader("Secret4").ToString()
-                End While
-            End If
-
-            ManageSettingsReader.Dispose()
-            cmdGetSettings.Dispose()
-            conPasswords.Dispose()
+                If (ManageSettingsReader.HasRows) Then
+                    While ManageSettingsReader.Read()
+                        Secret3 = ManageSettingsReader("Secret3").ToString()
+                        Secret4 = ManageSettingsReader("Secret4").ToString()
+                    End While
+                End If
+            Finally
+                If Not ManageSettingsReader Is Nothing Then
+                    ManageSettingsReader.Dispose()
+                End If
+                If Not cmdGetSettings Is Nothing Then
+                    cmdGetSettings.Dispose()
+                End If
+                conPasswords.Dispose()
+            End Try
 
             ' Now get the split bits from the Web.Config file
             Dim section As AppSettingsSection = CType(WebConfigurationManager.OpenWebConfiguration("~").GetSection("appSettings"), AppSettingsSection)
@@ -369,24 +385,23 @@ Namespace Passwordstate
                     myRijndael.KeySize = 256
                     myRijndael.BlockSize = 256
 
-                    ' Get the characters for the last 32 characters of the string - these are for our IV key
-                    Dim StoredString As String = Encoding.Default.GetString(myByte)
-                    ' The IV is the last 32 characters, matching the 32-byte IV appended by
-                    ' AES_Encrypt. Splitting by characters equals splitting by bytes only where
-                    ' the default code page maps one byte to one character.
-                    Dim IVString As String = Right(StoredString, 32)
-                    Dim MyDataString As String = Left(StoredString, StoredString.Length - 32)
-                    Dim MyDataByte As Byte() = Encoding.Default.GetBytes(MyDataString)
+                    ' Get the last 32 bytes of the array - these are for our IV key
+                    ' The IV is the last 32 bytes, matching the 32-byte IV appended by
+                    ' AES_Encrypt.
+                    Dim IVByte(31) As Byte
+                    Buffer.BlockCopy(myByte, myByte.Length - 32, IVByte, 0, 32)
+                    Dim MyDataByte(myByte.Length - 33) As Byte
+                    Buffer.BlockCopy(myByte, 0, MyDataByte, 0, myByte.Length - 32)
 
                     myRijndael.Key = SystemSettings.EncryptionKey
-                    myRijndael.IV = Encoding.Default.GetBytes(IVString)
+                    myRijndael.IV = IVByte
 
                     myString = decryptStringFromBytes_AES(MyDataByte, myRijndael.Key, myRijndael.IV)
 
                     myRijndael.Dispose()
                     myRijndael = Nothing
 
-                    IVString = Nothing
+                    IVByte = Nothing
 
                 Else
 
@@ -398,14 +413,15 @@ Namespace Passwordstate
                     myRijndael.Mode = CipherMode.CBC
                     myRijndael.Padding = PaddingMode.PKCS7
 
-                    ' Get the characters for the last 16 characters of the string - these are for our IV key
-                    Dim StoredString As String = Encoding.Default.GetString(myByte)
-                    ' Here it is 16 characters, matching the 16-byte AES IV.
-                    Dim IVString As String = Right(StoredString, 16)
-                    myRijndael.IV = Encoding.Default.GetBytes(IVString)
+                    ' Get the last 16 bytes of the array - these are for our IV key
+                    ' Here it is 16 bytes, matching the 16-byte AES IV.
+                    Dim IVByte(15) As Byte
+                    Buffer.BlockCopy(myByte, myByte.Length - 16, IVByte, 0, 16)
+                    myRijndael.IV = IVByte
 
-                    Dim MyDataString As String = Left(StoredString, StoredString.Length - 16)
-                    myByte = Encoding.Default.GetBytes(MyDataString)
+                    Dim MyDataByte(myByte.Length - 17) As Byte
+                    Buffer.BlockCopy(myByte, 0, MyDataByte, 0, myByte.Length - 16)
+                    myByte = MyDataByte
 
                     ' Step 1 - Decrypt our data using Rijndael encryption
                     Using myDecryptor As ICryptoTransform = myRijndael.CreateDecryptor
@@ -421,7 +437,7 @@ Namespace Passwordstate
                     myRijndael = Nothing
 
                     myByte = Nothing
-                    IVString = Nothing
+                    IVByte = Nothing
                 End If
 
             End If

@@ -120,7 +120,7 @@ Public Class RandomPassword
 			Next i
 
 			' Use a cryptographic random number generator for every random choice.
-			Dim rng As New RNGCryptoServiceProvider()
+			Using rng As New RNGCryptoServiceProvider()
 
 			' This array will hold password characters.
 			Dim password() As Char
@@ -216,6 +216,7 @@ Public Class RandomPassword
 
 			' Convert password characters into a string and return the result.
 			resultAlphaSpecial = New [String](password)
+			End Using
 
 		End If
 
@@ -226,7 +227,7 @@ Public Class RandomPassword
 			Dim SQLWords As String = ""
 			Dim WordsReader As OleDbDataReader
 			Dim AppendChar As String = ""
-			Dim conPasswords As New OleDbConnection("Provider=SQLOLEDB;" & Configuration.ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
+			Using conPasswords As New OleDbConnection("Provider=SQLOLEDB;" & Configuration.ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
 			conPasswords.Open()
 
 			' Returns up to NumberOfWords random words no longer than MaxWordLength. Fewer
@@ -272,6 +273,7 @@ Public Class RandomPassword
 			WordsReader.Dispose()
 			cmdGetTerms.Dispose()
 			conPasswords.Dispose()
+			End Using
 
 			resultWords = AppendChar
 

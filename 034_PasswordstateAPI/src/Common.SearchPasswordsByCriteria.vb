@@ -37,6 +37,7 @@ Public Shared Function SearchPasswordsByCriteria(ByVal PasswordListID As String,
 		Dim APIPasswordList As New List(Of SearchPasswordsResults)
 		Dim ExpiryDateRangeStart As String = Nothing
 		Dim ExpiryDateRangeEnd As String = Nothing
+		Dim RequestedPasswordListID As String = PasswordListID
 
 		Dim AndOr As String = SearchCriteria.AndOr
 		' The check ignores case, so "and" is accepted. The caller's own casing is what goes into
@@ -117,7 +118,7 @@ Public Shared Function SearchPasswordsByCriteria(ByVal PasswordListID As String,
 			' These are exact-match filters with no quote or LIKE handling.
 			If Not IsNothing(SearchCriteria.AccountTypeID) Then WhereClause += "(Passwords.AccountTypeID = @AccountTypeID) " & AndOr & " "
 
-			If Not IsNothing(SearchCriteria.AccountType) Then WhereClause += "(Passwords.AccountTypeID = @AccountTypeID) " & AndOr & " "
+			If Not IsNothing(SearchCriteria.AccountType) Then WhereClause += "(Passwords.AccountTypeID = @AccountTypeIDByName) " & AndOr & " "
 
 			If Not IsNothing(SearchCriteria.GenericField1) Then
 				If Left(SearchCriteria.GenericField1, 1) = """" And Right(SearchCriteria.GenericField1, 1) = """" Then
@@ -351,7 +352,7 @@ Public Shared Function SearchPasswordsByCriteria(ByVal PasswordListID As String,
 			If Not IsNothing(SearchCriteria.AccountType) Then
 				Dim AccountTypeID As String = ""
 				AccountTypeID = QueryAccountTypeID(SearchCriteria.AccountType)
-				sqlCommand.Parameters.AddWithValue("@AccountTypeID", AccountTypeID)
+				sqlCommand.Parameters.AddWithValue("@AccountTypeIDByName", AccountTypeID)
 			End If
 
 			If Not IsNothing(SearchCriteria.GenericField1) Then
@@ -507,7 +508,7 @@ Public Shared Function SearchPasswordsByCriteria(ByVal PasswordListID As String,
 					End If
 
 					' A named list that fails the IP check gets a Forbidden response.
-					If PasswordListID <> "" And HasAuthorization = False Then
+					If RequestedPasswordListID <> "" And HasAuthorization = False Then
 						ShowHttpResponseMessage(HttpStatusCode.Forbidden, String.Format("IP Address was not authorized to access the API (Allowed IP Ranges feature)."), True)
 					End If
 

@@ -142,9 +142,12 @@ Partial Public Class Common
             Dim Hour As String = ""
             Dim Minute As String = ""
 
-            ' The schedule must contain a colon, or LocalTime(1) throws. Parts after a second
+            ' A schedule without a colon is rejected as a bad request. Parts after a second
             ' colon are dropped, so "9:5" becomes "09:05" and "9:5:30" also becomes "09:05".
             LocalTime = MyPassword.PasswordResetSchedule.Split(":"c)
+            If LocalTime.Length < 2 Then
+                Common.ShowHttpResponseMessage(HttpStatusCode.BadRequest, String.Format("The PasswordResetSchedule value must be in the format HH:MM."), True)
+            End If
             Hour = LocalTime(0).ToString.PadLeft(2, "0"c)
             Minute = LocalTime(1).ToString.PadLeft(2, "0"c)
 

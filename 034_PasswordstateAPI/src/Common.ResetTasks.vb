@@ -302,12 +302,14 @@ Partial Public Class Common
             ' This is the count read before this insert, so it excludes the task being queued now.
             objCmd.Parameters.AddWithValue("Dependencies", Dependencies)
 
-            objConn.Open()
-            objCmd.ExecuteNonQuery()
-            objConn.Close()
-
-            objCmd.Dispose()
-            objConn.Dispose()
+            Try
+                objConn.Open()
+                objCmd.ExecuteNonQuery()
+                objConn.Close()
+            Finally
+                objCmd.Dispose()
+                objConn.Dispose()
+            End Try
 
 
             ' Writing this to the audit logs, just so that we can see that we are triggering password resets based on expirations vs some other event ....
@@ -358,12 +360,14 @@ Partial Public Class Common
         Dim objCmd As New OleDbCommand(sSQL, objConn)
         objCmd.Parameters.AddWithValue("PasswordID", PasswordID)
 
-        objConn.Open()
-        objCmd.ExecuteNonQuery()
-        objConn.Close()
-
-        objCmd.Dispose()
-        objConn.Dispose()
+        Try
+            objConn.Open()
+            objCmd.ExecuteNonQuery()
+            objConn.Close()
+        Finally
+            objCmd.Dispose()
+            objConn.Dispose()
+        End Try
     End Sub
 
     ''' <summary>

@@ -40,10 +40,10 @@ Partial Public Class Common
 
                     If SystemSettings.UseRegExMatchingBadPasswords = True Then
 
-                        ' Matching is case-insensitive. In this mode a row matches when the stored
-                        ' entry contains the password text. An empty password therefore matches
-                        ' any row.
-                        If (LCase(sqlReader("BadPassword").ToString).IndexOf(LCase(Password)) <> -1) Then
+                        ' Matching is case-insensitive. In this mode a row matches when the password
+                        ' contains the stored entry text. An empty entry therefore matches
+                        ' any password.
+                        If (LCase(Password).IndexOf(LCase(sqlReader("BadPassword").ToString)) <> -1) Then
                             boolResult = False
                         End If
 
@@ -236,10 +236,10 @@ Partial Public Class Common
         MinutesResult = rnd.Next(0, 60)
 
         ' Adjust the hour value if the minutes value picks a time that falls outside the specified time
-        If HoursResult = HeartbeatEndHour Then
+        If HoursResult = HeartbeatEndHour And HoursResult <> HeartbeatStartHour Then
             ' Picking the end hour itself would let the minutes run past it, so that hour moves
-            ' back one. For a window of 22 to 2, a pick of 2 becomes 1. In the whole-day case the
-            ' end hour is 0, so a pick of 0 becomes 23 and hour 0 is never returned.
+            ' back one. For a window of 22 to 2, a pick of 2 becomes 1. When start and end are the
+            ' same, as in the whole-day case, the pick is kept.
             HoursResult = HoursResult - 1
 
             If HoursResult = -1 Then HoursResult = 23
@@ -325,10 +325,9 @@ Partial Public Class Common
 
 
         If intMinimumSymbolCharacters > 0 Then
-            ' Anything other than ASCII letters, digits, spaces and commas counts as a symbol,
-            ' since the commas inside the class are literal. Non-ASCII letters therefore count as
-            ' symbols.
-            Dim col3Value As Double = Common.getRegexCount("[^a-z,A-Z,0-9,\x20]", strPassword)
+            ' Anything other than ASCII letters, digits and spaces counts as a symbol.
+            ' Non-ASCII letters therefore count as symbols.
+            Dim col3Value As Double = Common.getRegexCount("[^a-zA-Z0-9\x20]", strPassword)
             If col3Value >= intMinimumSymbolCharacters Then
                 decPasswordStrength += colSymbolCharacters
             End If

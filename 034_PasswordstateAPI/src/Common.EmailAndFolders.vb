@@ -403,11 +403,13 @@ Partial Public Class Common
         sqlcmd1.Parameters.AddWithValue("AddDaysToExpiryDate", 90)
         sqlcmd1.Parameters.AddWithValue("TreePath", "\")
 
-        sqlConnection1.Open()
-        ' @@IDENTITY comes back as a decimal. CLng converts it, and the assignment narrows it to
-        ' Integer, which throws if the ID exceeds Integer.MaxValue.
-        ReturnValue = CLng(sqlcmd1.ExecuteScalar)
-        sqlConnection1.Close()
+        Using sqlConnection1
+            sqlConnection1.Open()
+            ' @@IDENTITY comes back as a decimal. CLng converts it, and the assignment narrows it to
+            ' Integer, which throws if the ID exceeds Integer.MaxValue.
+            ReturnValue = CLng(sqlcmd1.ExecuteScalar)
+            sqlConnection1.Close()
+        End Using
 
         sqlcmd1.Dispose()
         sqlConnection1.Dispose()
@@ -430,9 +432,11 @@ Partial Public Class Common
         sqlcmd11.Parameters.AddWithValue("GUID", Passwordstate.Crypto.GenerateHMACHash(strGUID))
         sqlcmd11.Parameters.AddWithValue("PasswordListID", ReturnValue)
 
-        sqlConnection11.Open()
-        sqlcmd11.ExecuteNonQuery()
-        sqlConnection11.Close()
+        Using sqlConnection11
+            sqlConnection11.Open()
+            sqlcmd11.ExecuteNonQuery()
+            sqlConnection11.Close()
+        End Using
 
         sqlcmd11.Dispose()
         sqlConnection11.Dispose()
@@ -663,9 +667,11 @@ Partial Public Class Common
             sqlcmd11.Parameters.AddWithValue("PasswordListID", PasswordListID)
             sqlcmd11.Parameters.AddWithValue("ParentListID", ParentListID)
 
-            sqlConnection111.Open()
-            sqlcmd11.ExecuteNonQuery()
-            sqlConnection111.Close()
+            Using sqlConnection111
+                sqlConnection111.Open()
+                sqlcmd11.ExecuteNonQuery()
+                sqlConnection111.Close()
+            End Using
 
             sqlcmd11.Dispose()
             sqlConnection111.Dispose()

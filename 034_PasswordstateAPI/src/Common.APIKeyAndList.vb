@@ -105,7 +105,12 @@ Partial Public Class Common
 
         If sqlReader.HasRows Then
           Do While (sqlReader.Read())
-            ValidAPIKey = ValidateAPIKeyConstruct("APIKey", "GodMode", APIKey, PasswordstateAPI.Passwordstate.Crypto.AES_Decrypt(CheckNullByte(sqlReader("APIKey"))))
+            SystemSettingsAPIKey = PasswordstateAPI.Passwordstate.Crypto.AES_Decrypt(CheckNullByte(sqlReader("APIKey")))
+            If SystemSettingsAPIKey <> "" Then
+              ValidAPIKey = ValidateAPIKeyConstruct("APIKey", "GodMode", APIKey, SystemSettingsAPIKey)
+            Else
+              ValidAPIKey = 0
+            End If
 
             If ValidAPIKey = 1 Then
               SystemSettings.SystemWideAPIKeyInUse = True

@@ -78,12 +78,14 @@ Partial Public Class Common
 
         ' The insert runs first, so a failure here skips the folder sync, the emails and the audit
         ' entries. The sync also has to see the new row.
-        _Conn.Open()
-        _Command.ExecuteNonQuery()
-        _Conn.Close()
-
-        _Command.Dispose()
-        _Conn.Dispose()
+        Try
+            _Conn.Open()
+            _Command.ExecuteNonQuery()
+            _Conn.Close()
+        Finally
+            _Command.Dispose()
+            _Conn.Dispose()
+        End Try
 
         ' If we're dealing with a Password List, not a Folder, and if we just granted access, need to Synchronize Folder Permissions here
         If IsFolder = False Then

@@ -24,6 +24,7 @@ Partial Public Class Common
         ' The same connection string is used with SqlClient elsewhere in this file, so the OLE DB
         ' provider is prepended only here.
         Dim dbConnection As New OleDb.OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
+        Using dbConnection
         dbConnection.Open()
          
         ' When IDIsFromParent is True the ID already names the parent and is looked up directly.
@@ -64,6 +65,7 @@ Partial Public Class Common
         result.Dispose()
         command.Dispose()
         dbConnection.Dispose()
+        End Using
 
         Return dtPasswordList
 
@@ -134,7 +136,7 @@ Partial Public Class Common
 
             ' The user half returns a constant 0 for ADSecurityGroup so both halves of the UNION
             ' ALL have the same columns.
-            sql += "SELECT PasswordListsACL.*, PasswordLists.PasswordList, COALESCE(UserAccounts.FirstName, '''') + '' +  COALESCE(UserAccounts.Surname, '''') AS UserSecurityGroup, 0 AS ADSecurityGroup "
+            sql += "SELECT PasswordListsACL.*, PasswordLists.PasswordList, COALESCE(UserAccounts.FirstName, '''') + '' +  COALESCE(UserAccounts.Surname, '''') AS UserSecurityGroup, CAST(0 AS bit) AS ADSecurityGroup "
             sql += "FROM [PasswordListsACL] "
             sql += "INNER JOIN [UserAccounts] ON PasswordListsACL.UserID = UserAccounts.UserID "
             sql += "INNER JOIN [PasswordLists] ON PasswordLists.PasswordListID = PasswordListsACL.PasswordListID "
@@ -418,9 +420,11 @@ Partial Public Class Common
 
         End If
 
-        dbConnection.Open()
-        command.ExecuteNonQuery()
-        dbConnection.Close()
+        Using dbConnection
+            dbConnection.Open()
+            command.ExecuteNonQuery()
+            dbConnection.Close()
+        End Using
 
         command.Dispose()
         dbConnection.Dispose()
@@ -476,9 +480,11 @@ Partial Public Class Common
 
         End If
 
-        dbConnection.Open()
-        command.ExecuteNonQuery()
-        dbConnection.Close()
+        Using dbConnection
+            dbConnection.Open()
+            command.ExecuteNonQuery()
+            dbConnection.Close()
+        End Using
 
         command.Dispose()
         dbConnection.Dispose()
@@ -507,6 +513,7 @@ Partial Public Class Common
         If MemberType = "User Account" Then
 
             dbConnection = New OleDb.OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
+            Using dbConnection
             dbConnection.Open()
 
             sql = "SELECT FirstName, Surname, EmailAddress "
@@ -548,10 +555,12 @@ Partial Public Class Common
             dataReader.Dispose()
             command.Dispose()
             dbConnection.Dispose()
+            End Using
 
         Else
 
             dbConnection = New OleDb.OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
+            Using dbConnection
             dbConnection.Open()
 
             ' This runs after the insert above on purpose. It finds members through the group's
@@ -582,6 +591,7 @@ Partial Public Class Common
             dataReader.Dispose()
             command.Dispose()
             dbConnection.Dispose()
+            End Using
 
             ' A group gets one audit entry however many members were emailed, and it still gets
             ' one when the group has no members.

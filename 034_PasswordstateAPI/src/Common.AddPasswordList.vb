@@ -257,13 +257,15 @@ Partial Public Class Common
         newCmd.Parameters.AddWithValue("GenericField10_Settings", GenericField10_Settings)
         newCmd.Parameters.AddWithValue("PasswordListID", PasswordListID)
 
-        newConn.Open()
-        newCmd.ExecuteNonQuery()
+        Try
+            newConn.Open()
+            newCmd.ExecuteNonQuery()
 
-        newConn.Close()
-
-        newCmd.Dispose()
-        newConn.Dispose()
+            newConn.Close()
+        Finally
+            newCmd.Dispose()
+            newConn.Dispose()
+        End Try
 
     End Sub
 
@@ -285,12 +287,14 @@ Partial Public Class Common
         newCmd.Parameters.AddWithValue("PasswordListTemplateID", PasswordListTemplateID)
         newCmd.Parameters.AddWithValue("PasswordListID", PasswordListID)
 
-        newConn.Open()
-        newCmd.ExecuteNonQuery()
-        newConn.Close()
-
-        newCmd.Dispose()
-        newConn.Dispose()
+        Try
+            newConn.Open()
+            newCmd.ExecuteNonQuery()
+            newConn.Close()
+        Finally
+            newCmd.Dispose()
+            newConn.Dispose()
+        End Try
 
     End Sub
 
@@ -355,14 +359,16 @@ Partial Public Class Common
         newCmd.Parameters.AddWithValue("HidePasswords", HidePasswords)
         newCmd.Parameters.AddWithValue("ShowGuide", ShowGuide)
 
-        newConn.Open()
-        ' @@IDENTITY comes back as a numeric value. It is narrowed through Long to Integer, and
-        ' CInt throws OverflowException if the value is beyond the Integer range.
-        PasswordListID = CInt(CLng(newCmd.ExecuteScalar()))
-        newConn.Close()
-
-        newCmd.Dispose()
-        newConn.Dispose()
+        Try
+            newConn.Open()
+            ' @@IDENTITY comes back as a numeric value. It is narrowed through Long to Integer, and
+            ' CInt throws OverflowException if the value is beyond the Integer range.
+            PasswordListID = CInt(CLng(newCmd.ExecuteScalar()))
+            newConn.Close()
+        Finally
+            newCmd.Dispose()
+            newConn.Dispose()
+        End Try
 
         Dim newConn2 As New OleDbConnection("Provider=SQLOLEDB;" + System.Configuration.ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
         Dim newCmd2 As OleDbCommand
@@ -384,7 +390,7 @@ Partial Public Class Common
         If AuthenticationPassword <> "" Then
             newCmd2.Parameters.AddWithValue("AuthenticationPassword", Passwordstate.Crypto.AES_Encrypt(PasswordListID & "¿" & AuthenticationPassword))
         Else
-            newCmd2.Parameters.AddWithValue("AuthenticationPassword", Nothing)
+            newCmd2.Parameters.AddWithValue("AuthenticationPassword", DBNull.Value)
         End If
 
         ' The plaintext is the list ID, the "¿" separator, then the flags. For ID 42 and
@@ -394,12 +400,14 @@ Partial Public Class Common
         newCmd2.Parameters.AddWithValue("GUID", Passwordstate.Crypto.GenerateHMACHash(GUIDText))
         newCmd2.Parameters.AddWithValue("PasswordListID", PasswordListID)
 
-        newConn2.Open()
-        newCmd2.ExecuteNonQuery()
-        newConn2.Close()
-
-        newCmd2.Dispose()
-        newConn2.Dispose()
+        Try
+            newConn2.Open()
+            newCmd2.ExecuteNonQuery()
+            newConn2.Close()
+        Finally
+            newCmd2.Dispose()
+            newConn2.Dispose()
+        End Try
 
         ' The audit entry is written only after the insert and the update have both completed. An
         ' exception in either one leaves no audit record.

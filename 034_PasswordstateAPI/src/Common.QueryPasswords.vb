@@ -422,11 +422,14 @@ Partial Public Class Common
     Dim command As OleDbCommand = New OleDbCommand(strSQL, conn)
     ' OleDb binds parameters by position, so the name given here has no effect on matching.
     command.Parameters.AddWithValue(strFieldName, strFieldValue)
-    conn.Open()
-    command.ExecuteNonQuery()
-    conn.Close()
-    command.Dispose()
-    conn.Dispose()
+    Try
+      conn.Open()
+      command.ExecuteNonQuery()
+    Finally
+      conn.Close()
+      command.Dispose()
+      conn.Dispose()
+    End Try
 
   End Sub
 

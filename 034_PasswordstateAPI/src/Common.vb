@@ -38,7 +38,7 @@ Partial Public Class Common
                 strReason = HttpStatus.ToString
         End Select
 
-        ResponseMessage = "[{""errors"":[{""message"":""" & strReason & """},{""phrase"":""" & ResponseMessage & """}]}]"
+        ResponseMessage = "[{""errors"":[{""message"":""" & HttpUtility.JavaScriptStringEncode(strReason) & """},{""phrase"":""" & HttpUtility.JavaScriptStringEncode(ResponseMessage) & """}]}]"
         Throw New HttpResponseException(New HttpResponseMessage(HttpStatus) With {
             .Content = New StringContent(ResponseMessage),
             .ReasonPhrase = ResponseMessage
@@ -195,12 +195,15 @@ Partial Public Class Common
                 sqlComm.Parameters.AddWithValue("HostID", HostID)
             End If
 
-            sqlConn.Open()
-            Dim InsertedAuditingID As Integer = CType(sqlComm.ExecuteScalar(), Long)
-            sqlConn.Close()
+            Try
+                sqlConn.Open()
+                Dim InsertedAuditingID As Integer = CType(sqlComm.ExecuteScalar(), Long)
+            Finally
+                sqlConn.Close()
 
-            sqlComm.Dispose()
-            sqlConn.Dispose()
+                sqlComm.Dispose()
+                sqlConn.Dispose()
+            End Try
         Else
             Dim strConnectionFile As String = TrimStringEnd(HttpContext.Current.Server.MapPath("~").ToString.ToLower, "api") & "App_Data\HighAvailability.db"
             Dim sqlConn As New SQLiteConnection("data source=" & strConnectionFile)
@@ -239,12 +242,15 @@ Partial Public Class Common
                 sqlComm.Parameters.AddWithValue("HostID", HostID)
             End If
 
-            sqlConn.Open()
-            sqlComm.ExecuteScalar()
-            sqlConn.Close()
+            Try
+                sqlConn.Open()
+                sqlComm.ExecuteScalar()
+            Finally
+                sqlConn.Close()
 
-            sqlComm.Dispose()
-            sqlConn.Dispose()
+                sqlComm.Dispose()
+                sqlConn.Dispose()
+            End Try
         End If
     End Sub
 
@@ -294,12 +300,15 @@ Partial Public Class Common
             sqlComm.Parameters.AddWithValue("HostID", HostID)
         End If
 
-        sqlConn.Open()
-        Dim InsertedAuditingID As Integer = CType(sqlComm.ExecuteScalar(), Long)
-        sqlConn.Close()
+        Try
+            sqlConn.Open()
+            Dim InsertedAuditingID As Integer = CType(sqlComm.ExecuteScalar(), Long)
+        Finally
+            sqlConn.Close()
 
-        sqlComm.Dispose()
-        sqlConn.Dispose()
+            sqlComm.Dispose()
+            sqlConn.Dispose()
+        End Try
     End Sub
 
 

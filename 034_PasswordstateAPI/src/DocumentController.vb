@@ -458,8 +458,8 @@ Public Class DocumentController
 
     ''' <summary>
     ''' Replace-by-name upload. Every existing row with the same PasswordID and DocumentName is
-    ''' deleted, then one new row is inserted. The deletes and the insert run on separate
-    ''' connections with no shared transaction. If the insert fails, the deletes still stand.
+    ''' deleted, then one new row is inserted. The deletes and the insert run in one transaction
+    ''' on a second connection. If the insert fails, the deletes are rolled back.
     ''' </summary>
     Public Shared Function UploadDocument(ByVal PasswordID As Integer, PasswordListID As Integer, Title As String, PasswordList As String, DocumentDescription As String, DocumentName As String, DocumentContent As Object, FileSize As String) As Integer
         Dim DocumentID As Integer = 0
@@ -468,81 +468,88 @@ Public Class DocumentController
         ' First lets query to see if the document exists already
         Dim dbConnection As New OleDb.OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
         Dim cmd As New OleDb.OleDbCommand(sql, dbConnection)
+        Dim dr As OleDb.OleDbDataReader = Nothing
+        Dim sqlConnection2 As New OleDb.OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
+        Dim trans As OleDb.OleDbTransaction = Nothing
 
-        dbConnection.Open()
+        Try
+            dbConnection.Open()
+            sqlConnection2.Open()
+            trans = sqlConnection2.BeginTransaction()
 
-        sql = "SELECT DocumentID "
-        sql += "FROM [PasswordDocuments] "
-        sql += "WHERE (PasswordID = ?) AND (DocumentName = ?)"
+            sql = "SELECT DocumentID "
+            sql += "FROM [PasswordDocuments] "
+            sql += "WHERE (PasswordID = ?) AND (DocumentName = ?)"
 
-        cmd = New OleDbCommand(sql, dbConnection)
-        cmd.Parameters.AddWithValue("PasswordID", PasswordID)
-        cmd.Parameters.AddWithValue("DocumentName", DocumentName)
+            cmd = New OleDbCommand(sql, dbConnection)
+            cmd.Parameters.AddWithValue("PasswordID", PasswordID)
+            cmd.Parameters.AddWithValue("DocumentName", DocumentName)
 
-        ' Every row returned here is a same-named document on this password, and each one is
-        ' deleted individually in the loop below.
-        Dim dr As OleDb.OleDbDataReader = cmd.ExecuteReader
-        If dr.HasRows = True Then
-            While dr.Read
-                ' A second connection is opened for each delete because the first connection
-                ' still has the reader open. Without multiple active result sets, a connection
-                ' with an open data reader cannot run another command.
-                Dim sqlConnection2 As New OleDb.OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
-                sql = "DELETE FROM [PasswordDocuments] WHERE (DocumentID = ?)"
-                Dim cmd2 As New OleDb.OleDbCommand(sql, sqlConnection2)
-                cmd2.Parameters.AddWithValue("DocumentID", dr.Item("DocumentID"))
+            ' Every row returned here is a same-named document on this password, and each one is
+            ' deleted individually in the loop below.
+            dr = cmd.ExecuteReader
+            If dr.HasRows = True Then
+                While dr.Read
+                    ' The deletes run on a second connection because the first connection
+                    ' still has the reader open. Without multiple active result sets, a connection
+                    ' with an open data reader cannot run another command.
+                    sql = "DELETE FROM [PasswordDocuments] WHERE (DocumentID = ?)"
+                    Dim cmd2 As New OleDb.OleDbCommand(sql, sqlConnection2, trans)
+                    cmd2.Parameters.AddWithValue("DocumentID", dr.Item("DocumentID"))
 
-                sqlConnection2.Open()
-                cmd2.ExecuteNonQuery()
-                sqlConnection2.Close()
-                cmd2.Dispose()
-                sqlConnection2.Dispose()
-            End While
-        End If
-        dr.Dispose()
-        cmd.Dispose()
-        dbConnection.Dispose()
+                    cmd2.ExecuteNonQuery()
+                    cmd2.Dispose()
+                End While
+            End If
+            dr.Dispose()
+            cmd.Dispose()
+            dbConnection.Dispose()
 
-        ' If we got this far, then lets insert the Document
-        dbConnection = New OleDb.OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
+            ' If we got this far, then lets insert the Document
 
-        ' SET NOCOUNT ON stops the INSERT's row-count message from coming back first. That
-        ' lets ExecuteScalar read the value from SELECT @@IDENTITY, which becomes the new
-        ' DocumentID.
-        sql = "SET NOCOUNT ON "
-        sql += "INSERT INTO [PasswordDocuments] (DocumentName, DocumentDescription, DocumentContent, Modified, ModifiedBy, FileSize, PasswordID, GUID) "
-        ' OleDb binds "?" placeholders by position, not by name, so the AddWithValue calls
-        ' below must stay in the same order as the column list. The names given to
-        ' AddWithValue are not used for binding.
-        sql += "VALUES (?, ?, ?, ?, ?, ?, ?, ?) "
-        sql += "SELECT @@IDENTITY "
-        sql += "SET NOCOUNT OFF"
+            ' SET NOCOUNT ON stops the INSERT's row-count message from coming back first. That
+            ' lets ExecuteScalar read the value from SELECT @@IDENTITY, which becomes the new
+            ' DocumentID.
+            sql = "SET NOCOUNT ON "
+            sql += "INSERT INTO [PasswordDocuments] (DocumentName, DocumentDescription, DocumentContent, Modified, ModifiedBy, FileSize, PasswordID, GUID) "
+            ' OleDb binds "?" placeholders by position, not by name, so the AddWithValue calls
+            ' below must stay in the same order as the column list. The names given to
+            ' AddWithValue are not used for binding.
+            sql += "VALUES (?, ?, ?, ?, ?, ?, ?, ?) "
+            sql += "SELECT @@IDENTITY "
+            sql += "SET NOCOUNT OFF"
 
-        cmd = New OleDbCommand(sql, dbConnection)
-        cmd.Parameters.AddWithValue("DocumentName", DocumentName)
-        cmd.Parameters.AddWithValue("DocumentDescription", DocumentDescription)
-        ' The stored content is AES_Encrypt applied to the bytes decoded with
-        ' Encoding.Default. The download actions re-encode DocumentContent with
-        ' Encoding.Default, so both sides must use the same encoding.
-        cmd.Parameters.AddWithValue("DocumentContent", AES_Encrypt(System.Text.Encoding.Default.GetString(DocumentContent)))
-        cmd.Parameters.AddWithValue("Modified", Now)
-        cmd.Parameters.AddWithValue("ModifiedBy", "Web API")
-        ' FileSize is the raw upload length, not the encrypted length. A 1,024-byte upload
-        ' records 1024 however long the ciphertext is.
-        cmd.Parameters.AddWithValue("FileSize", FileSize)
-        cmd.Parameters.AddWithValue("PasswordID", PasswordID)
-        ' The GUID column holds GenerateHMACHash of the PasswordID, so every document on the
-        ' same password gets the same value.
-        cmd.Parameters.AddWithValue("GUID", GenerateHMACHash(PasswordID))
+            cmd = New OleDbCommand(sql, sqlConnection2, trans)
+            cmd.Parameters.AddWithValue("DocumentName", DocumentName)
+            cmd.Parameters.AddWithValue("DocumentDescription", DocumentDescription)
+            ' The stored content is AES_Encrypt applied to the bytes decoded with
+            ' Encoding.Default. The download actions re-encode DocumentContent with
+            ' Encoding.Default, so both sides must use the same encoding.
+            cmd.Parameters.AddWithValue("DocumentContent", AES_Encrypt(System.Text.Encoding.Default.GetString(DocumentContent)))
+            cmd.Parameters.AddWithValue("Modified", Now)
+            cmd.Parameters.AddWithValue("ModifiedBy", "Web API")
+            ' FileSize is the raw upload length, not the encrypted length. A 1,024-byte upload
+            ' records 1024 however long the ciphertext is.
+            cmd.Parameters.AddWithValue("FileSize", FileSize)
+            cmd.Parameters.AddWithValue("PasswordID", PasswordID)
+            ' The GUID column holds GenerateHMACHash of the PasswordID, so every document on the
+            ' same password gets the same value.
+            cmd.Parameters.AddWithValue("GUID", GenerateHMACHash(PasswordID))
 
-        dbConnection.Open()
-        ' ExecuteScalar returns the identity as a decimal. CLng converts it, and the
-        ' assignment narrows it to Integer.
-        DocumentID = CLng(cmd.ExecuteScalar)
-        dbConnection.Close()
+            ' ExecuteScalar returns the identity as a decimal. CLng converts it, and the
+            ' assignment narrows it to Integer.
+            DocumentID = CLng(cmd.ExecuteScalar)
+            trans.Commit()
 
-        cmd.Dispose()
-        dbConnection.Dispose()
+            cmd.Dispose()
+            sqlConnection2.Dispose()
+        Finally
+            If dr IsNot Nothing Then dr.Dispose()
+            cmd.Dispose()
+            If trans IsNot Nothing Then trans.Dispose()
+            sqlConnection2.Dispose()
+            dbConnection.Dispose()
+        End Try
 
         AddAuditing("Document Uploaded", "The Web API (WebAPI) uploaded the document '" & DocumentName & "' for the Password record '" & Title & "' (" & PasswordList & ").", PasswordListID, PasswordID, 2, "", "WebAPI", "Web API", "Account")
 
@@ -561,65 +568,72 @@ Public Class DocumentController
         ' First lets query to see if the document exists already
         Dim dbConnection As New OleDb.OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
         Dim cmd As New OleDb.OleDbCommand(sql, dbConnection)
+        Dim dr As OleDb.OleDbDataReader = Nothing
+        Dim sqlConnection2 As New OleDb.OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
+        Dim trans As OleDb.OleDbTransaction = Nothing
 
-        dbConnection.Open()
+        Try
+            dbConnection.Open()
+            sqlConnection2.Open()
+            trans = sqlConnection2.BeginTransaction()
 
-        sql = "SELECT DocumentID "
-        sql += "FROM [PasswordListDocuments] "
-        sql += "WHERE (PasswordListID = ?) AND (DocumentName = ?)"
+            sql = "SELECT DocumentID "
+            sql += "FROM [PasswordListDocuments] "
+            sql += "WHERE (PasswordListID = ?) AND (DocumentName = ?)"
 
-        cmd = New OleDbCommand(sql, dbConnection)
-        cmd.Parameters.AddWithValue("PasswordListID", PasswordListID)
-        cmd.Parameters.AddWithValue("DocumentName", DocumentName)
+            cmd = New OleDbCommand(sql, dbConnection)
+            cmd.Parameters.AddWithValue("PasswordListID", PasswordListID)
+            cmd.Parameters.AddWithValue("DocumentName", DocumentName)
 
-        ' This reader lists every same-named document on the list; each one is deleted below.
-        Dim dr As OleDb.OleDbDataReader = cmd.ExecuteReader
-        If dr.HasRows = True Then
-            While dr.Read
-                ' A separate connection is needed here for the same reason: dbConnection is
-                ' still reading through dr.
-                Dim sqlConnection2 As New OleDb.OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
-                sql = "DELETE FROM [PasswordListDocuments] WHERE (DocumentID = ?)"
-                Dim cmd2 As New OleDb.OleDbCommand(sql, sqlConnection2)
-                cmd2.Parameters.AddWithValue("DocumentID", dr.Item("DocumentID"))
+            ' This reader lists every same-named document on the list; each one is deleted below.
+            dr = cmd.ExecuteReader
+            If dr.HasRows = True Then
+                While dr.Read
+                    ' The deletes run on the second connection for the same reason: dbConnection is
+                    ' still reading through dr.
+                    sql = "DELETE FROM [PasswordListDocuments] WHERE (DocumentID = ?)"
+                    Dim cmd2 As New OleDb.OleDbCommand(sql, sqlConnection2, trans)
+                    cmd2.Parameters.AddWithValue("DocumentID", dr.Item("DocumentID"))
 
-                sqlConnection2.Open()
-                cmd2.ExecuteNonQuery()
-                sqlConnection2.Close()
-                cmd2.Dispose()
-                sqlConnection2.Dispose()
-            End While
-        End If
-        dr.Dispose()
-        cmd.Dispose()
-        dbConnection.Dispose()
+                    cmd2.ExecuteNonQuery()
+                    cmd2.Dispose()
+                End While
+            End If
+            dr.Dispose()
+            cmd.Dispose()
+            dbConnection.Dispose()
 
-        ' If we got this far, then lets insert the Document
-        dbConnection = New OleDb.OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
+            ' If we got this far, then lets insert the Document
 
-        sql = "SET NOCOUNT ON "
-        sql += "INSERT INTO [PasswordListDocuments] (DocumentName, DocumentDescription, DocumentContent, Modified, ModifiedBy, FileSize, PasswordListID, GUID) "
-        sql += "VALUES (?, ?, ?, ?, ?, ?, ?, ?) "
-        sql += "SELECT @@IDENTITY "
-        sql += "SET NOCOUNT OFF"
+            sql = "SET NOCOUNT ON "
+            sql += "INSERT INTO [PasswordListDocuments] (DocumentName, DocumentDescription, DocumentContent, Modified, ModifiedBy, FileSize, PasswordListID, GUID) "
+            sql += "VALUES (?, ?, ?, ?, ?, ?, ?, ?) "
+            sql += "SELECT @@IDENTITY "
+            sql += "SET NOCOUNT OFF"
 
-        cmd = New OleDbCommand(sql, dbConnection)
-        cmd.Parameters.AddWithValue("DocumentName", DocumentName)
-        cmd.Parameters.AddWithValue("DocumentDescription", DocumentDescription)
-        cmd.Parameters.AddWithValue("DocumentContent", AES_Encrypt(System.Text.Encoding.Default.GetString(DocumentContent)))
-        cmd.Parameters.AddWithValue("Modified", Now)
-        cmd.Parameters.AddWithValue("ModifiedBy", "Web API")
-        cmd.Parameters.AddWithValue("FileSize", FileSize)
-        cmd.Parameters.AddWithValue("PasswordListID", PasswordListID)
-        ' GUID is the HMAC hash of the PasswordListID, which parallels UploadDocument.
-        cmd.Parameters.AddWithValue("GUID", GenerateHMACHash(PasswordListID))
+            cmd = New OleDbCommand(sql, sqlConnection2, trans)
+            cmd.Parameters.AddWithValue("DocumentName", DocumentName)
+            cmd.Parameters.AddWithValue("DocumentDescription", DocumentDescription)
+            cmd.Parameters.AddWithValue("DocumentContent", AES_Encrypt(System.Text.Encoding.Default.GetString(DocumentContent)))
+            cmd.Parameters.AddWithValue("Modified", Now)
+            cmd.Parameters.AddWithValue("ModifiedBy", "Web API")
+            cmd.Parameters.AddWithValue("FileSize", FileSize)
+            cmd.Parameters.AddWithValue("PasswordListID", PasswordListID)
+            ' GUID is the HMAC hash of the PasswordListID, which parallels UploadDocument.
+            cmd.Parameters.AddWithValue("GUID", GenerateHMACHash(PasswordListID))
 
-        dbConnection.Open()
-        DocumentID = CLng(cmd.ExecuteScalar)
-        dbConnection.Close()
+            DocumentID = CLng(cmd.ExecuteScalar)
+            trans.Commit()
 
-        cmd.Dispose()
-        dbConnection.Dispose()
+            cmd.Dispose()
+            sqlConnection2.Dispose()
+        Finally
+            If dr IsNot Nothing Then dr.Dispose()
+            cmd.Dispose()
+            If trans IsNot Nothing Then trans.Dispose()
+            sqlConnection2.Dispose()
+            dbConnection.Dispose()
+        End Try
 
         ' The password ID is passed as 0 because a list document has no password record.
         AddAuditing("Document Uploaded", "The Web API (WebAPI) uploaded the document '" & DocumentName & "' for the Password List '" & PasswordList & "'.", PasswordListID, 0, 2, "", "WebAPI", "Web API", "Account")

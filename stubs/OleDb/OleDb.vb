@@ -29,6 +29,28 @@ Namespace Global.System.Data.OleDb
             Sql.Close()
         End Sub
 
+        Public Function BeginTransaction() As OleDbTransaction
+            Return New OleDbTransaction(Sql.BeginTransaction())
+        End Function
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Sql.Dispose()
+        End Sub
+    End Class
+
+    Public Class OleDbTransaction
+        Implements IDisposable
+
+        Friend ReadOnly Sql As SqlTransaction
+
+        Friend Sub New(transaction As SqlTransaction)
+            Sql = transaction
+        End Sub
+
+        Public Sub Commit()
+            Sql.Commit()
+        End Sub
+
         Public Sub Dispose() Implements IDisposable.Dispose
             Sql.Dispose()
         End Sub
@@ -54,12 +76,18 @@ Namespace Global.System.Data.OleDb
 
         Private ReadOnly _text As String
         Private ReadOnly _connection As OleDbConnection
+        Private ReadOnly _transaction As OleDbTransaction
         Public ReadOnly Property Parameters As New OleDbParameterCollection()
         Public Property CommandTimeout As Integer = 30
 
         Public Sub New(cmdText As String, connection As OleDbConnection)
             _text = cmdText
             _connection = connection
+        End Sub
+
+        Public Sub New(cmdText As String, connection As OleDbConnection, transaction As OleDbTransaction)
+            Me.New(cmdText, connection)
+            _transaction = transaction
         End Sub
 
         Public Function ExecuteNonQuery() As Integer
@@ -102,7 +130,7 @@ Namespace Global.System.Data.OleDb
                 conn = New SqlConnection(conn.ConnectionString)
                 conn.Open()
             End If
-            Dim c As New SqlCommand(BindMarkers(_text), conn)
+            Dim c As New SqlCommand(BindMarkers(_text), conn, If(conn Is _connection.Sql, _transaction?.Sql, Nothing))
             c.CommandTimeout = CommandTimeout
             For i = 0 To Parameters.Items.Count - 1
                 c.Parameters.AddWithValue("@p" & (i + 1), If(Parameters.Items(i).Value, DBNull.Value))

@@ -108,6 +108,15 @@ static class Program
         }
     }
 
+    // transaction manager request after ALL_HEADERS: 5 begin, 7 commit, 8 rollback, run on the session's PostgreSQL connection
+    static void Transaction(Session s, byte[] data, TokenWriter w)
+    {
+        ushort kind = BitConverter.ToUInt16(data, BitConverter.ToInt32(data, 0));
+        new NpgsqlCommand(kind switch { 5 => "BEGIN", 7 => "COMMIT", _ => "ROLLBACK" }, s.Pg).ExecuteNonQuery();
+        w.EnvTransaction(kind switch { 5 => (byte)8, 7 => (byte)9, _ => (byte)10 });
+        w.Done(0xFD, 0, 0, 0);
+    }
+
     public static string MapName(string db, string pgName, Stmt st) =>
         st.Names.TryGetValue(pgName, out var n) ? n
         : nameMaps.TryGetValue(db, out var m) && m.TryGetValue(pgName, out n) ? n
@@ -142,6 +151,9 @@ static class Program
                     }
                     case 0x03 when s != null:
                         Rpc(s, data, w);
+                        break;
+                    case 0x0E when s != null:
+                        Transaction(s, data, w);
                         break;
                     case 0x06:
                         w.Done(0xFD, Tds.DoneAttn, 0, 0);

@@ -266,6 +266,14 @@ sealed class TokenWriter
     }
 
     public void EnvChange(byte type, string nv, string ov) => Token(0xE3, b => { b.Write(type); BVar(b, nv); BVar(b, ov); });
+    // begin (8) gives the session's one transaction descriptor as the new value; commit (9) and rollback (10) as the old
+    public void EnvTransaction(byte type) => Token(0xE3, b =>
+    {
+        b.Write(type);
+        if (type != 8) b.Write((byte)0);
+        b.Write((byte)8); b.Write(1L);
+        if (type == 8) b.Write((byte)0);
+    });
     public void EnvCollation() => Token(0xE3, b => { b.Write((byte)7); b.Write((byte)5); b.Write(Tds.Collation); b.Write((byte)0); });
 
     public void LoginAck() => Token(0xAD, b =>

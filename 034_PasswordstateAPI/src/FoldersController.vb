@@ -25,6 +25,10 @@ Public Class FoldersController
 
             Dim GeneratePasswords As New List(Of GeneratePassword)
 
+            If IsNothing(MyFolder) Then
+                Common.ShowHttpResponseMessage(HttpStatusCode.BadRequest, String.Format("The request body is missing or could not be read."), True)
+            End If
+
             If Request.Headers.Contains("APIKey") Then
                 Dim HeaderAPIKey As String = Request.Headers.GetValues("APIKey").FirstOrDefault()
 
@@ -56,7 +60,7 @@ Public Class FoldersController
                 Common.ShowHttpResponseMessage(HttpStatusCode.BadRequest, String.Format("You cannot specify permissions for this Folder if it is inheriting permissions from an upper-level Folder."), True)
             End If
 
-            If IsNothing(MyFolder.FolderName) Then
+            If String.IsNullOrEmpty(MyFolder.FolderName) Then
                 Common.ShowHttpResponseMessage(HttpStatusCode.BadRequest, String.Format("The Folder Name field is mandatory and must have a value specified."), True)
             End If
 

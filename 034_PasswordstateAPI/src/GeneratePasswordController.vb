@@ -192,6 +192,7 @@ Public Class GeneratePasswordController
 
         Dim returnList As New List(Of GeneratePassword)
         Dim ListOfPasswords() As String
+        Dim DuplicateRetries As Integer = 0
         Dim RegexpInteger As New System.Text.RegularExpressions.Regex("^[+]?[1-9]\d*\.?[0]*$")
 
         If Qty = "" Then
@@ -228,10 +229,11 @@ Public Class GeneratePasswordController
                                                             Pattern) _
                                                             }
 
-                If System.Array.IndexOf(ListOfPasswords, GeneratePasswordModel) = -1 Then
-                    ListOfPasswords(i) = GeneratePasswordModel.ToString
+                If System.Array.IndexOf(ListOfPasswords, GeneratePasswordModel.Password) = -1 OrElse DuplicateRetries >= 100 Then
+                    ListOfPasswords(i) = GeneratePasswordModel.Password
                     returnList.Add(GeneratePasswordModel)
                 Else
+                    DuplicateRetries += 1
                     i -= 1
                 End If
 

@@ -53,7 +53,7 @@ Public Class HostsController
             If IsNothing(MyHost.OperatingSystem) = True Then Common.ShowHttpResponseMessage(HttpStatusCode.BadRequest, String.Format("The OperatingSystem is mandatory and must have a value specified."), True)
             ' A duplicate is answered with 400 and nothing is inserted. The name test is a
             ' contains match, as done in QueryHostExists.
-            If QueryHostExists(MyHost.HostName, MyHost.RemoteConnectionPortNumber) = True Then
+            If QueryHostExists(MyHost.HostName, DefaultRemoteConnectionPort(MyHost.HostType, MyHost.RemoteConnectionPortNumber)) = True Then
                 Common.ShowHttpResponseMessage(HttpStatusCode.BadRequest, String.Format("The Host Name '" & MyHost.HostName & "' already exists in the database - possibly set as Unmanaged."), True)
             Else
                 HostID = AddHost(MyHost.HostName, MyHost.HostType, MyHost.OperatingSystem, MyHost.SQLServer, MyHost.MySQLServer, MyHost.OracleServer, MyHost.SQLInstanceName, MyHost.DatabasePortNumber, MyHost.RemoteConnectionType, MyHost.RemoteConnectionPortNumber, MyHost.RemoteConnectionParameters, MyHost.Tag)
@@ -115,6 +115,18 @@ Public Class HostsController
 
     End Function
 
+    ' Gives the port AddHost stores: the supplied port, else the default for HostType.
+    Private Shared Function DefaultRemoteConnectionPort(ByVal HostType As String, ByVal RemoteConnectionPortNumber As String) As String
+        If RemoteConnectionPortNumber <> "" Then Return RemoteConnectionPortNumber
+        Select Case HostType
+            Case "Linux", "Router", "Switch", "Unix"
+                Return "22"
+            Case "Windows"
+                Return "3389"
+        End Select
+        Return ""
+    End Function
+
     ''' <summary>
     ''' Inserts a managed host, writes a 'Host Added' audit entry and returns the new ID. Empty
     ''' optional text fields are stored as NULL, and connection type and port get defaults from
@@ -135,7 +147,7 @@ Public Class HostsController
 
         ' OLE DB uses positional ? placeholders: the names given to AddWithValue are ignored,
         ' so parameters must be added in the exact order of the INSERT column list.
-        Dim sqlConnection1 As New OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
+        Using sqlConnection1 As New OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
 
         ' NOCOUNT ON keeps the INSERT's row-count message from coming back ahead of the
         ' SELECT, so ExecuteScalar reads the new identity value.
@@ -147,7 +159,7 @@ Public Class HostsController
         sql += "SELECT @@IDENTITY "
         sql += "SET NOCOUNT OFF"
 
-        Dim command As New OleDbCommand(sql, sqlConnection1)
+        Using command As New OleDbCommand(sql, sqlConnection1)
         command.Parameters.AddWithValue("HostName", HostName)
         command.Parameters.AddWithValue("HostType", HostType)
         command.Parameters.AddWithValue("OperatingSystem", OperatingSystem)
@@ -184,7 +196,7 @@ Public Class HostsController
                     RemoteConnectionType = "RDP"
             End Select
         End If
-        command.Parameters.AddWithValue("RemoteConnectionType", RemoteConnectionType)
+        command.Parameters.AddWithValue("RemoteConnectionType", If(RemoteConnectionType, ""))
 
         ' The port is chosen from HostType, not from the connection type, so a Linux host
         ' posted with RDP and no port gets 22. Unlisted host types keep an empty port.
@@ -202,7 +214,7 @@ Public Class HostsController
                     RemoteConnectionPortNumber = "3389"
             End Select
         End If
-        command.Parameters.AddWithValue("RemoteConnectionPortNumber", RemoteConnectionPortNumber)
+        command.Parameters.AddWithValue("RemoteConnectionPortNumber", If(RemoteConnectionPortNumber, ""))
 
         If RemoteConnectionParameters = "" Then
             command.Parameters.AddWithValue("RemoteConnectionParameters", DBNull.Value)
@@ -213,9 +225,9 @@ Public Class HostsController
         ' Hosts added through the API are always managed.
         command.Parameters.AddWithValue("Unmanaged", False)
         command.Parameters.AddWithValue("OracleServer", OracleServer)
-        ' Tag is sent as given; unlike the other optional text fields, an empty Tag is not
-        ' turned into NULL.
-        command.Parameters.AddWithValue("Tag", Tag)
+        ' Tag is sent as given, a missing Tag as an empty string; unlike the other optional
+        ' text fields, an empty Tag is not turned into NULL.
+        command.Parameters.AddWithValue("Tag", If(Tag, ""))
         command.Parameters.AddWithValue("HeartbeatHour", _HeartbeatHour)
         command.Parameters.AddWithValue("HeartbeatMinute", _HeartbeatMinute)
 
@@ -226,6 +238,8 @@ Public Class HostsController
         sqlConnection1.Close()
         command.Dispose()
         sqlConnection1.Dispose()
+        End Using
+        End Using
 
         ' The audit entry needs the new ID, so it is written only after the insert succeeded.
         Common.AddHostAuditing("Host Added", "The Web API (WebAPI) added a new Host called '" & HostName & "' of Type '" & HostType & "' and Operating System of '" & OperatingSystem & "'.", 0, 0, _HostID, 2, "WebAPI", "Web API", "Account")
@@ -421,6 +435,10 @@ Public Class HostsController
         Dim _Hosts As New List(Of Host)
 
         Common.CheckMaintenanceMode()
+
+        If SystemSettings.PreventAPIKeyQS = True And If(APIKey, "") <> "" Then
+            Common.ShowHttpResponseMessage(HttpStatusCode.Forbidden, String.Format("API Keys are not allowed to be used in QueryStrings. Please include in the Header Request instead."), True)
+        End If
 
         If SystemSettings.ValidIPAddress = False Then
             Common.ShowHttpResponseMessage(HttpStatusCode.Forbidden, String.Format("IP Address was not authorized to access the API (Allowed IP Ranges feature)."), True)

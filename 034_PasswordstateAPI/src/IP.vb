@@ -79,8 +79,8 @@ Public Class AuthorizeIPAddressAttribute
 
         ' Check if calling the url locally, by checking if the current host machine name is the same as the request url
         ' Allows for when they are calling from a web browser from their admin machine
-        Dim CurrentServerIPAddress As String = Dns.GetHostEntry(Dns.GetHostName()).AddressList.FirstOrDefault(Function(ip) ip.AddressFamily = AddressFamily.InterNetwork).ToString()
-        If ipAddress = CurrentServerIPAddress Then
+        Dim CurrentServerIPAddress As String = Convert.ToString(Dns.GetHostEntry(Dns.GetHostName()).AddressList.FirstOrDefault(Function(ip) ip.AddressFamily = AddressFamily.InterNetwork))
+        If CurrentServerIPAddress <> "" AndAlso ipAddress = CurrentServerIPAddress Then
             FoundMatchingAddress = True
         Else
             Using sqlConnection1 As New SqlConnection(ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
@@ -104,7 +104,7 @@ Public Class AuthorizeIPAddressAttribute
                 strAllowedList = Convert.ToString("::1,127.0.0.1," & strAllowedList)
 
                 ' Now step through each IP address or range, and break them out into Start and End arrays
-                For Each item In strAllowedList.Trim.Split(New Char() {","c})
+                For Each item In strAllowedList.Trim.Split(New Char() {","c}).Select(Function(s) s.Trim())
                     Dim IPRange As Boolean = False
 
                     If item = "::1" Then

@@ -27,7 +27,7 @@ Public Class PasswordListsController
       End If
 
       ' Let's make sure not only API Key is valid, but PasswordListID exists and if this PasswordListID has the API Key set
-      If SystemSettings.PreventAPIKeyQS = True Then
+      If SystemSettings.PreventAPIKeyQS = True And APIKey <> "" Then
         Common.ShowHttpResponseMessage(HttpStatusCode.Forbidden, String.Format("API Keys are not allowed to be used in QueryStrings. Please include in the Header Request instead."), True)
       End If
 
@@ -208,7 +208,10 @@ Public Class PasswordListsController
             command2.Parameters.AddWithValue("@UserID", MyPasswordList.ApplyPermissionsForUserID)
             Dim reader2 As OleDbDataReader = command2.ExecuteReader
             If reader2.HasRows = False Then
-              Common.ShowHttpResponseMessage(HttpStatusCode.BadRequest, String.Format("UserID of '" & MyPasswordList.ApplyPermissionsForUserID & "' was not found in the database when trying to add the new Password List called '" & MyPasswordList.PasswordList & "'."), True)
+              reader2.Dispose()
+              command2.Dispose()
+              conn2.Dispose()
+              Common.ShowHttpResponseMessage(HttpStatusCode.BadRequest, String.Format("UserID of '{0}' was not found in the database when trying to add the new Password List called '{1}'.", MyPasswordList.ApplyPermissionsForUserID, MyPasswordList.PasswordList), True)
             End If
             reader2.Dispose()
             command2.Dispose()
@@ -237,6 +240,9 @@ Public Class PasswordListsController
                 End If
               End While
             Else
+              reader2.Dispose()
+              command2.Dispose()
+              conn2.Dispose()
               Common.ShowHttpResponseMessage(HttpStatusCode.BadRequest, String.Format("SecurityGroupID of '" & MyPasswordList.ApplyPermissionsForSecurityGroupID & "' was not found in the database when trying to add the new Password List called '" & MyPasswordList.PasswordList & "'."), True)
             End If
             reader2.Dispose()
@@ -282,7 +288,7 @@ Public Class PasswordListsController
         If MyPasswordList.CopySettingsFromPasswordListID <> "" Then
 
           ' If the source query returns no rows, AddPasswordList is never called and
-          ' intPasswordListID keeps its initial 0 for every step below.
+          ' the request is rejected after the loop.
           dt2 = Common.QueryPasswordList(CInt(MyPasswordList.CopySettingsFromPasswordListID))
           For Each dtRow As DataRow In dt2.Rows
 
@@ -295,6 +301,9 @@ Public Class PasswordListsController
           
             intPasswordListID = Common.AddPasswordList(MyPasswordList.PasswordList, MyPasswordList.Description, dtRow("ImageFileName"), dtRow("Guide"), dtRow("AllowExport"), dtRow("TimeBasedAccessRequired"), dtRow("HandshakeApprovalRequired"), dtRow("PrivatePasswordList"), dtRow("PasswordStrengthPolicyID"), dtRow("PasswordGeneratorID"), dtRow("CodePage"), dtRow("PreventPasswordReuse"), dtRow("AuthenticationType"), dtRow("AuthenticationPerSession"), dtRow("AuthenticationPassword"), dtRow("PreventExpiryDateModification"), dtRow("SetExpiryDate"), dtRow("ResetExpiryDate"), dtRow("PreventDragDrop"), dtRow("PreventBadPasswordUse"), dtRow("ProvideAccessReason"), dtRow("ShowActiveDirectoryActions"), dtRow("EnablePasswordResetSchedule"), dtRow("PasswordResetSchedule"), dtRow("AddDaysToExpiryDate"), dtRow("AuthorisedAPICalls"), dtRow("PasswordResetEnabled"), dtRow("ForcePasswordGenerator"), dtRow("HidePasswords"), dtRow("ShowGuide"))
           Next
+          If intPasswordListID = 0 Then
+            Common.ShowHttpResponseMessage(HttpStatusCode.BadRequest, String.Format("PasswordListID of '{0}' to copy settings from was not found in the database.", MyPasswordList.CopySettingsFromPasswordListID), True)
+          End If
           ' Need to also copy the column field settings
           dt2 = Common.QueryPasswordListColumnSettingsDataTable(CInt(MyPasswordList.CopySettingsFromPasswordListID))
           For Each dtRow As DataRow In dt2.Rows

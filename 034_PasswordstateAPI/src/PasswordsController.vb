@@ -389,11 +389,11 @@ Public Class PasswordsController
                 End If
             End If
 
-            ' For an encrypted required generic field, GenerateGenFieldPassword satisfies the
-            ' requirement in place of a value. That single flag covers all ten fields.
+            ' For an encrypted required generic field of type "3", GenerateGenFieldPassword
+            ' satisfies the requirement in place of a value. That single flag covers all ten fields.
             If PasswordListColumnSettings(0).GenericField1_Required = True Then
                 If PasswordListColumnSettings(0).GenericField1_EncryptedField = True Then
-                    If IsNothing(MyPassword.GenericField1) And MyPassword.GenerateGenFieldPassword = False Then
+                    If IsNothing(MyPassword.GenericField1) And (MyPassword.GenerateGenFieldPassword = False Or PasswordListColumnSettings(0).GenericField1_FieldType <> "3") Then
                         Common.ShowHttpResponseMessage(HttpStatusCode.BadRequest, String.Format("The GenericField1 field is mandatory field and must have a value specified."), True)
                     End If
                 Else
@@ -405,7 +405,7 @@ Public Class PasswordsController
 
             If PasswordListColumnSettings(0).GenericField2_Required = True Then
                 If PasswordListColumnSettings(0).GenericField2_EncryptedField = True Then
-                    If IsNothing(MyPassword.GenericField2) And MyPassword.GenerateGenFieldPassword = False Then
+                    If IsNothing(MyPassword.GenericField2) And (MyPassword.GenerateGenFieldPassword = False Or PasswordListColumnSettings(0).GenericField2_FieldType <> "3") Then
                         Common.ShowHttpResponseMessage(HttpStatusCode.BadRequest, String.Format("The GenericField2 field is mandatory field and must have a value specified."), True)
                     End If
                 Else
@@ -417,7 +417,7 @@ Public Class PasswordsController
 
             If PasswordListColumnSettings(0).GenericField3_Required = True Then
                 If PasswordListColumnSettings(0).GenericField3_EncryptedField = True Then
-                    If IsNothing(MyPassword.GenericField3) And MyPassword.GenerateGenFieldPassword = False Then
+                    If IsNothing(MyPassword.GenericField3) And (MyPassword.GenerateGenFieldPassword = False Or PasswordListColumnSettings(0).GenericField3_FieldType <> "3") Then
                         Common.ShowHttpResponseMessage(HttpStatusCode.BadRequest, String.Format("The GenericField3 field is mandatory field and must have a value specified."), True)
                     End If
                 Else
@@ -429,7 +429,7 @@ Public Class PasswordsController
 
             If PasswordListColumnSettings(0).GenericField4_Required = True Then
                 If PasswordListColumnSettings(0).GenericField4_EncryptedField = True Then
-                    If IsNothing(MyPassword.GenericField4) And MyPassword.GenerateGenFieldPassword = False Then
+                    If IsNothing(MyPassword.GenericField4) And (MyPassword.GenerateGenFieldPassword = False Or PasswordListColumnSettings(0).GenericField4_FieldType <> "3") Then
                         Common.ShowHttpResponseMessage(HttpStatusCode.BadRequest, String.Format("The GenericField4 field is mandatory field and must have a value specified."), True)
                     End If
                 Else
@@ -441,7 +441,7 @@ Public Class PasswordsController
 
             If PasswordListColumnSettings(0).GenericField5_Required = True Then
                 If PasswordListColumnSettings(0).GenericField5_EncryptedField = True Then
-                    If IsNothing(MyPassword.GenericField5) And MyPassword.GenerateGenFieldPassword = False Then
+                    If IsNothing(MyPassword.GenericField5) And (MyPassword.GenerateGenFieldPassword = False Or PasswordListColumnSettings(0).GenericField5_FieldType <> "3") Then
                         Common.ShowHttpResponseMessage(HttpStatusCode.BadRequest, String.Format("The GenericField5 field is mandatory field and must have a value specified."), True)
                     End If
                 Else
@@ -453,7 +453,7 @@ Public Class PasswordsController
 
             If PasswordListColumnSettings(0).GenericField6_Required = True Then
                 If PasswordListColumnSettings(0).GenericField6_EncryptedField = True Then
-                    If IsNothing(MyPassword.GenericField6) And MyPassword.GenerateGenFieldPassword = False Then
+                    If IsNothing(MyPassword.GenericField6) And (MyPassword.GenerateGenFieldPassword = False Or PasswordListColumnSettings(0).GenericField6_FieldType <> "3") Then
                         Common.ShowHttpResponseMessage(HttpStatusCode.BadRequest, String.Format("The GenericField6 field is mandatory field and must have a value specified."), True)
                     End If
                 Else
@@ -465,7 +465,7 @@ Public Class PasswordsController
 
             If PasswordListColumnSettings(0).GenericField7_Required = True Then
                 If PasswordListColumnSettings(0).GenericField7_EncryptedField = True Then
-                    If IsNothing(MyPassword.GenericField7) And MyPassword.GenerateGenFieldPassword = False Then
+                    If IsNothing(MyPassword.GenericField7) And (MyPassword.GenerateGenFieldPassword = False Or PasswordListColumnSettings(0).GenericField7_FieldType <> "3") Then
                         Common.ShowHttpResponseMessage(HttpStatusCode.BadRequest, String.Format("The GenericField7 field is mandatory field and must have a value specified."), True)
                     End If
                 Else
@@ -477,7 +477,7 @@ Public Class PasswordsController
 
             If PasswordListColumnSettings(0).GenericField8_Required = True Then
                 If PasswordListColumnSettings(0).GenericField8_EncryptedField = True Then
-                    If IsNothing(MyPassword.GenericField8) And MyPassword.GenerateGenFieldPassword = False Then
+                    If IsNothing(MyPassword.GenericField8) And (MyPassword.GenerateGenFieldPassword = False Or PasswordListColumnSettings(0).GenericField8_FieldType <> "3") Then
                         Common.ShowHttpResponseMessage(HttpStatusCode.BadRequest, String.Format("The GenericField8 field is mandatory field and must have a value specified."), True)
                     End If
                 Else
@@ -489,7 +489,7 @@ Public Class PasswordsController
 
             If PasswordListColumnSettings(0).GenericField9_Required = True Then
                 If PasswordListColumnSettings(0).GenericField9_EncryptedField = True Then
-                    If IsNothing(MyPassword.GenericField9) And MyPassword.GenerateGenFieldPassword = False Then
+                    If IsNothing(MyPassword.GenericField9) And (MyPassword.GenerateGenFieldPassword = False Or PasswordListColumnSettings(0).GenericField9_FieldType <> "3") Then
                         Common.ShowHttpResponseMessage(HttpStatusCode.BadRequest, String.Format("The GenericField9 field is mandatory field and must have a value specified."), True)
                     End If
                 Else
@@ -501,7 +501,7 @@ Public Class PasswordsController
 
             If PasswordListColumnSettings(0).GenericField10_Required = True Then
                 If PasswordListColumnSettings(0).GenericField10_EncryptedField = True Then
-                    If IsNothing(MyPassword.GenericField10) And MyPassword.GenerateGenFieldPassword = False Then
+                    If IsNothing(MyPassword.GenericField10) And (MyPassword.GenerateGenFieldPassword = False Or PasswordListColumnSettings(0).GenericField10_FieldType <> "3") Then
                         Common.ShowHttpResponseMessage(HttpStatusCode.BadRequest, String.Format("The GenericField10 field is mandatory field and must have a value specified."), True)
                     End If
                 Else
@@ -2131,9 +2131,9 @@ Public Class PasswordsController
             AuditTitleSummary = AuditTitleSummary & ", Description = " & AuditDescription
         End If
         AuditDetails = AuditDetails & AuditTitleSummary & ")."
-        ' This audit call passes PasswordID and 0, where the recycle bin path passes
+        ' This audit call passes PasswordListID and 0, where the recycle bin path passes
         ' PasswordListID and PasswordID.
-        Common.AddAuditing("Password Deleted", AuditDetails, PasswordID, 0, 2, "", "WebAPI", "Web API", "Account")
+        Common.AddAuditing("Password Deleted", AuditDetails, PasswordListID, 0, 2, "", "WebAPI", "Web API", "Account")
 
         ' This runs after the deletion audit entry is written above.
         Common.DeleteAuditRecordsForPassword(PasswordID)

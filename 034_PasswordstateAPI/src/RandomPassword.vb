@@ -17,17 +17,20 @@ Public Class RandomPassword
 
     Private Shared PASSWORD_CHARS_LCASE As String = "abcdefghijkmnpqrstuvwxyz"
     Private Shared PASSWORD_CHARS_UCASE As String = "ABCDEFGHJKLMNPQRSTUVWXYZ"
-    Private Shared PASSWORD_CHARS_NUMERIC As String = "234567893"
+    Private Shared PASSWORD_CHARS_NUMERIC As String = "23456789"
     Private Shared PASSWORD_CHARS_SPECIALCHARS As String = ""
     Private Shared PASSWORD_CHARS_AMBIGUOUS_LCASE As String = "lo"
     Private Shared PASSWORD_CHARS_AMBIGUOUS_UCASE As String = "IO"
     Private Shared PASSWORD_CHARS_AMBIGUOUS_NUMERIC As String = "01"
+
+    Private Shared ReadOnly GenerateLock As New Object()
 
     ''' <summary>
     ''' With PasswordListID 0, one password is returned with no strength check. Any other ID
     ''' regenerates until the list's compliance score is met or the retries run out.
     ''' </summary>
     Public Shared Function Generate(IncludeAlphaSpecial As Boolean, IncludeWordPhrases As Boolean, minLength As Integer, maxLength As Integer, lowerCaseChars As Boolean, upperCaseChars As Boolean, numericChars As Boolean, higherAlphaRatio As Boolean, ambiguousChars As Boolean, specialChars As Boolean, specialCharsText As String, bracketChars As Boolean, bracketCharsText As String, NumberOfWords As Integer, MaxWordLength As Integer, PrefixAppend As String, SeparateWords As String, PasswordListID As Integer, PG_ExcludeChars As String, GeneratePattern As Boolean, Pattern As String) As String
+        SyncLock GenerateLock
 
         ' The Shared sets are reassigned on every call because the exclusions below edit them in
         ' place. GeneratePasswordFromPattern reads them as left here.
@@ -36,7 +39,7 @@ Public Class RandomPassword
 
         PASSWORD_CHARS_LCASE = "abcdefghijkmnpqrstuvwxyz"
         PASSWORD_CHARS_UCASE = "ABCDEFGHJKLMNPQRSTUVWXYZ"
-        PASSWORD_CHARS_NUMERIC = "234567893"
+        PASSWORD_CHARS_NUMERIC = "23456789"
         PASSWORD_CHARS_SPECIALCHARS = ""
         PASSWORD_CHARS_AMBIGUOUS_LCASE = "lo"
         PASSWORD_CHARS_AMBIGUOUS_UCASE = "IO"
@@ -205,6 +208,7 @@ Public Class RandomPassword
         WordDictionaryDataTable = Nothing
 
         Return ReturnPassword
+        End SyncLock
 
     End Function
 
@@ -345,6 +349,8 @@ Public Class RandomPassword
                 End If
 
             Next
+
+            _rng.Dispose()
 
             ReturnPassword_AlphaSpecial = New String(charsLeft)
 
@@ -563,6 +569,8 @@ Public Class RandomPassword
                 lastPoolIndex = lastPoolIndex - 1
             End If
         Next
+
+        _rng.Dispose()
 
         Return New String(charsLeft)
 

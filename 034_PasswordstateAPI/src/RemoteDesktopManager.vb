@@ -24,7 +24,7 @@ Public Class RemoteDesktopManager
         Using sqlConnection1 As New SqlConnection(ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
             sqlConnection1.Open()
 
-            sql = "SELECT PasswordListID, APIKey FROM [PasswordLists] WHERE (APIKey IS NOT NULL) OR (APIKey <> '')"
+            sql = "SELECT PasswordListID, APIKey FROM [PasswordLists] WHERE (APIKey IS NOT NULL) AND (APIKey <> '')"
             Dim cmd As SqlCommand = New SqlCommand(sql, sqlConnection1)
             Dim myReader As SqlDataReader = cmd.ExecuteReader()
             If myReader.HasRows Then
@@ -92,7 +92,7 @@ Public Class RemoteDesktopManager
         Using sqlConnection1 As New SqlConnection(ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
             sqlConnection1.Open()
 
-            sql = "SELECT PasswordListID, APIKey FROM [PasswordLists] WHERE (APIKey IS NOT NULL) OR (APIKey <> '')"
+            sql = "SELECT PasswordListID, APIKey FROM [PasswordLists] WHERE (APIKey IS NOT NULL) AND (APIKey <> '')"
             Dim cmd As SqlCommand = New SqlCommand(sql, sqlConnection1)
             Dim myReader As SqlDataReader = cmd.ExecuteReader()
             If myReader.HasRows Then

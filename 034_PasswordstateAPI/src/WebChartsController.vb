@@ -50,6 +50,11 @@ Public Class WebChartsController
         '' ******************************************************************************************
 
 
+        If Not UserCanAccessPasswordList(id, PasswordListID) Then
+            Common.ShowHttpResponseMessage(HttpStatusCode.Forbidden, "You do not have access to the specified Password List.", False)
+            Return New List(Of PasswordStrengthChart)
+        End If
+
         Dim PasswordStrengthPolicies As New List(Of PasswordStrengthPolicy)
         PasswordStrengthPolicies = Common.QueryPasswordStrengthPolicyByPasswordListID(PasswordListID)
 
@@ -215,6 +220,11 @@ Public Class WebChartsController
         '' End Validation of received request headers
         '' ******************************************************************************************
 
+
+        If Not UserCanAccessPasswordList(id, PasswordListID) Then
+            Common.ShowHttpResponseMessage(HttpStatusCode.Forbidden, "You do not have access to the specified Password List.", False)
+            Return New List(Of TopActivityChart)
+        End If
 
         Dim chart As New List(Of TopActivityChart)
         Using connection As New SqlConnection(ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
@@ -1934,6 +1944,22 @@ Public Class WebChartsController
         Return data
     End Function
 
+
+    Private Shared Function UserCanAccessPasswordList(ByVal UserID As String, ByVal PasswordListID As String) As Boolean
+        Using cn As New SqlConnection(ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
+            cn.Open()
+
+            Dim ls_SQL As String = "SELECT COUNT(*) FROM [PasswordListsACL] "
+            ls_SQL += "LEFT OUTER JOIN SecurityGroupsMembership ON PasswordListsACL.SecurityGroupID = SecurityGroupsMembership.SecurityGroupID "
+            ls_SQL += "WHERE (PasswordListsACL.PasswordListID = @PasswordListID) AND ((PasswordListsACL.UserID = @UserID) OR (SecurityGroupsMembership.UserID = @UserID))"
+
+            Dim cmd As New SqlCommand(ls_SQL, cn)
+            cmd.CommandTimeout = 0
+            cmd.Parameters.AddWithValue("@PasswordListID", PasswordListID)
+            cmd.Parameters.AddWithValue("@UserID", UserID)
+            Return CInt(cmd.ExecuteScalar()) > 0
+        End Using
+    End Function
 
     '' Global Variables
     Private PasswordListsToSearch As String = ""

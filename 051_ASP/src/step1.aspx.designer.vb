@@ -475,7 +475,7 @@ Public Class upgrades_step1_aspx
         ctrl.ApplyStyleSheetSkin(Me)
         ctrl.ID = "RadTabStrip1"
         ctrl.Orientation = Telerik.Web.UI.TabStripOrientation.HorizontalTop
-        ctrl.SelectedIndex = 1
+        ctrl.SelectedIndex = 0
         ctrl.MultiPageID = "RadMultiPage1"
         CType(ctrl, Telerik.Web.UI.RadDataBoundControl).Skin = "Metro"
         ctrl.CausesValidation = False

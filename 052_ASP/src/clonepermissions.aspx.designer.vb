@@ -186,7 +186,7 @@ Namespace ASP
         <DebuggerNonUserCode()>
         Private Function __BuildControl__control14() As AjaxSetting
             Dim ctrl As AjaxSetting = New AjaxSetting()
-            ctrl.AjaxControlID = "tbSourceSecurityGroups"
+            ctrl.AjaxControlID = "tbDestinationSecurityGroups"
             Me.__BuildControl__control15(ctrl.UpdatedControls)
             Return ctrl
         End Function

@@ -255,7 +255,7 @@ Public Class remotesessionlauncher_editcredential
 
     Protected Sub RadGrid1_NeedDataSource(ByVal source As Object, ByVal e As Telerik.Web.UI.GridNeedDataSourceEventArgs) Handles RadGrid1.NeedDataSource
         ' A zero-length array (upper bound -1) lets the grid render empty until a query is run.
-        If RadGrid1.DataSource = Nothing Then
+        If RadGrid1.DataSource Is Nothing Then
             Dim myArray(-1) As String
             RadGrid1.DataSource = myArray
         End If

@@ -7,17 +7,17 @@ Partial Public Class admin_emailtemplates_viewnotifications
     Inherits System.Web.UI.Page
 
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        If Not Page.IsPostBack Then Passwordstate.Common.QuerySessionStatus(Page.Request.Url.AbsolutePath)
+        ' Users without the email template role are sent away, except the EmergencyAccess
+        ' account. Passing True ends the response, so nothing below runs for them.
+        If Session("Role_EmailTemplates") = False And System.Web.HttpContext.Current.Session("UserID") <> "Passwordstate\EmergencyAccess" Then
+            Response.Redirect("/error/nonsecurityadmin.aspx", True)
+        End If
+
         If Not Page.IsPostBack Then
-            Passwordstate.Common.QuerySessionStatus(Page.Request.Url.AbsolutePath)
             litHead.Text = Environment.NewLine & Passwordstate.Common.ReturnCSSStyling()
 
             Passwordstate.GridSetting.LoadGridSettings("GroupNotifications", Session("ScreenResolution"), RadGrid1)
-
-            ' Users without the email template role are sent away, except the EmergencyAccess
-            ' account. Passing True ends the response, so nothing below runs for them.
-            If Session("Role_EmailTemplates") = False And System.Web.HttpContext.Current.Session("UserID") <> "Passwordstate\EmergencyAccess" Then
-                Response.Redirect("/error/nonsecurityadmin.aspx", True)
-            End If
 
             PopulateFields()
 

@@ -192,7 +192,7 @@ Namespace ASP
         Public Sub __DataBinding__control214(ByVal sender As Object, ByVal e As System.EventArgs)
             Dim target As System.Web.UI.WebControls.Image = CType(sender, System.Web.UI.WebControls.Image)
             Dim Container As GridItem = CType(target.BindingContainer, GridItem)
-            CType(target, IAttributeAccessor).SetAttribute("title", System.Convert.ToString(HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "GenericField9").ToString()), System.Globalization.CultureInfo.CurrentCulture))
+            CType(target, IAttributeAccessor).SetAttribute("title", System.Convert.ToString(DataBinder.Eval(Container.DataItem, "GenericField9").ToString(), System.Globalization.CultureInfo.CurrentCulture))
         End Sub
 
         <System.Diagnostics.DebuggerNonUserCode()>

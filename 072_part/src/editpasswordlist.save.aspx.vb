@@ -41,7 +41,7 @@ Partial Class passwords_shared_editpasswordlist
 
         ' now we need to insert some values into the API_IPAddressRangeSeparator field if required
         If APIAllowedIPRanges.Text <> "" Then
-            Dim ipRanges As String() = APIAllowedIPRanges.Text.Split(vbLf)
+            Dim ipRanges As String() = APIAllowedIPRanges.Text.Replace(vbCr, "").Split(vbLf)
             For Each i As String In ipRanges
                 If i <> "" Then allowedIPRange = allowedIPRange & i & ","
             Next

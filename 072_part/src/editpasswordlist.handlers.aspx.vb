@@ -197,6 +197,9 @@ Partial Class passwords_shared_editpasswordlist
         ExpiryDateResetOption.Checked = False
         ResetExpiryDate.Text = 0
         ResetExpiryDate.Enabled = False
+        SetExpiryDateOption.Checked = False
+        SetExpiryDate.Text = 0
+        SetExpiryDate.Enabled = False
         AuthenticationPerSession.Checked = False
     End Sub
 

@@ -42,7 +42,7 @@ Partial Class passwords_shared_editpasswordlist
             ' name and template ID are the ones shown.
             For Each dr As DataRow In dt_passwordLists.Rows
 
-                LinkedTemplate.InnerHtml = dr("PasswordList").ToString()
+                LinkedTemplate.InnerHtml = Server.HtmlEncode(dr("PasswordList").ToString())
 
                 ' CopyTemplate must already hold the template items for this selection to show.
                 CopyTemplate.SelectedValue = dr("PasswordListTemplateID")

@@ -229,7 +229,7 @@ Partial Public Class admin_systemsettings_default_aspx
         ctrl.ID = "RegularExpressionValidator41"
         ctrl.ControlToValidate = "TOTPDefaultTimeStep"
         ctrl.Display = Global.System.Web.UI.WebControls.ValidatorDisplay.None
-        ctrl.ValidationExpression = "\b\d+\b"
+        ctrl.ValidationExpression = "\b0*[1-9]\d*\b"
         ctrl.ErrorMessage = "Please enter a positive integer value for the TOTP Time Step setting"
         Return ctrl
     End Function

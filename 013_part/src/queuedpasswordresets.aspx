@@ -107,7 +107,7 @@
                     </ItemTemplate>
                     <ItemStyle /></telerik:GridTemplateColumn><telerik:GridTemplateColumn DataField="AccountType" UniqueName="AccountType" SortExpression="AccountType" HeaderText="Account Type" DataType="System.String" AutoPostBackOnFilter="True" HeaderStyle-HorizontalAlign="Left" ItemStyle-HorizontalAlign="Left">
                     <ItemTemplate>
-                        <asp:Image id="AccountTypeImage" runat="server" BorderWidth="0px" ImageUrl='<%# IIf(HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem,"ImageFileName").ToString)="", "~/images/spacer.gif", "~/images/LookupImages/" & HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "ImageFileName").ToString)) %>' Style="vertical-align: text-top;" title='<%# HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem,"AccountType").ToString) %>'></asp:Image>
+                        <asp:Image id="AccountTypeImage" runat="server" BorderWidth="0px" ImageUrl='<%# IIf(HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem,"ImageFileName").ToString)="", "~/images/spacer.gif", "~/images/LookupImages/" & HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "ImageFileName").ToString)) %>' Style="vertical-align: text-top;" title='<%# DataBinder.Eval(Container.DataItem,"AccountType").ToString %>'></asp:Image>
                         <%# iif (HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem,"AccountType").ToString) Is DBNull.Value Or HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem,"AccountType").ToString)="","&nbsp;",HttpUtility.HtmlEncode(Eval("AccountType"))) %>
                     </ItemTemplate>
                 </telerik:GridTemplateColumn>

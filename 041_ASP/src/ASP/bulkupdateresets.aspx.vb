@@ -55,7 +55,7 @@ Partial Public Class passwords_shared_bulkupdateresets_aspx
         target.ImageUrl = Global.System.Convert.ToString(IIf(Global.System.Web.HttpUtility.HtmlEncode(Global.System.Web.UI.DataBinder.Eval(Container.DataItem, "ImageFileName").ToString()) = "", "~/images/spacer.gif", "~/images/LookupImages/" & Global.System.Web.HttpUtility.HtmlEncode(Global.System.Web.UI.DataBinder.Eval(Container.DataItem, "ImageFileName").ToString())), Global.System.Globalization.CultureInfo.CurrentCulture)
         ' The tooltip carries the account type, so the type stays readable when the text beside
         ' the icon is not rendered.
-        CType(target, Global.System.Web.UI.IAttributeAccessor).SetAttribute("title", Global.System.Convert.ToString(Global.System.Web.HttpUtility.HtmlEncode(Global.System.Web.UI.DataBinder.Eval(Container.DataItem, "AccountType").ToString()), Global.System.Globalization.CultureInfo.CurrentCulture))
+        CType(target, Global.System.Web.UI.IAttributeAccessor).SetAttribute("title", Global.System.Convert.ToString(Global.System.Web.UI.DataBinder.Eval(Container.DataItem, "AccountType").ToString(), Global.System.Globalization.CultureInfo.CurrentCulture))
 
     End Sub
 

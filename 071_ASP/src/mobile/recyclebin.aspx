@@ -49,7 +49,7 @@
                             <telerik:GridTemplateColumn DataField="GenericField10" UniqueName="GenericField10URL1" SortExpression="GenericField10" HeaderText="Field 10" DataType="System.String" AutoPostBackOnFilter="true" 
                                 HeaderStyle-HorizontalAlign="Center" ItemStyle-HorizontalAlign="Center"> 
                                 <ItemTemplate>
-                                         <a href="javascript: MM_openBrWindow('<%#HttpUtility.HtmlEncode(HttpUtility.JavaScriptStringEncode(Convert.ToString(Eval("GenericField10"))))%>');" onmouseover="status=''; return true;" style="display: <%# IIF(HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "GenericField10").ToString()) = "", "none", "block") %>;">
+                                         <a href="javascript: MM_openBrWindow('<%#HttpUtility.HtmlEncode(HttpUtility.JavaScriptStringEncode(Convert.ToString(Eval("GenericField10"))).Replace("%", "%25"))%>');" onmouseover="status=''; return true;" style="display: <%# IIF(HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "GenericField10").ToString()) = "", "none", "block") %>;">
                                                 <asp:Image ToolTip="" title='<%# HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "GenericField10").ToString()) %>' ID="LaunchURLImageGen10" BorderWidth="0" runat="server" ImageUrl="/images/black-internet-16.png" Style="vertical-align: text-top;" />
                                          </a>
                                         <asp:Image ID="URLFillerGen10" BorderWidth="0" runat="server" ImageUrl="~/images/spacer.gif" Visible='<%# IIF(HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "GenericField10").ToString()) = "", "True", "False") %>' title=""/>
@@ -58,7 +58,7 @@
 
                             <telerik:GridTemplateColumn DataField="GenericField10" UniqueName="GenericField10URL2" SortExpression="GenericField10" HeaderText="Field 10" DataType="System.String" AutoPostBackOnFilter="true">
                                 <ItemTemplate>
-                                            <a href="javascript: MM_openBrWindow('<%#HttpUtility.HtmlEncode(HttpUtility.JavaScriptStringEncode(Convert.ToString(Eval("GenericField10"))))%>');" class="GridHyperlink" onmouseover="status=''; return true;">
+                                            <a href="javascript: MM_openBrWindow('<%#HttpUtility.HtmlEncode(HttpUtility.JavaScriptStringEncode(Convert.ToString(Eval("GenericField10"))).Replace("%", "%25"))%>');" class="GridHyperlink" onmouseover="status=''; return true;">
                                                 <%#IIF(HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "GenericField10").ToString()) Is DBNull.Value Or HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "GenericField10").ToString()) = "", "&nbsp;", HttpUtility.HtmlEncode(Eval("GenericField10")))%></a>
                                         </ItemTemplate>
                             </telerik:GridTemplateColumn>
@@ -73,7 +73,7 @@
 
                             <telerik:GridTemplateColumn DataField="GenericField10" UniqueName="GenericField10URL3" SortExpression="GenericField10" HeaderText="Field 10" DataType="System.String" AutoPostBackOnFilter="true" HeaderStyle-HorizontalAlign="Center" ItemStyle-HorizontalAlign="Center" > 
                                 <ItemTemplate>
-                                         <a href="javascript: MM_openBrWindow('<%#HttpUtility.HtmlEncode(HttpUtility.JavaScriptStringEncode(Convert.ToString(Eval("URL"))))%>');" onmouseover="status=''; return true;" style="display: <%# IIF(HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "URL").ToString()) = "", "none", "block") %>;">
+                                         <a href="javascript: MM_openBrWindow('<%#HttpUtility.HtmlEncode(HttpUtility.JavaScriptStringEncode(Convert.ToString(Eval("URL"))).Replace("%", "%25"))%>');" onmouseover="status=''; return true;" style="display: <%# IIF(HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "URL").ToString()) = "", "none", "block") %>;">
                                                 <asp:Image title='<%# HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "URL").ToString()) %>' ID="LaunchURLImage" BorderWidth="0" runat="server" ImageUrl="/images/black-internet-16.png" Style="vertical-align: text-top;" />
                                          </a>
                                         <asp:Image ID="URLFiller" BorderWidth="0" runat="server" ImageUrl="~/images/spacer.gif" Visible='<%# IIF(HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "URL").ToString()) = "", "True", "False") %>' title=""/>

@@ -109,7 +109,7 @@ Namespace ASP
         Public Sub __DataBinding__control274(sender As Object, e As EventArgs)
             Dim launchImage As Image = DirectCast(sender, Image)
             Dim container As Telerik.Web.UI.GridItem = DirectCast(launchImage.BindingContainer, Telerik.Web.UI.GridItem)
-            CType(launchImage, IAttributeAccessor).SetAttribute("title", Convert.ToString(HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "GenericField5").ToString()), System.Globalization.CultureInfo.CurrentCulture))
+            CType(launchImage, IAttributeAccessor).SetAttribute("title", Convert.ToString(DataBinder.Eval(container.DataItem, "GenericField5").ToString(), System.Globalization.CultureInfo.CurrentCulture))
         End Sub
 
         <DebuggerNonUserCode()>

@@ -93,7 +93,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         Dim Container As Telerik.Web.UI.GridItem
         Dim target As System.Web.UI.WebControls.Image = CType(sender, System.Web.UI.WebControls.Image)
         Container = CType(target.BindingContainer,Telerik.Web.UI.GridItem)
-        target.Attributes("title") = System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(Container.DataItem, "GenericField10").ToString()),System.Globalization.CultureInfo.CurrentCulture)
+        target.Attributes("title") = System.Convert.ToString(System.Web.UI.DataBinder.Eval(Container.DataItem, "GenericField10").ToString(),System.Globalization.CultureInfo.CurrentCulture)
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -247,7 +247,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         Dim target As System.Web.UI.WebControls.Image = CType(sender, System.Web.UI.WebControls.Image)
         Container = CType(target.BindingContainer,Telerik.Web.UI.GridItem)
         target.ImageUrl = System.Convert.ToString(IIf(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(Container.DataItem, "ImageFileName").ToString())="","~/images/spacer.gif","~/images/LookupImages/" & System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(Container.DataItem, "ImageFileName").ToString())),System.Globalization.CultureInfo.CurrentCulture)
-        target.Attributes("title") = System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(Container.DataItem, "AccountType").ToString()),System.Globalization.CultureInfo.CurrentCulture)
+        target.Attributes("title") = System.Convert.ToString(System.Web.UI.DataBinder.Eval(Container.DataItem, "AccountType").ToString(),System.Globalization.CultureInfo.CurrentCulture)
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -362,7 +362,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         Dim Container As Telerik.Web.UI.GridItem
         Dim target As System.Web.UI.WebControls.Image = CType(sender, System.Web.UI.WebControls.Image)
         Container = CType(target.BindingContainer,Telerik.Web.UI.GridItem)
-        target.Attributes("title") = System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(Container.DataItem, "URL").ToString()),System.Globalization.CultureInfo.CurrentCulture)
+        target.Attributes("title") = System.Convert.ToString(System.Web.UI.DataBinder.Eval(Container.DataItem, "URL").ToString(),System.Globalization.CultureInfo.CurrentCulture)
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

@@ -162,7 +162,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         Dim target As System.Web.UI.WebControls.Image
         target = CType(sender, System.Web.UI.WebControls.Image)
         Container = CType(target.BindingContainer, Telerik.Web.UI.GridItem)
-        target.Attributes("title") = System.Convert.ToString(HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "GenericField1").ToString()), System.Globalization.CultureInfo.CurrentCulture)
+        target.Attributes("title") = System.Convert.ToString(DataBinder.Eval(Container.DataItem, "GenericField1").ToString(), System.Globalization.CultureInfo.CurrentCulture)
     End Sub
 
     '''<summary>

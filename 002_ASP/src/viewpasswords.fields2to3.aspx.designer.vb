@@ -19,7 +19,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         target = CType(sender, System.Web.UI.WebControls.Image)
         Container = CType(target.BindingContainer,Telerik.Web.UI.GridItem)
-        target.Attributes("title") = Convert.ToString(System.Web.HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "GenericField2").ToString), System.Globalization.CultureInfo.CurrentCulture)
+        target.Attributes("title") = Convert.ToString(DataBinder.Eval(Container.DataItem, "GenericField2").ToString, System.Globalization.CultureInfo.CurrentCulture)
     End Sub
 
     '''<summary>
@@ -567,7 +567,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         target = CType(sender, System.Web.UI.WebControls.Image)
         Container = CType(target.BindingContainer,Telerik.Web.UI.GridItem)
-        target.Attributes("title") = Convert.ToString(System.Web.HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "GenericField3").ToString), System.Globalization.CultureInfo.CurrentCulture)
+        target.Attributes("title") = Convert.ToString(DataBinder.Eval(Container.DataItem, "GenericField3").ToString, System.Globalization.CultureInfo.CurrentCulture)
     End Sub
 
     '''<summary>

@@ -340,7 +340,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim control396 As Global.System.Web.UI.WebControls.Image = CType(sender, Global.System.Web.UI.WebControls.Image)
         Dim Container As Global.Telerik.Web.UI.GridItem = CType(control396.BindingContainer, Global.Telerik.Web.UI.GridItem)
-        CType(control396, Global.System.Web.UI.IAttributeAccessor).SetAttribute("title", Global.System.Convert.ToString(Global.System.Web.HttpUtility.HtmlEncode(Global.System.Web.UI.DataBinder.Eval(Container.DataItem, "GenericField4").ToString()), Global.System.Globalization.CultureInfo.CurrentCulture))
+        CType(control396, Global.System.Web.UI.IAttributeAccessor).SetAttribute("title", Global.System.Convert.ToString(Global.System.Web.UI.DataBinder.Eval(Container.DataItem, "GenericField4").ToString(), Global.System.Globalization.CultureInfo.CurrentCulture))
     End Sub
 
     '''<summary>

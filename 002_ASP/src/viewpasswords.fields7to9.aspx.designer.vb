@@ -394,7 +394,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim Container As Telerik.Web.UI.GridItem = CType(__lc2.BindingContainer, Telerik.Web.UI.GridItem)
 
-        __lc2.Attributes("title") = System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "GenericField8").ToString()), System.Globalization.CultureInfo.CurrentCulture)
+        __lc2.Attributes("title") = System.Convert.ToString(DataBinder.Eval(Container.DataItem, "GenericField8").ToString(), System.Globalization.CultureInfo.CurrentCulture)
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _

@@ -231,7 +231,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         Dim target As System.Web.UI.WebControls.Image
         target = CType(sender, System.Web.UI.WebControls.Image)
         Container = CType(target.BindingContainer, Telerik.Web.UI.GridItem)
-        target.Attributes.Add("title", System.Convert.ToString(HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "GenericField9").ToString), System.Globalization.CultureInfo.CurrentCulture))
+        target.Attributes.Add("title", System.Convert.ToString(DataBinder.Eval(Container.DataItem, "GenericField9").ToString, System.Globalization.CultureInfo.CurrentCulture))
     End Sub
 
     '''<summary>

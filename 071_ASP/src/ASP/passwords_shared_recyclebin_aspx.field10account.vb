@@ -115,7 +115,7 @@ Namespace ASP
             Dim container As GridItem
             Dim image As WebControls.Image = CType(sender, WebControls.Image)
             container = CType(image.BindingContainer, GridItem)
-            CType(image, IAttributeAccessor).SetAttribute("title", Convert.ToString(HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "GenericField10").ToString()), CultureInfo.CurrentCulture))
+            CType(image, IAttributeAccessor).SetAttribute("title", Convert.ToString(DataBinder.Eval(container.DataItem, "GenericField10").ToString(), CultureInfo.CurrentCulture))
         End Sub
 
         <DebuggerNonUserCode>
@@ -239,7 +239,7 @@ Namespace ASP
             Dim image As WebControls.Image = CType(sender, WebControls.Image)
             container = CType(image.BindingContainer, GridItem)
             image.ImageUrl = Convert.ToString(IIf(HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "ImageFileName").ToString()) = "", "~/images/spacer.gif", "~/images/LookupImages/" & HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "ImageFileName").ToString())), CultureInfo.CurrentCulture)
-            CType(image, IAttributeAccessor).SetAttribute("title", Convert.ToString(HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "AccountType").ToString()), CultureInfo.CurrentCulture))
+            CType(image, IAttributeAccessor).SetAttribute("title", Convert.ToString(DataBinder.Eval(container.DataItem, "AccountType").ToString(), CultureInfo.CurrentCulture))
         End Sub
 
         <DebuggerNonUserCode>
@@ -304,7 +304,7 @@ Namespace ASP
             Dim container As GridItem
             Dim image As WebControls.Image = CType(sender, WebControls.Image)
             container = CType(image.BindingContainer, GridItem)
-            CType(image, IAttributeAccessor).SetAttribute("title", Convert.ToString(HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "URL").ToString()), CultureInfo.CurrentCulture))
+            CType(image, IAttributeAccessor).SetAttribute("title", Convert.ToString(DataBinder.Eval(container.DataItem, "URL").ToString(), CultureInfo.CurrentCulture))
         End Sub
 
         <DebuggerNonUserCode>

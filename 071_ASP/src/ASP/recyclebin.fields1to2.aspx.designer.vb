@@ -116,7 +116,7 @@ Namespace ASP
             Dim container As Telerik.Web.UI.GridItem
             Dim target As WebControls.Image = CType(sender, WebControls.Image)
             container = CType(target.BindingContainer, Telerik.Web.UI.GridItem)
-            CType(target, IAttributeAccessor).SetAttribute("title", Convert.ToString(HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "GenericField1").ToString()), Globalization.CultureInfo.CurrentCulture))
+            CType(target, IAttributeAccessor).SetAttribute("title", Convert.ToString(DataBinder.Eval(container.DataItem, "GenericField1").ToString(), Globalization.CultureInfo.CurrentCulture))
         End Sub
 
         <System.Diagnostics.DebuggerNonUserCode()>

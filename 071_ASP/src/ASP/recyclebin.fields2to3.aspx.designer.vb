@@ -76,7 +76,7 @@ Partial Public Class passwords_shared_recyclebin_aspx
         target = CType(sender, Global.System.Web.UI.WebControls.Image)
         Container = CType(target.BindingContainer, Telerik.Web.UI.GridItem)
 
-        target.Attributes("title") = System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "GenericField2").ToString), System.Globalization.CultureInfo.CurrentCulture)
+        target.Attributes("title") = System.Convert.ToString(DataBinder.Eval(Container.DataItem, "GenericField2").ToString, System.Globalization.CultureInfo.CurrentCulture)
     End Sub
 
     '''<summary>
@@ -612,7 +612,7 @@ Partial Public Class passwords_shared_recyclebin_aspx
         target = CType(sender, Global.System.Web.UI.WebControls.Image)
         Container = CType(target.BindingContainer, Telerik.Web.UI.GridItem)
 
-        target.Attributes("title") = System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "GenericField3").ToString), System.Globalization.CultureInfo.CurrentCulture)
+        target.Attributes("title") = System.Convert.ToString(DataBinder.Eval(Container.DataItem, "GenericField3").ToString, System.Globalization.CultureInfo.CurrentCulture)
     End Sub
 
     '''<summary>

@@ -193,7 +193,7 @@ Partial Public Class passwords_shared_recyclebin_aspx
         Dim __ctrl As Global.System.Web.UI.WebControls.Image
         __ctrl = CType(sender,Global.System.Web.UI.WebControls.Image)
         Dim Container As Telerik.Web.UI.GridItem = CType(__ctrl.BindingContainer,Telerik.Web.UI.GridItem)
-        __ctrl.Attributes.Add("title", System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(Container.DataItem, "GenericField5").ToString),System.Globalization.CultureInfo.CurrentCulture))
+        __ctrl.Attributes.Add("title", System.Convert.ToString(System.Web.UI.DataBinder.Eval(Container.DataItem, "GenericField5").ToString,System.Globalization.CultureInfo.CurrentCulture))
 
     End Sub
 

@@ -112,7 +112,7 @@ Partial Public Class passwords_shared_recyclebin_aspx
         Dim target As Global.System.Web.UI.WebControls.Image
         target = CType(sender,Global.System.Web.UI.WebControls.Image)
         Container = CType(target.BindingContainer,Telerik.Web.UI.GridItem)
-        target.Attributes("title") = Global.System.Convert.ToString( HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "GenericField6").ToString()) , Global.System.Globalization.CultureInfo.CurrentCulture)
+        target.Attributes("title") = Global.System.Convert.ToString( DataBinder.Eval(Container.DataItem, "GenericField6").ToString() , Global.System.Globalization.CultureInfo.CurrentCulture)
     End Sub
 
     '''<summary>
@@ -497,7 +497,7 @@ Partial Public Class passwords_shared_recyclebin_aspx
         Dim target As Global.System.Web.UI.WebControls.Image
         target = CType(sender,Global.System.Web.UI.WebControls.Image)
         Container = CType(target.BindingContainer,Telerik.Web.UI.GridItem)
-        target.Attributes("title") = Global.System.Convert.ToString( HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "GenericField7").ToString()) , Global.System.Globalization.CultureInfo.CurrentCulture)
+        target.Attributes("title") = Global.System.Convert.ToString( DataBinder.Eval(Container.DataItem, "GenericField7").ToString() , Global.System.Globalization.CultureInfo.CurrentCulture)
     End Sub
 
 End Class

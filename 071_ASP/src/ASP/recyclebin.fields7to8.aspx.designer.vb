@@ -578,7 +578,7 @@ Partial Public Class passwords_shared_recyclebin_aspx
         target = CType(sender, Global.System.Web.UI.WebControls.Image)
         Container = CType(target.BindingContainer, Telerik.Web.UI.GridItem)
 
-        target.Attributes("title") = Global.System.Convert.ToString(Global.System.Web.HttpUtility.HtmlEncode(Global.System.Web.UI.DataBinder.Eval(Container.DataItem, "GenericField8").ToString()), Global.System.Globalization.CultureInfo.CurrentCulture)
+        target.Attributes("title") = Global.System.Convert.ToString(Global.System.Web.UI.DataBinder.Eval(Container.DataItem, "GenericField8").ToString(), Global.System.Globalization.CultureInfo.CurrentCulture)
 
     End Sub
 

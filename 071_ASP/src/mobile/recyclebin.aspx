@@ -50,7 +50,7 @@
                                 HeaderStyle-HorizontalAlign="Center" ItemStyle-HorizontalAlign="Center"> 
                                 <ItemTemplate>
                                          <a href="javascript: MM_openBrWindow('<%#HttpUtility.HtmlEncode(HttpUtility.JavaScriptStringEncode(Convert.ToString(Eval("GenericField10"))).Replace("%", "%25"))%>');" onmouseover="status=''; return true;" style="display: <%# IIF(HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "GenericField10").ToString()) = "", "none", "block") %>;">
-                                                <asp:Image ToolTip="" title='<%# HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "GenericField10").ToString()) %>' ID="LaunchURLImageGen10" BorderWidth="0" runat="server" ImageUrl="/images/black-internet-16.png" Style="vertical-align: text-top;" />
+                                                <asp:Image ToolTip="" title='<%# DataBinder.Eval(Container.DataItem, "GenericField10").ToString() %>' ID="LaunchURLImageGen10" BorderWidth="0" runat="server" ImageUrl="/images/black-internet-16.png" Style="vertical-align: text-top;" />
                                          </a>
                                         <asp:Image ID="URLFillerGen10" BorderWidth="0" runat="server" ImageUrl="~/images/spacer.gif" Visible='<%# IIF(HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "GenericField10").ToString()) = "", "True", "False") %>' title=""/>
                                         </ItemTemplate>   
@@ -67,14 +67,14 @@
                                         
                             <telerik:GridTemplateColumn DataField="AccountType" UniqueName="AccountType" SortExpression="AccountType" HeaderText="Account Type" DataType="System.String" AutoPostBackOnFilter="true" HeaderStyle-HorizontalAlign="Center" ItemStyle-HorizontalAlign="Center" AllowFiltering="false">
                                 <ItemTemplate>
-                                            <asp:Image ID="AccountTypeImage" BorderWidth="0" runat="server" ImageUrl='<%#IIF(HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "ImageFileName").ToString()) = "", "~/images/spacer.gif", "~/images/LookupImages/" + HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "ImageFileName").ToString()))%>' Style="vertical-align: text-top;" title='<%# HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "AccountType").ToString()) %>' />
+                                            <asp:Image ID="AccountTypeImage" BorderWidth="0" runat="server" ImageUrl='<%#IIF(HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "ImageFileName").ToString()) = "", "~/images/spacer.gif", "~/images/LookupImages/" + HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "ImageFileName").ToString()))%>' Style="vertical-align: text-top;" title='<%# DataBinder.Eval(Container.DataItem, "AccountType").ToString() %>' />
                                         </ItemTemplate>
                             </telerik:GridTemplateColumn>
 
                             <telerik:GridTemplateColumn DataField="GenericField10" UniqueName="GenericField10URL3" SortExpression="GenericField10" HeaderText="Field 10" DataType="System.String" AutoPostBackOnFilter="true" HeaderStyle-HorizontalAlign="Center" ItemStyle-HorizontalAlign="Center" > 
                                 <ItemTemplate>
                                          <a href="javascript: MM_openBrWindow('<%#HttpUtility.HtmlEncode(HttpUtility.JavaScriptStringEncode(Convert.ToString(Eval("URL"))).Replace("%", "%25"))%>');" onmouseover="status=''; return true;" style="display: <%# IIF(HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "URL").ToString()) = "", "none", "block") %>;">
-                                                <asp:Image title='<%# HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "URL").ToString()) %>' ID="LaunchURLImage" BorderWidth="0" runat="server" ImageUrl="/images/black-internet-16.png" Style="vertical-align: text-top;" />
+                                                <asp:Image title='<%# DataBinder.Eval(Container.DataItem, "URL").ToString() %>' ID="LaunchURLImage" BorderWidth="0" runat="server" ImageUrl="/images/black-internet-16.png" Style="vertical-align: text-top;" />
                                          </a>
                                         <asp:Image ID="URLFiller" BorderWidth="0" runat="server" ImageUrl="~/images/spacer.gif" Visible='<%# IIF(HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "URL").ToString()) = "", "True", "False") %>' title=""/>
                                         </ItemTemplate>   

@@ -167,7 +167,7 @@ Public Class AuthorizeIPAddressAttribute
         clientIPAddress = Common.GetIPAddress()
 
         addresses = Convert.ToString("::1,127.0.0.1," & addresses)
-        For Each item In addresses.Trim.Split(New Char() {","c})
+        For Each item In addresses.Trim.Split(New Char() {","c}).Select(Function(s) s.Trim())
             Dim IPRange As Boolean = False
 
             If item = "::1" Then

@@ -131,6 +131,10 @@ Public Class PasswordListsController
       ' Nothing.
       If Common.PassiveNode = False Then
 
+        If IsNothing(MyPasswordList) Then
+          Common.ShowHttpResponseMessage(HttpStatusCode.BadRequest, String.Format("The request body is missing or could not be read."), True)
+        End If
+
         ' A key in the request header takes precedence. The APIKey field in the posted body is
         ' only read when no header is sent.
         If Request.Headers.Contains("APIKey") Then
@@ -243,7 +247,7 @@ Public Class PasswordListsController
               reader2.Dispose()
               command2.Dispose()
               conn2.Dispose()
-              Common.ShowHttpResponseMessage(HttpStatusCode.BadRequest, String.Format("SecurityGroupID of '" & MyPasswordList.ApplyPermissionsForSecurityGroupID & "' was not found in the database when trying to add the new Password List called '" & MyPasswordList.PasswordList & "'."), True)
+              Common.ShowHttpResponseMessage(HttpStatusCode.BadRequest, String.Format("SecurityGroupID of '{0}' was not found in the database when trying to add the new Password List called '{1}'.", MyPasswordList.ApplyPermissionsForSecurityGroupID, MyPasswordList.PasswordList), True)
             End If
             reader2.Dispose()
             command2.Dispose()
@@ -316,6 +320,9 @@ Public Class PasswordListsController
           For Each dtRow As DataRow In dt2.Rows
             intPasswordListID = Common.AddPasswordList(MyPasswordList.PasswordList, MyPasswordList.Description, dtRow("ImageFileName"), dtRow("Guide"), dtRow("AllowExport"), dtRow("TimeBasedAccessRequired"), dtRow("HandshakeApprovalRequired"), dtRow("PrivatePasswordList"), dtRow("PasswordStrengthPolicyID"), dtRow("PasswordGeneratorID"), dtRow("CodePage"), dtRow("PreventPasswordReuse"), dtRow("AuthenticationType"), dtRow("AuthenticationPerSession"), dtRow("AuthenticationPassword"), dtRow("PreventExpiryDateModification"), dtRow("SetExpiryDate"), dtRow("ResetExpiryDate"), dtRow("PreventDragDrop"), dtRow("PreventBadPasswordUse"), dtRow("ProvideAccessReason"), dtRow("ShowActiveDirectoryActions"), dtRow("EnablePasswordResetSchedule"), dtRow("PasswordResetSchedule"), dtRow("AddDaysToExpiryDate"), dtRow("AuthorisedAPICalls"), dtRow("PasswordResetEnabled"), dtRow("ForcePasswordGenerator"), dtRow("HidePasswords"), dtRow("ShowGuide"))
           Next
+          If intPasswordListID = 0 Then
+            Common.ShowHttpResponseMessage(HttpStatusCode.BadRequest, String.Format("PasswordListTemplateID of '{0}' to copy settings from was not found in the database.", MyPasswordList.CopySettingsFromTemplateID), True)
+          End If
           ' Need to also copy the column field settings
           dt2 = Common.QueryPasswordListTemplateColumnSettingsDataTable(CInt(MyPasswordList.CopySettingsFromTemplateID))
           For Each dtRow As DataRow In dt2.Rows

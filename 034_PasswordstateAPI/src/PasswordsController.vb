@@ -150,6 +150,10 @@ Public Class PasswordsController
         ' Only the active node may add records. A passive High Availability node answers 403.
         If Common.PassiveNode = False Then
 
+            If IsNothing(MyPassword) Then
+                Common.ShowHttpResponseMessage(HttpStatusCode.BadRequest, String.Format("The request body is missing or could not be read."), True)
+            End If
+
             If IsNothing(MyPassword.PasswordListID) Then
                 Common.ShowHttpResponseMessage(HttpStatusCode.BadRequest, String.Format("The PasswordListID value is missing and must be specified."), True)
             End If
@@ -1338,6 +1342,10 @@ Public Class PasswordsController
         If Common.PassiveNode = False Then
 
             ' First query PasswordListID from PasswordID
+
+            If IsNothing(MyPassword) Then
+                Common.ShowHttpResponseMessage(HttpStatusCode.BadRequest, String.Format("The request body is missing or could not be read."), True)
+            End If
 
             If IsNothing(MyPassword.PasswordID) Then
                 Common.ShowHttpResponseMessage(HttpStatusCode.BadRequest, String.Format("The PasswordID value is missing and must be specified."), True)

@@ -47,6 +47,10 @@ Public Class HostsController
             ' The supplied key must equal the system-wide Hosts API key as text.
             If SystemSettings.HostsAPIKey.ToString <> Key Then Common.ShowHttpResponseMessage(HttpStatusCode.Unauthorized, String.Format("An error has occurred trying to validate the Hosts API Key. Please check if the System Wide Hosts API Key value is correct."), True)
 
+            If IsNothing(MyHost) Then
+                Common.ShowHttpResponseMessage(HttpStatusCode.BadRequest, String.Format("The request body is missing or could not be read."), True)
+            End If
+
             ' IsNothing only rejects missing fields; an empty string passes these checks.
             If IsNothing(MyHost.HostName) = True Then Common.ShowHttpResponseMessage(HttpStatusCode.BadRequest, String.Format("The HostName field is mandatory and must have a value specified."), True)
             If IsNothing(MyHost.HostType) = True Then Common.ShowHttpResponseMessage(HttpStatusCode.BadRequest, String.Format("The HostType field is mandatory and must have a value specified."), True)

@@ -32,6 +32,10 @@ Public Class DependenciesController
 
         If Common.PassiveNode = False Then
 
+            If IsNothing(MyDependency) Then
+                Common.ShowHttpResponseMessage(HttpStatusCode.BadRequest, String.Format("The request body is missing or could not be read."), True)
+            End If
+
             If IsNothing(MyDependency.PasswordID) Then
                 Common.ShowHttpResponseMessage(HttpStatusCode.BadRequest, String.Format("The PasswordID value is missing and must be specified."), True)
             End If

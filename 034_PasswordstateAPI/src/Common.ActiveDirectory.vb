@@ -531,6 +531,7 @@ Partial Public Class Common
 
 
         Dim UniquePasswords As String()
+        Dim DuplicateRetries As Integer = 0
 
         Dim objRegEx As Regex
 
@@ -569,10 +570,11 @@ Partial Public Class Common
                                                                  SQLReader("PG_NumericChars"), SQLReader("PG_HigherAlphaRatio"), SQLReader("PG_AmbiguousChars"), SQLReader("PG_SpecialChars"), SQLReader("PG_SpecialCharsText"), SQLReader("PG_BracketChars"),
                                                                  SQLReader("PG_BracketCharsText"), SQLReader("PG_NumberOfWords"), SQLReader("PG_MaximumWordLength"), SQLReader("PG_PrefixAppendWords"), SQLReader("PG_SeparateWordsWith"), PasswordListID, SQLReader("PG_ExcludeChars").ToString, SQLReader("PG_GeneratePattern"), SQLReader("PG_Pattern").ToString)}
 
-                            If Array.IndexOf(UniquePasswords, Password) = -1 Then
-                                UniquePasswords(i) = Password.ToString()
+                            If Array.IndexOf(UniquePasswords, Password.Password) = -1 OrElse DuplicateRetries >= 100 Then
+                                UniquePasswords(i) = Password.Password
                                 PasswordList.Add(Password)
                             Else
+                                DuplicateRetries += 1
                                 i += -1
                             End If
                         Next

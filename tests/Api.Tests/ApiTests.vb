@@ -45,6 +45,7 @@ Public Class ApiTests
         Assert.True(CBool(Execute("select deleted from passwords where passwordid = $1", id)))
         Assert.Equal(HttpStatusCode.NoContent, [Call]("DELETE", "/api/passwords/" & id & "?MoveToRecycleBin=false", ListKey).Status)
         Assert.Equal(0L, CLng(Execute("select count(*) from passwords where passwordid = $1", id)))
+        Assert.Equal(1L, CLng(Execute("select count(*) from auditing where passwordlistid = $1 and description like $2", api.ListID, "%permanently deleted the Password 'Delete " & Run & "'%")))
     End Sub
 
     <Fact>
@@ -170,6 +171,11 @@ Public Class ApiTests
         Assert.Equal(3, passwords.GetArrayLength())
         Assert.All(passwords.EnumerateArray(), Sub(p) Assert.InRange(p.GetProperty("Password").GetString().Length, 12, 16))
         Assert.Equal(1, Json([Call]("GET", "/api/generatepasswordwebtier?PasswordGeneratorID=" & api.GeneratorID, GeneratorKey).Body).GetArrayLength())
+        ' A one-digit pattern has eight values, so eight passwords are the eight digits, none twice.
+        Dim digit = Execute("insert into passwordgenerators (generatorname, generatordescription, pg_generatepattern, pg_pattern, pg_specialcharstext, pg_bracketcharstext, pg_excludechars, pg_prefixappendwords, pg_separatewordswith) " &
+                            "values ('Digit', '', true, 'n', '', '', '', 'A', '') returning passwordgeneratorid")
+        passwords = Json([Call]("GET", "/api/generatepassword?PasswordGeneratorID=" & digit & "&Qty=8", GeneratorKey).Body)
+        Assert.Equal(8, passwords.EnumerateArray().Select(Function(p) p.GetProperty("Password").GetString()).Distinct().Count())
     End Sub
 
     <Fact>
@@ -217,6 +223,9 @@ Public Class ApiTests
     <Fact>
     Public Sub WebCharts_TopActivityForTheUser()
         AddPassword("Chart " & Run)
+        ' Only for a list the user has access to.
+        Assert.Equal(HttpStatusCode.Forbidden, [Call]("GET", "/api/webcharts/TopActivity/" & User.Replace("\", "¿") & "?PasswordListID=" & api.ListID, UserKey).Status)
+        Execute("insert into passwordlistsacl (passwordlistid, userid, permissions) values ($1, $2, 'V')", api.ListID, User)
         Dim r = [Call]("GET", "/api/webcharts/TopActivity/" & User.Replace("\", "¿") & "?PasswordListID=" & api.ListID, UserKey)
         Assert.Contains("""UserID"":""WebAPI""", r.Body)
         Assert.Equal(HttpStatusCode.Unauthorized, [Call]("GET", "/api/webcharts/TopActivity/" & User.Replace("\", "¿") & "?PasswordListID=" & api.ListID, "wrong").Status)
@@ -243,6 +252,7 @@ Public Class ApiTests
         Try
             Restart(Function() [Call]("GET", "/api/folders?APIKey=" & SystemKey).Status = HttpStatusCode.Forbidden)
             Assert.Equal(HttpStatusCode.OK, [Call]("GET", "/api/folders", SystemKey).Status)
+            Assert.Equal(HttpStatusCode.Forbidden, [Call]("GET", "/api/hosts?APIKey=" & HostsKey).Status)
         Finally
             Execute("update systemsettings set preventapikeyqs = false")
             Restart(Function() [Call]("GET", "/api/folders?APIKey=" & SystemKey).Status = HttpStatusCode.OK)

@@ -146,7 +146,7 @@ namespace PasswordstateService
       var rnd = new Random();
       int hours = start == 0 && end == 0 ? rnd.Next(0, 24) : start > end ? (rnd.Next(0, 2) == 0 ? rnd.Next(start, 24) : rnd.Next(0, end + 1)) : rnd.Next(start, end + 1);
       int minutes = rnd.Next(0, 60);
-      if (hours == end) hours = hours == 0 ? 23 : hours - 1;
+      if (hours == end && end != start) hours = hours == 0 ? 23 : hours - 1;
       return hours + ":" + minutes;
     }
 

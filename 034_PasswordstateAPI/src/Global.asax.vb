@@ -98,7 +98,7 @@ Public Class CustomModifyingErrorMessageDelegatingHandler
                                                                                      If FullHttpResponseDebug = True Then
                                                                                          NewResponse = request.CreateResponse(Net.HttpStatusCode.InternalServerError, ErrorMessage)
                                                                                      Else
-                                                                                         HttpContentString = "[{""errors"":[{""message"":""" & response.ReasonPhrase & """},{""phrase"":""" & ErrorMessage & """}]}]"
+                                                                                         HttpContentString = "[{""errors"":[{""message"":""" & HttpUtility.JavaScriptStringEncode(response.ReasonPhrase) & """},{""phrase"":""" & HttpUtility.JavaScriptStringEncode(ErrorMessage) & """}]}]"
                                                                                          NewResponse = New HttpResponseMessage(response.StatusCode)
                                                                                          NewResponse.Content = New StringContent(HttpContentString)
                                                                                          NewResponse.ReasonPhrase = HttpContentString
@@ -108,7 +108,7 @@ Public Class CustomModifyingErrorMessageDelegatingHandler
                                                                                  End If
 
                                                                              Catch ex As Exception
-                                                                                 HttpContentString = "[{""errors"":[{""message"":""Invalid API Call""},{""phrase"":""Error = " & ex.Message.ToString & """}]}]"
+                                                                                 HttpContentString = "[{""errors"":[{""message"":""Invalid API Call""},{""phrase"":""Error = " & HttpUtility.JavaScriptStringEncode(ex.Message.ToString) & """}]}]"
                                                                                  NewResponse = New HttpResponseMessage(response.StatusCode)
                                                                                  NewResponse.Content = New StringContent(HttpContentString)
                                                                                  NewResponse.ReasonPhrase = HttpContentString

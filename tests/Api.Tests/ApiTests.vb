@@ -124,9 +124,17 @@ Public Class ApiTests
 
     <Fact>
     Public Sub SearchPasswords_FreeTextAndCriteria()
-        AddPassword("Search " & Run)
+        Dim id = AddPassword("Search " & Run)
         Assert.Contains("Search " & Run, [Call]("GET", "/api/searchpasswords/" & api.ListID & "?Search=Search " & Run, ListKey).Body)
         Assert.Contains("Search " & Run, [Call]("GET", "/api/searchpasswords?Title=Search " & Run, SystemKey).Body)
+        ' One account type by its ID, another by its name.
+        Dim typed = AddPassword("Typed " & Run)
+        Dim byID = Execute("insert into accounttypes (accounttype) values ($1) returning accounttypeid", "ByID " & Run)
+        Execute("update passwords set accounttypeid = $1 where passwordid = $2", byID, id)
+        Execute("update passwords set accounttypeid = $1 where passwordid = $2", Execute("insert into accounttypes (accounttype) values ($1) returning accounttypeid", "ByName " & Run), typed)
+        Dim body = [Call]("GET", "/api/searchpasswords?AccountTypeID=" & byID & "&AccountType=ByName " & Run, SystemKey).Body
+        Assert.Contains("Search " & Run, body)
+        Assert.Contains("Typed " & Run, body)
     End Sub
 
     <Fact>
@@ -276,6 +284,17 @@ Public Class ApiTests
     End Sub
 
     <Fact>
+    Public Sub AllowedIPRanges_ASearchOfAllListsLeavesOutARefusedList()
+        AddPassword("Ranged " & Run)
+        Dim other = NewList("Ranged list " & Run)
+        [Call]("POST", "/api/passwords", SystemKey, "{""PasswordListID"":""" & other & """,""Title"":""Ranged " & Run & """,""Password"":""Tr1cky!Secret#77""}")
+        Execute("update passwordlists set apiallowedipranges = $1 where passwordlistid = $2", Encrypt("10.1.1.9"), other)
+        Dim r = [Call]("GET", "/api/searchpasswords?Title=Ranged " & Run, SystemKey, header:="X-Forwarded-For", value:="10.1.1.5")
+        Assert.Equal(HttpStatusCode.OK, r.Status)
+        Assert.Equal(1, Json(r.Body).GetArrayLength())
+    End Sub
+
+    <Fact>
     Public Sub MaintenanceModeAndHttps_RefuseCalls()
         Execute("update systemsettings set maintenancemodeuserid = 'admin'")
         Try
@@ -302,6 +321,24 @@ Public Class ApiTests
             Assert.Equal(0L, CLng(Execute("select count(*) from passwords where title = $1", "Refused " & Run)))
         Finally
             api.ListSettings("True:True:True:True:False:False")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub BadPasswords_APasswordHoldingAListedWordIsRefused()
+        Dim word = "bad" & Run
+        Dim add = Function(password As String) [Call]("POST", "/api/passwords", ListKey, "{""PasswordListID"":""" & api.ListID & """,""Title"":""Bad " & Run & """,""Password"":""" & password & """}").Status
+        Execute("insert into badpasswords (badpassword) values ($1)", word)
+        Execute("update passwordlists set preventbadpassworduse = true where passwordlistid = $1", api.ListID)
+        Execute("update systemsettings set useregexmatchingbadpasswords = true, badpasswordstrengthindicator = 0")
+        Try
+            Restart(Function() add(word) = HttpStatusCode.Forbidden)
+            Assert.Equal(HttpStatusCode.Forbidden, add("My" & word & "!7"))
+        Finally
+            Execute("update systemsettings set useregexmatchingbadpasswords = false, badpasswordstrengthindicator = 5")
+            Restart(Function() add(word) = HttpStatusCode.Created)
+            Execute("update passwordlists set preventbadpassworduse = false where passwordlistid = $1", api.ListID)
+            Execute("delete from badpasswords where badpassword = $1", word)
         End Try
     End Sub
 

@@ -662,8 +662,11 @@ Public Class PasswordsController
                 Dim ScheduleHour As String = ""
                 Dim ScheduleMinute As String = ""
                 ' Times are normalised to two-digit HH:MM. For example, "9:5" becomes "09:05".
-                ' The value must contain a ":", or Schedule(1) is out of range.
+                ' A value without a ":" is rejected as a bad request.
                 Dim Schedule() As String = MyPassword.PasswordResetSchedule.Split(":")
+                If Schedule.Length < 2 Then
+                    Common.ShowHttpResponseMessage(HttpStatusCode.BadRequest, String.Format("The PasswordResetSchedule value must be in the format HH:MM."), True)
+                End If
                 ScheduleHour = Schedule(0).ToString().PadLeft(2, "0")
                 ScheduleMinute = Schedule(1).ToString().PadLeft(2, "0")
                 MyCommand2.Parameters.AddWithValue("@PasswordResetSchedule", ScheduleHour & ":" & ScheduleMinute)

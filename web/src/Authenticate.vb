@@ -15,6 +15,10 @@ Partial Public Class Authenticate
             If session("LoginFailureCount") = 1 Then
                 session("FirstLoginFailureTime") = Now
                 blnSendAlert = False
+            ElseIf Now >= CDate(session("FirstLoginFailureTime")).AddMinutes(CInt(settings("FailedLoginThresholdTime"))) Then
+                session("LoginFailureCount") = 1
+                session("FirstLoginFailureTime") = Now
+                blnSendAlert = False
             Else
                 blnSendAlert = Now < CDate(session("FirstLoginFailureTime")).AddMinutes(CInt(settings("FailedLoginThresholdTime"))) AndAlso session("LoginFailureCount") > CInt(settings("FailedLoginThresholdCount"))
                 If blnSendAlert Then session("LoginFailureCount") = 0

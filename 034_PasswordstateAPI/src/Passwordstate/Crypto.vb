@@ -25,7 +25,7 @@ Namespace Passwordstate
         Public Shared Function GenerateKey(ByVal KeySize As Integer) As Byte()
             ' ReSharper disable once JoinDeclarationAndInitializer
             Using rNGCsp = New RNGCryptoServiceProvider()
-                Dim Key = New Byte(KeySize) {}
+                Dim Key = New Byte(KeySize - 1) {}
                 ' Fill the array with a random value.
                 rNGCsp.GetBytes(Key)
                 Return Key
@@ -127,7 +127,7 @@ Namespace Passwordstate
             Dim Secret4 as string = ""
             Dim SqlCmd as string = ""
 
-            Dim SqlConn As New OleDb.OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
+            Using SqlConn As New OleDb.OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
             SqlConn.Open()
 
             ' Always using MS SQL for this table
@@ -144,6 +144,7 @@ Namespace Passwordstate
             UsersDR.Dispose()
             cmd.Dispose()
             SqlConn.Dispose()
+            End Using
 
             Dim myConfiguration As System.Configuration.Configuration = WebConfigurationManager.OpenWebConfiguration("~")
             Dim myAppSettings As System.Configuration.AppSettingsSection = TryCast(myConfiguration.GetSection("appSettings"), System.Configuration.AppSettingsSection)
@@ -201,7 +202,7 @@ Namespace Passwordstate
             Dim Secret4 as String = ""
             Dim SqlCmd as String = ""
 
-            Dim SqlConn As New OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
+            Using SqlConn As New OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
             SqlConn.Open()
 
             ' Always using MS SQL for this table
@@ -217,6 +218,7 @@ Namespace Passwordstate
             UsersDR.Dispose()
             cmd.Dispose()
             SqlConn.Dispose()
+            End Using
 
             Dim myConfiguration As System.Configuration.Configuration = WebConfigurationManager.OpenWebConfiguration("~")
             Dim myAppSettings As System.Configuration.AppSettingsSection = TryCast(myConfiguration.GetSection("appSettings"), System.Configuration.AppSettingsSection)
@@ -292,21 +294,19 @@ Namespace Passwordstate
                     UnicodeAES.KeySize = 256
                     UnicodeAES.BlockSize = 256
 
-                       Dim EncryptedString as String = Encoding.Default.GetString(myByte)
-                    Dim IVFromString as String = Right(EncryptedString, 32)   'grab the last 32 characters from out encrypted string, which is the IV chars                        
-                    Dim PasswordFromString as String = Left(EncryptedString, EncryptedString.Length - 32)    'grab everything from the encrypted string except for the last 32 characters
-                    Dim PasswordByte() as Byte = Encoding.Default.GetBytes(PasswordFromString)
+                    Dim IVFromBytes() as Byte = myByte.Skip(myByte.Length - 32).ToArray()   'grab the last 32 bytes of our encrypted data, which are the IV
+                    Dim PasswordByte() as Byte = myByte.Take(myByte.Length - 32).ToArray()    'grab everything from the encrypted data except for the last 32 bytes
 
                     'recreate the Key and IV values used for encryption
                     UnicodeAES.Key = PasswordstateAPI.SystemSettings.EncryptionKey
-                    UnicodeAES.IV = Encoding.Default.GetBytes(IVFromString)
+                    UnicodeAES.IV = IVFromBytes
 
                     ' Finally get our password and decrypt
                     rv = Passwordstate.Crypto.decryptStringFromBytes_AES(PasswordByte, UnicodeAES.Key, UnicodeAES.IV)
                     UnicodeAES.Dispose()
                     UnicodeAES = Nothing
 
-                    IVFromString = Nothing
+                    IVFromBytes = Nothing
 
                 Else
 
@@ -317,12 +317,10 @@ Namespace Passwordstate
                         objCrypto.Mode = CipherMode.CBC
                         objCrypto.Padding = PaddingMode.PKCS7
                  
-                       Dim EncryptedString as String = Encoding.Default.GetString(myByte)
-                    Dim IVFromString as String = Right(EncryptedString, 16)    'grab the last 16 characters from out encrypted string, which is the IV chars
-                    objCrypto.IV = Encoding.Default.GetBytes(IVFromString)
+                    Dim IVFromBytes() as Byte = myByte.Skip(myByte.Length - 16).ToArray()    'grab the last 16 bytes of our encrypted data, which are the IV
+                    objCrypto.IV = IVFromBytes
 
-                       Dim PasswordFromString as String = Left(EncryptedString, EncryptedString.Length - 16)    'grab everything from the encrypted string except for the last 16 characters
-                    myByte = Encoding.Default.GetBytes(PasswordFromString)
+                    myByte = myByte.Take(myByte.Length - 16).ToArray()    'grab everything from the encrypted data except for the last 16 bytes
 
                        Using objDecryptor As ICryptoTransform = objCrypto.CreateDecryptor()
                         Dim DecryptedDataArr() As Byte = objDecryptor.TransformFinalBlock(myByte, 0, myByte.Length)
@@ -333,7 +331,7 @@ Namespace Passwordstate
                     objCrypto = Nothing
 
                     myByte = Nothing
-                    IVFromString = Nothing
+                    IVFromBytes = Nothing
 
                 End If
 

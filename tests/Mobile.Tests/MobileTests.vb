@@ -59,6 +59,17 @@ Public Class MobileTests
     End Sub
 
     <Fact>
+    Public Sub NestedListShowsItsWholePath()
+        Database.Execute("insert into passwordlists (passwordlistid, passwordlist, description, treepath, imagefilename, folder, passwordstrengthpolicyid, passwordgeneratorid) values (9003, 'Nested List', '', '\Mobile Servers', '', false, 1, 0)")
+        Database.Execute("insert into passwordlistsacl (passwordlistid, userid, permissions, mobileaccess) values (9003, $1, 'A', true)", User)
+        Try
+            Assert.Contains("\\Mobile Servers\\Nested List", LoggedIn().Post("/Home/PasswordLists"))
+        Finally
+            Database.Execute("delete from passwordlistsacl where passwordlistid = 9003; delete from passwordlists where passwordlistid = 9003")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ListShowsItsPasswords()
         Dim phone = LoggedIn()
         Assert.Contains("querypasswords", phone.Get("/Passwords/Index/9001"))
@@ -70,6 +81,7 @@ Public Class MobileTests
         Dim found = LoggedIn().PostJson("/Passwords/SearchPasswords", "{""filter"":{""logic"":""and"",""filters"":[{""value"":""relay""}]}}")
         Assert.Contains("Mail Server", found)
         Assert.DoesNotContain("Hidden", found)
+        Assert.Contains("Mail Server", LoggedIn().PostJson("/Passwords/SearchPasswords", "{""filter"":{""logic"":""and"",""filters"":[{""value"":""  ""}]}}"))
     End Sub
 
     <Fact>
@@ -86,6 +98,7 @@ Public Class MobileTests
         Dim phone = LoggedIn()
         Assert.Contains("no mobile access to this password list", phone.Get("/Passwords/Index/9002").Replace("do not have", "no"))
         Assert.Contains("no mobile access to this password.", phone.Get("/Passwords/ViewPassword?id=9002&PasswordID=9102").Replace("do not have", "no"))
+        Assert.DoesNotContain("nope", phone.Post("/Passwords/QueryPassword"))
     End Sub
 
     <Fact>

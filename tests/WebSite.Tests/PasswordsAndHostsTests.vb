@@ -117,6 +117,25 @@ Public Class PasswordsAndHostsTests
         End Try
     End Sub
 
+    ''' <summary>A session without the role that posts the page's form back (as loaded by one with it) changes nothing.</summary>
+    <Fact>
+    Public Sub NotificationGroupPostbacksNeedTheEmailTemplatesRole()
+        Dim group As Integer = CInt(Database.Scalar("INSERT INTO emailnotificationgroups (notificationgroup) VALUES ('Ops " & Guid.NewGuid().ToString("N").Substring(0, 6) & "') RETURNING emailnotificationgroupid"))
+        Dim url As String = "/admin/emailtemplates/viewnotifications.aspx?EmailNotificationGroupID=" & group
+        Dim form As String = New Browser().Get(url)
+        Database.Scalar("UPDATE securityadmins SET role_emailtemplates = false WHERE userid = 'SECURITY\admin'")
+        Try
+            Dim browser As New Browser()
+            browser.Get(url)
+            browser.Page = form
+            browser.PostBack(url, "DisableAllNotificationsButton")
+            Assert.Equal("/error/nonsecurityadmin.aspx", browser.Location)
+            Assert.Equal(0L, CLng(Database.Scalar("SELECT COUNT(*) FROM blockedemailnotificationgroups WHERE emailnotificationgroupid = " & group)))
+        Finally
+            Database.Scalar("UPDATE securityadmins SET role_emailtemplates = true WHERE userid = 'SECURITY\admin'")
+        End Try
+    End Sub
+
     <Fact>
     Public Sub EditingARemoteSessionCredentialWithoutOneChosenFindsNoRecord()
         Dim browser As New Browser()

@@ -93,6 +93,14 @@ Public Class ApiTests
         Assert.Contains("Keyed " & Run, [Call]("GET", "/api/remotedesktopmanager?APIKey=" & key).Body)
     End Sub
 
+    ''' <summary>The allowed IP ranges typed one a line on the web site (the browser posts CR LF) each let their address in.</summary>
+    <Fact>
+    Public Sub PasswordLists_AllowedIPRangesSavedOneALineOnTheWebSiteEachLetTheirAddressIn()
+        Dim key = "ranges-key-" & Run
+        Dim id = WebSavedList("Ranges " & Run, "APIKey", key, "APIAllowedIPRanges", "10.3.3.1" & Microsoft.VisualBasic.vbCrLf & "10.3.3.2")
+        Assert.Equal(HttpStatusCode.OK, [Call]("GET", "/api/passwordlists/" & id, key, header:="X-Forwarded-For", value:="10.3.3.1").Status)
+    End Sub
+
     ''' <summary>The source has a separate password and no API key; the copy takes its settings and column settings, and no default ones besides.</summary>
     <Fact>
     Public Sub PasswordLists_SettingsAreCopiedFromAListSavedOnTheWebSite()

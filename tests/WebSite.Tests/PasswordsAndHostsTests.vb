@@ -145,6 +145,17 @@ Public Class PasswordsAndHostsTests
     End Sub
 
     <Fact>
+    Public Sub QueryingHostsOnTheRemoteSessionCredentialPageListsThem()
+        Dim name As String = "cred-" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        NewHost(name)
+        Dim browser As New Browser()
+        browser.Get("/remotesessionlauncher/editcredential.aspx")
+        browser.PostBack("/remotesessionlauncher/editcredential.aspx", "QueryButton", "HostName", name, "RemoteConnectionType", "SSH")
+        Assert.Equal(HttpStatusCode.OK, browser.Status)
+        Assert.Matches("HostImage_0[^>]*>\s*" & name, browser.Page)
+    End Sub
+
+    <Fact>
     Public Sub TheKeyRotationPageOpens()
         Dim browser As New Browser()
         browser.Get("/admin/encryptionkeys/keyrotation2.aspx")

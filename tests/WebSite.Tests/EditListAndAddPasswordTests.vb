@@ -67,6 +67,20 @@ Public Class EditListAndAddPasswordTests
         Assert.Matches($"value=""about {source.Substring(1)}""[^>]*id=""Description""", browser.Page)
     End Sub
 
+    ''' <summary>Going back to no list to copy from clears the set-expiry days the other list brought.</summary>
+    <Fact>
+    Public Sub ClearingTheListToCopyFromClearsItsSetExpiryDays()
+        Dim sourceId, listId As Integer
+        Open(sourceId)
+        Database.Scalar($"UPDATE passwordlists SET setexpirydate = 30 WHERE passwordlistid = {sourceId}")
+        Dim browser As Browser = Open(listId)
+        browser.PostBack(Url, "CopyPasswordList", "CopyPasswordList", CStr(sourceId))
+        browser.PostBack(Url, "CopyPasswordList", "CopyPasswordList", "0")
+        browser.PostBack(Url, "SaveButton")
+        Assert.Contains("PasswordListSettingsSaved(", browser.Page)
+        Assert.Equal(0, CInt(Database.Scalar($"SELECT setexpirydate FROM passwordlists WHERE passwordlistid = {listId}")))
+    End Sub
+
     ''' <summary>With the SystemSettings' APR_Shared_Enabled, a shared list's password resets can be turned on.</summary>
     <Fact>
     Public Sub PasswordResetsCanBeTurnedOnForASharedList()

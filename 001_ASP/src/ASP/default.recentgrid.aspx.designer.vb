@@ -203,7 +203,7 @@ Partial Public Class passwords_shared_default_aspx
         Dim Container As Telerik.Web.UI.GridItem
         Dim target As System.Web.UI.WebControls.Image = CType(sender, System.Web.UI.WebControls.Image)
         Container = CType(target.BindingContainer, Telerik.Web.UI.GridItem)
-        target.ImageUrl = System.Convert.ToString(GetPasswordStrengthImage(System.Web.HttpUtility.HtmlEncode(Me.Eval("Password").ToString()), CStr(Me.Eval("MinimumLowerCaseCharacters")), CStr(Me.Eval("MinimumNumericCharacters")), CStr(Me.Eval("MinimumSymbolCharacters")), CStr(Me.Eval("MinimumUpperCaseCharacters")), CStr(Me.Eval("PreferredPasswordLength")), CStr(Me.Eval("RequiresUpperAndLowerCase")), CStr(Me.Eval("CalculationWeightings"))), System.Globalization.CultureInfo.CurrentCulture)
+        target.ImageUrl = System.Convert.ToString(GetPasswordStrengthImage(Me.Eval("Password").ToString(), CStr(Me.Eval("MinimumLowerCaseCharacters")), CStr(Me.Eval("MinimumNumericCharacters")), CStr(Me.Eval("MinimumSymbolCharacters")), CStr(Me.Eval("MinimumUpperCaseCharacters")), CStr(Me.Eval("PreferredPasswordLength")), CStr(Me.Eval("RequiresUpperAndLowerCase")), CStr(Me.Eval("CalculationWeightings"))), System.Globalization.CultureInfo.CurrentCulture)
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCodeAttribute()>

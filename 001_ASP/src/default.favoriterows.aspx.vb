@@ -297,10 +297,10 @@ Partial Class passwords_shared_default
                                 ' CDate parses CheckInAt with the thread culture, not the culture
                                 ' chosen above. A parse failure is what the catch turns into the
                                 ' date-error redirect.
-                                CheckInDateTimeFormatted = String.Format("{0:" & UserCultureInfoDateFormat.ShortDatePattern & " " & UserCultureInfoDateFormat.LongTimePattern & "}", CDate(CheckInAt))
+                                CheckInDateTimeFormatted = String.Format(UserCultureInfoDateFormat, "{0:" & UserCultureInfoDateFormat.ShortDatePattern & " " & UserCultureInfoDateFormat.LongTimePattern & "}", CDate(CheckInAt))
                             Else
                                 Dim CultureInfoDateFormat As System.Globalization.DateTimeFormatInfo = New System.Globalization.CultureInfo(Session("CultureInfo").ToString, False).DateTimeFormat
-                                CheckInDateTimeFormatted = String.Format("{0:" & CultureInfoDateFormat.ShortDatePattern & " " & CultureInfoDateFormat.LongTimePattern & "}", CDate(CheckInAt))
+                                CheckInDateTimeFormatted = String.Format(CultureInfoDateFormat, "{0:" & CultureInfoDateFormat.ShortDatePattern & " " & CultureInfoDateFormat.LongTimePattern & "}", CDate(CheckInAt))
                             End If
 
                             checkoutInfo = checkoutInfo & "Auto Check-In Time: " & CheckInDateTimeFormatted & "<br>"

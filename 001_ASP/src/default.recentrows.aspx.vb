@@ -334,10 +334,10 @@ Partial Class passwords_shared_default
                             ' CheckInAt with the thread culture, not with this one.
                             If Not Session("UserCultureInfo").ToString() = "" Then
                                 Dim dateFormatInfo As DateTimeFormatInfo = New System.Globalization.CultureInfo(Session("UserCultureInfo").ToString(), False).DateTimeFormat
-                                autoCheckInTime = String.Format("{0:" & dateFormatInfo.ShortDatePattern & " " & dateFormatInfo.LongTimePattern & "}", CDate(CheckInAt))
+                                autoCheckInTime = String.Format(dateFormatInfo, "{0:" & dateFormatInfo.ShortDatePattern & " " & dateFormatInfo.LongTimePattern & "}", CDate(CheckInAt))
                             Else
                                 Dim dateFormatInfo As DateTimeFormatInfo = New System.Globalization.CultureInfo(Session("CultureInfo").ToString(), False).DateTimeFormat
-                                autoCheckInTime = String.Format("{0:" & dateFormatInfo.ShortDatePattern & " " & dateFormatInfo.LongTimePattern & "}", CDate(CheckInAt))
+                                autoCheckInTime = String.Format(dateFormatInfo, "{0:" & dateFormatInfo.ShortDatePattern & " " & dateFormatInfo.LongTimePattern & "}", CDate(CheckInAt))
                             End If
 
                             ToolTipText += "Auto Check-In Time: " & autoCheckInTime & "<br>"

@@ -289,7 +289,7 @@ namespace PasswordstateService
           {
             dateTimeFormat = new CultureInfo(this.EmailContext.Service.UserCultureInfo, false).DateTimeFormat;
           }
-          text4 = string.Format("{0:" + dateTimeFormat.ShortDatePattern + " " + dateTimeFormat.LongTimePattern + "}", Conversions.ToDate(this.EmailRow["AccessExpiresAt"].ToString()));
+          text4 = string.Format(dateTimeFormat, "{0:" + dateTimeFormat.ShortDatePattern + " " + dateTimeFormat.LongTimePattern + "}", Conversions.ToDate(this.EmailRow["AccessExpiresAt"].ToString()));
           // The flag is compared case-sensitively against "True" here. Any other text, including
           // "true", adds nothing.
           boolMailTLS = (Operators.CompareString(this.EmailRow["AccessExpiresOnPasswordChange"].ToString(), "True", false) == 0);
@@ -588,7 +588,7 @@ namespace PasswordstateService
           {
             dateTimeFormat = new CultureInfo(this.NotificationContext.Service.UserCultureInfo, false).DateTimeFormat;
           }
-          text5 = string.Format("{0:" + dateTimeFormat.ShortDatePattern + " " + dateTimeFormat.LongTimePattern + "}", Conversions.ToDate(this.NotificationRow["AccessExpiresAt"].ToString()));
+          text5 = string.Format(dateTimeFormat, "{0:" + dateTimeFormat.ShortDatePattern + " " + dateTimeFormat.LongTimePattern + "}", Conversions.ToDate(this.NotificationRow["AccessExpiresAt"].ToString()));
           boolMailTLS = (Operators.CompareString(this.NotificationRow["AccessExpiresOnPasswordChange"].ToString(), "True", false) == 0);
           if (boolMailTLS)
           {

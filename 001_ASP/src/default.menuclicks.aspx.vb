@@ -415,6 +415,7 @@ Partial Public Class passwords_shared_default
             Session("PasswordList") = PasswordList
             Session("PasswordListID") = PasswordListID
             Session("PasswordID") = PasswordID
+            Session("Permission") = SplitArray(3)
 
             Dim TargetURL As String = "/passwords/shared/editpassword.aspx?NavFrom=PasswordsHome"
             Dim sb As String = "OpenAddEditPasswordWindow('" & TargetURL & "');"

@@ -132,6 +132,44 @@ Public Class HomeSearchTests
     End Sub
 
     <Fact>
+    Public Sub AUrlWithAnApostropheOpensWholeFromEachGridsLink()
+        Dim title As String = Nothing, listId As Integer
+        Dim id As Integer = Seed(title, listId)
+        Dim address As String = $"https://intranet.test/{title}/O'Brien%20notes"
+        Database.Scalar($"UPDATE passwords SET url = '{address.Replace("'", "''")}' WHERE passwordid = {id}; INSERT INTO favoritepasswords (passwordid, userid) VALUES ({id}, 'SECURITY\admin')")
+        Database.Scalar($"INSERT INTO auditing (activity, auditdate, passwordid, passwordlistid, userid) VALUES ('Password Viewed', now(), {id}, {listId}, 'SECURITY\admin')")
+        ' The user's column settings show the URL column in each grid.
+        Database.Scalar("INSERT INTO homepagecolumns (userid, gridtype) VALUES ('SECURITY\admin', 'S')")
+        Try
+            Dim browser As New Browser()
+            browser.Get(Url)
+            browser.PostBack(Url, "", "SearchPasswordsDock$RadComboBox1", title, "SearchPasswordsDock$SearchButton.x", "1", "SearchPasswordsDock$SearchButton.y", "1")
+            ' The browser reads the link's attribute, then percent-decodes the javascript: URL, then runs it.
+            Dim links = Regex.Matches(browser.Page, $"href=""(javascript: MM_openBrWindow\([^""]*{title}[^""]*)""")
+            Assert.Equal(3, links.Count)
+            For Each link As Match In links
+                Dim argument = Regex.Match(Uri.UnescapeDataString(WebUtility.HtmlDecode(link.Groups(1).Value)), "^javascript: MM_openBrWindow\('((?:[^'\\]|\\.)*)'\);$").Groups(1)
+                Assert.True(argument.Success, link.Value)
+                Assert.Equal(address, Regex.Unescape(argument.Value))
+            Next
+        Finally
+            Database.Scalar("DELETE FROM homepagecolumns WHERE userid = 'SECURITY\admin'")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub APasswordInAListWithoutATreePathIsFound()
+        Dim title As String = Nothing, listId As Integer
+        Seed(title, listId)
+        Database.Scalar($"UPDATE passwordlists SET treepath = NULL WHERE passwordlistid = {listId}")
+        Dim browser As New Browser()
+        browser.Get(Url)
+        browser.PostBack(Url, "", "SearchPasswordsDock$RadComboBox1", title, "SearchPasswordsDock$SearchButton.x", "1", "SearchPasswordsDock$SearchButton.y", "1")
+        Assert.Equal(HttpStatusCode.OK, browser.Status)
+        Assert.Matches("SearchPasswordsRadMenu[\s\S]*" & title, browser.Page)
+    End Sub
+
+    <Fact>
     public Sub AFavoriteListIsShownAndItsMenuRemovesIt()
         Dim title As String = Nothing, listId As Integer
         Seed(title, listId)
@@ -167,6 +205,32 @@ Public Class HomeSearchTests
         browser.PostBack(Url, "SearchHostsDock$SearchHostsGrid$ctl00$ctl00$LinkButton1")
         Assert.Equal(1L, Database.Scalar($"SELECT COUNT(*) FROM auditing WHERE activity = 'Remote Session Connection' AND hostid = {hostId} AND description LIKE '%\\L{title} -> u{title}%'"))
         Assert.Matches("RecentHostsGrid[\s\S]*" & host, browser.Page)
+    End Sub
+
+    <Fact>
+    Public Sub AHostsConnectionParametersReachTheLaunchScriptsWhole()
+        Dim title As String = Nothing, listId As Integer
+        Dim id As Integer = Seed(title, listId)
+        Dim host As String = title.ToLower() & ".test"
+        Dim parameters As String = "-o ProxyCommand='ssh -W %h:%p bastion'"
+        Dim hostId = Database.Scalar($"INSERT INTO hosts (hostname, hosttype, operatingsystem, remoteconnectiontype, remoteconnectionportnumber, remoteconnectionparameters) VALUES ('{host}', 'Linux', 'Debian', 'SSH', 22, '{parameters.Replace("'", "''")}') RETURNING hostid")
+        Dim argument = Function(text As String, name As String) Regex.Unescape(Regex.Match(text, name & "\('((?:[^'\\]|\\.)*)'\);").Groups(1).Value)
+        Dim browser As New Browser()
+        browser.Get(Url)
+        browser.PostBack(Url, "SearchHostsDock$SearchHostsTextbox", "SearchHostsDock$SearchHostsTextbox", host)
+        Dim page As String = browser.Page
+        Dim launch As String = $"HostID={hostId}&HostName={host}&RemoteConnectionType=SSH&RemoteConnectionPortNumber=22&RemoteConnectionParameters={parameters}"
+        browser.PostBack(Url, "SearchHostsDock$SearchHostsGrid$ctl00$ctl00$LinkButton1")
+        Assert.Equal(launch, argument(browser.Page, "OpenManualRemoteSession"))
+        browser.Page = page
+        Dim menu = Regex.Match(page, "__doPostBack\(&#39;([^&]*SearchHostsRadMenu)&#39;,&#39;([^&]*)&#39;\)""[^>]*><img[^>]*/><span class=""rmText"">Manual Credentials").Groups
+        browser.PostBack(Url, menu(1).Value, "__EVENTARGUMENT", menu(2).Value)
+        Assert.Equal("ManualLaunch=True&" & launch, argument(browser.Page, "OpenManualRemoteSession"))
+        ' With two credentials for the host, the launch asks which.
+        Database.Scalar($"INSERT INTO remotesessioncredentials (description, hostname, hosttype, operatingsystem, remoteconnectiontype, remoteconnectionportnumber, passwordid) VALUES ('a', '{host}', '', '', 'SSH', 22, {id}), ('b', '{host}', '', '', 'SSH', 22, {id})")
+        browser.Page = page
+        browser.PostBack(Url, "SearchHostsDock$SearchHostsGrid$ctl00$ctl00$LinkButton1")
+        Assert.Equal(launch.Replace("&RemoteConnectionType", "&HostType=Linux&OperatingSystem=Debian&RemoteConnectionType"), argument(browser.Page, "OpenRemoteSessionMultipleCredentials"))
     End Sub
 
 End Class

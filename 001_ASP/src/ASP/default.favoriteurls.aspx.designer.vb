@@ -148,7 +148,7 @@ Partial Public Class passwords_shared_default_aspx
         Dim Container As Telerik.Web.UI.GridItem
         Container = CType(TargetControl.BindingContainer, Telerik.Web.UI.GridItem)
         TargetControl.ImageUrl = System.Convert.ToString(IIf(System.Web.HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem,"ImageFileName").ToString()) = "","~/images/spacer.gif","~/images/LookupImages/" + System.Web.HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem,"ImageFileName").ToString()))  , System.Globalization.CultureInfo.CurrentCulture)
-        TargetControl.Attributes("title") = System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem,"AccountType").ToString())  , System.Globalization.CultureInfo.CurrentCulture)
+        TargetControl.Attributes("title") = System.Convert.ToString(DataBinder.Eval(Container.DataItem,"AccountType").ToString()  , System.Globalization.CultureInfo.CurrentCulture)
     End Sub
 
     '''<summary>
@@ -313,7 +313,7 @@ Partial Public Class passwords_shared_default_aspx
 
         Dim Container As Telerik.Web.UI.GridItem
         Container = CType(TargetControl.BindingContainer, Telerik.Web.UI.GridItem)
-        TargetControl.Attributes("title") = System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem,"URL").ToString())  , System.Globalization.CultureInfo.CurrentCulture)
+        TargetControl.Attributes("title") = System.Convert.ToString(DataBinder.Eval(Container.DataItem,"URL").ToString()  , System.Globalization.CultureInfo.CurrentCulture)
     End Sub
 
     '''<summary>

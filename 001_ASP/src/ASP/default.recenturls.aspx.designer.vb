@@ -68,7 +68,7 @@ Partial Public Class passwords_shared_default_aspx
 
         __ctrl.ImageUrl = System.Convert.ToString(IIf(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(Container.DataItem, "ImageFileName").ToString) = "", "~/images/spacer.gif", "~/images/LookupImages/" + System.Web.UI.DataBinder.Eval(Container.DataItem, "ImageFileName").ToString), System.Globalization.CultureInfo.CurrentCulture)
 
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("title", System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(Container.DataItem, "AccountType").ToString), System.Globalization.CultureInfo.CurrentCulture))
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("title", System.Convert.ToString(System.Web.UI.DataBinder.Eval(Container.DataItem, "AccountType").ToString, System.Globalization.CultureInfo.CurrentCulture))
 
     End Sub
 
@@ -247,7 +247,7 @@ Partial Public Class passwords_shared_default_aspx
 
         Dim Container As Telerik.Web.UI.GridItem = CType(__ctrl.BindingContainer, Telerik.Web.UI.GridItem)
 
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("title", System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(Container.DataItem, "URL").ToString), System.Globalization.CultureInfo.CurrentCulture))
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("title", System.Convert.ToString(System.Web.UI.DataBinder.Eval(Container.DataItem, "URL").ToString, System.Globalization.CultureInfo.CurrentCulture))
 
     End Sub
 

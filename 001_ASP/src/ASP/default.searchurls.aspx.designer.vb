@@ -12,7 +12,7 @@ Partial Public Class passwords_shared_default_aspx
         target = CType(sender, Global.System.Web.UI.WebControls.Image)
         Container = CType(target.BindingContainer, Telerik.Web.UI.GridItem)
         target.ImageUrl = System.Convert.ToString(IIf(Web.HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "ImageFileName").ToString()) = "", "~/images/spacer.gif", "~/images/LookupImages/" & Web.HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "ImageFileName").ToString())), System.Globalization.CultureInfo.CurrentCulture)
-        CType(target, System.Web.UI.IAttributeAccessor).SetAttribute("title", System.Convert.ToString(Web.HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "AccountType").ToString()), System.Globalization.CultureInfo.CurrentCulture))
+        CType(target, System.Web.UI.IAttributeAccessor).SetAttribute("title", System.Convert.ToString(DataBinder.Eval(Container.DataItem, "AccountType").ToString(), System.Globalization.CultureInfo.CurrentCulture))
     End Sub
 
     '''<summary>
@@ -190,7 +190,7 @@ Partial Public Class passwords_shared_default_aspx
 
         target = CType(sender, Global.System.Web.UI.WebControls.Image)
         Container = CType(target.BindingContainer, Telerik.Web.UI.GridItem)
-        CType(target, System.Web.UI.IAttributeAccessor).SetAttribute("title", System.Convert.ToString(Web.HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "URL").ToString()), System.Globalization.CultureInfo.CurrentCulture))
+        CType(target, System.Web.UI.IAttributeAccessor).SetAttribute("title", System.Convert.ToString(DataBinder.Eval(Container.DataItem, "URL").ToString(), System.Globalization.CultureInfo.CurrentCulture))
     End Sub
 
     '''<summary>

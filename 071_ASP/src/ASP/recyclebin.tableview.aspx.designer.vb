@@ -240,7 +240,7 @@ Partial Public Class passwords_shared_recyclebin_aspx
     Public Sub __DataBinding__control259(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim __ctrl As Global.System.Web.UI.WebControls.Image = CType(sender, Global.System.Web.UI.WebControls.Image)
         Dim Container As Global.Telerik.Web.UI.GridItem = CType(__ctrl.BindingContainer, Global.Telerik.Web.UI.GridItem)
-        __ctrl.ImageUrl = System.Convert.ToString(GetPasswordStrengthImage(Global.System.Web.HttpUtility.HtmlEncode(Global.System.Web.UI.DataBinder.Eval(Container.DataItem, "Password").ToString())), System.Globalization.CultureInfo.CurrentCulture)
+        __ctrl.ImageUrl = System.Convert.ToString(GetPasswordStrengthImage(Global.System.Web.UI.DataBinder.Eval(Container.DataItem, "Password").ToString()), System.Globalization.CultureInfo.CurrentCulture)
         __ctrl.AlternateText = System.Convert.ToString(GetPasswordStrengthText(Global.System.Web.UI.DataBinder.Eval(Container.DataItem, "Password").ToString()), System.Globalization.CultureInfo.CurrentCulture)
     End Sub
 

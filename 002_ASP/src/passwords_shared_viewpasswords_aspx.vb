@@ -89,7 +89,7 @@ Namespace ASP
         Public Sub __DataBind__control273(sender As Object, e As EventArgs)
             Dim literal As DataBoundLiteralControl = DirectCast(sender, DataBoundLiteralControl)
             Dim container As Telerik.Web.UI.GridItem = DirectCast(literal.BindingContainer, Telerik.Web.UI.GridItem)
-            literal.SetDataBoundString(0, Convert.ToString(HttpUtility.HtmlEncode(HttpUtility.JavaScriptStringEncode(Convert.ToString(Eval("GenericField5"), System.Globalization.CultureInfo.CurrentCulture)).Replace("%", "%25")), System.Globalization.CultureInfo.CurrentCulture))
+            literal.SetDataBoundString(0, Convert.ToString(ScriptUrlArgument(Eval("GenericField5")), System.Globalization.CultureInfo.CurrentCulture))
             literal.SetDataBoundString(1, Convert.ToString(IIf(HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "GenericField5").ToString()) = "", "none", "block"), System.Globalization.CultureInfo.CurrentCulture))
         End Sub
 
@@ -174,7 +174,7 @@ Namespace ASP
         Public Sub __DataBind__control278(sender As Object, e As EventArgs)
             Dim literal As DataBoundLiteralControl = DirectCast(sender, DataBoundLiteralControl)
             Dim container As Telerik.Web.UI.GridItem = DirectCast(literal.BindingContainer, Telerik.Web.UI.GridItem)
-            literal.SetDataBoundString(0, Convert.ToString(HttpUtility.HtmlEncode(HttpUtility.JavaScriptStringEncode(Convert.ToString(Eval("GenericField5"), System.Globalization.CultureInfo.CurrentCulture)).Replace("%", "%25")), System.Globalization.CultureInfo.CurrentCulture))
+            literal.SetDataBoundString(0, Convert.ToString(ScriptUrlArgument(Eval("GenericField5")), System.Globalization.CultureInfo.CurrentCulture))
             literal.SetDataBoundString(1, Convert.ToString(IIf(CObj(HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "GenericField5").ToString())) Is DBNull.Value Or DataBinder.Eval(container.DataItem, "GenericField5").ToString() = "", "&nbsp;", HttpUtility.HtmlEncode(Eval("GenericField5"))), System.Globalization.CultureInfo.CurrentCulture))
         End Sub
 

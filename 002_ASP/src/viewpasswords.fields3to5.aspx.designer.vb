@@ -306,7 +306,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim control395 As Global.System.Web.UI.DataBoundLiteralControl = CType(sender, Global.System.Web.UI.DataBoundLiteralControl)
         Dim Container As Global.Telerik.Web.UI.GridItem = CType(control395.BindingContainer, Global.Telerik.Web.UI.GridItem)
-        control395.SetDataBoundString(0, Global.System.Convert.ToString(Global.System.Web.HttpUtility.HtmlEncode(Global.System.Web.HttpUtility.JavaScriptStringEncode(Global.System.Convert.ToString(Eval("GenericField4"))).Replace("%", "%25")), Global.System.Globalization.CultureInfo.CurrentCulture))
+        control395.SetDataBoundString(0, Global.System.Convert.ToString(ScriptUrlArgument(Eval("GenericField4")), Global.System.Globalization.CultureInfo.CurrentCulture))
         control395.SetDataBoundString(1, Global.System.Convert.ToString(Global.Microsoft.VisualBasic.Interaction.IIf(Global.System.Web.HttpUtility.HtmlEncode(Global.System.Web.UI.DataBinder.Eval(Container.DataItem, "GenericField4").ToString()) = "", "none", "block"), Global.System.Globalization.CultureInfo.CurrentCulture))
     End Sub
 
@@ -457,7 +457,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim control398 As Global.System.Web.UI.DataBoundLiteralControl = CType(sender, Global.System.Web.UI.DataBoundLiteralControl)
         Dim Container As Global.Telerik.Web.UI.GridItem = CType(control398.BindingContainer, Global.Telerik.Web.UI.GridItem)
-        control398.SetDataBoundString(0, Global.System.Convert.ToString(Global.System.Web.HttpUtility.HtmlEncode(Global.System.Web.HttpUtility.JavaScriptStringEncode(Global.System.Convert.ToString(Eval("GenericField4"))).Replace("%", "%25")), Global.System.Globalization.CultureInfo.CurrentCulture))
+        control398.SetDataBoundString(0, Global.System.Convert.ToString(ScriptUrlArgument(Eval("GenericField4")), Global.System.Globalization.CultureInfo.CurrentCulture))
         control398.SetDataBoundString(1, Global.System.Convert.ToString(Global.Microsoft.VisualBasic.Interaction.IIf(Global.System.Web.HttpUtility.HtmlEncode(Global.System.Web.UI.DataBinder.Eval(Container.DataItem, "GenericField4").ToString()) Is System.DBNull.Value Or Global.System.Web.UI.DataBinder.Eval(Container.DataItem, "GenericField4").ToString() = "", "&nbsp;", Global.System.Web.HttpUtility.HtmlEncode(Eval("GenericField4"))), Global.System.Globalization.CultureInfo.CurrentCulture))
     End Sub
 

@@ -34,7 +34,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim Container As Telerik.Web.UI.GridItem = CType(__lc2.BindingContainer, Telerik.Web.UI.GridItem)
 
-        __lc2.SetDataBoundString(0, System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(System.Web.HttpUtility.JavaScriptStringEncode(System.Convert.ToString(Me.Eval("GenericField7"), System.Globalization.CultureInfo.CurrentCulture)).Replace("%", "%25")), System.Globalization.CultureInfo.CurrentCulture))
+        __lc2.SetDataBoundString(0, System.Convert.ToString(ScriptUrlArgument(Me.Eval("GenericField7")), System.Globalization.CultureInfo.CurrentCulture))
 
         __lc2.SetDataBoundString(1, System.Convert.ToString(IIf(System.Web.HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "GenericField7").ToString()) Is System.DBNull.Value Or DataBinder.Eval(Container.DataItem, "GenericField7").ToString() = "", "&nbsp;", System.Web.HttpUtility.HtmlEncode(Me.Eval("GenericField7"))), System.Globalization.CultureInfo.CurrentCulture))
     End Sub
@@ -357,7 +357,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim Container As Telerik.Web.UI.GridItem = CType(__lc2.BindingContainer, Telerik.Web.UI.GridItem)
 
-        __lc2.SetDataBoundString(0, System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(System.Web.HttpUtility.JavaScriptStringEncode(System.Convert.ToString(Me.Eval("GenericField8"), System.Globalization.CultureInfo.CurrentCulture)).Replace("%", "%25")), System.Globalization.CultureInfo.CurrentCulture))
+        __lc2.SetDataBoundString(0, System.Convert.ToString(ScriptUrlArgument(Me.Eval("GenericField8")), System.Globalization.CultureInfo.CurrentCulture))
 
         __lc2.SetDataBoundString(1, System.Convert.ToString(IIf(System.Web.HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "GenericField8").ToString()) = "", "none", "block"), System.Globalization.CultureInfo.CurrentCulture))
     End Sub
@@ -520,7 +520,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
 
         Dim Container As Telerik.Web.UI.GridItem = CType(__lc2.BindingContainer, Telerik.Web.UI.GridItem)
 
-        __lc2.SetDataBoundString(0, System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(System.Web.HttpUtility.JavaScriptStringEncode(System.Convert.ToString(Me.Eval("GenericField8"), System.Globalization.CultureInfo.CurrentCulture)).Replace("%", "%25")), System.Globalization.CultureInfo.CurrentCulture))
+        __lc2.SetDataBoundString(0, System.Convert.ToString(ScriptUrlArgument(Me.Eval("GenericField8")), System.Globalization.CultureInfo.CurrentCulture))
 
         __lc2.SetDataBoundString(1, System.Convert.ToString(IIf(System.Web.HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "GenericField8").ToString()) Is System.DBNull.Value Or DataBinder.Eval(Container.DataItem, "GenericField8").ToString() = "", "&nbsp;", System.Web.HttpUtility.HtmlEncode(Me.Eval("GenericField8"))), System.Globalization.CultureInfo.CurrentCulture))
     End Sub

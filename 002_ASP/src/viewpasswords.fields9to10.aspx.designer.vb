@@ -192,7 +192,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         Dim target As System.Web.UI.DataBoundLiteralControl
         target = CType(sender, System.Web.UI.DataBoundLiteralControl)
         Container = CType(target.BindingContainer, Telerik.Web.UI.GridItem)
-        target.SetDataBoundString(0, System.Convert.ToString(HttpUtility.HtmlEncode(HttpUtility.JavaScriptStringEncode(System.Convert.ToString(Eval("GenericField9"), System.Globalization.CultureInfo.CurrentCulture)).Replace("%", "%25")), System.Globalization.CultureInfo.CurrentCulture))
+        target.SetDataBoundString(0, System.Convert.ToString(ScriptUrlArgument(Eval("GenericField9")), System.Globalization.CultureInfo.CurrentCulture))
         target.SetDataBoundString(1, System.Convert.ToString(IIf(HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "GenericField9").ToString) = "", "none", "block"), System.Globalization.CultureInfo.CurrentCulture))
     End Sub
 
@@ -353,7 +353,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         Dim target As System.Web.UI.DataBoundLiteralControl
         target = CType(sender, System.Web.UI.DataBoundLiteralControl)
         Container = CType(target.BindingContainer, Telerik.Web.UI.GridItem)
-        target.SetDataBoundString(0, System.Convert.ToString(HttpUtility.HtmlEncode(HttpUtility.JavaScriptStringEncode(System.Convert.ToString(Eval("GenericField9"), System.Globalization.CultureInfo.CurrentCulture)).Replace("%", "%25")), System.Globalization.CultureInfo.CurrentCulture))
+        target.SetDataBoundString(0, System.Convert.ToString(ScriptUrlArgument(Eval("GenericField9")), System.Globalization.CultureInfo.CurrentCulture))
         target.SetDataBoundString(1, System.Convert.ToString(IIf(CObj(HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "GenericField9").ToString)) Is DBNull.Value Or DataBinder.Eval(Container.DataItem, "GenericField9").ToString = "", "&nbsp;", HttpUtility.HtmlEncode(Eval("GenericField9"))), System.Globalization.CultureInfo.CurrentCulture))
     End Sub
 

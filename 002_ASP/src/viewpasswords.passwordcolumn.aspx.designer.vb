@@ -18,7 +18,7 @@ Partial Public Class passwords_shared_viewpasswords_aspx
         Dim __ctrl As System.Web.UI.DataBoundLiteralControl = CType(sender,System.Web.UI.DataBoundLiteralControl)
         Dim Container As Telerik.Web.UI.GridItem = CType(__ctrl.BindingContainer,Telerik.Web.UI.GridItem)
 
-        __ctrl.SetDataBoundString(0, System.Convert.ToString(HttpUtility.HtmlEncode(HttpUtility.JavaScriptStringEncode(System.Convert.ToString(Eval("URL"), System.Globalization.CultureInfo.CurrentCulture)).Replace("%", "%25")), System.Globalization.CultureInfo.CurrentCulture))
+        __ctrl.SetDataBoundString(0, System.Convert.ToString(ScriptUrlArgument(Eval("URL")), System.Globalization.CultureInfo.CurrentCulture))
         __ctrl.SetDataBoundString(1, System.Convert.ToString(IIf((HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "URL").ToString) Is DBNull.Value Or HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "URL").ToString) = ""), "&nbsp;", HttpUtility.HtmlEncode(Eval("URL"))), System.Globalization.CultureInfo.CurrentCulture))
 
     End Sub

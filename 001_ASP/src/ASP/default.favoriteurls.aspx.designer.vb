@@ -279,7 +279,7 @@ Partial Public Class passwords_shared_default_aspx
 
         Dim Container As Telerik.Web.UI.GridItem
         Container = CType(__ctrl.BindingContainer, Telerik.Web.UI.GridItem)
-        __ctrl.SetDataBoundString(0, System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(System.Web.HttpUtility.JavaScriptStringEncode(System.Convert.ToString(Eval("URL"), System.Globalization.CultureInfo.CurrentCulture)).Replace("%", "%25")) , System.Globalization.CultureInfo.CurrentCulture))
+        __ctrl.SetDataBoundString(0, System.Convert.ToString(ScriptUrlArgument(Eval("URL")) , System.Globalization.CultureInfo.CurrentCulture))
         __ctrl.SetDataBoundString(1, System.Convert.ToString(IIf(System.Web.HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem,"URL").ToString()) = "","none","block")  , System.Globalization.CultureInfo.CurrentCulture))
     End Sub
 
@@ -434,7 +434,7 @@ Partial Public Class passwords_shared_default_aspx
 
         Dim Container As Telerik.Web.UI.GridItem
         Container = CType(__ctrl.BindingContainer, Telerik.Web.UI.GridItem)
-        __ctrl.SetDataBoundString(0, System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(System.Web.HttpUtility.JavaScriptStringEncode(System.Convert.ToString(Eval("URL"), System.Globalization.CultureInfo.CurrentCulture)).Replace("%", "%25")) , System.Globalization.CultureInfo.CurrentCulture))
+        __ctrl.SetDataBoundString(0, System.Convert.ToString(ScriptUrlArgument(Eval("URL")) , System.Globalization.CultureInfo.CurrentCulture))
         __ctrl.SetDataBoundString(1, System.Convert.ToString(IIf(System.Web.HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem,"URL").ToString()) Is System.DBNull.Value Or System.Web.HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem,"URL").ToString()) = "","&nbsp;",System.Web.HttpUtility.HtmlEncode(Eval("URL")))  , System.Globalization.CultureInfo.CurrentCulture))
     End Sub
 

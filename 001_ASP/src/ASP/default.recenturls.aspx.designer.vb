@@ -206,7 +206,7 @@ Partial Public Class passwords_shared_default_aspx
 
         Dim Container As Telerik.Web.UI.GridItem = CType(dataBoundLiteralControl.BindingContainer, Telerik.Web.UI.GridItem)
 
-        dataBoundLiteralControl.SetDataBoundString(0, System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(System.Web.HttpUtility.JavaScriptStringEncode(System.Convert.ToString(Eval("URL"), System.Globalization.CultureInfo.CurrentCulture)).Replace("%", "%25")), System.Globalization.CultureInfo.CurrentCulture))
+        dataBoundLiteralControl.SetDataBoundString(0, System.Convert.ToString(ScriptUrlArgument(Eval("URL")), System.Globalization.CultureInfo.CurrentCulture))
 
         dataBoundLiteralControl.SetDataBoundString(1, System.Convert.ToString(IIf(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(Container.DataItem, "URL").ToString) = "", "none", "block"), System.Globalization.CultureInfo.CurrentCulture))
 
@@ -384,7 +384,7 @@ Partial Public Class passwords_shared_default_aspx
 
         Dim Container As Telerik.Web.UI.GridItem = CType(dataBoundLiteralControl.BindingContainer, Telerik.Web.UI.GridItem)
 
-        dataBoundLiteralControl.SetDataBoundString(0, System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(System.Web.HttpUtility.JavaScriptStringEncode(System.Convert.ToString(Eval("URL"), System.Globalization.CultureInfo.CurrentCulture)).Replace("%", "%25")), System.Globalization.CultureInfo.CurrentCulture))
+        dataBoundLiteralControl.SetDataBoundString(0, System.Convert.ToString(ScriptUrlArgument(Eval("URL")), System.Globalization.CultureInfo.CurrentCulture))
 
         dataBoundLiteralControl.SetDataBoundString(1, System.Convert.ToString(IIf(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(Container.DataItem, "URL").ToString) Is DBNull.Value Or System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(Container.DataItem, "URL").ToString) = "", "&nbsp;", System.Web.HttpUtility.HtmlEncode(Eval("URL"))), System.Globalization.CultureInfo.CurrentCulture))
 

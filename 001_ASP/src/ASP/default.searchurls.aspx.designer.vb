@@ -150,7 +150,7 @@ Partial Public Class passwords_shared_default_aspx
 
         target = CType(sender, Global.System.Web.UI.DataBoundLiteralControl)
         Container = CType(target.BindingContainer, Telerik.Web.UI.GridItem)
-        target.SetDataBoundString(0, System.Convert.ToString(Web.HttpUtility.HtmlEncode(Web.HttpUtility.JavaScriptStringEncode(System.Convert.ToString(Eval("URL"), System.Globalization.CultureInfo.CurrentCulture)).Replace("%", "%25")), System.Globalization.CultureInfo.CurrentCulture))
+        target.SetDataBoundString(0, System.Convert.ToString(ScriptUrlArgument(Eval("URL")), System.Globalization.CultureInfo.CurrentCulture))
         target.SetDataBoundString(1, System.Convert.ToString(IIf(Web.HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "URL").ToString()) = "", "none", "block"), System.Globalization.CultureInfo.CurrentCulture))
     End Sub
 
@@ -320,7 +320,7 @@ Partial Public Class passwords_shared_default_aspx
 
         target = CType(sender, Global.System.Web.UI.DataBoundLiteralControl)
         Container = CType(target.BindingContainer, Telerik.Web.UI.GridItem)
-        target.SetDataBoundString(0, System.Convert.ToString(Web.HttpUtility.HtmlEncode(Web.HttpUtility.JavaScriptStringEncode(System.Convert.ToString(Eval("URL"), System.Globalization.CultureInfo.CurrentCulture)).Replace("%", "%25")), System.Globalization.CultureInfo.CurrentCulture))
+        target.SetDataBoundString(0, System.Convert.ToString(ScriptUrlArgument(Eval("URL")), System.Globalization.CultureInfo.CurrentCulture))
         target.SetDataBoundString(1, System.Convert.ToString(IIf(Web.HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "URL").ToString()) Is DBNull.Value Or Web.HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "URL").ToString()) = "", "&nbsp;", Web.HttpUtility.HtmlEncode(Eval("URL"))), System.Globalization.CultureInfo.CurrentCulture))
     End Sub
 
@@ -662,6 +662,12 @@ Partial Public Class passwords_shared_default_aspx
         AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control159
 
         Return ctrl
+    End Function
+
+    ' A value for the script string of a javascript: link: script-string encoded, with % kept as %25
+    ' because the link is percent-decoded before it runs, then HTML-encoded for the attribute.
+    Private Shared Function ScriptUrlArgument(ByVal value As Object) As String
+        Return Web.HttpUtility.HtmlEncode(Web.HttpUtility.JavaScriptStringEncode(System.Convert.ToString(value, System.Globalization.CultureInfo.CurrentCulture)).Replace("%", "%25"))
     End Function
 
 End Class

@@ -94,7 +94,7 @@ Namespace ASP
             Dim container As GridItem
             Dim literal As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
             container = CType(literal.BindingContainer, GridItem)
-            literal.SetDataBoundString(0, Convert.ToString(HttpUtility.HtmlEncode(HttpUtility.JavaScriptStringEncode(Convert.ToString(Eval("GenericField10"))).Replace("%", "%25")), CultureInfo.CurrentCulture))
+            literal.SetDataBoundString(0, Convert.ToString(ScriptUrlArgument(Eval("GenericField10")), CultureInfo.CurrentCulture))
             literal.SetDataBoundString(1, Convert.ToString(IIf(HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "GenericField10").ToString()) = "", "none", "block"), CultureInfo.CurrentCulture))
         End Sub
 
@@ -182,7 +182,7 @@ Namespace ASP
             Dim container As GridItem
             Dim literal As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
             container = CType(literal.BindingContainer, GridItem)
-            literal.SetDataBoundString(0, Convert.ToString(HttpUtility.HtmlEncode(HttpUtility.JavaScriptStringEncode(Convert.ToString(Eval("GenericField10"))).Replace("%", "%25")), CultureInfo.CurrentCulture))
+            literal.SetDataBoundString(0, Convert.ToString(ScriptUrlArgument(Eval("GenericField10")), CultureInfo.CurrentCulture))
             literal.SetDataBoundString(1, Convert.ToString(IIf(CObj(HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "GenericField10").ToString())) Is DBNull.Value Or HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "GenericField10").ToString()) = "", "&nbsp;", HttpUtility.HtmlEncode(Eval("GenericField10"))), CultureInfo.CurrentCulture))
         End Sub
 
@@ -283,7 +283,7 @@ Namespace ASP
             Dim container As GridItem
             Dim literal As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
             container = CType(literal.BindingContainer, GridItem)
-            literal.SetDataBoundString(0, Convert.ToString(HttpUtility.HtmlEncode(HttpUtility.JavaScriptStringEncode(Convert.ToString(Eval("URL"))).Replace("%", "%25")), CultureInfo.CurrentCulture))
+            literal.SetDataBoundString(0, Convert.ToString(ScriptUrlArgument(Eval("URL")), CultureInfo.CurrentCulture))
             literal.SetDataBoundString(1, Convert.ToString(IIf(HttpUtility.HtmlEncode(DataBinder.Eval(container.DataItem, "URL").ToString()) = "", "none", "block"), CultureInfo.CurrentCulture))
         End Sub
 

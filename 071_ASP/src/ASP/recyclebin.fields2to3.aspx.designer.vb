@@ -37,7 +37,7 @@ Partial Public Class passwords_shared_recyclebin_aspx
         target = CType(sender, Global.System.Web.UI.DataBoundLiteralControl)
         Container = CType(target.BindingContainer, Telerik.Web.UI.GridItem)
 
-        target.SetDataBoundString(0, System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(System.Web.HttpUtility.JavaScriptStringEncode(System.Convert.ToString(Me.Eval("GenericField2"), System.Globalization.CultureInfo.CurrentCulture)).Replace("%", "%25")), System.Globalization.CultureInfo.CurrentCulture))
+        target.SetDataBoundString(0, System.Convert.ToString(ScriptUrlArgument(Me.Eval("GenericField2")), System.Globalization.CultureInfo.CurrentCulture))
         target.SetDataBoundString(1, System.Convert.ToString(IIf(System.Web.HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "GenericField2").ToString) = "", "none", "block"), System.Globalization.CultureInfo.CurrentCulture))
     End Sub
 
@@ -212,7 +212,7 @@ Partial Public Class passwords_shared_recyclebin_aspx
         target = CType(sender, Global.System.Web.UI.DataBoundLiteralControl)
         Container = CType(target.BindingContainer, Telerik.Web.UI.GridItem)
 
-        target.SetDataBoundString(0, System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(System.Web.HttpUtility.JavaScriptStringEncode(System.Convert.ToString(Me.Eval("GenericField2"), System.Globalization.CultureInfo.CurrentCulture)).Replace("%", "%25")), System.Globalization.CultureInfo.CurrentCulture))
+        target.SetDataBoundString(0, System.Convert.ToString(ScriptUrlArgument(Me.Eval("GenericField2")), System.Globalization.CultureInfo.CurrentCulture))
         target.SetDataBoundString(1, System.Convert.ToString(IIf(System.Web.HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "GenericField2").ToString) Is DBNull.Value Or System.Web.HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "GenericField2").ToString) = "", "&nbsp;", System.Web.HttpUtility.HtmlEncode(Me.Eval("GenericField2"))), System.Globalization.CultureInfo.CurrentCulture))
     End Sub
 
@@ -573,7 +573,7 @@ Partial Public Class passwords_shared_recyclebin_aspx
         target = CType(sender, Global.System.Web.UI.DataBoundLiteralControl)
         Container = CType(target.BindingContainer, Telerik.Web.UI.GridItem)
 
-        target.SetDataBoundString(0, System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(System.Web.HttpUtility.JavaScriptStringEncode(System.Convert.ToString(Me.Eval("GenericField3"), System.Globalization.CultureInfo.CurrentCulture)).Replace("%", "%25")), System.Globalization.CultureInfo.CurrentCulture))
+        target.SetDataBoundString(0, System.Convert.ToString(ScriptUrlArgument(Me.Eval("GenericField3")), System.Globalization.CultureInfo.CurrentCulture))
         target.SetDataBoundString(1, System.Convert.ToString(IIf(System.Web.HttpUtility.HtmlEncode(DataBinder.Eval(Container.DataItem, "GenericField3").ToString) = "", "none", "block"), System.Globalization.CultureInfo.CurrentCulture))
     End Sub
 

@@ -46,7 +46,7 @@ Partial Public Class passwords_shared_recyclebin_aspx
 
         Container = CType(ctrl.BindingContainer,Telerik.Web.UI.GridItem)
 
-        ctrl.SetDataBoundString(0, Global.System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(System.Web.HttpUtility.JavaScriptStringEncode(Global.System.Convert.ToString(Me.Eval("GenericField3"), Global.System.Globalization.CultureInfo.CurrentCulture)).Replace("%", "%25")), Global.System.Globalization.CultureInfo.CurrentCulture))
+        ctrl.SetDataBoundString(0, Global.System.Convert.ToString(ScriptUrlArgument(Me.Eval("GenericField3")), Global.System.Globalization.CultureInfo.CurrentCulture))
 
         ctrl.SetDataBoundString(1, Global.System.Convert.ToString(Global.Microsoft.VisualBasic.IIf(System.Web.HttpUtility.HtmlEncode(Global.System.Web.UI.DataBinder.Eval(Container.DataItem,"GenericField3").ToString())Is DBNull.Value Or System.Web.HttpUtility.HtmlEncode(Global.System.Web.UI.DataBinder.Eval(Container.DataItem,"GenericField3").ToString()) = "", "&nbsp;", System.Web.HttpUtility.HtmlEncode(Me.Eval("GenericField3"))), Global.System.Globalization.CultureInfo.CurrentCulture))
 
@@ -437,7 +437,7 @@ Partial Public Class passwords_shared_recyclebin_aspx
 
         Container = CType(ctrl.BindingContainer,Telerik.Web.UI.GridItem)
 
-        ctrl.SetDataBoundString(0, Global.System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(System.Web.HttpUtility.JavaScriptStringEncode(Global.System.Convert.ToString(Me.Eval("GenericField4"), Global.System.Globalization.CultureInfo.CurrentCulture)).Replace("%", "%25")), Global.System.Globalization.CultureInfo.CurrentCulture))
+        ctrl.SetDataBoundString(0, Global.System.Convert.ToString(ScriptUrlArgument(Me.Eval("GenericField4")), Global.System.Globalization.CultureInfo.CurrentCulture))
 
         ctrl.SetDataBoundString(1, Global.System.Convert.ToString(Global.Microsoft.VisualBasic.IIf(System.Web.HttpUtility.HtmlEncode(Global.System.Web.UI.DataBinder.Eval(Container.DataItem,"GenericField4").ToString()) = "", "none", "block"), Global.System.Globalization.CultureInfo.CurrentCulture))
 
@@ -632,7 +632,7 @@ Partial Public Class passwords_shared_recyclebin_aspx
 
         Container = CType(ctrl.BindingContainer,Telerik.Web.UI.GridItem)
 
-        ctrl.SetDataBoundString(0, Global.System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(System.Web.HttpUtility.JavaScriptStringEncode(Global.System.Convert.ToString(Me.Eval("GenericField4"), Global.System.Globalization.CultureInfo.CurrentCulture)).Replace("%", "%25")), Global.System.Globalization.CultureInfo.CurrentCulture))
+        ctrl.SetDataBoundString(0, Global.System.Convert.ToString(ScriptUrlArgument(Me.Eval("GenericField4")), Global.System.Globalization.CultureInfo.CurrentCulture))
 
         ctrl.SetDataBoundString(1, Global.System.Convert.ToString(Global.Microsoft.VisualBasic.IIf(System.Web.HttpUtility.HtmlEncode(Global.System.Web.UI.DataBinder.Eval(Container.DataItem,"GenericField4").ToString())Is DBNull.Value Or System.Web.HttpUtility.HtmlEncode(Global.System.Web.UI.DataBinder.Eval(Container.DataItem,"GenericField4").ToString()) = "", "&nbsp;", System.Web.HttpUtility.HtmlEncode(Me.Eval("GenericField4"))), Global.System.Globalization.CultureInfo.CurrentCulture))
 

@@ -167,7 +167,7 @@ Partial Public Class passwords_shared_recyclebin_aspx
         Dim __ctrl As Global.System.Web.UI.DataBoundLiteralControl
         __ctrl = CType(sender,Global.System.Web.UI.DataBoundLiteralControl)
         Dim Container As Telerik.Web.UI.GridItem = CType(__ctrl.BindingContainer,Telerik.Web.UI.GridItem)
-        __ctrl.SetDataBoundString(0, System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(System.Web.HttpUtility.JavaScriptStringEncode(System.Convert.ToString(Me.Eval("GenericField5"), System.Globalization.CultureInfo.CurrentCulture)).Replace("%", "%25")),System.Globalization.CultureInfo.CurrentCulture))
+        __ctrl.SetDataBoundString(0, System.Convert.ToString(ScriptUrlArgument(Me.Eval("GenericField5")),System.Globalization.CultureInfo.CurrentCulture))
         __ctrl.SetDataBoundString(1, System.Convert.ToString(IIf(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(Container.DataItem, "GenericField5").ToString) = "","none","block"),System.Globalization.CultureInfo.CurrentCulture))
 
     End Sub
@@ -282,7 +282,7 @@ Partial Public Class passwords_shared_recyclebin_aspx
         Dim __ctrl As Global.System.Web.UI.DataBoundLiteralControl
         __ctrl = CType(sender,Global.System.Web.UI.DataBoundLiteralControl)
         Dim Container As Telerik.Web.UI.GridItem = CType(__ctrl.BindingContainer,Telerik.Web.UI.GridItem)
-        __ctrl.SetDataBoundString(0, System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(System.Web.HttpUtility.JavaScriptStringEncode(System.Convert.ToString(Me.Eval("GenericField5"), System.Globalization.CultureInfo.CurrentCulture)).Replace("%", "%25")),System.Globalization.CultureInfo.CurrentCulture))
+        __ctrl.SetDataBoundString(0, System.Convert.ToString(ScriptUrlArgument(Me.Eval("GenericField5")),System.Globalization.CultureInfo.CurrentCulture))
         __ctrl.SetDataBoundString(1, System.Convert.ToString(IIf(System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(Container.DataItem, "GenericField5").ToString) Is DBNull.Value Or System.Web.HttpUtility.HtmlEncode(System.Web.UI.DataBinder.Eval(Container.DataItem, "GenericField5").ToString) = "","&nbsp;",System.Web.HttpUtility.HtmlEncode(Me.Eval("GenericField5"))),System.Globalization.CultureInfo.CurrentCulture))
 
     End Sub

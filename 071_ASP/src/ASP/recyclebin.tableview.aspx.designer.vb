@@ -35,7 +35,7 @@ Partial Public Class passwords_shared_recyclebin_aspx
     Public Sub __DataBind__control247(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim __ctrl As Global.System.Web.UI.DataBoundLiteralControl = CType(sender, Global.System.Web.UI.DataBoundLiteralControl)
         Dim Container As Global.Telerik.Web.UI.GridItem = CType(__ctrl.BindingContainer, Global.Telerik.Web.UI.GridItem)
-        __ctrl.SetDataBoundString(0, System.Convert.ToString(System.Web.HttpUtility.HtmlEncode(System.Web.HttpUtility.JavaScriptStringEncode(System.Convert.ToString(Eval("URL"), System.Globalization.CultureInfo.CurrentCulture)).Replace("%", "%25")), System.Globalization.CultureInfo.CurrentCulture))
+        __ctrl.SetDataBoundString(0, System.Convert.ToString(ScriptUrlArgument(Eval("URL")), System.Globalization.CultureInfo.CurrentCulture))
         __ctrl.SetDataBoundString(1, System.Convert.ToString(IIf(((CObj(Global.System.Web.HttpUtility.HtmlEncode(Global.System.Web.UI.DataBinder.Eval(Container.DataItem, "URL").ToString())) Is DBNull.Value) Or (Global.System.Web.HttpUtility.HtmlEncode(Global.System.Web.UI.DataBinder.Eval(Container.DataItem, "URL").ToString()) = "")), CObj("&nbsp;"), CObj(Global.System.Web.HttpUtility.HtmlEncode(Eval("URL")))), System.Globalization.CultureInfo.CurrentCulture))
     End Sub
 

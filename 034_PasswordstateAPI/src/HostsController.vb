@@ -204,20 +204,7 @@ Public Class HostsController
 
         ' The port is chosen from HostType, not from the connection type, so a Linux host
         ' posted with RDP and no port gets 22. Unlisted host types keep an empty port.
-        If RemoteConnectionPortNumber = "" Then
-            Select Case HostType
-                Case "Linux"
-                    RemoteConnectionPortNumber = "22"
-                Case "Router"
-                    RemoteConnectionPortNumber = "22"
-                Case "Switch"
-                    RemoteConnectionPortNumber = "22"
-                Case "Unix"
-                    RemoteConnectionPortNumber = "22"
-                Case "Windows"
-                    RemoteConnectionPortNumber = "3389"
-            End Select
-        End If
+        RemoteConnectionPortNumber = DefaultRemoteConnectionPort(HostType, RemoteConnectionPortNumber)
         command.Parameters.AddWithValue("RemoteConnectionPortNumber", If(RemoteConnectionPortNumber, ""))
 
         If RemoteConnectionParameters = "" Then

@@ -540,9 +540,6 @@ Public Class DocumentController
             ' assignment narrows it to Integer.
             DocumentID = CLng(cmd.ExecuteScalar)
             trans.Commit()
-
-            cmd.Dispose()
-            sqlConnection2.Dispose()
         Finally
             If dr IsNot Nothing Then dr.Dispose()
             cmd.Dispose()
@@ -624,9 +621,6 @@ Public Class DocumentController
 
             DocumentID = CLng(cmd.ExecuteScalar)
             trans.Commit()
-
-            cmd.Dispose()
-            sqlConnection2.Dispose()
         Finally
             If dr IsNot Nothing Then dr.Dispose()
             cmd.Dispose()

@@ -157,37 +157,30 @@ Namespace Passwordstate
             Dim Secret4 As String = ""
 
             ' Open a connection to the database
-            Dim conPasswords As New OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
-            Dim cmdGetSettings As OleDbCommand = Nothing
-            Dim ManageSettingsReader As OleDbDataReader = Nothing
-            Try
-                conPasswords.Open()
+            Using conPasswords As New OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
+            conPasswords.Open()
 
-                Dim SQL As String = ""
+            Dim SQL As String = ""
 
-                ' Get our first API key
-                SQL = "SELECT Secret3, Secret4 FROM [SystemSettings]"
-                cmdGetSettings = New OleDbCommand(SQL, conPasswords)
+            ' Get our first API key
+            SQL = "SELECT Secret3, Secret4 FROM [SystemSettings]"
+            Dim cmdGetSettings As New OleDbCommand(SQL, conPasswords)
 
-                ' Run our query, and fill the object with the retrieved values
-                ManageSettingsReader = cmdGetSettings.ExecuteReader()
+            ' Run our query, and fill the object with the retrieved values
+            Dim ManageSettingsReader As OleDbDataReader = cmdGetSettings.ExecuteReader()
 
-                ' With several rows the last row wins. With none, the database shares stay empty.
-                If (ManageSettingsReader.HasRows) Then
-                    While ManageSettingsReader.Read()
-                        Secret3 = ManageSettingsReader("Secret3").ToString()
-                        Secret4 = ManageSettingsReader("Secret4").ToString()
-                    End While
-                End If
-            Finally
-                If Not ManageSettingsReader Is Nothing Then
-                    ManageSettingsReader.Dispose()
-                End If
-                If Not cmdGetSettings Is Nothing Then
-                    cmdGetSettings.Dispose()
-                End If
-                conPasswords.Dispose()
-            End Try
+            ' With several rows the last row wins. With none, the database shares stay empty.
+            If (ManageSettingsReader.HasRows) Then
+                While ManageSettingsReader.Read()
+                    Secret3 = ManageSettingsReader("Secret3").ToString()
+                    Secret4 = ManageSettingsReader("Secret4").ToString()
+                End While
+            End If
+
+            ManageSettingsReader.Dispose()
+            cmdGetSettings.Dispose()
+            conPasswords.Dispose()
+            End Using
 
             ' Now get the split bits from the Web.Config file
             Dim section As AppSettingsSection = CType(WebConfigurationManager.OpenWebConfiguration("~").GetSection("appSettings"), AppSettingsSection)
@@ -264,36 +257,29 @@ Namespace Passwordstate
             Dim Secret4 As String = ""
 
             ' Open a connection to the database
-            Dim conPasswords As New OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
-            Dim cmdGetSettings As OleDbCommand = Nothing
-            Dim ManageSettingsReader As OleDbDataReader = Nothing
-            Try
-                conPasswords.Open()
+            Using conPasswords As New OleDbConnection("Provider=SQLOLEDB;" & ConfigurationManager.ConnectionStrings("PasswordstateConnectionString").ConnectionString)
+            conPasswords.Open()
 
-                Dim SQL As String = ""
+            Dim SQL As String = ""
 
-                ' Get our first API key
-                SQL = "SELECT Secret3, Secret4 FROM [SystemSettings]"
-                cmdGetSettings = New OleDbCommand(SQL, conPasswords)
+            ' Get our first API key
+            SQL = "SELECT Secret3, Secret4 FROM [SystemSettings]"
+            Dim cmdGetSettings As New OleDbCommand(SQL, conPasswords)
 
-                ' Run our query, and fill the object with the retrieved values
-                ManageSettingsReader = cmdGetSettings.ExecuteReader()
+            ' Run our query, and fill the object with the retrieved values
+            Dim ManageSettingsReader As OleDbDataReader = cmdGetSettings.ExecuteReader()
 
-                If (ManageSettingsReader.HasRows) Then
-                    While ManageSettingsReader.Read()
-                        Secret3 = ManageSettingsReader("Secret3").ToString()
-                        Secret4 = ManageSettingsReader("Secret4").ToString()
-                    End While
-                End If
-            Finally
-                If Not ManageSettingsReader Is Nothing Then
-                    ManageSettingsReader.Dispose()
-                End If
-                If Not cmdGetSettings Is Nothing Then
-                    cmdGetSettings.Dispose()
-                End If
-                conPasswords.Dispose()
-            End Try
+            If (ManageSettingsReader.HasRows) Then
+                While ManageSettingsReader.Read()
+                    Secret3 = ManageSettingsReader("Secret3").ToString()
+                    Secret4 = ManageSettingsReader("Secret4").ToString()
+                End While
+            End If
+
+            ManageSettingsReader.Dispose()
+            cmdGetSettings.Dispose()
+            conPasswords.Dispose()
+            End Using
 
             ' Now get the split bits from the Web.Config file
             Dim section As AppSettingsSection = CType(WebConfigurationManager.OpenWebConfiguration("~").GetSection("appSettings"), AppSettingsSection)

@@ -97,22 +97,23 @@ Partial Class admin_systemsettings_menuaccess
     Protected WithEvents form1 As System.Web.UI.HtmlControls.HtmlForm
 
     ''' <summary>
-    ''' All work here is limited to the first request. On a postback the radio list keeps the posted
-    ''' choice. Setting it again here would overwrite that choice, and SelectedIndexChanged, which
-    ''' runs after Load, would then save the stored value instead of the new one.
+    ''' The role check runs on every request, postbacks included; the rest is limited to the first
+    ''' request. On a postback the radio list keeps the posted choice. Setting it again here would
+    ''' overwrite that choice, and SelectedIndexChanged, which runs after Load, would then save the
+    ''' stored value instead of the new one.
     ''' </summary>
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
-        If Not Page.IsPostBack Then
+        ' AbsolutePath excludes the query string, so only the page path is passed.
+        If Not Page.IsPostBack Then Common.QuerySessionStatus(Page.Request.Url.AbsolutePath)
 
-            ' AbsolutePath excludes the query string, so only the page path is passed.
-            Common.QuerySessionStatus(Page.Request.Url.AbsolutePath)
+        If Session("Role_SystemSettings") = False And HttpContext.Current.Session("UserID") <> "Passwordstate\EmergencyAccess" Then Response.Redirect("/error/nonsecurityadmin.aspx", True)
+
+        If Not Page.IsPostBack Then
 
             ' The leading newline keeps the injected styling on its own line inside the head
             ' markup.
             litHead.Text = Environment.NewLine + Common.ReturnCSSStyling()
-
-            If Session("Role_SystemSettings") = False And HttpContext.Current.Session("UserID") <> "Passwordstate\EmergencyAccess" Then Response.Redirect("/error/nonsecurityadmin.aspx", True)
 
             ' A non-empty session value must equal one of the list's item values, or this
             ' assignment throws when the items are declared in markup.

@@ -267,6 +267,9 @@ Partial Class passwords_hosts_default
 
     Protected Sub RadMenu1_ItemClick(sender As Object, e As RadMenuEventArgs)
 
+        ' The items that RadGrid1_ItemDataBound disables for this user or node do nothing when posted.
+        If Session("PassiveNode") = True Or (Session("UserHasHostPermissions") = False And e.Item.Text <> "Send Heartbeat Request for Host") Then Exit Sub
+
         Dim _data As String = e.Item.Value.ToString
 
         Dim arrData() As String = _data.Split("¿"c)

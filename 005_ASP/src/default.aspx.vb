@@ -104,8 +104,9 @@ Partial Class preferences_default
             Else
                 ' A TextBox in Password mode does not render its Text. The key is therefore
                 ' written to the "value" attribute so the masked field still posts it back on
-                ' save.
+                ' save, and to Text for the QR code below.
                 OTPSecretKey.Attributes.Add("value", Session("OTPSecretKey").ToString)
+                OTPSecretKey.Text = Session("OTPSecretKey").ToString
                 OTPSecretKey.TextMode = TextBoxMode.Password
 
                 Dim appName As String = "Passwordstate-" & Session("UserID")

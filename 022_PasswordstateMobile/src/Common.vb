@@ -398,7 +398,8 @@ Public Class Common
 
         Dim ipAddress As String = System.Web.HttpContext.Current.Request.ServerVariables("HTTP_X_FORWARDED_FOR")
 
-        If String.IsNullOrEmpty(ipAddress) Then
+        ' The forwarded-for header is taken only from a proxy on this machine; another caller's own address is used.
+        If String.IsNullOrEmpty(ipAddress) OrElse Not System.Web.HttpContext.Current.Request.IsLocal Then
             Return System.Web.HttpContext.Current.Request.UserHostAddress
         Else
             Return ipAddress.Split(","c)(0)

@@ -322,7 +322,8 @@ Partial Public Class Common
 
     Public Shared Function GetIPAddress() As String
         Dim sSourceAddress As String = HttpContext.Current.Request.ServerVariables("HTTP_X_FORWARDED_FOR")
-        If System.String.IsNullOrEmpty(sSourceAddress) Then
+        ' The forwarded-for header is taken only from a proxy on this machine; another caller's own address is used.
+        If System.String.IsNullOrEmpty(sSourceAddress) OrElse Not HttpContext.Current.Request.IsLocal Then
             Return HttpContext.Current.Request.UserHostAddress
         Else
             Return sSourceAddress.Split(","c)(0)

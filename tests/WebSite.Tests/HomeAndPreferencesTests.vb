@@ -65,7 +65,9 @@ Public Class PreferencesTests
         Assert.NotEqual("", secret)
         browser.PostBack(Url, "SaveButton", "RadioButtonList1", "True", "AuthenticationOption", "-1", "OTPType", type, "TOTPTimeStep", "30", "OTPSecretKey", secret, "ScramblePadPin", "")
         Assert.Equal(type, CStr(Database.Scalar("SELECT otptype FROM useraccounts WHERE userid = 'SECURITY\admin'")))
-        Assert.Contains($"value=""{secret}""", New Browser().Get(Url))
+        Dim reopened As New Browser()
+        Assert.Contains($"value=""{secret}""", reopened.Get(Url))
+        Assert.Contains("?secret=" & secret, reopened.PostBack(Url, "ShowOTPSecretButton"))
     End Sub
 
     <Theory>
@@ -111,11 +113,17 @@ Public Class MenuAccessTests
 
     <Fact>
     Public Sub OthersThanSecurityAdministratorsAreSentAway()
+        Dim form As String = New Browser().Get(Url)
+        Database.Scalar("UPDATE systemsettings SET disablemenuswithnoaccess = false")
         Database.Scalar("UPDATE securityadmins SET role_systemsettings = false WHERE userid = 'SECURITY\admin'")
         Try
             Dim browser As New Browser()
             browser.Get(Url)
             Assert.Equal("/error/nonsecurityadmin.aspx", browser.Location)
+            browser.Page = form
+            browser.PostBack(Url, "DisableMenusWithNoAccess_0", "DisableMenusWithNoAccess", "True")
+            Assert.Equal("/error/nonsecurityadmin.aspx", browser.Location)
+            Assert.Equal(False, Database.Scalar("SELECT disablemenuswithnoaccess FROM systemsettings"))
         Finally
             Database.Scalar("UPDATE securityadmins SET role_systemsettings = true WHERE userid = 'SECURITY\admin'")
         End Try

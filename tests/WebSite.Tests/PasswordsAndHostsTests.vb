@@ -65,6 +65,20 @@ Public Class PasswordsAndHostsTests
         Assert.Contains("associated with one or more Password records", browser.PostBack("/passwords/hosts/default.aspx", "RadGrid1$ctl00$ctl00$RadMenu1", "__EVENTARGUMENT", "2"))
         Assert.Equal(1L, Database.Scalar("SELECT COUNT(*) FROM hosts WHERE hostid = " & id))
         Database.Scalar("DELETE FROM passwords WHERE hostid = " & id)
+        Dim form As String = browser.Page
+
+        ' Without the Host Permissions feature, a posted delete (from a page loaded with it) does nothing.
+        Database.Scalar("INSERT INTO featurepermissions (feature, userid) VALUES ('Host Permissions', 'SECURITY\someone-else')")
+        Try
+            Dim without As New Browser()
+            without.Get("/passwords/hosts/default.aspx")
+            without.Page = form
+            without.PostBack("/passwords/hosts/default.aspx", "RadGrid1$ctl00$ctl00$RadMenu1", "__EVENTARGUMENT", "2")
+            Assert.Equal(1L, Database.Scalar("SELECT COUNT(*) FROM hosts WHERE hostid = " & id))
+        Finally
+            Database.Scalar("DELETE FROM featurepermissions WHERE feature = 'Host Permissions'")
+        End Try
+
         browser.PostBack("/passwords/hosts/default.aspx", "RadGrid1$ctl00$ctl00$RadMenu1", "__EVENTARGUMENT", "2")
         Assert.Equal(0L, Database.Scalar("SELECT COUNT(*) FROM hosts WHERE hostid = " & id))
     End Sub

@@ -47,7 +47,7 @@ Public Class AccountController
 
             Return View("WebServerNotRegistered")
 
-        ElseIf Session("LoginFailureCount") = SystemSettings.MobileBrutForceAttempts Then
+        ElseIf Session("LoginFailureCount") >= SystemSettings.MobileBrutForceAttempts Then
 
             Return View("BruteForceLockout")
 
@@ -129,6 +129,12 @@ Public Class AccountController
             Return Json(objJsonResponse2)
         End If
 
+        If Session("LoginFailureCount") >= SystemSettings.MobileBrutForceAttempts Then
+            objJsonResponse.Success = False
+            objJsonResponse.Message = "Brute Force Lockout."
+            Return Json(objJsonResponse)
+        End If
+
         Dim SQLQuery As String = ""
         Dim IPAddress As String = ""
         Dim UserLoggedIn As Boolean = False
@@ -138,7 +144,7 @@ Public Class AccountController
             Session("LoginFailureCount") += 1
             objJsonResponse.Success = False
             objJsonResponse.Message = "UserID cannot be blank."
-            If Session("LoginFailureCount") = SystemSettings.MobileBrutForceAttempts Then
+            If Session("LoginFailureCount") >= SystemSettings.MobileBrutForceAttempts Then
                 objJsonResponse.Success = False
                 objJsonResponse.Message = "Brute Force Lockout."
                 Return Json(objJsonResponse)
@@ -151,7 +157,7 @@ Public Class AccountController
             Session("LoginFailureCount") += 1
             objJsonResponse.Success = False
             objJsonResponse.Message = "Pin Number cannot be blank."
-            If Session("LoginFailureCount") = SystemSettings.MobileBrutForceAttempts Then
+            If Session("LoginFailureCount") >= SystemSettings.MobileBrutForceAttempts Then
                 objJsonResponse.Success = False
                 objJsonResponse.Message = "Brute Force Lockout."
                 Return Json(objJsonResponse)
@@ -322,7 +328,7 @@ Public Class AccountController
             End If
 
 
-            If Session("LoginFailureCount") = SystemSettings.MobileBrutForceAttempts Then
+            If Session("LoginFailureCount") >= SystemSettings.MobileBrutForceAttempts Then
                 objJsonResponse.Success = False
                 objJsonResponse.Message = "Brute Force Lockout."
                 Return Json(objJsonResponse)
@@ -351,6 +357,12 @@ Public Class AccountController
             Return Json(objJsonResponse2)
         End If
 
+        If Session("LoginFailureCount") >= SystemSettings.MobileBrutForceAttempts Then
+            objJsonResponse.Success = False
+            objJsonResponse.Message = "Brute Force Lockout."
+            Return Json(objJsonResponse)
+        End If
+
         Dim SQLQuery As String = ""
         Dim IPAddress As String = ""
         Dim UserLoggedIn As Boolean = False
@@ -360,7 +372,7 @@ Public Class AccountController
             Session("LoginFailureCount") += 1
             objJsonResponse.Success = False
             objJsonResponse.Message = "UserID cannot be blank."
-            If Session("LoginFailureCount") = SystemSettings.MobileBrutForceAttempts Then
+            If Session("LoginFailureCount") >= SystemSettings.MobileBrutForceAttempts Then
                 objJsonResponse.Success = False
                 objJsonResponse.Message = "Brute Force Lockout."
                 Return Json(objJsonResponse)
@@ -373,7 +385,7 @@ Public Class AccountController
             Session("LoginFailureCount") += 1
             objJsonResponse.Success = False
             objJsonResponse.Message = "Password cannot be blank."
-            If Session("LoginFailureCount") = SystemSettings.MobileBrutForceAttempts Then
+            If Session("LoginFailureCount") >= SystemSettings.MobileBrutForceAttempts Then
                 objJsonResponse.Success = False
                 objJsonResponse.Message = "Brute Force Lockout."
                 Return Json(objJsonResponse)
@@ -564,7 +576,7 @@ Public Class AccountController
             End If
 
 
-            If Session("LoginFailureCount") = SystemSettings.MobileBrutForceAttempts Then
+            If Session("LoginFailureCount") >= SystemSettings.MobileBrutForceAttempts Then
                 objJsonResponse.Success = False
                 objJsonResponse.Message = "Brute Force Lockout."
                 Return Json(objJsonResponse)
@@ -644,7 +656,7 @@ Public Class AccountController
             Session("LoginFailureCount") += 1
             objJsonResponse.Success = False
             objJsonResponse.Message = "UserID cannot be blank."
-            If Session("LoginFailureCount") = SystemSettings.MobileBrutForceAttempts Then
+            If Session("LoginFailureCount") >= SystemSettings.MobileBrutForceAttempts Then
                 objJsonResponse.Success = False
                 objJsonResponse.Message = "Brute Force Lockout."
                 Return Json(objJsonResponse)
@@ -801,7 +813,7 @@ Public Class AccountController
         End If
 
 
-        If Session("LoginFailureCount") = SystemSettings.MobileBrutForceAttempts Then
+        If Session("LoginFailureCount") >= SystemSettings.MobileBrutForceAttempts Then
             objJsonResponse.Success = False
             objJsonResponse.Message = "Brute Force Lockout."
             Return Json(objJsonResponse)
@@ -821,6 +833,7 @@ Public Class AccountController
             ResetPassword = RandomPassword.Generate(True, False, SystemSettings.TempPinCodeLength, SystemSettings.TempPinCodeLength, False, False, True, False, False, False, "", False, "", 0, 0, "P", "D")
             Session("TemporaryPinCode") = ResetPassword
             Session("TemporaryPinCodeUserID") = Session("UserID")
+            Session("TemporaryPinCodeTime") = Now
 
             Dim SmtpMail As New SmtpClient
             SmtpMail.Timeout = 300000
@@ -884,6 +897,12 @@ Public Class AccountController
             Return Json(objJsonResponse2)
         End If
 
+        If Session("LoginFailureCount") >= SystemSettings.MobileBrutForceAttempts Then
+            objJsonResponse.Success = False
+            objJsonResponse.Message = "Brute Force Lockout."
+            Return Json(objJsonResponse)
+        End If
+
         Dim IPAddress As String = ""
 
         If UserID = "" Then
@@ -891,7 +910,7 @@ Public Class AccountController
             Session("LoginFailureCount") += 1
             objJsonResponse.Success = False
             objJsonResponse.Message = "UserID cannot be blank."
-            If Session("LoginFailureCount") = SystemSettings.MobileBrutForceAttempts Then
+            If Session("LoginFailureCount") >= SystemSettings.MobileBrutForceAttempts Then
                 objJsonResponse.Success = False
                 objJsonResponse.Message = "Brute Force Lockout."
                 Return Json(objJsonResponse)
@@ -904,7 +923,7 @@ Public Class AccountController
             Session("LoginFailureCount") += 1
             objJsonResponse.Success = False
             objJsonResponse.Message = "Pin Code cannot be blank."
-            If Session("LoginFailureCount") = SystemSettings.MobileBrutForceAttempts Then
+            If Session("LoginFailureCount") >= SystemSettings.MobileBrutForceAttempts Then
                 objJsonResponse.Success = False
                 objJsonResponse.Message = "Brute Force Lockout."
                 Return Json(objJsonResponse)
@@ -916,7 +935,7 @@ Public Class AccountController
 
             IPAddress = Common.GetIPAddress
 
-            If Session("TemporaryPinCode").ToString = PinNumber AndAlso Session("TemporaryPinCodeUserID") IsNot Nothing AndAlso Session("TemporaryPinCodeUserID").ToString <> "" Then
+            If Session("TemporaryPinCode").ToString = PinNumber AndAlso Session("TemporaryPinCodeUserID") IsNot Nothing AndAlso Session("TemporaryPinCodeUserID").ToString <> "" AndAlso Now < CDate(Session("TemporaryPinCodeTime")).AddMinutes(SystemSettings.TempPinCodeExpires) Then
 
                 Dim PinCodeUserID As String = Session("TemporaryPinCodeUserID").ToString
                 Session("UserID") = PinCodeUserID
@@ -940,7 +959,7 @@ Public Class AccountController
 
         End If
 
-        If Session("LoginFailureCount") = SystemSettings.MobileBrutForceAttempts Then
+        If Session("LoginFailureCount") >= SystemSettings.MobileBrutForceAttempts Then
             objJsonResponse.Success = False
             objJsonResponse.Message = "Brute Force Lockout."
             Return Json(objJsonResponse)
@@ -979,6 +998,12 @@ Public Class AccountController
             Return Json(objJsonResponse2)
         End If
 
+        If Session("LoginFailureCount") >= SystemSettings.MobileBrutForceAttempts Then
+            objJsonResponse.Success = False
+            objJsonResponse.Message = "Brute Force Lockout."
+            Return Json(objJsonResponse)
+        End If
+
         Dim SQLQuery As String = ""
         Dim IPAddress As String = ""
 
@@ -993,7 +1018,7 @@ Public Class AccountController
             Session("LoginFailureCount") += 1
             objJsonResponse.Success = False
             objJsonResponse.Message = "Username cannot be blank."
-            If Session("LoginFailureCount") = SystemSettings.MobileBrutForceAttempts Then
+            If Session("LoginFailureCount") >= SystemSettings.MobileBrutForceAttempts Then
                 objJsonResponse.Success = False
                 objJsonResponse.Message = "Brute Force Lockout."
                 Return Json(objJsonResponse)
@@ -1006,7 +1031,7 @@ Public Class AccountController
             Session("LoginFailureCount") += 1
             objJsonResponse.Success = False
             objJsonResponse.Message = "Passcode cannot be blank."
-            If Session("LoginFailureCount") = SystemSettings.MobileBrutForceAttempts Then
+            If Session("LoginFailureCount") >= SystemSettings.MobileBrutForceAttempts Then
                 objJsonResponse.Success = False
                 objJsonResponse.Message = "Brute Force Lockout."
                 Return Json(objJsonResponse)
@@ -1104,7 +1129,7 @@ Public Class AccountController
                 dbHelperDataReader.Dispose()
             End Using
 
-            If Session("LoginFailureCount") = SystemSettings.MobileBrutForceAttempts Then
+            If Session("LoginFailureCount") >= SystemSettings.MobileBrutForceAttempts Then
                 objJsonResponse.Success = False
                 objJsonResponse.Message = "Brute Force Lockout."
                 Return Json(objJsonResponse)
@@ -1136,6 +1161,12 @@ Public Class AccountController
             Return Json(objJsonResponse2)
         End If
 
+        If Session("LoginFailureCount") >= SystemSettings.MobileBrutForceAttempts Then
+            objJsonResponse.Success = False
+            objJsonResponse.Message = "Brute Force Lockout."
+            Return Json(objJsonResponse)
+        End If
+
         Dim SQLQuery As String = ""
         Dim IPAddress As String = ""
 
@@ -1144,7 +1175,7 @@ Public Class AccountController
             Session("LoginFailureCount") += 1
             objJsonResponse.Success = False
             objJsonResponse.Message = "Username cannot be blank."
-            If Session("LoginFailureCount") = SystemSettings.MobileBrutForceAttempts Then
+            If Session("LoginFailureCount") >= SystemSettings.MobileBrutForceAttempts Then
                 objJsonResponse.Success = False
                 objJsonResponse.Message = "Brute Force Lockout."
                 Return Json(objJsonResponse)
@@ -1157,7 +1188,7 @@ Public Class AccountController
             Session("LoginFailureCount") += 1
             objJsonResponse.Success = False
             objJsonResponse.Message = "Passcode cannot be blank."
-            If Session("LoginFailureCount") = SystemSettings.MobileBrutForceAttempts Then
+            If Session("LoginFailureCount") >= SystemSettings.MobileBrutForceAttempts Then
                 objJsonResponse.Success = False
                 objJsonResponse.Message = "Brute Force Lockout."
                 Return Json(objJsonResponse)
@@ -1231,6 +1262,7 @@ Public Class AccountController
                                     Session("FirstName") = "Unknown"
                                     Session("Surname") = "Unknown"
                                     objJsonResponse.Message = "Failure - Check UserName and Passcode."
+                                    Session("LoginFailureCount") += 1
 
                                 Case 1 ' STANDARD PASSCODE SUCCEEDED
 
@@ -1299,7 +1331,7 @@ Public Class AccountController
                 dbHelperDataReader.Dispose()
             End Using
 
-            If Session("LoginFailureCount") = SystemSettings.MobileBrutForceAttempts Then
+            If Session("LoginFailureCount") >= SystemSettings.MobileBrutForceAttempts Then
                 objJsonResponse.Success = False
                 objJsonResponse.Message = "Brute Force Lockout."
                 Return Json(objJsonResponse)
@@ -1331,6 +1363,12 @@ Public Class AccountController
             Return Json(objJsonResponse2)
         End If
 
+        If Session("LoginFailureCount") >= SystemSettings.MobileBrutForceAttempts Then
+            objJsonResponse.Success = False
+            objJsonResponse.Message = "Brute Force Lockout."
+            Return Json(objJsonResponse)
+        End If
+
         Dim SQLQuery As String = ""
         Dim IPAddress As String = ""
 
@@ -1339,7 +1377,7 @@ Public Class AccountController
             Session("LoginFailureCount") += 1
             objJsonResponse.Success = False
             objJsonResponse.Message = "Username cannot be blank."
-            If Session("LoginFailureCount") = SystemSettings.MobileBrutForceAttempts Then
+            If Session("LoginFailureCount") >= SystemSettings.MobileBrutForceAttempts Then
                 objJsonResponse.Success = False
                 objJsonResponse.Message = "Brute Force Lockout."
                 Return Json(objJsonResponse)
@@ -1352,7 +1390,7 @@ Public Class AccountController
             Session("LoginFailureCount") += 1
             objJsonResponse.Success = False
             objJsonResponse.Message = "Passcode cannot be blank."
-            If Session("LoginFailureCount") = SystemSettings.MobileBrutForceAttempts Then
+            If Session("LoginFailureCount") >= SystemSettings.MobileBrutForceAttempts Then
                 objJsonResponse.Success = False
                 objJsonResponse.Message = "Brute Force Lockout."
                 Return Json(objJsonResponse)
@@ -1533,7 +1571,7 @@ Public Class AccountController
                 dbHelperDataReader.Dispose()
             End Using
 
-            If Session("LoginFailureCount") = SystemSettings.MobileBrutForceAttempts Then
+            If Session("LoginFailureCount") >= SystemSettings.MobileBrutForceAttempts Then
                 objJsonResponse.Success = False
                 objJsonResponse.Message = "Brute Force Lockout."
                 Return Json(objJsonResponse)
@@ -1651,7 +1689,7 @@ Public Class AccountController
             Session("LoginFailureCount") += 1
             objJsonResponse.Success = False
             objJsonResponse.Message = "Username cannot be blank."
-            If Session("LoginFailureCount") = SystemSettings.MobileBrutForceAttempts Then
+            If Session("LoginFailureCount") >= SystemSettings.MobileBrutForceAttempts Then
                 objJsonResponse.Success = False
                 objJsonResponse.Message = "Brute Force Lockout."
                 Return Json(objJsonResponse)
@@ -1782,7 +1820,7 @@ Public Class AccountController
             End Using
         End If
 
-        If Session("LoginFailureCount") = SystemSettings.MobileBrutForceAttempts Then
+        If Session("LoginFailureCount") >= SystemSettings.MobileBrutForceAttempts Then
             objJsonResponse.Success = False
             objJsonResponse.Message = "Brute Force Lockout."
             Return Json(objJsonResponse)
@@ -1830,6 +1868,12 @@ Public Class AccountController
         objJsonResponse.Success = False
         objJsonResponse.Message = "Dou Authentication Failed."
         objJsonResponse.ReturnFlag = ""
+
+        If Session("LoginFailureCount") >= SystemSettings.MobileBrutForceAttempts Then
+            objJsonResponse.Success = False
+            objJsonResponse.Message = "Brute Force Lockout."
+            Return Json(objJsonResponse)
+        End If
 
         Dim SQLQuery As String = ""
         Dim IPAddress As String = ""
@@ -1906,7 +1950,7 @@ Public Class AccountController
 
         End If
 
-        If Session("LoginFailureCount") = SystemSettings.MobileBrutForceAttempts Then
+        If Session("LoginFailureCount") >= SystemSettings.MobileBrutForceAttempts Then
             objJsonResponse.Success = False
             objJsonResponse.Message = "Brute Force Lockout."
             Return Json(objJsonResponse)
@@ -1936,6 +1980,12 @@ Public Class AccountController
             Return Json(objJsonResponse2)
         End If
 
+        If Session("LoginFailureCount") >= SystemSettings.MobileBrutForceAttempts Then
+            objJsonResponse.Success = False
+            objJsonResponse.Message = "Brute Force Lockout."
+            Return Json(objJsonResponse)
+        End If
+
         Dim SQLQuery As String = ""
         Dim IPAddress As String = ""
 
@@ -1944,7 +1994,7 @@ Public Class AccountController
             Session("LoginFailureCount") += 1
             objJsonResponse.Success = False
             objJsonResponse.Message = "UserID cannot be blank."
-            If Session("LoginFailureCount") = SystemSettings.MobileBrutForceAttempts Then
+            If Session("LoginFailureCount") >= SystemSettings.MobileBrutForceAttempts Then
                 objJsonResponse.Success = False
                 objJsonResponse.Message = "Brute Force Lockout."
                 Return Json(objJsonResponse)
@@ -1957,7 +2007,7 @@ Public Class AccountController
             Session("LoginFailureCount") += 1
             objJsonResponse.Success = False
             objJsonResponse.Message = "Code cannot be blank."
-            If Session("LoginFailureCount") = SystemSettings.MobileBrutForceAttempts Then
+            If Session("LoginFailureCount") >= SystemSettings.MobileBrutForceAttempts Then
                 objJsonResponse.Success = False
                 objJsonResponse.Message = "Brute Force Lockout."
                 Return Json(objJsonResponse)
@@ -2045,7 +2095,7 @@ Public Class AccountController
 
             End If
 
-            If Session("LoginFailureCount") = SystemSettings.MobileBrutForceAttempts Then
+            If Session("LoginFailureCount") >= SystemSettings.MobileBrutForceAttempts Then
                 objJsonResponse.Success = False
                 objJsonResponse.Message = "Brute Force Lockout."
                 Return Json(objJsonResponse)
@@ -2101,6 +2151,12 @@ Public Class AccountController
             Return Json(objJsonResponse2)
         End If
 
+        If Session("LoginFailureCount") >= SystemSettings.MobileBrutForceAttempts Then
+            objJsonResponse.Success = False
+            objJsonResponse.Message = "Brute Force Lockout."
+            Return Json(objJsonResponse)
+        End If
+
         Dim SQLQuery As String = ""
         Dim IPAddress As String = ""
 
@@ -2109,7 +2165,7 @@ Public Class AccountController
             Session("LoginFailureCount") += 1
             objJsonResponse.Success = False
             objJsonResponse.Message = "UserID cannot be blank."
-            If Session("LoginFailureCount") = SystemSettings.MobileBrutForceAttempts Then
+            If Session("LoginFailureCount") >= SystemSettings.MobileBrutForceAttempts Then
                 objJsonResponse.Success = False
                 objJsonResponse.Message = "Brute Force Lockout."
                 Return Json(objJsonResponse)
@@ -2122,7 +2178,7 @@ Public Class AccountController
             Session("LoginFailureCount") += 1
             objJsonResponse.Success = False
             objJsonResponse.Message = "Password cannot be blank."
-            If Session("LoginFailureCount") = SystemSettings.MobileBrutForceAttempts Then
+            If Session("LoginFailureCount") >= SystemSettings.MobileBrutForceAttempts Then
                 objJsonResponse.Success = False
                 objJsonResponse.Message = "Brute Force Lockout."
                 Return Json(objJsonResponse)
@@ -2223,7 +2279,7 @@ Public Class AccountController
 
             End If
 
-            If Session("LoginFailureCount") = SystemSettings.MobileBrutForceAttempts Then
+            If Session("LoginFailureCount") >= SystemSettings.MobileBrutForceAttempts Then
                 objJsonResponse.Success = False
                 objJsonResponse.Message = "Brute Force Lockout."
                 Return Json(objJsonResponse)
@@ -2348,7 +2404,7 @@ Public Class AccountController
                 If OneTimePassword = password Then
                     Result = True
                     passwordFound = True
-                    UpdateUsersHOTPCounter(Session("UserID"), CurrentCounter.ToString)
+                    UpdateUsersHOTPCounter(Session("UserID"), (CurrentCounter + 1).ToString)
                     Exit For
                 End If
             End If
@@ -2396,6 +2452,12 @@ Public Class AccountController
             Return Json(objJsonResponse2)
         End If
 
+        If Session("LoginFailureCount") >= SystemSettings.MobileBrutForceAttempts Then
+            objJsonResponse.Success = False
+            objJsonResponse.Message = "Brute Force Lockout."
+            Return Json(objJsonResponse)
+        End If
+
         Dim SQLQuery As String = ""
         Dim IPAddress As String = ""
 
@@ -2405,7 +2467,7 @@ Public Class AccountController
             Session("LoginFailureCount") += 1
             objJsonResponse.Success = False
             objJsonResponse.Message = "Username cannot be blank."
-            If Session("LoginFailureCount") = SystemSettings.MobileBrutForceAttempts Then
+            If Session("LoginFailureCount") >= SystemSettings.MobileBrutForceAttempts Then
                 objJsonResponse.Success = False
                 objJsonResponse.Message = "Brute Force Lockout."
                 Return Json(objJsonResponse)
@@ -2418,7 +2480,7 @@ Public Class AccountController
             Session("LoginFailureCount") += 1
             objJsonResponse.Success = False
             objJsonResponse.Message = "Password cannot be blank."
-            If Session("LoginFailureCount") = SystemSettings.MobileBrutForceAttempts Then
+            If Session("LoginFailureCount") >= SystemSettings.MobileBrutForceAttempts Then
                 objJsonResponse.Success = False
                 objJsonResponse.Message = "Brute Force Lockout."
                 Return Json(objJsonResponse)
@@ -2493,7 +2555,7 @@ Public Class AccountController
 
             End If
 
-            If Session("LoginFailureCount") = SystemSettings.MobileBrutForceAttempts Then
+            If Session("LoginFailureCount") >= SystemSettings.MobileBrutForceAttempts Then
                 objJsonResponse.Success = False
                 objJsonResponse.Message = "Brute Force Lockout."
                 Return Json(objJsonResponse)

@@ -423,6 +423,9 @@ Public Class Common
 
     Public Shared Sub SendFailedLoginAttemptAlert(strUserID As String, LoginType As String)
 
+        ' Since we cannot reliably use "Session.IsNewSession" to determine if this was the first login failure, we created a quasi backup variable to use instead, incase of a page refresh (F5) on the home page
+        HttpContext.Current.Session("LoginFailureCount") += 1
+
         If EmailTemplates.FailedLoginAttempt = True And SystemSettings.FailedLoginAttemptsAlert = True Then
 
 
@@ -439,9 +442,7 @@ Public Class Common
 
             Dim dt As New DataTable
 
-            ' Since we cannot reliably use "Session.IsNewSession" to determine if this was the first login failure, we created a quasi backup variable to use instead, incase of a page refresh (F5) on the home page
             strIPAddress = GetIPAddress()
-            HttpContext.Current.Session("LoginFailureCount") += 1
 
             If SystemSettings.FailedLoginThresholdCount <> "0" Then
                 Dim timeNow = DateTime.Now

@@ -121,10 +121,15 @@ Public Class MobileTests
             reset.LingerState = New Sockets.LingerOption(True, 0)
         End Using
         Assert.DoesNotContain(Success, New Phone().Login("/Account/LoginTempPinCode", "UserID", User, "PinNumber", "WRONG"))
+        Dim lastPin = Function() Directory.GetFiles(Site.MailDir).Order().Select(Function(f) Regex.Match(File.ReadAllText(f), "Temporary Pin Code: <strong>(\w+)<").Groups(1).Value).Last(Function(p) p <> "")
         Dim phone As New Phone()
         Assert.Contains(Success, phone.Login("/Account/InitiateEmailPinCode", "UserID", User))
-        Dim pin = Directory.GetFiles(Site.MailDir).Order().Select(Function(f) Regex.Match(File.ReadAllText(f), "Temporary Pin Code: <strong>(\w+)<").Groups(1).Value).Last(Function(p) p <> "")
-        Assert.Contains(Success, phone.Post("/Account/LoginTempPinCode", "UserID", User, "PinNumber", pin))
+        Assert.Contains(Success, phone.Post("/Account/LoginTempPinCode", "UserID", User, "PinNumber", lastPin()))
+        ' A PIN past its expiry (here 0 minutes) is refused.
+        Database.Execute("update systemsettings set temppincodeexpires = 0")
+        phone = New Phone()
+        Assert.Contains(Success, phone.Login("/Account/InitiateEmailPinCode", "UserID", User))
+        Assert.DoesNotContain(Success, phone.Post("/Account/LoginTempPinCode", "UserID", User, "PinNumber", lastPin()))
     End Sub
 
     <Fact>
@@ -139,6 +144,14 @@ Public Class MobileTests
         Database.Settings(7)
         Assert.DoesNotContain(Success, New Phone().Login("/Account/LoginOtp", "UserID", User, "OneTimePassword", Totp(Encoding.ASCII.GetBytes("not the user's key"))))
         Assert.Contains(Success, New Phone().Login("/Account/LoginOtp", "UserID", User, "OneTimePassword", Totp(Convert.FromHexString("3132333435363738393031323334353637383930"))))
+        ' HOTP: the key's first code (RFC 4226's 755224) logs in once only.
+        Database.Execute("update useraccounts set otptype = '1', hotpotpdigits = 6, hotpusercounter = 0 where userid = $1", User)
+        Try
+            Assert.Contains(Success, New Phone().Login("/Account/LoginOtp", "UserID", User, "OneTimePassword", "755224"))
+            Assert.DoesNotContain(Success, New Phone().Login("/Account/LoginOtp", "UserID", User, "OneTimePassword", "755224"))
+        Finally
+            Database.Execute("update useraccounts set otptype = '0' where userid = $1", User)
+        End Try
     End Sub
 
     <Fact>
@@ -203,11 +216,19 @@ Public Class MobileTests
 
     <Fact>
     Public Sub WrongPinsLockTheSessionOut()
-        Dim phone As New Phone()
-        Assert.Contains("Incorrect Login Details", phone.Login("/Account/Login", "UserID", User, "PinNumber", "0000"))
-        phone.Post("/Account/Login", "UserID", User, "PinNumber", "0000")
-        Assert.Contains("Brute Force Lockout.", phone.Post("/Account/Login", "UserID", User, "PinNumber", "0000"))
-        Assert.Contains("locked", phone.Get("/Account/Login"))
+        For Each alerts In {False, True} ' with the failed-login alert off and on
+            Database.Execute("update systemsettings set failedloginattemptsalert = $1", alerts)
+            Dim phone As New Phone()
+            Assert.Contains("Incorrect Login Details", phone.Login("/Account/Login", "UserID", User, "PinNumber", "0000"))
+            phone.Post("/Account/Login", "UserID", User, "PinNumber", "0000")
+            Assert.Contains("Brute Force Lockout.", phone.Post("/Account/Login", "UserID", User, "PinNumber", "0000"))
+            ' A further wrong PIN, then the right one: still locked out, and not logged in.
+            phone.Post("/Account/Login", "UserID", User, "PinNumber", "0000")
+            Assert.Contains("Brute Force Lockout.", phone.Post("/Account/Login", "UserID", User, "PinNumber", "1234"))
+            phone.Get("/")
+            Assert.Contains("/Account/Login", phone.Location)
+            Assert.Contains("locked", phone.Get("/Account/Login"))
+        Next
     End Sub
 
 End Class

@@ -423,7 +423,7 @@ Public Class Common
 
     Public Shared Sub SendFailedLoginAttemptAlert(strUserID As String, LoginType As String)
 
-        ' Since we cannot reliably use "Session.IsNewSession" to determine if this was the first login failure, we created a quasi backup variable to use instead, incase of a page refresh (F5) on the home page
+        ' Every failed login counts toward the brute force lockout, whether or not alerts are sent.
         HttpContext.Current.Session("LoginFailureCount") += 1
 
         If EmailTemplates.FailedLoginAttempt = True And SystemSettings.FailedLoginAttemptsAlert = True Then
@@ -442,13 +442,16 @@ Public Class Common
 
             Dim dt As New DataTable
 
+            ' Since we cannot reliably use "Session.IsNewSession" to determine if this was the first login failure, we created a quasi backup variable to use instead, incase of a page refresh (F5) on the home page
+            ' The alert window keeps a count of its own, so resetting it leaves the lockout count as it is.
             strIPAddress = GetIPAddress()
+            HttpContext.Current.Session("FailedLoginAlertCount") += 1
 
             If SystemSettings.FailedLoginThresholdCount <> "0" Then
                 Dim timeNow = DateTime.Now
                 Dim firstLoginFailureTime As DateTime
 
-                If HttpContext.Current.Session("LoginFailureCount") = 1 Then
+                If HttpContext.Current.Session("FailedLoginAlertCount") = 1 Then
                     HttpContext.Current.Session("FirstLoginFailureTime") = Now
                     blnDoSendFailedLoginAttemptAlert = False
                 Else
@@ -457,17 +460,17 @@ Public Class Common
                     ' Check to see if the current time is still within the "Failed Login Threshold Time"
                     If timeNow < firstLoginFailureTime.AddMinutes(SystemSettings.FailedLoginThresholdTime) Then
                         ' If it is, we now need to check the count of failed attempts against the setting in "Failed Login Threshold Count"
-                        If HttpContext.Current.Session("LoginFailureCount") > SystemSettings.FailedLoginThresholdCount Then
+                        If HttpContext.Current.Session("FailedLoginAlertCount") > SystemSettings.FailedLoginThresholdCount Then
                             blnDoSendFailedLoginAttemptAlert = True
                             ' reset failed login counters if we are sending an alert
-                            HttpContext.Current.Session("LoginFailureCount") = 0
+                            HttpContext.Current.Session("FailedLoginAlertCount") = 0
                             HttpContext.Current.Session("FirstLoginFailure") = ""
                         Else
                             blnDoSendFailedLoginAttemptAlert = False
                         End If
                     Else
                         ' threshold window has expired, so start a new window from this failure
-                        HttpContext.Current.Session("LoginFailureCount") = 1
+                        HttpContext.Current.Session("FailedLoginAlertCount") = 1
                         HttpContext.Current.Session("FirstLoginFailureTime") = timeNow
                         blnDoSendFailedLoginAttemptAlert = False
                     End If

@@ -216,8 +216,8 @@ Public Class MobileTests
 
     <Fact>
     Public Sub WrongPinsLockTheSessionOut()
-        For Each alerts In {False, True} ' with the failed-login alert off and on
-            Database.Execute("update systemsettings set failedloginattemptsalert = $1", alerts)
+        For Each alerts In {False, True} ' with the failed-login alert off, and on with an alert from the second failure
+            Database.Execute("update systemsettings set failedloginattemptsalert = $1, failedloginthresholdcount = 1", alerts)
             Dim phone As New Phone()
             Assert.Contains("Incorrect Login Details", phone.Login("/Account/Login", "UserID", User, "PinNumber", "0000"))
             phone.Post("/Account/Login", "UserID", User, "PinNumber", "0000")

@@ -104,10 +104,10 @@ Public Module Database
         End Using
     End Function
 
-    ''' <summary>Forms-based sign-in with the login option under test (0, the built-in PIN, by default), the gates open, the failed-login alert on and temporary PINs lasting 10 minutes.</summary>
+    ''' <summary>Forms-based sign-in with the login option under test (0, the built-in PIN, by default), the gates open, the failed-login alert on after 3 failures and temporary PINs lasting 10 minutes.</summary>
     Public Sub Settings(Optional opt As Integer = 0)
         Execute("update systemsettings set mobilebuildno = '7772', mobileaccessenabled = true, forcessl = false, mobilebrutforceattempts = 3, formsbasedauthentication = true, " &
-                "maintenancemodeuserid = null, failedloginattemptsalert = true, temppincodeexpires = 10, mobileauthenticationoption = " & opt)
+                "maintenancemodeuserid = null, failedloginattemptsalert = true, failedloginthresholdcount = 3, temppincodeexpires = 10, mobileauthenticationoption = " & opt)
     End Sub
 
     Public Sub Seed()

@@ -443,7 +443,8 @@ Partial Class preferences_default
             End If
 
             ' All secrets copied from Session into controls are dropped here. From now on the page
-            ' holds them only in the rendered fields and ViewState.
+            ' holds them only in the rendered fields and ViewState. For an impersonating administrator,
+            ' the two PINs go back into Session below.
             Session.Remove("SeparatePassword")
             Session.Remove("ScramblePadPin")
             Session.Remove("MobileAccessPin")
@@ -455,7 +456,9 @@ Partial Class preferences_default
                 RadTabStrip1.FindTabByText("Browser Extension").Enabled = False
                 RadTabStrip1.FindTabByText("Remote Session Launcher").Enabled = False
                 ' This masking runs after the PINs were loaded, so an impersonating administrator
-                ' sees only the PIN length, never the digits.
+                ' sees only the PIN length, never the digits. The PINs stay in Session for the save.
+                Session("MobileAccessPin") = MobileAccessPin.Text
+                Session("ScramblePadPin") = ScramblePadPin.Text
                 If MobileAccessPin.Text <> "" Then MobileAccessPin.Text = MaskPassword(MobileAccessPin.Text)
                 If ScramblePadPin.Text <> "" Then ScramblePadPin.Text = MaskPassword(ScramblePadPin.Text)
             End If
@@ -637,12 +640,17 @@ Partial Class preferences_default
 
         If ValidateScrambleDetails() Then
 
+            ' An impersonating administrator sees the PINs masked: a box that still holds its mask
+            ' keeps the stored PIN.
+            Dim ScramblePadPinValue As String = If(Session("ImpersonatingUser") = "True" AndAlso ScramblePadPin.Text = MaskPassword(Session("ScramblePadPin")), Session("ScramblePadPin"), ScramblePadPin.Text)
+            Dim MobileAccessPinValue As String = If(Session("ImpersonatingUser") = "True" AndAlso MobileAccessPin.Text = MaskPassword(Session("MobileAccessPin")), Session("MobileAccessPin"), MobileAccessPin.Text)
+
             ' The PIN is stored before the OTP-key check, so it is saved even when the rest of the
             ' preferences are not.
             If ScramblePadPin.Text = "" Then
                 UpdateScramblePadPin("", Session("UserID"))
             Else
-                UpdateScramblePadPin(ScramblePadPin.Text, Session("UserID"))
+                UpdateScramblePadPin(ScramblePadPinValue, Session("UserID"))
             End If
 
             ' Turning stickiness off also clears any search term already kept in Session.
@@ -683,7 +691,7 @@ Partial Class preferences_default
                                   Session("GoogleTFSecretKey"),
                                   MobileHomePage.SelectedValue,
                                   CType(MobileMaxRecords.Text, Integer),
-                                  MobileAccessPin.Text,
+                                  MobileAccessPinValue,
                                   SecurIDUserID.Text,
                                   TempPinCodeEmailAddress.Text,
                                   SortPasswordListGrids.SelectedValue,

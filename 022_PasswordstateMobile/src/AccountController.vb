@@ -308,19 +308,19 @@ Public Class AccountController
                             dbHelperDataReaderMain.Dispose()
                         End Using
 
-                        If UserLoggedIn = False Then
-
-                            Session("UserID") = UserID
-                            Session("FirstName") = "Unknown"
-                            Session("Surname") = "Unknown"
-
-                            Common.AddAuditing("Login Attempt Failed", "Failed 'Mobile' login attempt for UserID '" + UserID + "' from the IP Address '" + IPAddress + "'. This UserID is not currently recorded in the database.", 0, 0, 1)
-                            objJsonResponse.Message = "Incorrect Login Details. Please try again."
-                            Common.SendFailedLoginAttemptAlert(UserID, "Mobile Client")
-
-                        End If
-
                     End While
+
+                    If UserLoggedIn = False Then
+
+                        Session("UserID") = UserID
+                        Session("FirstName") = "Unknown"
+                        Session("Surname") = "Unknown"
+
+                        Common.AddAuditing("Login Attempt Failed", "Failed 'Mobile' login attempt for UserID '" + UserID + "' from the IP Address '" + IPAddress + "'. This UserID is not currently recorded in the database.", 0, 0, 1)
+                        objJsonResponse.Message = "Incorrect Login Details. Please try again."
+                        Common.SendFailedLoginAttemptAlert(UserID, "Mobile Client")
+
+                    End If
 
                     dbHelperDataReader.Dispose()
                 End Using
@@ -556,19 +556,19 @@ Public Class AccountController
                             dbHelperDataReaderMain.Dispose()
                         End Using
 
-                        If UserLoggedIn = False Then
-
-                            Session("UserID") = UserID
-                            Session("FirstName") = "Unknown"
-                            Session("Surname") = "Unknown"
-
-                            Common.AddAuditing("Login Attempt Failed", "Failed 'Mobile' login attempt for UserID '" + UserID + "' from the IP Address '" + IPAddress + "' (no domain prefix specified by user). This UserID is not currently recorded in the database.", 0, 0, 1)
-                            objJsonResponse.Message = "Incorrect Login Details. Please try again."
-                            Common.SendFailedLoginAttemptAlert(UserID, "Mobile Client")
-
-                        End If
-
                     End While
+
+                    If UserLoggedIn = False Then
+
+                        Session("UserID") = UserID
+                        Session("FirstName") = "Unknown"
+                        Session("Surname") = "Unknown"
+
+                        Common.AddAuditing("Login Attempt Failed", "Failed 'Mobile' login attempt for UserID '" + UserID + "' from the IP Address '" + IPAddress + "' (no domain prefix specified by user). This UserID is not currently recorded in the database.", 0, 0, 1)
+                        objJsonResponse.Message = "Incorrect Login Details. Please try again."
+                        Common.SendFailedLoginAttemptAlert(UserID, "Mobile Client")
+
+                    End If
 
                     dbHelperDataReader.Dispose()
                 End Using
@@ -792,20 +792,20 @@ Public Class AccountController
                         dbHelperDataReaderMain.Dispose()
                     End Using
 
-                    If UserLoggedIn = False Then
-
-                        Session("UserID") = ADDomainNetBIOS
-                        Session("FirstName") = "Unknown"
-                        Session("Surname") = "Unknown"
-
-                        objJsonResponse.Success = False
-                        Common.AddAuditing("Login Attempt Failed", "Failed 'Mobile' login attempt for UserID '" + ADDomainNetBIOS + "' from the IP Address '" + IPAddress + "'. This UserID is not currently recorded in the database.", 0, 0, 1)
-                        objJsonResponse.Message = "Incorrect Login Details. Please try again."
-                        Common.SendFailedLoginAttemptAlert(ADDomainNetBIOS, "Mobile Client")
-
-                    End If
-
                 End While
+
+                If UserLoggedIn = False Then
+
+                    Session("UserID") = ADDomainNetBIOS
+                    Session("FirstName") = "Unknown"
+                    Session("Surname") = "Unknown"
+
+                    objJsonResponse.Success = False
+                    Common.AddAuditing("Login Attempt Failed", "Failed 'Mobile' login attempt for UserID '" + ADDomainNetBIOS + "' from the IP Address '" + IPAddress + "'. This UserID is not currently recorded in the database.", 0, 0, 1)
+                    objJsonResponse.Message = "Incorrect Login Details. Please try again."
+                    Common.SendFailedLoginAttemptAlert(ADDomainNetBIOS, "Mobile Client")
+
+                End If
 
                 dbHelperDataReader.Dispose()
             End Using

@@ -448,7 +448,7 @@ Partial Class passwords_hosts_default
                 Dim arrFilters2() As String = data2.Split(","c)
 
                 For Each item As String In arrFilters2
-                    OperatingSystems.FindItemByText(item).Checked = True
+                    If OperatingSystems.FindItemByText(item) IsNot Nothing Then OperatingSystems.FindItemByText(item).Checked = True
                 Next
 
                 Dim checkedItems As IList(Of RadComboBoxItem) = OperatingSystems.CheckedItems

@@ -56,6 +56,15 @@ Public Class ADAndSecurIDTests
         Dim phone As New Phone()
         Assert.Contains(Success, phone.Login("/Account/LoginAD", "UserID", MobileApi.ADUser, "Password", MobileApi.ADPassword))
         Assert.Contains("passwordlists", phone.Get("/"))
+        ' Without the prefix, under a default domain the user is not in: no failure is counted for that domain.
+        Database.Execute("update systemsettings set formsbasedauthentication = false")
+        Database.Execute("insert into addomains (addomainnetbios, defaultdomain) values ('FIRST', true)")
+        Dim failures = Function() CLng(Database.Execute("select count(*) from auditing where activity = 'Login Attempt Failed' and description like '%jdoe'' from the IP%not currently recorded%'"))
+        Dim before = failures()
+        answer = New Phone().Login("/Account/LoginAD", "UserID", "jdoe", "Password", MobileApi.ADPassword)
+        Database.Execute("delete from addomains where addomainnetbios = 'FIRST'")
+        Assert.Contains(Success, answer)
+        Assert.Equal(before, failures())
     End Sub
 
     <Fact>

@@ -42,6 +42,24 @@ Public Class MobileTests
         Assert.Equal(HttpStatusCode.OK, phone.Status)
     End Sub
 
+    ''' <summary>Without forms-based sign-in, a user of a domain other than the default gives no prefix: no failure is counted for the default domain.</summary>
+    <Fact>
+    Public Sub AUserOfAnotherDomainLogsInWithoutThePrefix()
+        Database.Execute("update systemsettings set formsbasedauthentication = false")
+        Database.Execute("delete from addomains where addomainnetbios in ('FIRST', 'SECOND')")
+        Database.Execute("delete from useraccounts where userid = $1", "SECOND\" & User)
+        Database.Execute("insert into addomains (addomainnetbios, defaultdomain) values ('FIRST', true), ('SECOND', false)")
+        Database.Execute("insert into useraccounts (userid, firstname, surname, enabled, mobilehomepage, mobilemaxrecords, cultureinfo, mobileaccesspin, temppincodeemailaddress) values ($1, 'Se', 'Cond', true, 'L', 50, 'en-US', $2, $3)",
+                         "SECOND\" & User, Encrypt("SECOND\" & User & "¿1234"), Encrypt("SECOND\" & User & "¿mo@security.test"))
+        Dim failures = Function() CLng(Database.Execute("select count(*) from auditing where activity = 'Login Attempt Failed' and description like '%' || $1 || ''' from the IP%not currently recorded%'", User))
+        Dim before = failures()
+        Assert.Contains(Success, New Phone().Login("/Account/Login", "UserID", User, "PinNumber", "1234"))
+        Assert.Contains(Success, New Phone().Login("/Account/InitiateEmailPinCode", "UserID", User))
+        Assert.Equal(before, failures())
+        Database.Execute("delete from useraccounts where userid = $1", "SECOND\" & User)
+        Database.Execute("delete from addomains where addomainnetbios in ('FIRST', 'SECOND')")
+    End Sub
+
     <Fact>
     Public Sub LogOffEndsTheSession()
         Dim phone = LoggedIn()

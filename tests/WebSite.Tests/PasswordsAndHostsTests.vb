@@ -36,6 +36,10 @@ Public Class PasswordsAndHostsTests
         Dim page As String = browser.PostBack("/passwords/hosts/default.aspx", "SearchButton", "HostName", name, "HostTypes", CStr(Database.Scalar("SELECT hosttypeid FROM hosttypes WHERE hosttype = 'Linux'")))
         Assert.Contains(name, page)
         Assert.DoesNotContain(name & "-win", page)
+        ' An operating system searched for, then gone from the list when the host type changes, is left out of the filter on sort.
+        browser.PostBack("/passwords/hosts/default.aspx", "SearchButton", "HostName", name, "OperatingSystems", "Debian")
+        browser.PostBack("/passwords/hosts/default.aspx", "HostTypes", "HostTypes", CStr(Database.Scalar("SELECT hosttypeid FROM hosttypes WHERE hosttype = 'Windows'")))
+        Assert.Contains(name, browser.PostBack("/passwords/hosts/default.aspx", "RadGrid1", "__EVENTARGUMENT", "Sort$HostName"))
     End Sub
 
     <Theory>

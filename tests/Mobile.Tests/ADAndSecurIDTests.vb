@@ -59,12 +59,11 @@ Public Class ADAndSecurIDTests
         ' Without the prefix, under a default domain the user is not in: no failure is counted for that domain.
         Database.Execute("update systemsettings set formsbasedauthentication = false")
         Database.Execute("insert into addomains (addomainnetbios, defaultdomain) values ('FIRST', true)")
-        Dim failures = Function() CLng(Database.Execute("select count(*) from auditing where activity = 'Login Attempt Failed' and description like '%jdoe'' from the IP%not currently recorded%'"))
-        Dim before = failures()
+        Dim before = UnrecordedLoginFailures("jdoe")
         answer = New Phone().Login("/Account/LoginAD", "UserID", "jdoe", "Password", MobileApi.ADPassword)
         Database.Execute("delete from addomains where addomainnetbios = 'FIRST'")
         Assert.Contains(Success, answer)
-        Assert.Equal(before, failures())
+        Assert.Equal(before, UnrecordedLoginFailures("jdoe"))
     End Sub
 
     <Fact>

@@ -51,11 +51,10 @@ Public Class MobileTests
         Database.Execute("insert into addomains (addomainnetbios, defaultdomain) values ('FIRST', true), ('SECOND', false)")
         Database.Execute("insert into useraccounts (userid, firstname, surname, enabled, mobilehomepage, mobilemaxrecords, cultureinfo, mobileaccesspin, temppincodeemailaddress) values ($1, 'Se', 'Cond', true, 'L', 50, 'en-US', $2, $3)",
                          "SECOND\" & User, Encrypt("SECOND\" & User & "¿1234"), Encrypt("SECOND\" & User & "¿mo@security.test"))
-        Dim failures = Function() CLng(Database.Execute("select count(*) from auditing where activity = 'Login Attempt Failed' and description like '%' || $1 || ''' from the IP%not currently recorded%'", User))
-        Dim before = failures()
+        Dim before = UnrecordedLoginFailures(User)
         Assert.Contains(Success, New Phone().Login("/Account/Login", "UserID", User, "PinNumber", "1234"))
         Assert.Contains(Success, New Phone().Login("/Account/InitiateEmailPinCode", "UserID", User))
-        Assert.Equal(before, failures())
+        Assert.Equal(before, UnrecordedLoginFailures(User))
         Database.Execute("delete from useraccounts where userid = $1", "SECOND\" & User)
         Database.Execute("delete from addomains where addomainnetbios in ('FIRST', 'SECOND')")
     End Sub

@@ -110,6 +110,11 @@ Public Module Database
                 "maintenancemodeuserid = null, failedloginattemptsalert = true, failedloginthresholdcount = 3, temppincodeexpires = 10, mobileauthenticationoption = " & opt)
     End Sub
 
+    ''' <summary>The audited failed logins of this user ID, with any domain prefix, as a user ID the database does not hold.</summary>
+    Public Function UnrecordedLoginFailures(userID As String) As Long
+        Return CLng(Execute("select count(*) from auditing where activity = 'Login Attempt Failed' and description like '%' || $1 || ''' from the IP%not currently recorded%'", userID))
+    End Function
+
     Public Sub Seed()
         Settings()
         Execute("delete from useraccounts where userid = $1", User)
